@@ -1,0 +1,68 @@
+Imports DataAccessLayer
+
+Public Class ExceptionProjectNIDLayer
+    Inherits ObjectLayer(Of ExceptionProjectNID)
+    Implements IDisposable
+
+    ''' <summary>
+    ''' Delete is soft. The row stays and gets MW_Validation 2 with the modified date and modifier.
+    ''' Add starts rows at 1, and Edit keeps the caller's value.
+    ''' </summary>
+    Overrides Sub Save(Action As ObjectControl)
+        Try
+            If Action = ObjectControl.Delete Then
+                ' Replaces the caller's object with the stored row, so any other edits in it are
+                ' dropped. An ID with no row leaves PropertyObject as Nothing, and the next line
+                ' throws.
+                PropertyObject = (From x In Db.ExceptionProjectNIDs Where x.ID = PropertyObject.ID).FirstOrDefault
+                PropertyObject.MW_Validation = 2
+                PropertyObject.ModifiedDate = GeneralObject.Today()
+                PropertyObject.Modifier = UserTableID
+
+                ' Returning here skips MyBase.Save, so Delete never removes the row.
+                Db.SubmitChanges()
+                Return
+            End If
+            If Action = ObjectControl.Add Then
+                PropertyObject.MW_Validation = 1
+            End If
+            MyBase.Save(Action)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+
+    Public Sub New()
+        MyBase.New(0, "ExceptionProjectNID")
+    End Sub
+    Public Sub New(PUserID As Integer)
+        MyBase.New(PUserID, "ExceptionProjectNID")
+    End Sub
+
+    Public Sub New(i As Integer, PUserID As Integer)
+        MyBase.New(i, "ExceptionProjectNID", PUserID)
+    End Sub
+
+
+#Region "IDisposable Support"
+    Private disposedValue As Boolean ' To detect redundant calls
+
+    ' IDisposable
+    Protected Overridable Sub Dispose(disposing As Boolean)
+        If Not Me.disposedValue Then
+            If disposing Then
+            End If
+        End If
+        Me.disposedValue = True
+    End Sub
+
+    ' This code added by Visual Basic to correctly implement the disposable pattern.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ' Do not change this code.  Put cleanup code in Dispose(disposing As Boolean) above.
+        Dispose(True)
+        GC.SuppressFinalize(Me)
+    End Sub
+#End Region
+
+End Class

@@ -1,0 +1,2 @@
+Partial Public Class BI_ElectionDefect
+End Class

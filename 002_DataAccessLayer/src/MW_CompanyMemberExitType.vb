@@ -1,0 +1,3 @@
+Partial Public Class MW_CompanyMemberExitType
+
+End Class

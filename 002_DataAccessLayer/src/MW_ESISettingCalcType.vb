@@ -1,0 +1,127 @@
+Imports System.Data.Linq.Mapping
+Imports System.ComponentModel
+Imports System.Data.Linq
+
+<Table(Name:="dbo.MW_ESISettingCalcType")>  _
+Partial Public Class MW_ESISettingCalcType
+    Implements INotifyPropertyChanging, INotifyPropertyChanged
+	
+	''' <summary>
+	''' One shared instance with an empty property name serves every change notice, so no argument
+	''' object is allocated per setter call.
+	''' </summary>
+	Private Shared emptyChangingEventArgs As PropertyChangingEventArgs = New PropertyChangingEventArgs(String.Empty)
+	
+	Private _ID As Short
+	
+	Private _Description As String
+	
+	Private _ESISanadSettings As EntitySet(Of ESISanadSetting)
+	
+    #Region "Extensibility Method Definitions"
+    Partial Private Sub OnLoaded()
+    End Sub
+    Partial Private Sub OnValidate(action As ChangeAction)
+    End Sub
+    Partial Private Sub OnCreated()
+    End Sub
+    Partial Private Sub OnIDChanging(value As Short)
+    End Sub
+    Partial Private Sub OnIDChanged()
+    End Sub
+    Partial Private Sub OnDescriptionChanging(value As String)
+    End Sub
+    Partial Private Sub OnDescriptionChanged()
+    End Sub
+    #End Region
+	
+	Public Sub New()
+		MyBase.New
+		' These callbacks keep both sides in step. Adding a setting to this collection points its
+		' MW_ESISettingCalcType1 here, and removing it clears that reference.
+		Me._ESISanadSettings = New EntitySet(Of ESISanadSetting)(AddressOf Me.attach_ESISanadSettings, AddressOf Me.detach_ESISanadSettings)
+		OnCreated
+	End Sub
+	
+	''' <summary>
+	''' The key is not database-generated, so the caller sets it before insert. A smallint holds
+	''' -32768 to 32767.
+	''' </summary>
+	<Column(Storage:="_ID", DbType:="SmallInt NOT NULL", IsPrimaryKey:=true)>  _
+	Public Property ID() As Short
+		Get
+			Return Me._ID
+		End Get
+		Set
+			If ((Me._ID = value)  _
+						= false) Then
+				Me.OnIDChanging(value)
+				' Raised before the field is written, so a listening change tracker can still read
+				' the old value. An equal value skips every notice.
+				Me.SendPropertyChanging
+				Me._ID = value
+				Me.SendPropertyChanged("ID")
+				Me.OnIDChanged
+			End If
+		End Set
+	End Property
+	
+	<Column(Storage:="_Description", DbType:="NVarChar(250)")>  _
+	Public Property Description() As String
+		Get
+			Return Me._Description
+		End Get
+		Set
+			' Nothing and an empty string count as different values here.
+			If (String.Equals(Me._Description, value) = false) Then
+				Me.OnDescriptionChanging(value)
+				Me.SendPropertyChanging
+				Me._Description = value
+				Me.SendPropertyChanged("Description")
+				Me.OnDescriptionChanged
+			End If
+		End Set
+	End Property
+	
+	<Association(Name:="MW_ESISettingCalcType_ESISanadSetting", Storage:="_ESISanadSettings", ThisKey:="ID", OtherKey:="MW_ESISettingCalcType")>  _
+	Public Property ESISanadSettings() As EntitySet(Of ESISanadSetting)
+		Get
+			Return Me._ESISanadSettings
+		End Get
+		Set
+			Me._ESISanadSettings.Assign(value)
+		End Set
+	End Property
+	
+	Public Event PropertyChanging As PropertyChangingEventHandler Implements INotifyPropertyChanging.PropertyChanging
+	
+	Public Event PropertyChanged As PropertyChangedEventHandler Implements INotifyPropertyChanged.PropertyChanged
+	
+	Protected Overridable Sub SendPropertyChanging()
+		If ((Not (Me.PropertyChangingEvent)  _
+					Is Nothing) _
+					= true) Then
+			RaiseEvent PropertyChanging(Me, emptyChangingEventArgs)
+		End If
+	End Sub
+	
+	Protected Overridable Sub SendPropertyChanged(ByVal propertyName As [String])
+		If ((Not (Me.PropertyChangedEvent)  _
+					Is Nothing) _
+					= true) Then
+			RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs(propertyName))
+		End If
+	End Sub
+	
+	Private Sub attach_ESISanadSettings(ByVal entity As ESISanadSetting)
+		' Marks this row as changing before the related setting is repointed.
+		Me.SendPropertyChanging
+		entity.MW_ESISettingCalcType1 = Me
+	End Sub
+	
+	Private Sub detach_ESISanadSettings(ByVal entity As ESISanadSetting)
+		Me.SendPropertyChanging
+		entity.MW_ESISettingCalcType1 = Nothing
+	End Sub
+	
+End Class

@@ -1,0 +1,54 @@
+''' <summary>
+''' Row values for a detail entry under a BI_CondemnationKhande record.
+''' </summary>
+Public Class BI_CondemnationKhandeDetailEntity
+    Private M_TbName As String = "dbo.BI_CondemnationKhandeDetail"
+    Public Property TbName() As String
+        Get
+            Return M_TbName
+        End Get
+        Set(ByVal value As String)
+            M_TbName = value
+        End Set
+    End Property
+    Private M_ID As Int32
+    Public Property ID() As Int32
+        Get
+            Return M_ID
+        End Get
+        Set(ByVal value As Int32)
+            M_ID = value
+        End Set
+    End Property
+    Private M_Description As String
+    Public Property Description() As String
+        Get
+            Return M_Description
+        End Get
+        Set(ByVal value As String)
+            M_Description = value
+        End Set
+    End Property
+    Private M_EntityCode As String
+    Public Property EntityCode() As String
+        Get
+            Return M_EntityCode
+        End Get
+        Set(ByVal value As String)
+            M_EntityCode = value
+        End Set
+    End Property
+    ''' <summary>
+    ''' ID of the parent BI_CondemnationKhande row. The metadata class flags this column as a
+    ''' foreign key and shows it in the grid.
+    ''' </summary>
+    Private M_BI_CondemnationKhande As Int32
+    Public Property BI_CondemnationKhande() As Int32
+        Get
+            Return M_BI_CondemnationKhande
+        End Get
+        Set(ByVal value As Int32)
+            M_BI_CondemnationKhande = value
+        End Set
+    End Property
+End Class

@@ -1,0 +1,85 @@
+''' <summary>
+''' Column metadata for the BI_CondemnationKhande lookup. It has two grid columns, Description and
+''' EntityCode, and ID is kept out of the grid.
+''' </summary>
+Public Class BI_CondemnationKhande
+
+    Inherits BaseDataInfo
+    Private M_ID As New ClsColumn
+    Public Property ID() As ClsColumn
+        Get
+            Return M_ID
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_ID = value
+        End Set
+    End Property
+    Private M_Description As New ClsColumn
+    Public Property Description() As ClsColumn
+        Get
+            Return M_Description
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_Description = value
+        End Set
+    End Property
+    Private M_EntityCode As New ClsColumn
+    Public Property EntityCode() As ClsColumn
+        Get
+            Return M_EntityCode
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_EntityCode = value
+        End Set
+    End Property
+
+
+    ''' <summary>
+    ''' Defaults first, then SetSetting. The later call decides ID's final visibility (True) and
+    ''' grid flag (False).
+    ''' </summary>
+    Public Sub New()
+
+        With ID
+            .ColEngName = "ID"
+            .ColFrsName = "ID"
+
+            .Visible = False
+
+            .DefineType = "numeric"
+            .IsForignKey = False
+        End With
+
+        With Description
+            .ColEngName = "Description"
+            .ColFrsName = "عنوان"
+            .ShowInGrid = True
+            .Visible = True
+
+            .DefineType = "string"
+            .IsForignKey = False
+        End With
+
+        With EntityCode
+            .ColEngName = "EntityCode"
+            .ColFrsName = "کد"
+            .ShowInGrid = True
+            .Visible = True
+
+            .DefineType = "string"
+            .IsForignKey = False
+        End With
+
+        ' Must stay after the With blocks so its ID settings are the ones left in place.
+        SetSetting()
+    End Sub
+
+
+    Private Sub SetSetting()
+        Me.ID.ShowInGrid = False
+
+        Me.ID.Visible = True
+
+    End Sub
+
+End Class

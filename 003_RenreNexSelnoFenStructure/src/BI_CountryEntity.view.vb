@@ -1,0 +1,84 @@
+''' <summary>
+''' Column metadata for the country lookup. It has no foreign keys, and Description and EntityCode
+''' are the grid columns.
+''' </summary>
+Public Class BI_Country
+
+    Inherits BaseDataInfo
+    Private M_ID As New ClsColumn
+    Public Property ID() As ClsColumn
+        Get
+            Return M_ID
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_ID = value
+        End Set
+    End Property
+    Private M_Description As New ClsColumn
+    Public Property Description() As ClsColumn
+        Get
+            Return M_Description
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_Description = value
+        End Set
+    End Property
+    Private M_EntityCode As New ClsColumn
+    Public Property EntityCode() As ClsColumn
+        Get
+            Return M_EntityCode
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_EntityCode = value
+        End Set
+    End Property
+
+
+    ''' <summary>
+    ''' Defaults first, then SetSetting, which leaves ID visible but out of the grid.
+    ''' </summary>
+    Public Sub New()
+
+        With ID
+            .ColEngName = "ID"
+            .ColFrsName = "ID"
+
+            .Visible = False
+
+            .DefineType = "numeric"
+            .IsForignKey = False
+        End With
+
+        With Description
+            .ColEngName = "Description"
+            .ColFrsName = "عنوان"
+            .ShowInGrid = True
+            .Visible = True
+
+            .DefineType = "string"
+            .IsForignKey = False
+        End With
+
+        With EntityCode
+            .ColEngName = "EntityCode"
+            .ColFrsName = "کد"
+            .ShowInGrid = True
+            .Visible = True
+
+            .DefineType = "string"
+            .IsForignKey = False
+        End With
+
+        ' Must stay after the With blocks so the ID override is what remains.
+        SetSetting()
+    End Sub
+
+
+    Private Sub SetSetting()
+        Me.ID.ShowInGrid = False
+
+        Me.ID.Visible = True
+
+    End Sub
+
+End Class

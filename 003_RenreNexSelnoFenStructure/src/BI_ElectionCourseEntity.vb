@@ -1,0 +1,114 @@
+Imports System
+
+''' <summary>
+''' Record for one row of dbo.BI_ElectionCourse. ID is an Integer here, not a Short.
+''' </summary>
+Public Class BI_ElectionCourseEntity
+	Private M_TbName As String = "dbo.BI_ElectionCourse"
+	Public Property TbName() As String
+		Get
+			Return M_TbName
+		End Get
+		Set(ByVal value As String)
+			M_TbName = value
+		End Set
+	End Property
+	Private M_ID As Integer
+	Public Property ID() As Integer
+		Get
+			Return M_ID
+		End Get
+		Set(ByVal value As Integer)
+			M_ID = value
+		End Set
+	End Property
+	Private M_Description As String
+	Public Property Description() As String
+		Get
+			Return M_Description
+		End Get
+		Set(ByVal value As String)
+			M_Description = value
+		End Set
+	End Property
+	Private M_EntityCode As String
+	Public Property EntityCode() As String
+		Get
+			Return M_EntityCode
+		End Get
+		Set(ByVal value As String)
+			M_EntityCode = value
+		End Set
+	End Property
+	''' <summary>
+	''' The date and the start and end times are plain strings. Nothing in this class parses or
+	''' compares them.
+	''' </summary>
+	Private M_ElectionCourseDate As String
+	Public Property ElectionCourseDate() As String
+		Get
+			Return M_ElectionCourseDate
+		End Get
+		Set(ByVal value As String)
+			M_ElectionCourseDate = value
+		End Set
+	End Property
+	Private M_StartTime As String
+	Public Property StartTime() As String
+		Get
+			Return M_StartTime
+		End Get
+		Set(ByVal value As String)
+			M_StartTime = value
+		End Set
+	End Property
+	Private M_EndTime As String
+	Public Property EndTime() As String
+		Get
+			Return M_EndTime
+		End Get
+		Set(ByVal value As String)
+			M_EndTime = value
+		End Set
+	End Property
+	Private M_CreatedDate As String
+	Public Property CreatedDate() As String
+		Get
+			Return M_CreatedDate
+		End Get
+		Set(ByVal value As String)
+			M_CreatedDate = value
+		End Set
+	End Property
+	''' <summary>
+	''' Modifier and Creator hold Integer values. ModifiedDate and CreatedDate are strings, like
+	''' the other dates.
+	''' </summary>
+	Private M_Modifier As Integer
+	Public Property Modifier() As Integer
+		Get
+			Return M_Modifier
+		End Get
+		Set(ByVal value As Integer)
+			M_Modifier = value
+		End Set
+	End Property
+	Private M_ModifiedDate As String
+	Public Property ModifiedDate() As String
+		Get
+			Return M_ModifiedDate
+		End Get
+		Set(ByVal value As String)
+			M_ModifiedDate = value
+		End Set
+	End Property
+	Private M_Creator As Integer
+	Public Property Creator() As Integer
+		Get
+			Return M_Creator
+		End Get
+		Set(ByVal value As Integer)
+			M_Creator = value
+		End Set
+	End Property
+End Class

@@ -1,0 +1,44 @@
+''' <summary>
+''' Plain record for dbo.BI_MemberCompanyType, with an Int32 key and two text fields.
+''' </summary>
+Public Class BI_MemberCompanyTypeEntity
+	''' <summary>
+	''' Settable default table name. Changing it redirects whatever code reads TbName.
+	''' </summary>
+	Dim M_TbName As String = "dbo.BI_MemberCompanyType"
+	Private M_ID As Int32
+	Private M_Description As String
+	Private M_EntityCode As String
+	Public Property TbName As String
+		Get
+			Return M_TbName
+		End Get
+		Set(value As String)
+			M_TbName = value
+		End Set
+	End Property
+	Public Property ID As Int32
+		Get
+			Return M_ID
+		End Get
+		Set(value As Int32)
+			M_ID = value
+		End Set
+	End Property
+	Public Property Description As String
+		Get
+			Return M_Description
+		End Get
+		Set(value As String)
+			M_Description = value
+		End Set
+	End Property
+	Public Property EntityCode As String
+		Get
+			Return M_EntityCode
+		End Get
+		Set(value As String)
+			M_EntityCode = value
+		End Set
+	End Property
+End Class

@@ -1,0 +1,229 @@
+Imports System
+''' <summary>
+''' Holds the values of one dbo.BI_NIDExtraInformationType row: title and code plus audit fields.
+''' </summary>
+Public Class BI_NIDExtraInformationTypeEntity
+    ''' <summary>
+    ''' The default table name includes the dbo schema. The setter replaces it for this instance
+    ''' only.
+    ''' </summary>
+    Private M_TbName As String = "dbo.BI_NIDExtraInformationType"
+    Public Property TbName() As String
+        Get
+            Return M_TbName
+        End Get
+        Set(ByVal value As String)
+            M_TbName = value
+        End Set
+    End Property
+    Private M_ID As Integer
+    Public Property ID() As Integer
+        Get
+            Return M_ID
+        End Get
+        Set(ByVal value As Integer)
+            M_ID = value
+        End Set
+    End Property
+    Private M_Description As String
+    Public Property Description() As String
+        Get
+            Return M_Description
+        End Get
+        Set(ByVal value As String)
+            M_Description = value
+        End Set
+    End Property
+    Private M_EntityCode As String
+    Public Property EntityCode() As String
+        Get
+            Return M_EntityCode
+        End Get
+        Set(ByVal value As String)
+            M_EntityCode = value
+        End Set
+    End Property
+    ''' <summary>
+    ''' Dates are kept as plain strings; this record enforces no format.
+    ''' </summary>
+    Private M_CreatedDate As String
+    Public Property CreatedDate() As String
+        Get
+            Return M_CreatedDate
+        End Get
+        Set(ByVal value As String)
+            M_CreatedDate = value
+        End Set
+    End Property
+    ''' <summary>
+    ''' Until set, Modifier and Creator are 0 and the String fields are Nothing, so an unfilled
+    ''' record shows 0 and Nothing rather than an error.
+    ''' </summary>
+    Private M_Modifier As Integer
+    Public Property Modifier() As Integer
+        Get
+            Return M_Modifier
+        End Get
+        Set(ByVal value As Integer)
+            M_Modifier = value
+        End Set
+    End Property
+    Private M_ModifiedDate As String
+    Public Property ModifiedDate() As String
+        Get
+            Return M_ModifiedDate
+        End Get
+        Set(ByVal value As String)
+            M_ModifiedDate = value
+        End Set
+    End Property
+    Private M_Creator As Integer
+    Public Property Creator() As Integer
+        Get
+            Return M_Creator
+        End Get
+        Set(ByVal value As Integer)
+            M_Creator = value
+        End Set
+    End Property
+End Class
+''' <summary>
+''' Column map for BI_NIDExtraInformationType. Every ClsColumn exists before New runs, because the
+''' field initializers create them.
+''' </summary>
+Public Class BI_NIDExtraInformationType
+    Inherits BaseDataInfo
+    Private M_ID As New ClsColumn
+    Private M_Description As New ClsColumn
+    Private M_EntityCode As New ClsColumn
+    Private M_CreatedDate As New ClsColumn
+    Private M_Modifier As New ClsColumn
+    Private M_ModifiedDate As New ClsColumn
+    Private M_Creator As New ClsColumn
+    ''' <summary>
+    ''' Assigning a new ClsColumn through any setter drops the captions, type and flags set in New.
+    ''' </summary>
+    Public Property ID() As ClsColumn
+        Get
+            Return M_ID
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_ID = value
+        End Set
+    End Property
+    Public Property Description() As ClsColumn
+        Get
+            Return M_Description
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_Description = value
+        End Set
+    End Property
+    Public Property EntityCode() As ClsColumn
+        Get
+            Return M_EntityCode
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_EntityCode = value
+        End Set
+    End Property
+    Public Property CreatedDate() As ClsColumn
+        Get
+            Return M_CreatedDate
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_CreatedDate = value
+        End Set
+    End Property
+    Public Property Modifier() As ClsColumn
+        Get
+            Return M_Modifier
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_Modifier = value
+        End Set
+    End Property
+    Public Property ModifiedDate() As ClsColumn
+        Get
+            Return M_ModifiedDate
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_ModifiedDate = value
+        End Set
+    End Property
+    Public Property Creator() As ClsColumn
+        Get
+            Return M_Creator
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_Creator = value
+        End Set
+    End Property
+    ''' <summary>
+    ''' Sets captions, types and flags for each column, then calls SetSetting last so its ID values
+    ''' are the ones that remain.
+    ''' </summary>
+    Public Sub New()
+        With ID
+            .ColEngName = "ID"
+            .ColFrsName = "ID"
+            .Visible = False
+            .DefineType = "numeric"
+            .IsForignKey = False
+        End With
+        With Description
+            .ColEngName = "Description"
+            .ColFrsName = "عنوان"
+            .Visible = True
+            .ShowInGrid = True
+            .DefineType = "string"
+            .IsForignKey = False
+        End With
+        With EntityCode
+            .ColEngName = "EntityCode"
+            .ColFrsName = "کد"
+            .Visible = True
+            .ShowInGrid = True
+            .DefineType = "string"
+            .IsForignKey = False
+        End With
+        ' CreatedDate, Modifier, ModifiedDate and Creator keep their English names as captions and
+        ' set no ShowInGrid, so ClsColumn's default applies.
+        With CreatedDate
+            .ColEngName = "CreatedDate"
+            .ColFrsName = "CreatedDate"
+            .Visible = True
+            .DefineType = "string"
+            .IsForignKey = False
+        End With
+        With Modifier
+            .ColEngName = "Modifier"
+            .ColFrsName = "Modifier"
+            .Visible = True
+            .DefineType = "numeric"
+            .IsForignKey = False
+        End With
+        With ModifiedDate
+            .ColEngName = "ModifiedDate"
+            .ColFrsName = "ModifiedDate"
+            .Visible = True
+            .DefineType = "string"
+            .IsForignKey = False
+        End With
+        With Creator
+            .ColEngName = "Creator"
+            .ColFrsName = "Creator"
+            .Visible = True
+            .DefineType = "numeric"
+            .IsForignKey = False
+        End With
+        SetSetting()
+    End Sub
+    ''' <summary>
+    ''' Runs after New's With blocks, so ID finishes Visible = True and out of the grid.
+    ''' </summary>
+    Private Sub SetSetting()
+        ID.ShowInGrid = False
+        ID.Visible = True
+    End Sub
+End Class

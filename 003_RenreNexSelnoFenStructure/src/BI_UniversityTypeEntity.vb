@@ -1,0 +1,57 @@
+Imports System.Data.OleDb
+Imports System.Data.SqlClient
+
+''' <summary>
+''' Plain row holder for dbo.BI_UniversityType. ID is a Short, so values are limited to
+''' -32768..32767. An unassigned ID reads 0 and the strings read Nothing.
+''' </summary>
+Public Class BI_UniversityTypeEntity
+
+    Private M_TbName As String = "dbo.BI_UniversityType"
+
+    Property TbName() As String
+        Get
+            Return M_TbName
+        End Get
+
+        Set(ByVal value As String)
+            M_TbName = value
+        End Set
+    End Property
+    Private M_ID As Short
+
+    Property ID() As Short
+        Get
+            Return M_ID
+        End Get
+
+        Set(ByVal value As Short)
+            M_ID = value
+        End Set
+    End Property
+
+    Private M_Description As String
+
+    Property Description() As String
+        Get
+            Return M_Description
+        End Get
+
+        Set(ByVal value As String)
+            M_Description = value
+        End Set
+    End Property
+
+    Private M_EntityCode As String
+
+    Property EntityCode() As String
+        Get
+            Return M_EntityCode
+        End Get
+
+        Set(ByVal value As String)
+            M_EntityCode = value
+        End Set
+    End Property
+
+End Class

@@ -1,0 +1,97 @@
+''' <summary>
+''' Plain record for one row. TbName defaults to the dbo-qualified table name and can be reset
+''' per instance.
+''' </summary>
+Public Class MW_DutyEntity
+    Public Sub New()
+    End Sub
+
+#Region "Properties"
+
+    Public Property TbName As String = "dbo.MW_Duty"
+    ''' <summary>
+    ''' Int16 ID, range -32768..32767.
+    ''' </summary>
+    Public Property ID As Int16
+    Public Property Description As String
+
+#End Region
+
+End Class
+
+''' <summary>
+''' Column metadata for the table, filled in by the constructor.
+''' </summary>
+Public Class MW_Duty
+    Inherits BaseDataInfo
+
+#Region "Declare"
+
+    Private M_ID As New ClsColumn
+    Private M_Description As New ClsColumn
+
+#End Region
+
+#Region "Properties"
+    Public Property ID() As ClsColumn
+        Get
+            Return M_ID
+        End Get
+        Set(ByVal value As ClsColumn)
+            ' A ClsColumn assigned here replaces the configured one, losing its captions and
+            ' flags.
+            M_ID = value
+        End Set
+    End Property
+    Public Property Description() As ClsColumn
+        Get
+            Return M_Description
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_Description = value
+        End Set
+    End Property
+
+#End Region
+
+#Region "initialize SetSetting"
+    Public Sub New()
+
+        With ID
+            .ColEngName = "ID"
+            .ColFrsName = "ID"
+            .Visible = False
+            .DefineType = "numeric"
+            .IsForignKey = False
+        End With
+
+        With Description
+            .ColEngName = "Description"
+            .ColFrsName = "عنوان"
+            .ShowInGrid = True
+            .Visible = True
+            .DefineType = "string"
+            .IsForignKey = False
+
+        End With
+
+        'Add ---------------------
+        SetSetting()
+        'Add ---------------------
+    End Sub
+
+    'Add ---------------------
+    Private Sub SetSetting()
+        ' Runs after the With blocks, so ID ends visible but hidden from the grid. Moving it
+        ' earlier lets Visible = False win.
+        ID.ShowInGrid = False
+        ID.Visible = True
+
+    End Sub
+    'Add ---------------------
+
+    'Normal:   End of Constractor
+
+#End Region
+
+End Class

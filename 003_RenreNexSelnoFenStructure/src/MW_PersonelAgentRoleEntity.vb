@@ -1,0 +1,102 @@
+''' <summary>
+''' Plain record for one row of dbo.MW_PersonelAgentRole. TbName defaults to the schema-qualified
+''' name, and its setter lets one instance point at another table.
+''' </summary>
+Public Class MW_PersonelAgentRoleEntity
+    Private M_TbName As String = "dbo.MW_PersonelAgentRole"
+    Public Property TbName() As String
+        Get
+            Return M_TbName
+        End Get
+        Set(ByVal value As String)
+            M_TbName = value
+        End Set
+    End Property
+
+    Private M_ID As Short
+    ''' <summary>
+    ''' Short limits IDs to -32768..32767, and an unset record reads 0 rather than null.
+    ''' </summary>
+    Public Property ID() As Short
+        Get
+            Return M_ID
+        End Get
+        Set(ByVal value As Short)
+            M_ID = value
+        End Set
+    End Property
+
+    Private M_Description As String
+    Public Property Description() As String
+        Get
+            Return M_Description
+        End Get
+        Set(ByVal value As String)
+            M_Description = value
+        End Set
+    End Property
+
+End Class
+
+''' <summary>
+''' Column map for the same table: one ClsColumn per record property, with ColEngName repeating the
+''' property name.
+''' </summary>
+Public Class MW_PersonelAgentRole
+    Inherits BaseDataInfo
+
+    Private M_ID As New ClsColumn
+    Public Property ID() As ClsColumn
+        Get
+            Return M_ID
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_ID = value
+        End Set
+    End Property
+
+    Private M_Description As New ClsColumn
+    Public Property Description() As ClsColumn
+        Get
+            Return M_Description
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_Description = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Field initializers create every ClsColumn before this body runs, so the With blocks never
+    ''' see Nothing.
+    ''' </summary>
+    Public Sub New()
+
+        With ID
+            .ColEngName = "ID"
+            .ColFrsName = "اعتبار"
+            .Visible = False
+            .DefineType = "numeric"
+            .IsForignKey = False
+        End With
+
+        With Description
+            .ColEngName = "Description"
+            .ColFrsName = "عنوان"
+            .ShowInGrid = True
+            .Visible = True
+            .DefineType = "string"
+            .IsForignKey = False
+        End With
+
+        SetSetting()
+
+    End Sub
+    ''' <summary>
+    ''' Runs after the With blocks, so the ID ends up Visible = True despite the False above, while
+    ''' ShowInGrid stays False.
+    ''' </summary>
+    Private Sub SetSetting()
+        ID.ShowInGrid = False
+        ID.Visible = True
+    End Sub
+End Class

@@ -1,0 +1,100 @@
+''' <summary>
+''' Plain record for one row of dbo.MW_SecureType. TbName defaults to the schema-qualified name and
+''' can be reassigned per instance.
+''' </summary>
+Public Class MW_SecureTypeEntity
+    Private M_TbName As String = "dbo.MW_SecureType"
+    Public Property TbName() As String
+        Get
+            Return M_TbName
+        End Get
+        Set(ByVal value As String)
+            M_TbName = value
+        End Set
+    End Property
+
+    Private M_ID As Integer
+    ''' <summary>
+    ''' Integer ID. An unset record reads 0, not null.
+    ''' </summary>
+    Public Property ID() As Integer
+        Get
+            Return M_ID
+        End Get
+        Set(ByVal value As Integer)
+            M_ID = value
+        End Set
+    End Property
+
+    Private M_Description As String
+    Public Property Description() As String
+        Get
+            Return M_Description
+        End Get
+        Set(ByVal value As String)
+            M_Description = value
+        End Set
+    End Property
+
+End Class
+
+''' <summary>
+''' Column map for the same table, named property for property like the record.
+''' </summary>
+Public Class MW_SecureType
+    Inherits BaseDataInfo
+
+    Private M_ID As New ClsColumn
+    Public Property ID() As ClsColumn
+        Get
+            Return M_ID
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_ID = value
+        End Set
+    End Property
+
+    Private M_Description As New ClsColumn
+    Public Property Description() As ClsColumn
+        Get
+            Return M_Description
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_Description = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Every ClsColumn exists from its field initializer before the With blocks run.
+    ''' </summary>
+    Public Sub New()
+
+        With ID
+            .ColEngName = "ID"
+            .ColFrsName = "ID"
+            .Visible = False
+            .DefineType = "numeric"
+            .IsForignKey = False
+        End With
+
+        With Description
+            .ColEngName = "Description"
+            .ColFrsName = "عنوان"
+            .ShowInGrid = True
+            .Visible = True
+            .DefineType = "string"
+            .IsForignKey = False
+        End With
+
+        SetSetting()
+
+    End Sub
+    ''' <summary>
+    ''' Runs after the With blocks, so the ID's final flags are Visible = True and ShowInGrid =
+    ''' False.
+    ''' </summary>
+    Private Sub SetSetting()
+        ID.ShowInGrid = False
+        ID.Visible = True
+    End Sub
+End Class

@@ -1,0 +1,101 @@
+''' <summary>
+''' Plain record for one row of dbo.MW_ValidatePersonelComment. TbName defaults to the
+''' schema-qualified name and can be changed per instance.
+''' </summary>
+Public Class MW_ValidatePersonelCommentEntity
+    Private M_TbName As String = "dbo.MW_ValidatePersonelComment"
+    Public Property TbName() As String
+        Get
+            Return M_TbName
+        End Get
+        Set(ByVal value As String)
+            M_TbName = value
+        End Set
+    End Property
+
+    Private M_ID As Short
+    ''' <summary>
+    ''' Short caps the ID at 32767. An unset record reads 0, so 0 cannot be told apart from no
+    ''' value.
+    ''' </summary>
+    Public Property ID() As Short
+        Get
+            Return M_ID
+        End Get
+        Set(ByVal value As Short)
+            M_ID = value
+        End Set
+    End Property
+
+    Private M_Description As String
+    Public Property Description() As String
+        Get
+            Return M_Description
+        End Get
+        Set(ByVal value As String)
+            M_Description = value
+        End Set
+    End Property
+
+End Class
+
+''' <summary>
+''' Column map for the same table, one ClsColumn per record property.
+''' </summary>
+Public Class MW_ValidatePersonelComment
+    Inherits BaseDataInfo
+
+    Private M_ID As New ClsColumn
+    Public Property ID() As ClsColumn
+        Get
+            Return M_ID
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_ID = value
+        End Set
+    End Property
+
+    Private M_Description As New ClsColumn
+    Public Property Description() As ClsColumn
+        Get
+            Return M_Description
+        End Get
+        Set(ByVal value As ClsColumn)
+            M_Description = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Every ClsColumn is created by its field initializer before this body runs, so none of them
+    ''' is Nothing here.
+    ''' </summary>
+    Public Sub New()
+
+        With ID
+            .ColEngName = "ID"
+            .ColFrsName = "اعتبار"
+            .Visible = False
+            .DefineType = "numeric"
+            .IsForignKey = False
+        End With
+
+        With Description
+            .ColEngName = "Description"
+            .ColFrsName = "عنوان"
+            .ShowInGrid = True
+            .Visible = True
+            .DefineType = "string"
+            .IsForignKey = False
+        End With
+
+        SetSetting()
+
+    End Sub
+    ''' <summary>
+    ''' Runs after the With blocks, so the ID ends Visible = True with ShowInGrid = False.
+    ''' </summary>
+    Private Sub SetSetting()
+        ID.ShowInGrid = False
+        ID.Visible = True
+    End Sub
+End Class

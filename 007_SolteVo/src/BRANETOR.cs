@@ -1,0 +1,185 @@
+using System;
+using System.Linq;
+using System.Text;
+using Intek.PcPosLibrary;
+using System.Net.Sockets;
+
+
+
+namespace SolteVo
+{
+    public class BRANETOR
+    {
+        public static string ResultPOS;
+        private void SetTextRequest(string text)
+        {
+        }
+        public ResultPos StartCommunicate(string TransactionValue, string IP, int Port)
+        {
+            ResultPOS = "";
+            ResultPos res = new ResultPos();
+            TcpClient tcpc = null;
+            System.Net.Sockets.NetworkStream stream = null;
+            string strRequest = TransactionValue.ToString();
+            var inputFields = new BTLV();
+
+            inputFields.AddEntry("PR", "000000");
+            inputFields.AddEntry("AM", strRequest);
+            inputFields.AddEntry("CU", "364");
+
+            inputFields.AddEntry("R1", "test");
+            inputFields.AddEntry("R2", "test2");
+
+            inputFields.AddEntry("T1", "title1");
+            inputFields.AddEntry("T2", "title2");
+
+            inputFields.AddEntry("SV", "");
+            inputFields.AddEntry("SG", "");
+
+            inputFields.AddEntry("AD", "");
+            inputFields.AddEntry("PD", "1");
+
+           string str = "1=500\n2=500";
+           string str1 ="تت=23\nبب=27\nکک=28";
+
+            //additional data fields: indexes
+            if (!string.IsNullOrEmpty(str))
+            {
+                string line = str.Replace("\r\n", "\n");
+                var lines = line.Split('\n');
+                foreach (var item in lines)
+                {
+                    var filed = new BTLV();
+                    var kv = item.Split('=');
+                    if (kv.Length != 2)
+                        continue;
+
+                    filed.AddEntry("AC", kv[0]);
+                    filed.AddEntry("AM", kv[1]);
+
+                    inputFields.AddEntry("ST", filed.ToString());
+                }
+            }
+
+            //additional data fields: values
+            if (!string.IsNullOrEmpty(str))
+            {
+                string lin = str1.Replace("\r\n", "\n");
+                var lines = lin.Split('\n');
+                foreach (var item in lines)
+                {
+                    var filed = new BTLV();
+                    var kv = item.Split('=');
+                    if (kv.Length != 2)
+                        continue;
+
+                    filed.AddEntry("KY", kv[0]);
+                    filed.AddEntry("VL", kv[1]);
+
+                    inputFields.AddEntry("AV", filed.ToString());
+                    inputFields.AddEntry("PV", filed.ToString());
+
+                }
+            }
+
+
+            var subsetMessage = inputFields.ToString();
+            inputFields = new BTLV();
+            inputFields.AddEntry("RQ", subsetMessage);
+            SetTextRequest(inputFields.ToString());
+
+
+            try
+            {
+                // Pads the amount length to three digits, e.g. 6 becomes "006" and 45 becomes
+                // "045".
+                string str2 = strRequest.Length.ToString();
+                if (Convert.ToInt32(str2) < 100)
+                    str2 = "0" + str2;
+                if (Convert.ToInt32(str2) < 10)
+                    str2 = "0" + str2;
+                // The RQ length assumes a four-character amount; a five-character amount gives
+                // 250, so the RQ length grows by one per extra character.
+                int num = 249 + (strRequest.Length - 4);
+                // This frame is what is actually sent: only the AM length and value vary, every
+                // other tag and its three-digit length is fixed text, so the BTLV message built
+                // above never reaches the terminal.
+                string str3 = "PR006000000AM" + str2 + strRequest+  "CU003364R1005AsterR2005AsterT1009NovaShopsT2009NovaShopsSV000SG000AD000PD0011ST014AC0011AM003500ST014AC0012AM003500AV014KY002تتVL00223PV014KY002تتVL00223AV014KY002ببVL00227PV014KY002ببVL00227AV014KY002ککVL00228PV014KY002ککVL00228";
+                string str4 = "RQ" + num.ToString() + str3;
+                // The whole frame is prefixed by its own length, padded to four digits, e.g. a
+                // 300-character frame is sent as "0300" followed by the frame.
+                byte[] s = Encoding.GetEncoding("windows-1256").GetBytes(str4.Length.ToString().PadLeft(4, '0') + str4);
+             
+                string hkm = System.Text.Encoding.ASCII.GetString(s);
+                tcpc = new System.Net.Sockets.TcpClient(IP, Port);
+                stream = tcpc.GetStream();
+                
+                Console.WriteLine("Sending : " + hkm);
+                byte[] bb = Encoding.GetEncoding("windows-1256").GetBytes(hkm);
+                stream.Write(bb, 0, bb.Length);
+
+                byte[] bytes = new byte[500];
+                // Only one read of at most 500 bytes is made, so a longer or split reply is cut
+                // short.
+                int comand = stream.Read(bytes, 0, 500);
+                
+                string resultpos = System.Text.Encoding.ASCII.GetString(bytes);
+
+                Boolean success = false;
+                string ss1 = new BTLV().ParsPosResp(bytes, comand, out success);
+                // Success is decided only by this response text; the flag from ParsPosResp is
+                // overwritten.
+                if(ss1.Contains(" پاسخ تراکنش : 00"))
+                    success = true;
+                else
+                    success = false;
+                if (success)
+                {
+                    ss1 = "موفق";
+                    res.Code = 0;
+                    res.Mass = "";
+
+
+                }
+                else
+                {
+                    // The first response line, minus the "RS->" prefix, must be numeric, or
+                    // Convert throws and the outer catch returns the exception message.
+                    ss1 = ss1.Split("\n".ToCharArray())[0];
+                    ss1 = ss1.Replace("RS->", "");
+                    res.Code = Convert.ToInt32(ss1);
+                    res.Mass = "تراکنش ناموفق کد خظای کارتخوان : " + ss1;
+
+
+                }
+
+                try
+                {
+                    // Each tag is followed by a three-digit length and then that many characters;
+                    // a missing tag throws and is swallowed, leaving the fields null.
+                    int len = Convert.ToInt32(resultpos.Substring(resultpos.IndexOf("RN") + 2, 3));
+                    string refno = resultpos.Substring(resultpos.IndexOf("RN") + 2 + 3, len);
+                    int lenn2 = Convert.ToInt32(resultpos.Substring(resultpos.IndexOf("PN") + 2, 3));
+                    string pann = resultpos.Substring(resultpos.IndexOf("PN") + 2 + 3, lenn2);
+
+                    res.RefNo = refno;
+                    res.buyerCardNo = pann;
+                }
+                catch
+                {
+                }
+                tcpc.Close();
+                return res;
+
+            }
+            catch (Exception exc)
+            {
+                // Connection and parse failures leave Code at 0, so callers must check Mass as
+                // well.
+                res.Mass = exc.Message;
+                return res;
+
+            }
+        }
+    }
+}

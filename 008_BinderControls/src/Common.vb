@@ -1,0 +1,32 @@
+Imports Persia
+
+Public Class Common
+    Public Shared Function Today() As String
+        Try
+            Dim temp() As String
+            Today = Calendar.ConvertToPersian(Now.Date).Simple
+            temp = Today.Split("/")
+            temp(0) = Number.ConvertToLatin(temp(0))
+            temp(1) = Number.ConvertToLatin(temp(1))
+            temp(2) = Number.ConvertToLatin(temp(2))
+            ' Month and day are compared as numbers after the digit conversion above and padded to
+            ' two digits, so month 7 becomes "07". The year is left as is.
+            Today = temp(0) & "/" & IIf(temp(1) < 10, "0" & temp(1), temp(1)) & "/" & IIf(temp(2) < 10, "0" & temp(2), temp(2))
+        Catch ex As Exception
+            Throw ex
+        End Try
+    End Function
+    Public Shared Function CreateInsnatnceObject(ByVal AssemblyFilePath As String, ByVal ObjectName As String) As Object
+        Try
+            Dim Obj As Object = Nothing
+            Dim AssemblyTEMP As Reflection.Assembly = Reflection.Assembly.LoadFile(AssemblyFilePath)
+            ' The type name lookup ignores case, and an unknown name gives Nothing rather than an
+            ' error.
+            If Not IsNothing(AssemblyTEMP) Then Obj = AssemblyTEMP.CreateInstance(ObjectName, True)
+            Return Obj
+        Catch ex As Exception
+            Throw ex
+        End Try
+
+    End Function
+End Class

@@ -1,0 +1,90 @@
+Imports CysaDex
+Imports BussinessLayer
+Imports FarsiLibrary.Win
+''' <summary>
+''' Captioned lookup editor. The list is filled from the business object named by the inner editor's
+''' ObjectName, and the selected record is reported through SelectValueChanged.
+''' </summary>
+Public Class SelnoFenLookUpEditControl
+    Public Delegate Sub SelectValueChangedEventHandler(ByVal PSelectedObject As Object, ByVal PEditValue As Object)
+    Public Event SelectValueChanged As SelectValueChangedEventHandler
+
+    Private _Tilte As String = "موضوع آبجکت"
+
+#Region "Property"
+    Public ReadOnly Property SelectedObject() As Object
+        Get
+            Return UiSelnoFenLookUpEdit1.GetSelectedDataRow
+        End Get
+    End Property
+    Public Property SelectedValue() As Object
+        Get
+            Return UiSelnoFenLookUpEdit1.EditValue
+        End Get
+        Set(ByVal value As Object)
+            Try
+
+                UiSelnoFenLookUpEdit1.EditValue = (value)
+
+            Catch ex As Exception
+
+            End Try
+        End Set
+    End Property
+    Public Property ObjectNameFrs() As String
+        Get
+            Return _Tilte
+        End Get
+        Set(ByVal value As String)
+            _Tilte = value
+            Lbl.Text = _Tilte.Trim
+        End Set
+    End Property
+    Public Property UISelnoFenLookUpEdit() As UISelnoFenLookUpEdit
+        Get
+            Return UiSelnoFenLookUpEdit1
+        End Get
+        Set(ByVal value As UISelnoFenLookUpEdit)
+            ' Because the field is WithEvents, the edit handler moves to the new editor, but the
+            ' new editor is not placed in SplitContainer1.
+            UiSelnoFenLookUpEdit1 = value
+        End Set
+    End Property
+#End Region
+#Region "Method"
+    Public Sub Fill()
+        Try
+
+            UiSelnoFenLookUpEdit1.Fill()
+
+        Catch ex As Exception
+            Throw ex
+
+        End Try
+    End Sub
+
+
+    Private Sub SelnoFenLookUpEditControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Try
+            ' In VB, Nothing compares equal to "", so the automatic fill on load is skipped until
+            ' ObjectName is set.
+            If UiSelnoFenLookUpEdit1.ObjectName <> "" Then
+                UiSelnoFenLookUpEdit1.Fill()
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+#End Region
+
+    Private Sub UiSelnoFenLookUpEdit1_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiSelnoFenLookUpEdit1.EditValueChanged
+        ' The event is raised only while the value matches a row, so a value with no matching row
+        ' raises nothing.
+        If Not SelectedObject Is Nothing Then
+            RaiseEvent SelectValueChanged(SelectedObject, UiSelnoFenLookUpEdit1.EditValue)
+        End If
+
+
+    End Sub
+
+End Class
