@@ -346,6 +346,8 @@ Public Class FrmBilling
         Try
             Me.Cursor = Cursors.WaitCursor
             PayID = CDec(sender.Tag)
+            Me.UiSearchCodePlan1.ChargeValue = ""
+            Me.SimpleButton5.Enabled = False
             Me.txtAccountType.Text = ""
             Dim _name As String = CType(sender, Button).Name
             Dim str As String = ""

@@ -375,6 +375,8 @@ Public Class FrmMain
 
     Private Sub S_2_3_Click(sender As Object, e As EventArgs) Handles S_2_5.Click, S_2_4.Click, S_9_0.Click, S_2_3.Click, S_2_1.Click, S_1_6.Click, S_1_5.Click, S_1_4.Click, S_1_3.Click, S_1_1.Click, S_6_0.Click
         PayID = sender.Tag
+        UiSearchCodePlan1.ChargeValue = ""
+        SimpleButton5.Enabled = False
 
         Dim k As DevExpress.XtraEditors.SimpleButton = sender
         Dim n As String = k.Name
