@@ -368,7 +368,17 @@ namespace DevExpress.XtraEditors
             content.Focus();
         }
 
+        /// <summary>F4 and Alt+Down open the drop-down when KeyDown's handlers leave the key.</summary>
+        protected override void OnKeyDown(KeyEventArgs e)
+        {
+            base.OnKeyDown(e);
+            if (!e.Handled && (e.KeyData == Keys.F4 || e.KeyData == (Keys.Alt | Keys.Down)) && !Properties.ReadOnly) { e.Handled = true; ShowPopup(); }
+        }
+
         public void ClosePopup() { if (dropDown != null) { dropDown.Close(); dropDown.Dispose(); dropDown = null; } }
+
+        /// <summary>The open drop-down, or null.</summary>
+        protected internal ToolStripDropDown PopupForm { get { return dropDown; } }
     }
 
     /// <summary>A combo box: lists Properties.Items; picking one sets EditValue to it.</summary>
@@ -470,6 +480,7 @@ namespace DevExpress.XtraEditors
             foreach (LookUpColumnInfo c in cols)
                 g.Columns.Add(new DataGridViewTextBoxColumn { DataPropertyName = c.FieldName, HeaderText = c.Caption, Name = c.FieldName });
             g.ColumnHeadersVisible = Properties.ShowHeader || Properties.Columns.Count > 0;
+            g.BindingContext = new BindingContext();
             g.DataSource = rows;
             EventHandler pick = (s, e) =>
             {

@@ -809,12 +809,15 @@ namespace DevExpress.XtraGrid.Views.Grid
         internal void RaiseDoubleClick(EventArgs e) { if (DoubleClick != null) DoubleClick(this, e); }
         internal void RaiseClick(EventArgs e) { if (Click != null) Click(this, e); }
 
-        /// <summary>Colours a cell, or every cell of its row, whose value meets a format condition.</summary>
+        /// <summary>Shows a lookup column's display text for its key, and colours a cell, or every cell
+        /// of its row, whose value meets a format condition.</summary>
         internal void FormatCell(DataGridViewCellFormattingEventArgs e)
         {
             DataGridView g = Dgv;
-            if (g == null || formatConditions.Count == 0 || e.RowIndex < 0 || e.ColumnIndex < 0) return;
+            if (g == null || e.RowIndex < 0 || e.ColumnIndex < 0) return;
             GridColumn cellColumn = g.Columns[e.ColumnIndex].Tag as GridColumn;
+            RepositoryItemLookUpEdit lookup = cellColumn == null ? null : cellColumn.ColumnEdit as RepositoryItemLookUpEdit;
+            if (lookup != null) { e.Value = lookup.GetDisplayText(e.Value); e.FormattingApplied = true; }
             foreach (StyleFormatCondition c in formatConditions)
             {
                 if (c.Column == null || (!c.ApplyToRow && c.Column != cellColumn)) continue;

@@ -111,12 +111,13 @@ namespace DevExpress.XtraEditors.Controls
     {
         public event EventHandler Changed;
         public EditorButton this[int index] { get { return (EditorButton)List[index]; } }
-        /// <summary>The button an editor puts in by itself; the first button a caller adds takes its place.</summary>
+        /// <summary>The button an editor puts in by itself; the first button a caller adds takes its place,
+        /// except that a drop-down editor keeps its drop-down button beside buttons of other kinds.</summary>
         internal EditorButton AutoButton;
         public int Add(EditorButton b) { DropAutoButton(b); return List.Add(b); }
         public void AddRange(EditorButton[] buttons) { foreach (EditorButton b in buttons) Add(b); }
         internal void AddAuto(EditorButton b) { List.Add(b); AutoButton = b; }
-        private void DropAutoButton(EditorButton b) { if (AutoButton != null && AutoButton != b && List.Contains(AutoButton)) List.Remove(AutoButton); AutoButton = null; }
+        private void DropAutoButton(EditorButton b) { if (AutoButton != null && AutoButton != b && List.Contains(AutoButton) && (AutoButton.Kind != ButtonPredefines.Combo || b.Kind == ButtonPredefines.Combo)) List.Remove(AutoButton); AutoButton = null; }
         public int IndexOf(EditorButton b) { return List.IndexOf(b); }
         protected override void OnInsertComplete(int index, object value) { ((EditorButton)value).Owner = this; OnChanged(); }
         protected override void OnRemoveComplete(int index, object value) { OnChanged(); }
