@@ -137,7 +137,20 @@ namespace DevExpress.XtraEditors
 
         protected override bool ProcessDialogKey(Keys keyData)
         {
-            if (EnterMoveNextControl && keyData == Keys.Enter) { Form f = FindForm(); if (f != null) f.SelectNextControl(this, true, true, true, true); return true; }
+            if (EnterMoveNextControl && keyData == Keys.Enter)
+            {
+                // The key goes to KeyDown first; focus moves on only when the handler leaves it unhandled.
+                KeyEventArgs e = new KeyEventArgs(keyData);
+                OnKeyDown(e);
+                if (!e.Handled)
+                {
+                    // From the editor's last inner control, so focus leaves the editor rather than entering its own box.
+                    Control last = this;
+                    for (Control n = GetNextControl(this, true); n != null; n = GetNextControl(n, true)) last = n;
+                    Form f = FindForm(); if (f != null) f.SelectNextControl(last, true, true, true, true);
+                }
+                return true;
+            }
             return base.ProcessDialogKey(keyData);
         }
     }
@@ -179,6 +192,8 @@ namespace DevExpress.XtraEditors
             Box.Leave += (s, e) => ShowNullText();
             Size = new Size(100, 20);
             BackColor = SystemColors.Window;
+            // Focus given to the editor (tab order, Enter) goes to its box.
+            SetStyle(ControlStyles.Selectable, false);
         }
 
         private void ShowNullText()
@@ -265,6 +280,8 @@ namespace DevExpress.XtraEditors
         }
 
         protected override void OnEnabledChanged(EventArgs e) { base.OnEnabledChanged(e); OnPropertiesChanged(); }
+        // The editor shows its BackColor through the box it paints with.
+        protected override void OnBackColorChanged(EventArgs e) { base.OnBackColorChanged(e); if (Box != null && BackColor.A == 255) { Box.BackColor = BackColor; ShowNullText(); } }
         protected override void OnRightToLeftChanged(EventArgs e) { base.OnRightToLeftChanged(e); Box.RightToLeft = RightToLeft; }
     }
 
