@@ -6,6 +6,21 @@ Partial Public Class GasRequestCoreLayer
     Inherits ObjectLayer(Of GasRequestCore)
     Implements IDisposable
 
+    ''' <summary>
+    ''' A request is saved with the modules and units of its applicant's rows (Extra_IdenUser), new
+    ''' modules numbered on from the highest module number and starting at the request's step.
+    ''' </summary>
+    Public Overrides Sub Save(Action As ObjectControl)
+        Try
+            If Action <> ObjectControl.Delete Then
+                FillGasModule(Convert.ToDecimal(GeneralRule.ExecuteScaller("select ISNULL(Max(ModuleNo),0) from GasModule")), "", PropertyObject.MW_GasRequestStause)
+            End If
+            MyBase.Save(Action)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
 End Class
 
 Public Class GasRequestCoreLogLayer

@@ -154,7 +154,7 @@ Partial Public Class MemberCoreActivityEditRequestLayer
 
             Dim MemberCoreActivityRequestLayer As New MemberCoreActivityRequestLayer(1, UserTableID)
 
-            MemberCoreActivityRequestLayer.OfficeID_ProjectNID = (From x In Db.BI_Cities Where x.ID = MemberCoreActivityRequest.ProjectNID Select x.OfficeBase).FirstOrDefault
+            MemberCoreActivityRequestLayer.OfficeID_ProjectNID = (From x In Db.BI_Cities Where x.ID = MemberCoreActivityRequest.ProjectNID1.BI_City Select x.OfficeBase).FirstOrDefault
             MemberCoreActivityRequestLayer.PropertyObject = MemberCoreActivityRequest
             MemberCoreActivityRequestLayer.CalcOtherPriceValue(MemberCoreActivityRequest.BI_TariffGroupProject)
 

@@ -248,6 +248,49 @@ Public Class MemberCoreActivityRequestLayer
             Throw
         End Try
     End Sub
+    ''' <summary>
+    ''' Prices the request as it is saved. Unless ISForecdValue keeps the value given, the tariff
+    ''' group is the project's band at ActivatyDate (today when empty) and TotalPayValue is the area
+    ''' times its price per metre (the camera formula for camera tasks); a group other than
+    ''' OLDBI_TariffGroup keeps the former area and price in BeforeMetraj and BeforeTariffValue. The
+    ''' supervisor's share follows the group, the engineer's share is the rest, of which OLDPaid was
+    ''' paid before. Then the request's unconfirmed voucher is totalled again and the request
+    ''' IDWillBeDeleted, when set, is removed.
+    ''' </summary>
+    Public Overrides Sub Save(Action As ObjectControl)
+        Try
+            If Action <> ObjectControl.Delete Then
+                With PropertyObject
+                    If Not ISForecdValue Then
+                        Dim objProject = (From x In Db.ProjectNIDs Where x.ID = .ProjectNID).FirstOrDefault
+                        Dim TariffGroupProjectID As Integer? = GetBI_TariffGroupByProjectID(.ProjectNID, .MW_MemberTask, .MW_MemberCourse, ActivatyDate, Nothing, objProject)
+                        If If(TariffGroupProjectID, 0) = 0 Then Throw New Exception("تعرفه ای برای این درخواست پیدا نشده است")
+                        If TariffGroupProjectID <> OLDBI_TariffGroup Then
+                            .BeforeMetraj = .MetrajProject
+                            .BeforeTariffValue = .PayValue
+                        End If
+                        .BI_TariffGroupProject = TariffGroupProjectID
+                        .MetrajProject = Convert.ToDouble(GetTotalMetrajForCala(.ProjectNID))
+                        .PayValue = (From x In Db.BI_TariffGroupProjects Where x.ID = TariffGroupProjectID Select x.PricePerMeter).FirstOrDefault
+                        .TotalPayValue = Convert.ToInt64(.MetrajProject * If(.PayValue, 0))
+                        If IsCammeraTask() Then .TotalPayValue = GetOprationFoCammera(.MetrajProject, objProject.CountFloor, If(objProject.UnderFloor, 0), If(.PayValue, 0))
+                    End If
+                    CalcOtherPriceValue(.BI_TariffGroupProject)
+                    .MemberCoreValue = .TotalPayValue - .SuppValue
+                    .MemberCoreValueToPay = .MemberCoreValue - OLDPaid
+                    If OLDPaid > 0 Then .PaidBeforeMemberCore = OLDPaid
+                End With
+            End If
+            MyBase.Save(Action)
+            If Action = ObjectControl.Delete Then Exit Sub
+            Dim Sanad = (From x In Db.MemberCoreActivitySanads Where x.ID = PropertyObject.MemberCoreActivitySanad And (x.DateConfirmFishOwner Is Nothing Or x.DateConfirmFishOwner = "")).FirstOrDefault
+            If Sanad IsNot Nothing Then SetTotalValueFromMemberCoreActivityRequest(Sanad)
+            If IDWillBeDeleted > 0 Then Db.MemberCoreActivityRequests.DeleteAllOnSubmit(From x In Db.MemberCoreActivityRequests Where x.ID = IDWillBeDeleted)
+            Db.SubmitChanges()
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
     Public Sub SaveSanadByChangeGroupProject(ByVal pProjectNID As Decimal)
         Try
 

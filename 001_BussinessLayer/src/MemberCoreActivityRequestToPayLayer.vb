@@ -24,15 +24,16 @@ Public Class MemberCoreActivityRequestToPayLayer
                     End If
 
                     Try
-                        ' Each sum stays Nothing when its query fails or finds no rows.
-                        TSUM = (From x In Db.MemberCoreActivityRequestToPays Where x.MemberCoreActivityRequest = Me.PropertyObject.MemberCoreActivityRequest And x.MemberCoreValue.HasValue = True).Select(Function(x) x.MemberCoreValue).Sum
+                        ' Each sum takes in the line being saved, which is not stored yet, and stays
+                        ' Nothing only when its query fails.
+                        TSUM = If((From x In Db.MemberCoreActivityRequestToPays Where x.MemberCoreActivityRequest = Me.PropertyObject.MemberCoreActivityRequest And x.MemberCoreValue.HasValue = True).Select(Function(x) x.MemberCoreValue).Sum, 0) + If(Me.PropertyObject.MemberCoreValue, 0)
 
                     Catch ex As Exception
 
                     End Try
 
                     Try
-                        D = (From x In Db.MemberCoreActivityRequestToPays Where x.MemberCoreActivityRequest = Me.PropertyObject.MemberCoreActivityRequest And x.ReturnValue.HasValue = True).Select(Function(x) x.ReturnValue).Sum
+                        D = If((From x In Db.MemberCoreActivityRequestToPays Where x.MemberCoreActivityRequest = Me.PropertyObject.MemberCoreActivityRequest And x.ReturnValue.HasValue = True).Select(Function(x) x.ReturnValue).Sum, 0) + Me.PropertyObject.ReturnValue
                     Catch ex As Exception
 
                     End Try
@@ -40,7 +41,7 @@ Public Class MemberCoreActivityRequestToPayLayer
                     LNGv = 0
 
                     ' Comparing a Nothing difference gives Nothing, which takes the Else branch,
-                    ' so a missing sum or a negative balance stores PMCV, which is Nothing here.
+                    ' so a failed sum or a negative balance stores PMCV, which is Nothing here.
                     ' Example: paid 500, returned 200 gives 300.
                     If TSUM - D >= LNGv Then
                         MCR.PaidMemberCoreValue = TSUM - D

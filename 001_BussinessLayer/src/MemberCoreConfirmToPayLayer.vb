@@ -119,6 +119,7 @@ Public Class MemberCoreConfirmToPayLayer
                         confirm1.ConfirmDateTimeUser = GeneralObject.Today() & " " & GeneralObject.GetSimpleTimeNow() & " " & (From x In Db.UserAgents Where x.ID = UserTableID Select x.FullName).FirstOrDefault
                         confirm1.CreatedDate = GeneralObject.Today()
                         confirm1.Creator = UserTableID
+                        confirm1.SysComment = PropertyObject.SysComment
                         Db.MemberCoreConfirmToPays.InsertOnSubmit(confirm1)
 
 
@@ -164,6 +165,7 @@ Public Class MemberCoreConfirmToPayLayer
                     lst1.Add(Log.PropertyObject)
 
                 Next
+                Db.ESILogs.InsertAllOnSubmit(lst1)
                 Db.SubmitChanges()
                 ' When nothing was reverted, the stored confirmation rows are kept.
                 If lst1.Count > 0 Then

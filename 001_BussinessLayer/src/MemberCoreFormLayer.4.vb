@@ -238,10 +238,9 @@ Partial Public Class MemberCoreFormLayer
                 Dim MarhaleRah1 As Boolean = False
                 Dim asd As Integer = 1
 
-                MarhaleName = "اول"
+                MarhaleName = {"اول", "دوم", "سوم", "چهارم", "پنجم", "ششم", "هفتم", "هشتم"}(Marhale - 1)
                 ' The external register is matched on the exact stage number. The local check
-                ' below searches for the name in MarhaleName, which is the first-stage name at
-                ' this point.
+                ' below searches for the name of the stage being filed.
                 If HasExtraID Then
 
                     Dim query As String = "select ID from [203.0.113.165\SQL2014].Engineering.dbo.NezaratGozaresh  where  IdParvande=" & ExtraID & "  and kind=" & kind & " and Marhale=" & Marhale

@@ -56,7 +56,7 @@ Public Class OwnerSanadLayer : Inherits ObjectLayer(Of DataAccessLayer.OwnerSana
                     End If
                 End If
             End If
-            If Action = DataAccessLayer.ObjectControl.ShowData Then
+            If Action = DataAccessLayer.ObjectControl.DeActive Then
                 ' Reloads the stored record, so deactivation changes only the validation fields
                 ' and other values on the passed object are not saved.
                 Me.PropertyObject = ReturnOne(PropertyObject.ID)

@@ -5,12 +5,12 @@ Public Class ProjectNIDCopyLayer
     Implements IDisposable
 
     ''' <summary>
-    ''' On Add, recalculates the area and work year, checks reference order, then saves and updates
+    ''' On Update, recalculates the area and work year, checks reference order, then saves and updates
     ''' the parent ProjectNID record. Other actions go straight to the base save.
     ''' </summary>
     Public Overrides Sub Save(Action As ObjectControl)
         Try
-            If Action = ObjectControl.Insert Then
+            If Action = ObjectControl.Update Then
                 Dim CurrentItem = (From x In Db.ProjectNIDCopies Where x.ID = Me.PropertyObject.ID).FirstOrDefault
                 If PropertyObject.DiffMetraj Is Nothing Then PropertyObject.DiffMetraj = 0
                 If PropertyObject.DiffFloor Is Nothing Then PropertyObject.DiffFloor = 0
@@ -31,6 +31,9 @@ Public Class ProjectNIDCopyLayer
                     End If
                 End If
 
+                ' The base save copies the new values onto the tracked CurrentItem, so the stored
+                ' difference is kept first.
+                Dim StoredDiffMetraj As Double? = CurrentItem.DiffMetraj
                 MyBase.Save(Action)
 
 
@@ -41,12 +44,12 @@ Public Class ProjectNIDCopyLayer
                 NIDCard.MW_SysProjectNID = 5
                 ' The log line is added only when the difference changed, and it records the
                 ' recalculated total.
-                If CurrentItem.DiffMetraj <> PropertyObject.DiffMetraj Then
+                If StoredDiffMetraj <> PropertyObject.DiffMetraj Then
                     Dim CommentsProjectNID As ProjectNID = NIDCard
                     CommentsProjectNID.LastSystemChange += vbNewLine & "مورخه:" & GeneralObject.Today() & " " & "تغییرمتراژ  به " & MainMetrajCopy.ToString & " توسط" & " " & "کاربر:" + (From x In Db.UserAgents Where x.ID = UserTableID Select x.FullName).FirstOrDefault
                 End If
                 Db.SubmitChanges()
-                ' Stops here so the base save does not run a second time for Add.
+                ' Stops here so the base save does not run a second time for Update.
                 Exit Sub
             End If
             MyBase.Save(Action)

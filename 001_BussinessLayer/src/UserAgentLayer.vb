@@ -147,13 +147,13 @@ Public Class UserAgentLayer
             If Not PropertyObject.MW_Validation.HasValue Then
                 PropertyObject.MW_Validation = Convert.ToInt32(1)
             End If
-            If PropertyObject.FirstName Is Nothing And Not Action = ObjectControl.ShowData Then
+            If PropertyObject.FirstName Is Nothing And Not Action = ObjectControl.valid Then
                 Dim persfn = (From x In Db.PersonelAgents Where x.ID = PropertyObject.PersonelAgent Select x.FirstName).FirstOrDefault
                 Dim perslLN = (From x In Db.PersonelAgents Where x.ID = PropertyObject.PersonelAgent Select x.LastName).FirstOrDefault
                 PropertyObject.FirstName = persfn
                 PropertyObject.LastName = perslLN
             End If
-            If Action = ObjectControl.ShowData Then
+            If Action = ObjectControl.valid Then
                 GetOne(Me.PropertyObject.ID)
                 PropertyObject.MW_Validation = Convert.ToInt32(2)
                 Action = ObjectControl.Update

@@ -13,5 +13,7 @@ Public Enum ObjectControl
     Update = 1
     Delete = 2
     ShowData = 3
+    DeActive = 4
+    valid = 5
 
 End Enum
