@@ -187,6 +187,8 @@ def split_statements(toks):
                 split = False
             elif first in ('CREATE', 'ALTER') and u in ('DELETE', 'UPDATE') and prev.up == 'ON':
                 split = False
+            elif first == 'ALTER' and u in ('DROP', 'ALTER') and all(x.k in ('word', 'qid') or x.v == '.' for x in s[1:]):
+                split = False  # ALTER TABLE t DROP CONSTRAINT / ALTER COLUMN
             if split:
                 flush()
         if u == 'END' and case_depth > 0:
@@ -194,6 +196,61 @@ def split_statements(toks):
         cur.append(t)
     flush()
     return stmts
+
+
+def stmt_end(stmts, i):
+    """Index after the statement at stmts[i], taking a BEGIN ... END block or an IF with its ELSE whole."""
+    if i >= len(stmts):
+        return i
+    s = sig(stmts[i])
+    if s[0].up == 'BEGIN' and not (len(s) > 1 and s[1].up in ('TRAN', 'TRANSACTION')):
+        depth = 1
+        i += 1
+        while i < len(stmts) and depth:
+            t = sig(stmts[i])
+            depth += 1 if t[0].up == 'BEGIN' and not (len(t) > 1 and t[1].up in ('TRAN', 'TRANSACTION')) else -1 if t[0].up == 'END' else 0
+            i += 1
+        return i
+    if s[0].up == 'IF':
+        i = stmt_end(stmts, i + 1)
+        if i < len(stmts) and sig(stmts[i])[0].up == 'ELSE':
+            i = stmt_end(stmts, i + 1)
+        return i
+    return i + 1
+
+
+def proc_parts(text):
+    """CREATE/ALTER PROC[EDURE] name [(] @p [AS] type [= default] [OUTPUT], ... [)] [WITH ...] AS body:
+    returns (name parts, [(@name, type, default tokens or None)], body text)."""
+    ms = [m for m in TOKEN_RE.finditer(text) if m.lastgroup not in ('ws', 'comment')]
+    s = sig(tokenize(text))
+    j = 2
+    parts = [s[j].v]
+    while j + 2 < len(s) and s[j + 1].v == '.':
+        parts.append(s[j + 2].v)
+        j += 2
+    j += 1
+    if j + 1 < len(s) and s[j].v == ';':
+        j += 2  # ;number
+    d, k = 0, j
+    while k < len(s) and not (d == 0 and s[k].up == 'AS' and s[k - 1].k != 'var'):
+        d += 1 if s[k].v == '(' else -1 if s[k].v == ')' else 0
+        k += 1
+    if k >= len(s):
+        raise SqlError(102, "Incorrect syntax near '%s'." % s[-1].v)
+    head = s[j:k]
+    w = [x for x, t in enumerate(head) if t.up == 'WITH']
+    head = head[:w[0]] if w else head
+    if head and head[0].v == '(' and find_close(head, 0) == len(head) - 1:
+        head = head[1:-1]
+    params = []
+    for part in split_commas(head) if head else []:
+        p = sig(part)
+        q = 2 if p[1].up == 'AS' else 1
+        n = type_len(p, q)
+        rest = [t for t in p[q + n:] if t.up not in ('OUTPUT', 'OUT', 'READONLY')]
+        params.append((p[0].v.lower(), parse_type(p[q:q + n]), rest[1:] if rest and rest[0].v == '=' else None))
+    return parts, params, text[ms[k].end():]
 
 
 def find_close(toks, i):
@@ -263,7 +320,7 @@ def pg_type(t):
         'datetime2': 'timestamp', 'date': 'date', 'time': 'time', 'datetimeoffset': 'timestamptz',
         'uniqueidentifier': 'uuid', 'varbinary': 'bytea', 'binary': 'bytea', 'image': 'bytea',
         'timestamp': 'bytea', 'rowversion': 'bytea', 'money': 'numeric(19,4)', 'smallmoney': 'numeric(10,4)',
-        'xml': 'text', 'sql_variant': 'text', 'sysname': 'citext',
+        'xml': 'text', 'sql_variant': 'text', 'sysname': 'citext', 'geography': 'text',
     }.get(name) or ('numeric(%d,%d)' % (prec, scale) if name in ('decimal', 'numeric') else
                     'citext' if name in ('nvarchar', 'varchar', 'nchar', 'char', 'text', 'ntext') else None) or \
         _bad_type(name)
@@ -564,6 +621,7 @@ class Session:
             self.use(database)
         else:
             self.use('master')
+        self.login_db = self.db
 
     def close(self):
         try:
@@ -612,6 +670,13 @@ class Session:
     def reset(self, keep_tran=False):
         env = b'' if keep_tran else self.rollback()
         self.vars = {}
+        # as SQL Server's sp_reset_connection: back in the login's database after any `use`
+        if self.db != self.login_db:
+            try:
+                old = self.use(self.login_db)
+                env += token_envchange(1, b_varchar(self.db), b_varchar(old))
+            except SqlError:
+                pass
         return env
 
     # -- running PostgreSQL text
@@ -633,7 +698,37 @@ class Session:
                 self.cur.execute('RELEASE SAVEPOINT standin_stmt')
             return rows, desc, count
         except psycopg2.Error as e:
-            raise pg_error(e, self.declared_name)
+            err = pg_error(e, self.declared_name)
+            if e.pgcode == '23503':
+                err.message = self.fk_conflict(e, sql) or err.message
+            raise err
+
+    def fk_conflict(self, e, sql):
+        """SQL Server's text for a foreign-key refusal (547), from the constraint PostgreSQL names."""
+        ref = (e.diag.message_primary or '').startswith('update or delete')
+        try:
+            # the REFERENCE form names the referencing table and column, the FOREIGN KEY form the referenced ones
+            self.cur.execute("""SELECT n.nspname, r.relname, a.attname FROM pg_constraint c
+                JOIN pg_class r ON r.oid = CASE WHEN %s THEN c.conrelid ELSE c.confrelid END
+                JOIN pg_namespace n ON n.oid = r.relnamespace
+                JOIN pg_attribute a ON a.attrelid = r.oid AND a.attnum = (CASE WHEN %s THEN c.conkey ELSE c.confkey END)[1]
+                WHERE c.conname = %s AND c.conrelid = (SELECT t.oid FROM pg_class t JOIN pg_namespace tn ON tn.oid = t.relnamespace
+                                                      WHERE tn.nspname = %s AND t.relname = %s)""",
+                             (ref, ref, e.diag.constraint_name, e.diag.schema_name, e.diag.table_name))
+            r = self.cur.fetchone()
+            if not r:
+                return None
+            db, _, schema = r[0].partition('.')
+            self.cur.execute("""SELECT c.name::text FROM standin.columns c JOIN standin.objects o ON o.object_id = c.object_id
+                WHERE o.db = %s::citext AND o.schema_name = %s::citext AND o.name = %s::citext AND c.name = %s::citext""",
+                             (db, schema, r[1], r[2]))
+            col = self.cur.fetchone()
+            verb = sql.split(None, 1)[0].upper()
+            return 'The %s statement conflicted with the %s constraint "%s". The conflict occurred in database "%s", table "%s", column \'%s\'.' % (
+                verb, 'REFERENCE' if ref else 'FOREIGN KEY', e.diag.constraint_name, self.database_name(db) or db,
+                self.declared_name(r[0], r[1]), col[0] if col else r[2])
+        except psycopg2.Error:
+            return None
 
     def declared_name(self, pg_schema, pg_table):
         """schema.table as the DDL spelled it, from PostgreSQL's "db.schema" and table names."""
@@ -651,24 +746,26 @@ class Session:
         """Runs a T-SQL batch; yields Result per statement.  params: dict lower-name -> value."""
         log('BATCH: ' + text[:4000] + ('  PARAMS: %r' % (params,) if params else ''))
         self.vars = dict(params or {})
-        stmts = split_statements(tokenize(text))
-        skip = 0
-        ran_if = False
+        toks = tokenize(text)
+        head = sig(toks)[:2]
+        if len(head) == 2 and head[0].up in ('CREATE', 'ALTER') and head[1].up in ('PROC', 'PROCEDURE'):
+            # the whole batch is the procedure
+            try:
+                yield self.create_proc(text, head[0].up == 'ALTER')
+            except SqlError as e:
+                yield e
+            return
+        stmts = split_statements(toks)
+        jumps = {}  # end of an IF's statement that ran -> end of its ELSE part
         i = 0
         while i < len(stmts):
+            if i in jumps:
+                i = jumps.pop(i)
+                continue
             st = stmts[i]
             s = sig(st)
             u = s[0].up
             i += 1
-            if skip:
-                skip -= 1
-                if u == 'BEGIN' and not (len(s) > 1 and s[1].up in ('TRAN', 'TRANSACTION')):
-                    depth = 1
-                    while i < len(stmts) and depth:
-                        uu = sig(stmts[i])[0].up
-                        depth += 1 if uu == 'BEGIN' else -1 if uu == 'END' else 0
-                        i += 1
-                continue
             if u == 'IF':
                 try:
                     cond = render(self.translate(s[1:]))
@@ -676,13 +773,17 @@ class Session:
                 except SqlError as e:
                     yield e
                     return
-                ran_if = bool(rows[0][0])
-                if not ran_if:
-                    skip = 1
+                end = stmt_end(stmts, i)
+                has_else = end < len(stmts) and sig(stmts[end])[0].up == 'ELSE'
+                if rows[0][0]:
+                    if has_else:
+                        jumps[end] = stmt_end(stmts, end + 1)
+                else:
+                    i = end + 1 if has_else else end
                 continue
+            if u == 'RETURN':
+                return
             if u in ('ELSE', 'END') or (u == 'BEGIN' and not (len(s) > 1 and s[1].up in ('TRAN', 'TRANSACTION'))):
-                if u == 'ELSE' and ran_if:
-                    skip = 1
                 continue
             # as in T-SQL, an error ends the statement and the batch goes on
             try:
@@ -692,7 +793,10 @@ class Session:
             except Exception as e:
                 log('ERROR: ' + traceback.format_exc())
                 res = SqlError(50000, 'Stand-in error: %s' % e)
-            if res is not None:
+            if isinstance(res, list):
+                for r in res:
+                    yield r
+            elif res is not None:
                 yield res
 
     def run_statement(self, st, first=False):
@@ -979,6 +1083,14 @@ class Session:
         schema = parts[-2] if len(parts) > 1 and parts[-2] else 'dbo'
         db = parts[-3] if len(parts) > 2 else self.db
         pre = []
+        self.cur.execute("""SELECT p.definition FROM standin.procedures p JOIN standin.objects o ON o.object_id = p.object_id
+            WHERE o.db = %s::citext AND o.schema_name = %s::citext AND o.name = %s::citext""", (db, schema, name))
+        r = self.cur.fetchone()
+        if r:
+            results = self.run_proc(r[0], args, name)
+            if out_var:
+                self.vars[out_var] = 0
+            return results
         if name.lower() in ('sp_addextendedproperty', 'sp_dropextendedproperty'):
             target = 'standin.%s' % name.lower()
             pre = ["'%s'" % db.replace("'", "''")]
@@ -1000,6 +1112,52 @@ class Session:
             return Result('done', count=0, curcmd=0xE0)
         rows, desc, count = self.pg_exec('SELECT * FROM %s(%s)' % (target, ', '.join(arglist)))
         return Result('rows', rows=rows, cols=self.describe(desc, rows, [], ({}, {})), count=len(rows))
+
+    def run_proc(self, definition, args, name):
+        """Runs a stored procedure's body with its parameters bound to the arguments (translated SQL);
+        returns the body's results."""
+        _, params, body = proc_parts(definition)
+        positional = [v for n, v in args if not n]
+        named = {'@' + n: v for n, v in args if n}
+        if len(args) > len(params) or any(n not in [p[0] for p in params] for n in named):
+            raise SqlError(8144, "Procedure or function %s has too many arguments specified." % name)
+        exprs = []
+        for k, (pname, decl, default) in enumerate(params):
+            if k < len(positional):
+                e = positional[k]
+            elif pname in named:
+                e = named[pname]
+            elif default is not None:
+                e = render(self.translate(default))
+            else:
+                raise SqlError(201, "Procedure or function '%s' expects parameter '%s', which was not supplied." % (name, pname))
+            exprs.append(self.cast_sql(e, decl))
+        values = self.pg_exec('SELECT ' + ', '.join(exprs))[0][0] if exprs else ()
+        saved = self.vars
+        try:
+            return list(self.run_batch(body, dict(zip([p[0] for p in params], values))))
+        finally:
+            self.vars = saved
+
+    def create_proc(self, text, alter):
+        parts, params, body = proc_parts(text)
+        for _, decl, _ in params:
+            pg_type(decl)
+        name = parts[-1]
+        schema = parts[-2] if len(parts) > 1 and parts[-2] else 'dbo'
+        self.cur.execute("""SELECT o.object_id, o.type FROM standin.objects o
+            WHERE o.db = %s::citext AND o.schema_name = %s::citext AND o.name = %s::citext""", (self.db, schema, name))
+        r = self.cur.fetchone()
+        if alter:
+            if not r or r[1] != 'P':
+                raise SqlError(208, "Invalid object name '%s'." % name)
+            self.cur.execute("UPDATE standin.procedures SET definition = %s WHERE object_id = %s", (text, r[0]))
+        elif r:
+            raise SqlError(2714, "There is already an object named '%s' in the database." % name)
+        else:
+            self.cur.execute("""INSERT INTO standin.objects (db, schema_name, name, type) VALUES (%s, %s, %s, 'P');
+                INSERT INTO standin.procedures VALUES (currval('standin.objects_object_id_seq'), %s)""", (self.db, schema, name, text))
+        return Result('done', count=0)
 
     # -- DDL
     def run_create(self, s):
@@ -1223,6 +1381,13 @@ class Session:
             CATALOG.clear()
             return Result('done', count=0)
         rest = [t for t in rest if t.up not in ('CLUSTERED', 'NONCLUSTERED')]
+        if len(rest) > 2 and rest[0].up == 'DROP' and rest[1].up == 'CONSTRAINT':
+            # names match whatever their case, as in SQL Server
+            self.cur.execute("""SELECT conname FROM pg_constraint WHERE lower(conname) = lower(%s)
+                AND conrelid = (SELECT c.oid FROM pg_class c JOIN pg_namespace n ON n.oid = c.relnamespace
+                                WHERE n.nspname = %s AND c.relname = %s)""", (rest[2].v, pgschema(db, schema).strip('"'), name.lower()))
+            r = self.cur.fetchone()
+            rest[2] = Tok('qid', r[0] if r else rest[2].v)
         sql = 'ALTER TABLE %s."%s" %s' % (pgschema(db, schema), name.lower(), render(self.translate(rest)))
         self.pg_exec(sql, fetch=False)
         return Result('done', count=0)
@@ -1246,6 +1411,13 @@ class Session:
             self.pg_exec('DROP %s %s."%s" CASCADE; DELETE FROM standin.objects WHERE db = %s::citext AND schema_name = %s::citext AND name = %s::citext' % (
                 kind, pgschema(db, schema), name.lower(), literal(db), literal(schema), literal(name)), fetch=False)
             CATALOG.clear()
+            return Result('done', count=0)
+        if kind in ('PROCEDURE', 'PROC'):
+            db, schema, name, j = self.table_name(s, 2)
+            self.cur.execute("""DELETE FROM standin.objects WHERE db = %s::citext AND schema_name = %s::citext
+                AND name = %s::citext AND type = 'P'""", (db, schema, name))
+            if not self.cur.rowcount:
+                raise SqlError(3701, "Cannot drop the procedure '%s', because it does not exist or you do not have permission." % name)
             return Result('done', count=0)
         raise SqlError(102, "Incorrect syntax near '%s'." % s[1].v)
 
@@ -1337,6 +1509,13 @@ class Session:
             if u == 'WITH' and t.k == 'word' and i + 2 < n and s[i + 1].v == '(' and s[i + 2].up in TABLE_HINTS:
                 i = find_close(s, i + 1) + 1
                 continue
+            # geography::Point(lat, long, srid): the point as its text, 'POINT (long lat)'
+            if u == 'GEOGRAPHY' and i + 3 < n and s[i + 1].v == '::' and s[i + 2].up == 'POINT' and s[i + 3].v == '(':
+                c = find_close(s, i + 3)
+                lat, lng = [render(self.translate(a)) for a in split_commas(s[i + 4:c])][:2]
+                out.append(Tok('sql', "('POINT (' || CAST(%s AS text) || ' ' || CAST(%s AS text) || ')')" % (lng, lat)))
+                i = c + 1
+                continue
             # CONVERT(type, x[, style]) / CAST(x AS type)
             if u == 'CONVERT' and t.k == 'word' and i + 1 < n and s[i + 1].v == '(':
                 c = find_close(s, i + 1)
@@ -1391,6 +1570,11 @@ class Session:
                 continue
             if t.k == 'word' and u in ('GETDATE', 'CURRENT_TIMESTAMP'):
                 out.append(Tok('sql', 'LOCALTIMESTAMP'))
+                i += 1
+                continue
+            # a constraint keeps the name as declared, for SQL Server's error texts
+            if out and out[-1].up == 'CONSTRAINT' and t.k in ('qid', 'word') and u not in KEYWORDS:
+                out.append(Tok('sql', '"%s"' % t.v.replace('"', '""')))
                 i += 1
                 continue
             # multi-part names
@@ -1567,7 +1751,7 @@ def pg_error(e, declared_name=None):
     if number == 2627:
         m = re.search(r'=\((.*)\) already exists', e.diag.message_detail or '')
         msg = "Violation of %s constraint '%s'. Cannot insert duplicate key in object '%s'. The duplicate key value is (%s)." % (
-            'PRIMARY KEY' if (e.diag.constraint_name or '').startswith('pk') else 'UNIQUE KEY', e.diag.constraint_name,
+            'PRIMARY KEY' if (e.diag.constraint_name or '').lower().startswith('pk') else 'UNIQUE KEY', e.diag.constraint_name,
             table, m.group(1) if m else '')
     elif number == 547:
         msg = "The statement conflicted with the constraint \"%s\" (table \"%s\"). %s" % (

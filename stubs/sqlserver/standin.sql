@@ -13,6 +13,9 @@ CREATE TABLE IF NOT EXISTS standin.columns (
     object_id int NOT NULL REFERENCES standin.objects ON DELETE CASCADE, column_id int NOT NULL,
     name citext NOT NULL, type text NOT NULL, max_length int, precision int, scale int,
     is_nullable boolean NOT NULL, is_identity boolean NOT NULL, PRIMARY KEY (object_id, column_id));
+-- Stored procedures (objects of type 'P'): the CREATE PROCEDURE text, run by server.py on EXEC.
+CREATE TABLE IF NOT EXISTS standin.procedures (
+    object_id int PRIMARY KEY REFERENCES standin.objects ON DELETE CASCADE, definition text NOT NULL);
 CREATE TABLE IF NOT EXISTS standin.extended_properties (
     db citext NOT NULL, schema_name citext NOT NULL, table_name citext NOT NULL, column_name citext,
     name citext NOT NULL, value text);
@@ -49,7 +52,7 @@ CREATE OR REPLACE FUNCTION standin.information_schema_tables(d text) RETURNS TAB
     table_schema citext, table_name citext, table_type citext)
 LANGUAGE sql STABLE AS $$
   SELECT o.db, o.schema_name, o.name, CASE WHEN o.type = 'V' THEN 'VIEW' ELSE 'BASE TABLE' END::citext
-  FROM standin.objects o WHERE o.db = d::citext $$;
+  FROM standin.objects o WHERE o.db = d::citext AND o.type IN ('U', 'V') $$;
 
 -- OBJECT_ID(N'[schema].[name]'), SCHEMA_NAME(id), SCHEMA_ID(N'name').
 CREATE OR REPLACE FUNCTION standin.object_id(d text, n text) RETURNS int LANGUAGE sql STABLE AS $$
@@ -115,6 +118,22 @@ END $$;
 INSERT INTO standin.databases VALUES ('master') ON CONFLICT DO NOTHING;
 INSERT INTO standin.schemas (db, name) VALUES ('master', 'dbo') ON CONFLICT DO NOTHING;
 CREATE SCHEMA IF NOT EXISTS "master.dbo";
+
+-- The linked server's database (standin.conf linked_servers): Engineering.dbo.NezaratGozaresh, the
+-- supervision reports MemberCoreFormLayer looks up by case file (IdParvande), discipline (kind) and
+-- stage (Marhale), with the controller's date (DateControler) once checked.
+INSERT INTO standin.databases VALUES ('Engineering') ON CONFLICT DO NOTHING;
+INSERT INTO standin.schemas (db, name) VALUES ('Engineering', 'dbo') ON CONFLICT DO NOTHING;
+CREATE SCHEMA IF NOT EXISTS "engineering.dbo";
+CREATE TABLE IF NOT EXISTS "engineering.dbo"."nezaratgozaresh" ("id" serial PRIMARY KEY,
+    "idparvande" integer NOT NULL, "kind" integer NOT NULL, "marhale" integer NOT NULL, "datecontroler" citext);
+INSERT INTO standin.objects (db, schema_name, name, type) VALUES ('Engineering', 'dbo', 'NezaratGozaresh', 'U')
+  ON CONFLICT DO NOTHING;
+INSERT INTO standin.columns SELECT o.object_id, c.* FROM standin.objects o, (VALUES
+    (1, 'ID', 'int', NULL::int, NULL::int, NULL::int, false, true), (2, 'IdParvande', 'int', NULL, NULL, NULL, false, false),
+    (3, 'kind', 'int', NULL, NULL, NULL, false, false), (4, 'Marhale', 'int', NULL, NULL, NULL, false, false),
+    (5, 'DateControler', 'nvarchar', 10, NULL, NULL, true, false)) AS c
+  WHERE o.db = 'Engineering' AND o.name = 'NezaratGozaresh' ON CONFLICT DO NOTHING;
 
 -- T-SQL converts a string to the number it is compared with or added to (EntityCode = 3,
 -- ISNULL(MAX(EntityCode), 0) + 1 on an nvarchar column): operators for citext against numbers.
