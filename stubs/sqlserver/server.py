@@ -187,8 +187,9 @@ def split_statements(toks):
                 split = False
             elif first in ('CREATE', 'ALTER') and u in ('DELETE', 'UPDATE') and prev.up == 'ON':
                 split = False
-            elif first == 'ALTER' and u in ('DROP', 'ALTER') and all(x.k in ('word', 'qid') or x.v == '.' for x in s[1:]):
-                split = False  # ALTER TABLE t DROP CONSTRAINT / ALTER COLUMN
+            elif first == 'ALTER' and u in ('DROP', 'ALTER') and len(s) % 2 and all(
+                    x.v == '.' if k % 2 else x.k in ('word', 'qid') for k, x in enumerate(s[2:])):
+                split = False  # ALTER TABLE [db.][schema.]t DROP CONSTRAINT / ALTER COLUMN
             if split:
                 flush()
         if u == 'END' and case_depth > 0:
