@@ -44,6 +44,14 @@ Public Class Common
 
                 ' Your database has been created successfullly.
 
+                ' Then the objects the mapping cannot make (procedures, tables, delete rules): the
+                ' script named after the database beside this assembly, one batch per GO line.
+                Dim Script As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Common).Assembly.Location), DataBaseName & ".sql")
+                If IO.File.Exists(Script) Then
+                    For Each Batch As String In Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(Script), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline Or Text.RegularExpressions.RegexOptions.IgnoreCase)
+                        If Batch.Trim() <> "" Then BaseDBDataContext.ExecuteCommand(Batch)
+                    Next
+                End If
 
             End If
         Catch ex As Exception
