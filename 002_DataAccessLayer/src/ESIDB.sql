@@ -43,7 +43,6 @@ CREATE PROCEDURE dbo.SP_gas_calculate_ST_ByModule
     @BI_GasUsageType smallint, @MW_BuildingType smallint, @BI_City int, @GasModule decimal(36, 0)
 AS
 BEGIN
-    SET NOCOUNT ON
     DECLARE @Units int, @GasTariff decimal(36, 0), @ST int, @PerUnit int, @PerValue int, @PercentOff smallint
     SET @Units = CAST(@UnitNos AS int)
     SELECT TOP 1 @GasTariff = ID, @ST = StepOneValue + StepTwoValue + ExtraValue FROM dbo.GasTariff
@@ -74,7 +73,6 @@ CREATE PROCEDURE dbo.SP_gas_calculate_ST
     @BI_GasUsageType smallint, @MW_BuildingType smallint, @BI_City int
 AS
 BEGIN
-    SET NOCOUNT ON
     EXEC dbo.SP_gas_calculate_ST_ByModule @MW_GasTariffType, @ModuleCapacity, @UnitNos, @ModuleMetraj,
         @BI_GasUsageType, @MW_BuildingType, @BI_City, NULL
 END
@@ -88,7 +86,6 @@ CREATE PROCEDURE dbo.SP_gas_delete_package
     @GasPackage decimal(36, 0), @UserID int
 AS
 BEGIN
-    SET NOCOUNT ON
     DELETE FROM dbo.GasModulePackage WHERE GasPackage = @GasPackage
     DELETE FROM dbo.GasPackageRefHistory WHERE GasPackage = @GasPackage
     DELETE FROM dbo.GasPackage WHERE ID = @GasPackage
@@ -107,7 +104,6 @@ CREATE PROCEDURE dbo.SP_GetNextMemberCoreforForcedPlan
     @ESICourseDate int, @BI_City int, @MW_MemberCourse smallint, @NotMemberCore nvarchar(4000), @Metraj float
 AS
 BEGIN
-    SET NOCOUNT ON
     SELECT TOP 1 m.ID FROM dbo.MemberCore m
     INNER JOIN dbo.MemberCoreInfo i ON i.MemberCore = m.ID
     INNER JOIN dbo.MemberCoreSpecialization s ON s.MemberCore = m.ID
