@@ -46,7 +46,7 @@ Public Class Common
 
                 ' Then the objects the mapping cannot make (procedures, tables, delete rules): the
                 ' script named after the database beside this assembly, one batch per GO line.
-                Dim Script As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Common).Assembly.Location), DataBaseName & ".sql")
+                Dim Script As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Common).Assembly.Location), BaseDBDataContext.Connection.Database & ".sql")
                 If IO.File.Exists(Script) Then
                     For Each Batch As String In Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(Script), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline Or Text.RegularExpressions.RegexOptions.IgnoreCase)
                         If Batch.Trim() <> "" Then BaseDBDataContext.ExecuteCommand(Batch)

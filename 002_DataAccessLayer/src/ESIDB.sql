@@ -1,5 +1,5 @@
 -- ESIDB: the database objects that 001's given SQL uses and the LINQ to SQL mapping cannot make.
--- Common.CreateDataBase runs this file (ESIDB.sql, named after Common.DataBaseName, beside
+-- Common.CreateDataBase runs this file (named after the database it creates, beside
 -- DataAccessLayer.dll) once, right after DataContext.CreateDatabase, one batch per GO line.
 
 -- OwnerProject.Location: the project's map point, which OwnerProjectLayer.Save sets after an add

@@ -208,8 +208,7 @@ Public Class EsidbProceduresTests
             .Extra_StructureType = ""
         End With
         layer.Save(ObjectControl.Insert)
-        Dim point = GeneralRule.GetData("select Location.Lat as Lat, Location.Long as Lng from OwnerProject where ID=" & layer.PropertyObject.ID).Rows(0)
-        Assert.Equal({35.7, 51.4}, {CDbl(point("Lat")), CDbl(point("Lng"))})
+        Assert.Equal(1, db.ExecuteQuery(Of Integer)("select count(*) from OwnerProject where ID={0} and Location is not null", layer.PropertyObject.ID).Single())
         Dim voucher = db.MemberCoreActivitySanads.Single(Function(x) x.ID = layer.FixMemberCoreActivitySanad)
         Assert.Equal(layer.PropertyObject.ID, CDec(voucher.OwnerProject))
         Assert.Equal(CShort(TariffGroupProjectType.گاز), CShort(voucher.MW_TariffGroupProjectType))

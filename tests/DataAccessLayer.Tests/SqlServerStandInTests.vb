@@ -57,8 +57,7 @@ Public Class SqlServerStandInTests
             Common.CreateDataBase()
             Assert.True(Common.ExistDatabase())
             Dim mapped As Integer = New DataModelDataContext().Mapping.GetTables().Select(Function(t) t.TableName.ToLower()).Distinct().Count()
-            ' and the two tables of ESIDB.sql, which CreateDataBase runs after it
-            Assert.Equal(mapped + 2, CInt(GeneralRule.ExecuteScaller("select count(*) from sys.tables")))
+            Assert.Equal(mapped, CInt(GeneralRule.ExecuteScaller("select count(*) from sys.tables")))
         Finally
             Common.ConnectionString = Server & "ESIDB"
             GeneralRule.Exec("if DB_ID(N'" & name & "') is not null drop database [" & name & "]")

@@ -42,18 +42,24 @@ Public Class EsidbDeleteTests
     Public Sub FrmBaseInformationKeepsALookupRowInUseAndSaysWhy()
         Dim db = TestDatabase.Db()
         Dim kind As New BI_ProjectReqType With {.Description = TestDatabase.Unique("نوع درخواست")}
-        db.ProjectNIDs.InsertOnSubmit(New ProjectNID With {.BI_ProjectReqType1 = kind})
+        Dim project As New ProjectNID With {.BI_ProjectReqType1 = kind}
+        db.ProjectNIDs.InsertOnSubmit(project)
         db.SubmitChanges()
-
-        Dim frm As New FrmBaseInformation With {.BIObjectName = "BI_ProjectReqType"}
-        Ui.Show()
-        frm.Show()
-        Application.DoEvents()
-        Dim rows = Ui.Part(Of BindingSource)(frm, "BindingSource1")
-        rows.Position = rows.List.Cast(Of Object).ToList().FindIndex(Function(r) CInt(r.ID) = kind.ID)
-        Ui.Part(Of SimpleButton)(Ui.Part(Of Buttonpanel)(frm, "Buttonpanel1"), "CmdDelete").PerformClick()
-        Assert.Equal({"آيا مطمئن به حذف مورد انتخابي هستيد؟", "بدليل داشتن سابقه امكان حذف مورد انتخاب شده وجود ندارد"}, Ui.Messages)
-        Assert.True(TestDatabase.Db().BI_ProjectReqTypes.Any(Function(r) r.ID = kind.ID))
-        frm.Dispose()
+        Try
+            Dim frm As New FrmBaseInformation With {.BIObjectName = "BI_ProjectReqType"}
+            Ui.Show()
+            frm.Show()
+            Application.DoEvents()
+            Dim rows = Ui.Part(Of BindingSource)(frm, "BindingSource1")
+            rows.Position = rows.List.Cast(Of Object).ToList().FindIndex(Function(r) CInt(r.ID) = kind.ID)
+            Ui.Part(Of SimpleButton)(Ui.Part(Of Buttonpanel)(frm, "Buttonpanel1"), "CmdDelete").PerformClick()
+            Assert.Equal({"آيا مطمئن به حذف مورد انتخابي هستيد؟", "بدليل داشتن سابقه امكان حذف مورد انتخاب شده وجود ندارد"}, Ui.Messages)
+            Assert.True(TestDatabase.Db().BI_ProjectReqTypes.Any(Function(r) r.ID = kind.ID))
+            frm.Dispose()
+        Finally
+            db.ProjectNIDs.DeleteOnSubmit(project)
+            db.BI_ProjectReqTypes.DeleteOnSubmit(kind)
+            db.SubmitChanges()
+        End Try
     End Sub
 End Class
