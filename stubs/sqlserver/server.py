@@ -173,9 +173,9 @@ def split_statements(toks):
                 split = False
             elif u == 'SELECT' and (prev.up in ('UNION', 'ALL', 'EXCEPT', 'INTERSECT', 'AS') or (first == 'INSERT' and not any(x.up == 'VALUES' for x in s))):
                 split = False
-            elif u in ('SET',) and (first == 'UPDATE' or (prev.up in ('ON', 'DELETE', 'UPDATE'))):
+            elif u in ('SET',) and (first == 'UPDATE' or (first != 'SET' and prev.up in ('ON', 'DELETE', 'UPDATE'))):
                 split = False
-            elif u in ('DELETE', 'UPDATE') and prev.up == 'ON':
+            elif u in ('DELETE', 'UPDATE') and prev.up == 'ON' and first != 'SET':
                 split = False
             elif u in ('CREATE', 'ALTER', 'DROP', 'SET', 'BEGIN', 'COMMIT', 'ROLLBACK', 'INSERT', 'UPDATE', 'DELETE', 'SELECT') and prev.up in ('BEGIN', 'COMMIT', 'ROLLBACK') and first in ('BEGIN', 'COMMIT', 'ROLLBACK') and u not in ('SELECT', 'INSERT', 'UPDATE', 'DELETE', 'CREATE', 'ALTER', 'DROP', 'SET'):
                 split = False

@@ -24,8 +24,8 @@ Public Class SqlServerStandInProcedureTests
         db.BI_Cities.InsertOnSubmit(city)
         db.SubmitChanges()
         GeneralRule.Exec("CREATE PROCEDURE dbo." & name & " @Description nvarchar(250), @Skip int = 0 AS" & vbCrLf &
-                         "BEGIN" & vbCrLf & "  SET NOCOUNT ON" & vbCrLf & "  DECLARE @ID int" & vbCrLf &
-                         "  SELECT @ID = ID FROM BI_City WHERE Description = @Description" & vbCrLf &
+                         "BEGIN" & vbCrLf & "  DECLARE @ID int" & vbCrLf & "  SET NOCOUNT ON" & vbCrLf &
+                         "  SET @ID = (SELECT ID FROM BI_City WHERE Description = @Description)" & vbCrLf &
                          "  IF @ID = @Skip" & vbCrLf & "    SELECT 0 AS ID" & vbCrLf & "  ELSE" & vbCrLf &
                          "  BEGIN" & vbCrLf & "    SELECT @ID AS ID" & vbCrLf & "  END" & vbCrLf & "END")
         Try
