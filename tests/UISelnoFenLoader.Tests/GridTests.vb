@@ -29,6 +29,10 @@ Public Class GridTests
             Assert.Contains(schedule.ID, CType(grid.DataSource, IEnumerable).Cast(Of TaskUnitSchedule).Select(Function(s) s.ID))
             Dim lookup = CType(grid.MainGridView.Columns("BI_TaskUnit").ColumnEdit, RepositoryItemLookUpEdit)
             Assert.Contains(unit.ID, CType(lookup.DataSource, IEnumerable).Cast(Of BI_TaskUnit).Select(Function(t) t.ID))
+            ' The lookup column shows the task unit's name, not its key.
+            Dim shown = grid.Controls.OfType(Of DataGridView).Single().Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).FormattedValue))
+            Assert.Contains(unit.Description, shown)
+            Assert.DoesNotContain(unit.ID.ToString(), shown)
             ' Generated columns come from the layer's column captions, one for each field of the rows.
             grid.SelnoFenAutoGenerateColumns = True
             grid.SelnoFenLoadData()

@@ -3,7 +3,7 @@ Imports DataAccessLayer
 Imports DevExpress.XtraEditors.Controls
 Imports UISelnoFenLoader
 
-''' <summary>The part's lookups as a user sees and works them: the grid's lookup column and the lookup edit's list.</summary>
+''' <summary>The part's lookup edit as a user works it: its list opened and a row picked.</summary>
 Public Class LookupTests
     Implements IDisposable
 
@@ -11,27 +11,6 @@ Public Class LookupTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Ui.Dispose()
-    End Sub
-
-    <Fact>
-    Public Sub SelnoFenGridShowsTheLookupColumnsNamesNotItsKeys()
-        Dim unit = Rows.TaskUnit(1)
-        Dim db = TestDatabase.Db()
-        Dim schedule As New TaskUnitSchedule With {.BI_TaskUnit = unit.ID, .ScheduleDate = "1403/01/01", .Capacity = 3}
-        db.TaskUnitSchedules.InsertOnSubmit(schedule)
-        db.SubmitChanges()
-        Try
-            Dim grid As New SelnoFenGrid With {.SelnoFenPropertyObjectAddress = "TaskUnitSchedule"}
-            grid.MainGridView.Columns.AddField("BI_TaskUnit").Visible = True
-            Ui.Show(grid)
-            Dim shown = grid.Controls.OfType(Of DataGridView).Single().Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).FormattedValue))
-            Assert.Contains(unit.Description, shown)
-            Assert.DoesNotContain(unit.ID.ToString(), shown)
-        Finally
-            db.TaskUnitSchedules.DeleteOnSubmit(schedule)
-            db.SubmitChanges()
-            Rows.Remove(unit)
-        End Try
     End Sub
 
     <Fact>
