@@ -394,6 +394,9 @@ namespace DevExpress.XtraEditors
 
         public void ClosePopup() { if (dropDown != null) { dropDown.Close(); dropDown.Dispose(); dropDown = null; } }
 
+        /// <summary>The drop-down, open or closed by itself, goes with its editor, not to a finalizer.</summary>
+        protected override void Dispose(bool disposing) { if (disposing) ClosePopup(); base.Dispose(disposing); }
+
         /// <summary>The open drop-down, or null.</summary>
         protected internal ToolStripDropDown PopupForm { get { return dropDown; } }
     }

@@ -734,9 +734,21 @@ namespace DevExpress.XtraGrid.Views.Grid
                 g.DataSource = null;
                 RebuildColumns();
                 g.DataMember = GridControl.DataMember;
+                // Heard before the DataGridView hears it: see KeepPositionInList.
+                CurrencyManager cm = src == null || g.BindingContext == null ? null : g.BindingContext[src, g.DataMember] as CurrencyManager;
+                if (cm != null) { cm.ListChanged -= KeepPositionInList; cm.ListChanged += KeepPositionInList; }
                 g.DataSource = src;
             }
             UpdateFooter();
+        }
+
+        /// <summary>A list reloaded shorter (a BindingSource given a new DataSource) is first announced
+        /// with its columns, while Mono's CurrencyManager still holds the old position; the DataGridView
+        /// would move to that row and throw. Refresh brings the position into the list first.</summary>
+        private static void KeepPositionInList(object sender, ListChangedEventArgs e)
+        {
+            CurrencyManager cm = (CurrencyManager)sender;
+            if (cm.Position >= cm.Count) cm.Refresh();
         }
 
         internal void OnColumnsChanged() { if (!refreshing) Refresh(); }

@@ -39,6 +39,11 @@ Public Class FormTests
     <Fact>
     Public Sub FrmBaseInformationAddsEditsAndDeletesALookupRowThroughItsButtonPanel()
         Dim name = TestDatabase.Unique("نوع درخواست")
+        ' Another row stays in the table, so the deleted row is the last of a list reloaded shorter.
+        Dim other As New BI_ProjectReqType With {.Description = TestDatabase.Unique("نوع درخواست")}
+        Dim db = TestDatabase.Db()
+        db.BI_ProjectReqTypes.InsertOnSubmit(other)
+        db.SubmitChanges()
         Dim frm As New FrmBaseInformation With {.BIObjectName = "BI_ProjectReqType"}
         Ui.Show()
         frm.Show()
@@ -63,6 +68,8 @@ Public Class FormTests
         ' The only message is the delete's question.
         Assert.Equal({"آيا مطمئن به حذف مورد انتخابي هستيد؟"}, Ui.Messages)
         frm.Dispose()
+        db.BI_ProjectReqTypes.DeleteOnSubmit(other)
+        db.SubmitChanges()
     End Sub
 
     ''' <summary>A host form that names its record type, as the forms that hold UIEntityCode do.</summary>

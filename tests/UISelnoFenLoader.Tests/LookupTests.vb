@@ -34,7 +34,11 @@ Public Class LookupTests
             Assert.Null(Ui.Part(Of ToolStripDropDown)(edit, "PopupForm"))
             ' F4 opens it from the keyboard.
             Ui.Press(edit, Keys.F4)
-            Assert.True(PopupGrid(edit).Rows.Count > 0)
+            Dim open = PopupGrid(edit)
+            Assert.True(open.Rows.Count > 0)
+            ' The open list goes with its editor, not to a finalizer.
+            control.Dispose()
+            Assert.True(open.IsDisposed)
         Finally
             Rows.Remove(unit)
         End Try
