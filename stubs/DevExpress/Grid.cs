@@ -147,15 +147,18 @@ namespace DevExpress.XtraGrid
         {
             get
             {
-                if (Grid.DataSource != null && Grid.BindingContext != null)
-                {
-                    CurrencyManager cm = Grid.BindingContext[Grid.DataSource, Grid.DataMember] as CurrencyManager;
-                    if (cm != null) return cm.List;
-                }
+                CurrencyManager cm = ManagerOf(Grid.DataSource);
+                if (cm != null) return cm.List;
                 object s = BindableSource;
                 if (s == null) return null;
                 return ListBindingHelper.GetList(s, dataMember) as IList;
             }
+        }
+
+        /// <summary>The CurrencyManager the DataGridView binds to for this source, or null.</summary>
+        internal CurrencyManager ManagerOf(object source)
+        {
+            return source == null || Grid.BindingContext == null ? null : Grid.BindingContext[source, Grid.DataMember] as CurrencyManager;
         }
 
         public void BeginInit() { initCount++; }
@@ -735,7 +738,7 @@ namespace DevExpress.XtraGrid.Views.Grid
                 RebuildColumns();
                 g.DataMember = GridControl.DataMember;
                 // Heard before the DataGridView hears it: see KeepPositionInList.
-                CurrencyManager cm = src == null || g.BindingContext == null ? null : g.BindingContext[src, g.DataMember] as CurrencyManager;
+                CurrencyManager cm = GridControl.ManagerOf(src);
                 if (cm != null) { cm.ListChanged -= KeepPositionInList; cm.ListChanged += KeepPositionInList; }
                 g.DataSource = src;
             }
