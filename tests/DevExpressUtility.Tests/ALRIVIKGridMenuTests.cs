@@ -214,6 +214,32 @@ namespace DevExpressUtility.Tests
                 Assert.Contains("Name", text);
             }
         }
+
+        [Fact]
+        public void ExcelItemTellsWhenTheChosenFileCannotBeWritten()
+        {
+            using (GridForm f = new GridForm())
+            {
+                string shown = null;
+                f.ClickWithDialog("itemExcel", dialog =>
+                {
+                    Timer t = new Timer { Interval = 200 };
+                    t.Tick += (s, e) =>
+                    {
+                        Form box = Application.OpenForms.Cast<Form>().LastOrDefault(x => x != f && x != dialog && x.Visible && x.Modal);
+                        if (box == null) return;
+                        t.Dispose();
+                        shown = box.GetType().Name + ": " + box.Text;
+                        box.Close();
+                    };
+                    t.Start();
+                    ComboBox name = dialog.Controls.OfType<ComboBox>().First(c => c.DropDownStyle == ComboBoxStyle.DropDown);
+                    name.Text = "/proc/people.xls";
+                    ((Button)dialog.AcceptButton).PerformClick();
+                });
+                Assert.Equal("MessageBoxForm: Export Excel", shown);
+            }
+        }
     }
 
     public class MenuStateTests

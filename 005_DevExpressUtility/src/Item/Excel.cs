@@ -52,7 +52,7 @@ namespace DevExpressUtility.Item
                     }
                 }
                 catch (Exception ex)
-                { }
+                { MessageBox.Show(ex.Message, "Export Excel", MessageBoxButtons.OK, MessageBoxIcon.Error); }
             }
         } 
         #endregion
