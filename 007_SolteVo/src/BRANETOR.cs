@@ -115,7 +115,7 @@ namespace SolteVo
                 stream = tcpc.GetStream();
                 
                 Console.WriteLine("Sending : " + hkm);
-                byte[] bb = Encoding.GetEncoding("windows-1256").GetBytes(hkm);
+                byte[] bb = s;
                 stream.Write(bb, 0, bb.Length);
 
                 byte[] bytes = new byte[500];

@@ -1,3 +1,7 @@
+using System.Net;
+using System.Net.Sockets;
+using System.Text;
+using System.Threading.Tasks;
 using SolteVo;
 using Xunit;
 
@@ -30,6 +34,29 @@ namespace SolteVo.Tests
             var res = new BRANETOR().StartCommunicate("1000", "127.0.0.1", 1);
             Assert.Equal(0, res.Code);
             Assert.False(string.IsNullOrEmpty(res.Mass));
+        }
+
+        [Fact]
+        public void TheFrameCarriesTheKeyLettersInWindows1256()
+        {
+            var terminal = new TcpListener(IPAddress.Loopback, 0);
+            terminal.Start();
+            var frame = Task.Run(() =>
+            {
+                using (var client = terminal.AcceptTcpClient())
+                {
+                    var stream = client.GetStream();
+                    var head = new byte[4];
+                    for (int n = 0; n < 4; n += stream.Read(head, n, 4 - n)) { }
+                    var body = new byte[int.Parse(Encoding.ASCII.GetString(head))];
+                    for (int n = 0; n < body.Length; n += stream.Read(body, n, body.Length - n)) { }
+                    return Encoding.GetEncoding("windows-1256").GetString(body);
+                }
+            });
+            new BRANETOR().StartCommunicate("1500", "127.0.0.1", ((IPEndPoint)terminal.LocalEndpoint).Port);
+            terminal.Stop();
+            Assert.Contains("KY002تتVL00223", frame.Result);
+            Assert.Contains("KY002ککVL00228", frame.Result);
         }
     }
 }
