@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports DataAccessLayer
 
 ''' <summary>
-''' What issue 11 asks of the SQL Server stand-in, through the data layer: stored procedures created
+''' What the project asks of the SQL Server stand-in, through the data layer: stored procedures created
 ''' and called (exec, a bare call, sp_executesql), geography::Point, the linked server's table,
 ''' SQL Server's foreign-key texts and a pooled connection's reset. Objects and rows carry unique names
 ''' and are removed.
