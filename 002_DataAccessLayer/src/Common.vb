@@ -218,9 +218,7 @@ Public Class Common
             Englishdate = Calendar.ConvertToGregorian(yearText, monthText, dayText, CType(1, Persia.DateType))
             ' The hour, minute and second strings are converted to numbers implicitly here, so
             ' non-numeric text throws.
-            Dim TT As Date = Englishdate.AddHours(HH)
-            Dim MMN As Date = TT.AddMinutes(MM)
-            Englishdate = MMN.AddSeconds(ss)
+            Englishdate = Englishdate.AddHours(HH).AddMinutes(MM).AddSeconds(ss)
 
             ' Duration.Sec and any other value fall through to seconds.
             Select Case pType
