@@ -281,9 +281,7 @@ Public Class Common
 
         Try
 
-            Dim obj As Object = Nothing
-            obj = CreateInsnatnceObjectFromSprcified(ObjectName)
-            Return obj
+            Return CreateInsnatnceObjectFromSprcified(ObjectName)
         Catch ex As Exception
             Throw ex
 
@@ -291,13 +289,11 @@ Public Class Common
     End Function
 
     Public Function CreateInsnatnceObjectFromSprcified(ByVal DataAccessObjectName As String)
-        Dim Parameter() As Object = {1}
         Dim myAssembly As System.Reflection.Assembly = _
         System.Reflection.Assembly.GetExecutingAssembly()
         ' The name is given without its namespace. If no such type exists, CreateInstance returns
         ' Nothing rather than throwing.
-        Dim mydynamicObject As Object = myAssembly.CreateInstance("DataAccessLayer." & DataAccessObjectName)
-        Return mydynamicObject
+        Return myAssembly.CreateInstance("DataAccessLayer." & DataAccessObjectName)
     End Function
 
     ''' <summary>
@@ -519,8 +515,7 @@ Public Class Common
             ' Types are looked up in the assembly that defines BaseDataAccessLayer, which may not
             ' be the executing assembly used above.
             Dim assembly As Assembly = Assembly.GetAssembly(GetType(BaseDataAccessLayer))
-            Dim obj As Object = assembly.CreateInstance("DataAccessLayer." & DataAccessObjectName)
-            Return obj
+            Return assembly.CreateInstance("DataAccessLayer." & DataAccessObjectName)
         Catch ex As Exception
             Throw ex
 
