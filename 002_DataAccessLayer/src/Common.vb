@@ -316,10 +316,10 @@ Public Class Common
                 Try
                     ' EntitySet associations and references to other entity types in this
                     ' namespace are skipped, so only scalar column values are copied.
-                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.ToString.StartsWith("DataAccessLayer") Then Continue For
+                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.StartsWith("DataAccessLayer") Then Continue For
 
 
-                    If prop.Name.ToString.ToUpper <> "" Then
+                    If prop.Name.ToUpper <> "" Then
 
                         value = SourceObject.GetType.GetProperty(prop.Name).GetValue(SourceObject, Nothing)
                         ' A source value of Nothing is never copied, so these methods cannot clear
@@ -360,7 +360,7 @@ Public Class Common
             For Each prop As PropertyInfo In SourceObject.GetType.GetProperties()
 
                 Try
-                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.ToString.StartsWith("DataAccessLayer") Then Continue For
+                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.StartsWith("DataAccessLayer") Then Continue For
 
 
                     Try
@@ -373,7 +373,7 @@ Public Class Common
                     End Try
                     ' The key is excluded whatever its case, so an update never overwrites the
                     ' destination's ID.
-                    If prop.Name.ToString.ToUpper <> "ID" Then
+                    If prop.Name.ToUpper <> "ID" Then
 
                         value = SourceObject.GetType.GetProperty(prop.Name).GetValue(SourceObject, Nothing)
                         If Not IsNothing(value) Then
@@ -411,7 +411,7 @@ Public Class Common
             For Each prop As PropertyInfo In SourceObject.GetType.GetProperties()
 
                 Try
-                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.ToString.StartsWith("DataAccessLayer") Then Continue For
+                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.StartsWith("DataAccessLayer") Then Continue For
 
 
 
@@ -420,7 +420,7 @@ Public Class Common
 
                     Catch
                     End Try
-                    If prop.Name.ToString.ToUpper <> "ID" Then
+                    If prop.Name.ToUpper <> "ID" Then
 
                         value = SourceObject.GetType.GetProperty(prop.Name).GetValue(SourceObject, Nothing)
                         If Not IsNothing(value) Then
@@ -473,7 +473,7 @@ Public Class Common
                     ' Unlike the other copy methods, this one does not skip association properties
                     ' or ID. It also assigns the value without converting it, so the source and
                     ' destination property types must match.
-                    If prop.Name.ToString.ToUpper <> "" Then
+                    If prop.Name.ToUpper <> "" Then
 
                         ' The value is read before the attribute check. A failing getter therefore
                         ' skips the property even when the column would be excluded anyway.
