@@ -532,9 +532,6 @@ Public Class Common
         Try
             ' list Of dictonary 
             Dim ListOfDic As Object = (From G In SourceObject Where Not G.Value Is Nothing)
-            If NullValueINcluded = True Then
-                ListOfDic = ListOfDic
-            End If
 
             For Each Item As Object In ListOfDic
                 ' Dictionary keys must match destination property names exactly, including case.
