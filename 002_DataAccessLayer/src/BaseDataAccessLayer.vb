@@ -32,25 +32,25 @@ Public MustInherit Class BaseDataAccessLayer
                 Dim ObjectHistory As Object = c.CreateInsnatnceObjectFromSprcified(ObjDataObjectType & "History")
                 If ObjectHistory Is Nothing Then Exit Sub
                 c.CopyObjectForUpdate(ObjDataObject, ObjectHistory)
-                Dim _FLD As PropertyInfo = ObjectHistory.GetType.GetProperties.Where(Function(x) x.Name = "CreateDate" Or x.Name = "CreatedDate").FirstOrDefault
-                If Not IsNothing(_FLD) Then
+                Dim auditProperty As PropertyInfo = ObjectHistory.GetType.GetProperties.Where(Function(x) x.Name = "CreateDate" Or x.Name = "CreatedDate").FirstOrDefault
+                If Not IsNothing(auditProperty) Then
                     ' Audit fields copied from the original are kept. Only empty ones are filled
                     ' here.
-                    If _FLD.GetValue(ObjectHistory, Nothing) Is Nothing Then _FLD.SetValue(ObjectHistory, c.Today, Nothing)
+                    If auditProperty.GetValue(ObjectHistory, Nothing) Is Nothing Then auditProperty.SetValue(ObjectHistory, c.Today, Nothing)
                 End If
-                _FLD = ObjectHistory.GetType.GetProperties.Where(Function(x) x.Name = "Creator").FirstOrDefault
-                If Not IsNothing(_FLD) Then
-                    If _FLD.GetValue(ObjectHistory, Nothing) Is Nothing Then _FLD.SetValue(ObjectHistory, UserTableID, Nothing)
+                auditProperty = ObjectHistory.GetType.GetProperties.Where(Function(x) x.Name = "Creator").FirstOrDefault
+                If Not IsNothing(auditProperty) Then
+                    If auditProperty.GetValue(ObjectHistory, Nothing) Is Nothing Then auditProperty.SetValue(ObjectHistory, UserTableID, Nothing)
                 End If
-                _FLD = ObjectHistory.GetType.GetProperties.Where(Function(x) x.Name = "Time").FirstOrDefault
-                If Not IsNothing(_FLD) Then
-                    If _FLD.GetValue(ObjectHistory, Nothing) Is Nothing Then _FLD.SetValue(ObjectHistory, c.GetTime, Nothing)
+                auditProperty = ObjectHistory.GetType.GetProperties.Where(Function(x) x.Name = "Time").FirstOrDefault
+                If Not IsNothing(auditProperty) Then
+                    If auditProperty.GetValue(ObjectHistory, Nothing) Is Nothing Then auditProperty.SetValue(ObjectHistory, c.GetTime, Nothing)
                 End If
-                _FLD = ObjectHistory.GetType.GetProperties.Where(Function(x) x.Name = "ChangeDateEng").FirstOrDefault
-                If Not IsNothing(_FLD) Then
+                auditProperty = ObjectHistory.GetType.GetProperties.Where(Function(x) x.Name = "ChangeDateEng").FirstOrDefault
+                If Not IsNothing(auditProperty) Then
                     ' ChangeDateEng is always overwritten with today's date, unlike the fields
                     ' above.
-                    _FLD.SetValue(ObjectHistory, Now.Date, Nothing)
+                    auditProperty.SetValue(ObjectHistory, Now.Date, Nothing)
                 End If
                 CallByName(DatabaseEntityProperty.GetValue(Db, Nothing), "InsertOnSubmit", CallType.Method, ObjectHistory)
                 ' The history row is submitted before the updates below, which read
@@ -80,8 +80,8 @@ Public MustInherit Class BaseDataAccessLayer
     Private Sub SetID(ByRef ObjDataObject As Object)
         Try
             Dim IdProp As PropertyInfo = ObjDataObject.GetType.GetProperties.Where(Function(x) x.Name = "ID").FirstOrDefault
-            Dim cat As String = GeneralRule.ExecuteScaller("select distinct TABLE_SCHEMA from INFORMATION_SCHEMA.COLUMNS where TABLE_NAME='" & ObjDataObject.GetType.Name & "'").ToString
-            Dim id As Object = GeneralRule.ExecuteScaller("Select ISNULL(MAX(ID),0)+1 as ID from " & cat & "." & ObjDataObject.GetType.Name)
+            Dim schema As String = GeneralRule.ExecuteScaller("select distinct TABLE_SCHEMA from INFORMATION_SCHEMA.COLUMNS where TABLE_NAME='" & ObjDataObject.GetType.Name & "'").ToString
+            Dim id As Object = GeneralRule.ExecuteScaller("Select ISNULL(MAX(ID),0)+1 as ID from " & schema & "." & ObjDataObject.GetType.Name)
             IdProp.SetValue(ObjDataObject, CTypeDynamic(id, IdProp.PropertyType), Nothing)
 
         Catch ex As Exception
