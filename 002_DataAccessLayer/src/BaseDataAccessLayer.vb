@@ -92,9 +92,6 @@ Public MustInherit Class BaseDataAccessLayer
 
     Protected Sub Sumbit(ByVal ObjDataObject As Object, ByVal Action As ObjectControl)
         Try
-           Dim InsertOnSubmit As String = "InsertOnSubmit"
-           Dim SubmitChanges As String = "SubmitChanges"
-           Dim DeleteOnSubmit As String = "DeleteOnSubmit"
             Dim c As New Common
             If Action = ObjectControl.Insert Then
                 If Db Is Nothing Then
@@ -126,13 +123,13 @@ Public MustInherit Class BaseDataAccessLayer
             ' Audit fields are set before SubmitChanges so they are saved with the row.
             gr.SetCommonFieldValue(ObjDataObject, Action, UserTableID)
             If Action = ObjectControl.Insert Then
-                CallByName(DatabaseEntityProperty.GetValue(Db, Nothing), InsertOnSubmit, CallType.Method, ObjDataObject)
+                CallByName(DatabaseEntityProperty.GetValue(Db, Nothing), "InsertOnSubmit", CallType.Method, ObjDataObject)
             ElseIf Action = ObjectControl.Delete Then
-                CallByName(DatabaseEntityProperty.GetValue(Db, Nothing), DeleteOnSubmit, CallType.Method, ObjDataObject)
+                CallByName(DatabaseEntityProperty.GetValue(Db, Nothing), "DeleteOnSubmit", CallType.Method, ObjDataObject)
             End If
             ' An update makes no Insert or Delete call. Its changes go out only through this
             ' submit.
-            CallByName(Db, SubmitChanges, CallType.Method, Nothing)
+            CallByName(Db, "SubmitChanges", CallType.Method, Nothing)
             ' History is taken after the submit so the saved ID is the one that gets linked.
             SyncHistoryEntity(Action, ObjDataObject)
         Catch ex As Exception
