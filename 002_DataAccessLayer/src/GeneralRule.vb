@@ -62,17 +62,17 @@ Public Class GeneralRule
             ObjectName = BaseInfoObj.GetType.Name
             If Not ObjectName.EndsWith("s") Then ObjectName = ObjectName & "s"
 
-            Dim PropList As PropertyInfo = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
-            If PropList Is Nothing Then
+            Dim tableProperty As PropertyInfo = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
+            If tableProperty Is Nothing Then
                 ObjectName = BaseInfoObj.GetType.Name & "es"
-                PropList = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
-                If PropList Is Nothing Then
+                tableProperty = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
+                If tableProperty Is Nothing Then
                     ObjectName = BaseInfoObj.GetType.Name.Substring(0, BaseInfoObj.GetType.Name.Length - 1) & "ies"
-                    PropList = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
+                    tableProperty = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
                 End If
             End If
 
-            Return PropList.GetValue(MContext, Nothing)
+            Return tableProperty.GetValue(MContext, Nothing)
 
         Catch ex As Exception
             Throw ex
@@ -139,8 +139,8 @@ Public Class GeneralRule
 
             Dim db As New DataModelDataContext
             Dim connection As New SqlConnection
-            Dim connectionStringBuilder As String = db.Connection.ConnectionString + ";Asynchronous Processing=true;"
-            connection.ConnectionString = connectionStringBuilder
+            Dim asyncConnectionString As String = db.Connection.ConnectionString + ";Asynchronous Processing=true;"
+            connection.ConnectionString = asyncConnectionString
             connection.Open()
             Dim myCommand = New SqlCommand(Pstr, connection)
             Dim asyncResult As IAsyncResult = myCommand.BeginExecuteReader(CommandBehavior.SequentialAccess)
