@@ -113,8 +113,7 @@ Public Class GeneralRule
         Try
 
             Dim result As Integer = 0
-            Dim connectionString As String = Common.ConnectionString
-            Using connection = New SqlConnection(connectionString)
+            Using connection = New SqlConnection(Common.ConnectionString)
                 Dim Search As New SqlCommand
                 Search.Connection = connection
                 Search.CommandText = Pstr
@@ -161,8 +160,7 @@ Public Class GeneralRule
         Try
 
             Dim result As Object = Nothing
-            Dim connectionString As String = Common.ConnectionString
-            Using connection = New SqlConnection(connectionString)
+            Using connection = New SqlConnection(Common.ConnectionString)
                 Dim Search As New SqlCommand
                 Search.Connection = connection
                 Search.CommandText = Pstr
@@ -187,8 +185,7 @@ Public Class GeneralRule
         Try
 
             Dim result As Object = Nothing
-            Dim connectionString1 As String = ConnectionString
-            Using connection = New SqlConnection(connectionString1)
+            Using connection = New SqlConnection(ConnectionString)
                 Dim Search As New SqlCommand
                 Search.Connection = connection
                 Search.CommandText = Pstr
@@ -218,8 +215,7 @@ Public Class GeneralRule
                 Return 0
             End If
             Dim result As Object
-            Dim connectionString As String = Common.ConnectionString
-            Using connection = New SqlConnection(connectionString)
+            Using connection = New SqlConnection(Common.ConnectionString)
                 Dim Search As New SqlCommand
                 Search.Connection = connection
 
@@ -253,8 +249,7 @@ Public Class GeneralRule
                 Return 0
             End If
             Dim result As Object
-            Dim connectionString As String = pconnectionString
-            Using connection = New SqlConnection(connectionString)
+            Using connection = New SqlConnection(pconnectionString)
                 Dim Search As New SqlCommand
                 Search.Connection = connection
 
