@@ -52,9 +52,8 @@ Public Module ExtensionClass
     Public Function GetProperty(ByVal ctx As System.Data.Linq.Mapping.DataAttribute, ByVal PTableName As String,
                                 ByVal PColumnName As String, ByVal propertyName As String) As String
 
-        Dim FieldName As String = PColumnName
         Dim cn As New DataModelDataContext
-        Dim extendedProperty As GetExtendedPropertyResult = cn.GetExtendedProperty(PTableName.Split(".")(0), PTableName.Split(".")(1), FieldName).FirstOrDefault
+        Dim extendedProperty As GetExtendedPropertyResult = cn.GetExtendedProperty(PTableName.Split(".")(0), PTableName.Split(".")(1), PColumnName).FirstOrDefault
         cn.Dispose()
         If extendedProperty Is Nothing Then Return ""
         Return extendedProperty.Value
