@@ -221,7 +221,7 @@ Public Class XmlBaseSelnoFenCombo
             ComboData.Dock = DockStyle.Fill
         End If
         ' Zero means no XML type is chosen. Any failure while filling leaves the combo unbound.
-        If _Xml > 0 Then
+        If _Xml > SelnoFenGeneralObject.LoadXmlData.XmlDatatype.None Then
             Try
                 Fill()
             Catch ex As Exception
@@ -240,7 +240,7 @@ Public Class XmlBaseSelnoFenCombo
     End Sub
 
     Public Sub Fill()
-        If _Xml = 0 Then
+        If _Xml = SelnoFenGeneralObject.LoadXmlData.XmlDatatype.None Then
             Exit Sub
         End If
         Dim Selnofen As SelnoFenGeneralObject.LoadXmlData
