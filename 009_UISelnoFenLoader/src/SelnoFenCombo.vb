@@ -60,13 +60,13 @@ Public Class SelnoFenCombo
     ''' This one string serves both as a DataView RowFilter when reading cached XML and as the
     ''' argument to FindAllByCondition, so it must be valid in both places.
     ''' </summary>
-    Private _SelnoFenCombo As String
+    Private _SelnoFenComboControlCondition As String
     Public Property SelnoFenComboControlCondition() As String
         Get
-            Return _SelnoFenCombo
+            Return _SelnoFenComboControlCondition
         End Get
         Set(ByVal value As String)
-            _SelnoFenCombo = value
+            _SelnoFenComboControlCondition = value
         End Set
     End Property
 
@@ -343,11 +343,11 @@ Public Class SelnoFenCombo
                     End If
 
                 End If
-                If Not (_SelnoFenCombo Is Nothing OrElse _SelnoFenCombo.Trim = "") Then
+                If Not (_SelnoFenComboControlCondition Is Nothing OrElse _SelnoFenComboControlCondition.Trim = "") Then
                     Dim vdw As New DataView
                     Dim newDataTAble As New DataTable
                     vdw.Table = vdt
-                    vdw.RowFilter = _SelnoFenCombo
+                    vdw.RowFilter = _SelnoFenComboControlCondition
                     ' ToTable copies only the rows that match, so the bound list no longer holds
                     ' the filtered-out rows.
                     newDataTAble = vdw.ToTable
