@@ -72,7 +72,7 @@ Public Class BI_ProjectLicTypeLayer
         Try
             If Action = ObjectControl.Insert Then
                 If Not PropertyObject.MW_ProjectTaskByMetraj.HasValue Then
-                    PropertyObject.MW_ProjectTaskByMetraj = 1
+                    PropertyObject.MW_ProjectTaskByMetraj = DataAccessLayer.MW_ProjectTaskByMetrajValue.ByGroup
                 End If
             End If
             ' -1 means no city and is stored as Nothing.
