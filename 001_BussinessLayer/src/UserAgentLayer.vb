@@ -145,7 +145,7 @@ Public Class UserAgentLayer
                 If (From x In Db.UserAgents Where x.ID <> PropertyObject.ID And x.UserName = PropertyObject.UserName).FirstOrDefault IsNot Nothing Then Throw New Exception("نام کاربری تکراری می باشد لطفا نام کاربری دیگری را انتخاب فرمایید")
             End If
             If Not PropertyObject.MW_Validation.HasValue Then
-                PropertyObject.MW_Validation = Convert.ToInt32(1)
+                PropertyObject.MW_Validation = 1
             End If
             If PropertyObject.FirstName Is Nothing And Not Action = ObjectControl.valid Then
                 Dim persfn = (From x In Db.PersonelAgents Where x.ID = PropertyObject.PersonelAgent Select x.FirstName).FirstOrDefault
@@ -155,7 +155,7 @@ Public Class UserAgentLayer
             End If
             If Action = ObjectControl.valid Then
                 GetOne(Me.PropertyObject.ID)
-                PropertyObject.MW_Validation = Convert.ToInt32(2)
+                PropertyObject.MW_Validation = 2
                 Action = ObjectControl.Update
             End If
             MyBase.Save(Action)
