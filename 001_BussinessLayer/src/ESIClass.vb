@@ -291,8 +291,7 @@ Public Class ESIClass
             ' A Nothing result cannot convert to Integer. The conversion throws, and this method
             ' also returns Nothing.
             Dim out1 As Integer = GetPlanDelayForMemberByLicense(pMemberID)
-            Dim out2 As Integer = 0
-            Return out1 + out2
+            Return out1
 
         Catch ex As Exception
 
