@@ -6,7 +6,7 @@ Public Class MemberCoreConfirmToPayLayer
     Implements IDisposable
     Public Overrides Sub Save(ByVal Action As ObjectControl)
         Try
-            If Action = 0 Then
+            If Action = ObjectControl.Insert Then
                 Dim requestsToConfirm = (From x In Db.MemberCoreActivityRequests Where x.DateConfirmMemberCoreValue = "" And
                           x.ProjectNID = PropertyObject.ProjectNID And
                           (x.MW_ActivityRequestStatuseType = 6 Or x.MW_ActivityRequestStatuseType = 11)).ToList
@@ -132,7 +132,7 @@ Public Class MemberCoreConfirmToPayLayer
                     End If
                 Next
                 Db.SubmitChanges()
-            ElseIf Action = 2 Then
+            ElseIf Action = ObjectControl.Delete Then
 
                 GetOne(PropertyObject.ID)
                 Dim lst1 As New List(Of ESILog)
@@ -147,7 +147,7 @@ Public Class MemberCoreConfirmToPayLayer
                     Dim Log As New ESILogLayer(1, UserTableID)
                     With Log.PropertyObject
 
-                        .MW_ESILogType = 1
+                        .MW_ESILogType = DataAccessLayer.MW_ESILogTypeValue.Delete
                         .FromInfo = item.MemberCore1.Description & " " & item.DateConfirmMemberCoreValue
                         .ToInfo = item.MW_MemberCourse1.Description & " " & item.MW_MemberTask1.Description
                         .BaseValue = (From c In Db.ProjectNIDs Where c.ID = PropertyObject.ProjectNID Select c.NID).FirstOrDefault
