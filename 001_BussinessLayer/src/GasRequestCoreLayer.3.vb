@@ -157,7 +157,7 @@ Partial Public Class GasRequestCoreLayer
                                 Dim sameNumberCount = (From x In .Db.GasModules Where x.ModuleNo = parentModule.ModuleNo).Count
                                 CQ.ModuleNo = parentModule.ModuleNo
                                 CQ.GasVersion = sameNumberCount.ToString
-                                If Convert.ToInt64(sameNumberCount) < 10 Then CQ.GasVersion = "0" & sameNumberCount.ToString
+                                If sameNumberCount < 10 Then CQ.GasVersion = "0" & sameNumberCount.ToString
                             End If
                         End If
 
