@@ -285,7 +285,7 @@ Public Class ObjectLayer(Of ObjectType)
             Log = New ESILog
             rc = New Common
             With Log
-                .MW_ESILogType = 1
+                .MW_ESILogType = DataAccessLayer.MW_ESILogTypeValue.Delete
                 .LogDateTime = rc.PersianDate(Now.Date) & " " & rc.GetTime()
                 .EngTableName = pobj.GetType().Name
                 .FrsTableName = pFrs
