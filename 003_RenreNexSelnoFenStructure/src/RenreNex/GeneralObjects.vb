@@ -103,7 +103,7 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
             ListOfForeignKey = New Dictionary(Of String, String)
             Dim ColumnValue As Object
             Dim ForeignTable As String
-            Dim lmnt As String
+            Dim foreignTableName As String
             For Each P As PropertyInfo In Pobject.GetType().GetProperties()
                 If CType(Pobject, BaseDataInfo).FilterColumn(P.Name.Replace("Column", ""), ReportMode) Then
                     Dim ColumnEntity As New DataTablesColumn
@@ -143,13 +143,13 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
                         If ForeignTable = "" Then
                             ForeignTable = GetSchema(PropertyName)
                         End If
-                        lmnt = ForeignTable
+                        foreignTableName = ForeignTable
                         ListOfForeignKey.Add(PropertyName, ForeignTable)
                         ForeignTable = GetColumnNameDescription(ForeignTable, objAssembly)
                         If ForeignTable <> "" Then
                             If CType(P.GetValue(Pobject, Nothing), ClsColumn).Visible Then
                                 Dim ColumnEntity As New DataTablesColumn
-                                Dim ColumnNameAlias As String = lmnt
+                                Dim ColumnNameAlias As String = foreignTableName
                                 With ColumnEntity
                                     If ColumnNameAlias.Contains(".") Then
                                         ColumnNameAlias = ColumnNameAlias.Split(".")(1)
@@ -159,8 +159,8 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
                                     If Not ListColentity.Where(Function(x) x.SelectExp.Contains(" as " & ColumnNameAlias)).FirstOrDefault Is Nothing Then
                                         ListColentity.Remove(ListColentity.Where(Function(x) x.SelectExp.Contains(" as " & ColumnNameAlias)).FirstOrDefault)
                                     ElseIf ColumnNameAlias = "UserAgent" Then
-                                        lmnt = "Creator"
-                                        ColumnNameAlias = lmnt
+                                        foreignTableName = "Creator"
+                                        ColumnNameAlias = foreignTableName
                                         If Not ListColentity.Where(Function(x) x.SelectExp.Contains(" as " & ColumnNameAlias)).FirstOrDefault Is Nothing Then
                                             ListColentity.Remove(ListColentity.Where(Function(x) x.SelectExp.Contains(" as " & ColumnNameAlias)).FirstOrDefault)
                                         End If
@@ -175,7 +175,7 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
                                         .SelectExp = ForeignTable & " as " & ColumnNameAlias
                                     End If
                                     .bVisible = True
-                                    .sName = lmnt
+                                    .sName = foreignTableName
                                     .sTitle = CType(P.GetValue(Pobject, Nothing), ClsColumn).ColFrsName
                                     .sType = "string"
                                     .ShowInGrid = CType(ColumnValue, ClsColumn).ShowInGrid
