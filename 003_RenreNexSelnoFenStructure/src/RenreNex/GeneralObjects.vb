@@ -8,8 +8,7 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
     Public Function CreateInsnatnceObjectFromSprcified(ByVal PobjectName As String) As Object
         Try
             Dim objAssembly As [Assembly] = System.Reflection.Assembly.GetExecutingAssembly()
-            Dim instance As Object = objAssembly.CreateInstance("RenreNex.SelnoFenStructure." & PobjectName)
-            Return instance
+            Return objAssembly.CreateInstance("RenreNex.SelnoFenStructure." & PobjectName)
         Catch ex As Exception
             Throw ex
         End Try
@@ -20,8 +19,7 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
             Dim mEntity As Object
             mEntity = objAssembly.CreateInstance("RenreNex.SelnoFenStructure." & PobjectName & "Entity")
             Dim tmpres As String = mEntity.GetType().GetProperty("TbName").GetValue(mEntity, Nothing).ToString()
-            Dim res As String = tmpres.Split(".")(1)
-            Return res
+            Return tmpres.Split(".")(1)
         Catch ex As Exception
             Throw ex
         End Try
