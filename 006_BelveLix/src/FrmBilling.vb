@@ -301,7 +301,7 @@ Public Class FrmBilling
             txtSUM.Text = project.ValueFish
             UiSearchCodePlan1.ChargeValue = ""
             txtAccountType.Text = ""
-            Dim _y = 0
+            Dim nextTabIndex = 0
             Me.PnlBtn.Controls.Clear()
             For Each item In project.lstBtn
                 Dim btn As Button = New Button()
@@ -321,8 +321,8 @@ Public Class FrmBilling
                 btn.Font = New System.Drawing.Font("B Yagut", 16.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
                 btn.Location = New System.Drawing.Point(2, 2)
                 btn.Size = New System.Drawing.Size(798, 88)
-                btn.TabIndex = _y
-                _y += 1
+                btn.TabIndex = nextTabIndex
+                nextTabIndex += 1
                 btn.UseVisualStyleBackColor = False
                 ' The tag is the button name minus "btn_", so a key of "btn_1024" gives the tag
                 ' "1024". The click handler converts it to Decimal for PayID, and paid buttons are
