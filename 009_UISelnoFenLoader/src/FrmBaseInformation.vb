@@ -92,7 +92,7 @@ Public Class FrmBaseInformation
         Try
             Try
                 Dim Id As String = "0"
-                Dim foEntityObject As New BinderControls.BinderObject
+                Dim entityBinder As New BinderControls.BinderObject
                 Dim layerName As String = _ObjectName
                 If Action = ObjectControl.Insert Then
                     ' The new ID is the highest existing ID plus one. For example, a highest ID of
@@ -106,7 +106,7 @@ Public Class FrmBaseInformation
                 If Not Action = ObjectControl.Insert Then
                     Id = BindingSource1.Current.ID
                 End If
-                foEntityObject.GetObjectFromContainer(layerObject.PropertyObject, PnlItems)
+                entityBinder.GetObjectFromContainer(layerObject.PropertyObject, PnlItems)
                 ' Set again after the panel values are copied in, so the row's own ID is what gets
                 ' saved, not anything copied from the controls. On insert it is the new ID;
                 ' otherwise it is the selected row's ID.
