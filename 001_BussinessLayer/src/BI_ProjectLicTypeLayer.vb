@@ -41,7 +41,6 @@ Public Class BI_ProjectLicTypeLayer
             Dim currentLicTypeID As Nullable(Of Integer)
             Dim ProjectCity As Nullable(Of Integer)
             If pProjectNID > 0 Then
-                ' currentLicTypeID here holds the project's current licence type ID, not a city.
                 currentLicTypeID = Db.ProjectNIDs.Where(Function(x) x.ID = pProjectNID).Select(Function(x) x.BI_ProjectLicType).FirstOrDefault
             End If
             ProjectCity = Db.ProjectNIDs.Where(Function(x) x.ID = pProjectNID).Select(Function(x) x.BI_City).FirstOrDefault
