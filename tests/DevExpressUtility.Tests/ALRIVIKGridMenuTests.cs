@@ -54,20 +54,26 @@ namespace DevExpressUtility.Tests
             if (Directory.Exists(Folder)) Directory.Delete(Folder, true);
         }
 
+        /// <summary>Does the given work on the next modal window, other than this form and those given, once it shows.</summary>
+        public Timer OnNextDialog(Action<Form> onDialog, params Form[] besides)
+        {
+            Timer t = new Timer { Interval = 200 };
+            t.Tick += (s, e) =>
+            {
+                Form f = Application.OpenForms.Cast<Form>().LastOrDefault(x => x != this && !besides.Contains(x) && x.Visible && x.Modal);
+                if (f == null) return;
+                t.Stop();
+                onDialog(f);
+            };
+            t.Start();
+            return t;
+        }
+
         /// <summary>Runs a click that opens a modal window, and does the given work on that window once it shows.</summary>
         public void ClickWithDialog(string item, Action<Form> onDialog)
         {
             Form seen = null;
-            Timer t = new Timer { Interval = 200 };
-            t.Tick += (s, e) =>
-            {
-                Form f = Application.OpenForms.Cast<Form>().LastOrDefault(x => x != this && x.Visible && x.Modal);
-                if (f == null) return;
-                t.Stop();
-                seen = f;
-                onDialog(f);
-            };
-            t.Start();
+            Timer t = OnNextDialog(f => { seen = f; onDialog(f); });
             Item(item).PerformClick();
             t.Dispose();
             Assert.NotNull(seen);
@@ -221,22 +227,19 @@ namespace DevExpressUtility.Tests
             using (GridForm f = new GridForm())
             {
                 string shown = null;
+                Timer watch = null;
                 f.ClickWithDialog("itemExcel", dialog =>
                 {
-                    Timer t = new Timer { Interval = 200 };
-                    t.Tick += (s, e) =>
+                    watch = f.OnNextDialog(box =>
                     {
-                        Form box = Application.OpenForms.Cast<Form>().LastOrDefault(x => x != f && x != dialog && x.Visible && x.Modal);
-                        if (box == null) return;
-                        t.Dispose();
                         shown = box.GetType().Name + ": " + box.Text;
                         box.Close();
-                    };
-                    t.Start();
+                    }, dialog);
                     ComboBox name = dialog.Controls.OfType<ComboBox>().First(c => c.DropDownStyle == ComboBoxStyle.DropDown);
                     name.Text = "/proc/people.xls";
                     ((Button)dialog.AcceptButton).PerformClick();
                 });
+                watch.Dispose();
                 Assert.Equal("MessageBoxForm: Export Excel", shown);
             }
         }
