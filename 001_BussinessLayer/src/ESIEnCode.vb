@@ -64,7 +64,8 @@ Public Class ESIEnCode
                 End If
             Next
 
-            Return Convert.ToDecimal(result)
+            Dim resultInt As Decimal = Convert.ToDecimal(result)
+            Return resultInt
         Catch ex As Exception
             Return 0
         End Try

@@ -14,14 +14,16 @@ Public Class ESISanadSettingSplitLayer
             Dim IsForUpdateBaseFormTemplate = False
             ' Delete skips these checks, so the row is removed as it stands.
             If Not Action = ObjectControl.Delete Then
+                Dim zeroInt = 0
                 ' A Nothing value counts as not negative here and is left unchanged.
-                If PropertyObject.BI_ProjectReqType < 0 Then
+                If PropertyObject.BI_ProjectReqType < zeroInt Then
                     PropertyObject.BI_ProjectReqType = Nothing
                     IsForUpdateProjectReqType = False
                 End If
 
 
-                If PropertyObject.BaseFormTemplate < 0 Then
+                Dim zerodec As Decimal = 0
+                If PropertyObject.BaseFormTemplate < zerodec Then
                     PropertyObject.BaseFormTemplate = Nothing
                     IsForUpdateBaseFormTemplate = False
                 End If

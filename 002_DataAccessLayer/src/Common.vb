@@ -77,16 +77,16 @@ Public Class Common
             Return ""
         Else
             Dim parts() As String
-            Dim shamsiDate As String
-            shamsiDate = (Persia.Calendar.ConvertToPersian(PDate).Simple)
-            parts = shamsiDate.Split("/")
+            Dim shp As String
+            shp = (Persia.Calendar.ConvertToPersian(PDate).Simple)
+            parts = shp.Split("/")
             parts(0) = Number.ConvertToLatin(parts(0))
             parts(1) = Number.ConvertToLatin(parts(1))
             parts(2) = Number.ConvertToLatin(parts(2))
             ' Month and day are compared as numbers and padded to two digits, so a converted date
             ' of 1402/3/7 becomes "1402/03/07". The year is left as it is.
-            shamsiDate = parts(0) & "/" & IIf((parts(1) < 10), ("0" & parts(1)), parts(1)) & "/" & IIf((parts(2) < 10), ("0" & parts(2)), parts(2))
-            Return shamsiDate
+            shp = parts(0) & "/" & IIf((parts(1) < 10), ("0" & parts(1)), parts(1)) & "/" & IIf((parts(2) < 10), ("0" & parts(2)), parts(2))
+            Return shp
         End If
 
     End Function
@@ -135,20 +135,20 @@ Public Class Common
 
     Function Today() As String
         Try
-            Dim shamsiDate As String
+            Dim shp As String
             ' Today's Persian date is formatted the same way as PersianDate, with Latin digits and
             ' a padded month and day.
-            shamsiDate = (Persia.Calendar.ConvertToPersian(Now.Date).Simple)
+            shp = (Persia.Calendar.ConvertToPersian(Now.Date).Simple)
             Dim parts() As String
-            parts = shamsiDate.Split("/")
+            parts = shp.Split("/")
             parts(0) = Number.ConvertToLatin(parts(0))
             parts(1) = Number.ConvertToLatin(parts(1))
             parts(2) = Number.ConvertToLatin(parts(2))
 
-            shamsiDate = parts(0) & "/" & IIf((parts(1) < 10), ("0" & parts(1)), parts(1)) & "/" & IIf((parts(2) < 10), ("0" & parts(2)), parts(2))
+            shp = parts(0) & "/" & IIf((parts(1) < 10), ("0" & parts(1)), parts(1)) & "/" & IIf((parts(2) < 10), ("0" & parts(2)), parts(2))
 
 
-            Return shamsiDate
+            Return shp
 
         Catch ex As Exception
             Throw ex
@@ -158,18 +158,18 @@ Public Class Common
     End Function
     Function GetPersinanDate(ByVal PDate As Date) As String
         Try
-            Dim shamsiDate As String
+            Dim shp As String
             Dim parts() As String
 
 
-            shamsiDate = (Persia.Calendar.ConvertToPersian(PDate).Simple)
-            parts = shamsiDate.Split("/")
+            shp = (Persia.Calendar.ConvertToPersian(PDate).Simple)
+            parts = shp.Split("/")
             parts(0) = Number.ConvertToLatin(parts(0))
             parts(1) = Number.ConvertToLatin(parts(1))
             parts(2) = Number.ConvertToLatin(parts(2))
-            shamsiDate = parts(0) & "/" & IIf((parts(1) < 10), ("0" & parts(1)), parts(1)) & "/" & IIf((parts(2) < 10), ("0" & parts(2)), parts(2))
+            shp = parts(0) & "/" & IIf((parts(1) < 10), ("0" & parts(1)), parts(1)) & "/" & IIf((parts(2) < 10), ("0" & parts(2)), parts(2))
 
-            Return shamsiDate
+            Return shp
         Catch ex As Exception
             Throw ex
         End Try
@@ -177,13 +177,13 @@ Public Class Common
     End Function
     Function GetEnglishDate(ByVal PpersianDate As String) As DateTime
         Try
-            Dim dayText, monthText, yearText, dat As String
+            Dim yr, da, mo, dat As String
             ' Only the text before the first space is used, so any time part is ignored.
             dat = (PpersianDate.Split(" "))(0)
-            yearText = (dat.Split("/"))(0)
-            monthText = (dat.Split("/"))(1)
-            dayText = (dat.Split("/"))(2)
-            Return Calendar.ConvertToGregorian(yearText, monthText, dayText, CType(1, Persia.DateType))
+            mo = (dat.Split("/"))(0)
+            da = (dat.Split("/"))(1)
+            yr = (dat.Split("/"))(2)
+            Return Calendar.ConvertToGregorian(mo, da, yr, CType(1, Persia.DateType))
 
         Catch ex As Exception
             Throw
@@ -194,7 +194,7 @@ Public Class Common
     End Function
     Function AddDurationDate(ByVal PpersianDate As String, ByVal pVal As Integer, ByVal pType As Duration, ByVal pResult As DateType) As String
         Try
-            Dim dayText, monthText, yearText, dat As String
+            Dim yr, da, mo, dat As String
             Dim Englishdate As Date
             Dim HH As String = "00"
             Dim MM As String = "00"
@@ -203,9 +203,9 @@ Public Class Common
             ' The date is read as three "/"-separated parts in order, after digits are converted
             ' to Latin ones.
             dat = (PpersianDate.Split(" "))(0)
-            yearText = Number.ConvertToLatin((dat.Split("/"))(0))
-            monthText = Number.ConvertToLatin((dat.Split("/"))(1))
-            dayText = Number.ConvertToLatin((dat.Split("/"))(2))
+            mo = Number.ConvertToLatin((dat.Split("/"))(0))
+            da = Number.ConvertToLatin((dat.Split("/"))(1))
+            yr = Number.ConvertToLatin((dat.Split("/"))(2))
 
             ' The time after the first space is optional and defaults to 00:00:00. If present, it
             ' must have three colon-separated fields, or the index error is rethrown.
@@ -215,10 +215,12 @@ Public Class Common
                 MM = (PpersianDate.Split(" ")(1)).Split(":")(1)
                 ss = (PpersianDate.Split(" ")(1)).Split(":")(2)
             End If
-            Englishdate = Calendar.ConvertToGregorian(yearText, monthText, dayText, CType(1, Persia.DateType))
+            Englishdate = Calendar.ConvertToGregorian(mo, da, yr, CType(1, Persia.DateType))
             ' The hour, minute and second strings are converted to numbers implicitly here, so
             ' non-numeric text throws.
-            Englishdate = Englishdate.AddHours(HH).AddMinutes(MM).AddSeconds(ss)
+            Dim TT As Date = Englishdate.AddHours(HH)
+            Dim MMN As Date = TT.AddMinutes(MM)
+            Englishdate = MMN.AddSeconds(ss)
 
             ' Duration.Sec and any other value fall through to seconds.
             Select Case pType
@@ -281,7 +283,9 @@ Public Class Common
 
         Try
 
-            Return CreateInsnatnceObjectFromSprcified(ObjectName)
+            Dim obj As Object = Nothing
+            obj = CreateInsnatnceObjectFromSprcified(ObjectName)
+            Return obj
         Catch ex As Exception
             Throw ex
 
@@ -289,11 +293,13 @@ Public Class Common
     End Function
 
     Public Function CreateInsnatnceObjectFromSprcified(ByVal DataAccessObjectName As String)
+        Dim Parameter() As Object = {1}
         Dim myAssembly As System.Reflection.Assembly = _
         System.Reflection.Assembly.GetExecutingAssembly()
         ' The name is given without its namespace. If no such type exists, CreateInstance returns
         ' Nothing rather than throwing.
-        Return myAssembly.CreateInstance("DataAccessLayer." & DataAccessObjectName)
+        Dim mydynamicObject As Object = myAssembly.CreateInstance("DataAccessLayer." & DataAccessObjectName)
+        Return mydynamicObject
     End Function
 
     ''' <summary>
@@ -316,10 +322,10 @@ Public Class Common
                 Try
                     ' EntitySet associations and references to other entity types in this
                     ' namespace are skipped, so only scalar column values are copied.
-                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.StartsWith("DataAccessLayer") Then Continue For
+                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.ToString.StartsWith("DataAccessLayer") Then Continue For
 
 
-                    If prop.Name.ToUpper <> "" Then
+                    If prop.Name.ToString.ToUpper <> "" Then
 
                         value = SourceObject.GetType.GetProperty(prop.Name).GetValue(SourceObject, Nothing)
                         ' A source value of Nothing is never copied, so these methods cannot clear
@@ -360,7 +366,7 @@ Public Class Common
             For Each prop As PropertyInfo In SourceObject.GetType.GetProperties()
 
                 Try
-                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.StartsWith("DataAccessLayer") Then Continue For
+                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.ToString.StartsWith("DataAccessLayer") Then Continue For
 
 
                     Try
@@ -373,7 +379,7 @@ Public Class Common
                     End Try
                     ' The key is excluded whatever its case, so an update never overwrites the
                     ' destination's ID.
-                    If prop.Name.ToUpper <> "ID" Then
+                    If prop.Name.ToString.ToUpper <> "ID" Then
 
                         value = SourceObject.GetType.GetProperty(prop.Name).GetValue(SourceObject, Nothing)
                         If Not IsNothing(value) Then
@@ -411,7 +417,7 @@ Public Class Common
             For Each prop As PropertyInfo In SourceObject.GetType.GetProperties()
 
                 Try
-                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.StartsWith("DataAccessLayer") Then Continue For
+                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.ToString.StartsWith("DataAccessLayer") Then Continue For
 
 
 
@@ -420,7 +426,7 @@ Public Class Common
 
                     Catch
                     End Try
-                    If prop.Name.ToUpper <> "ID" Then
+                    If prop.Name.ToString.ToUpper <> "ID" Then
 
                         value = SourceObject.GetType.GetProperty(prop.Name).GetValue(SourceObject, Nothing)
                         If Not IsNothing(value) Then
@@ -473,7 +479,7 @@ Public Class Common
                     ' Unlike the other copy methods, this one does not skip association properties
                     ' or ID. It also assigns the value without converting it, so the source and
                     ' destination property types must match.
-                    If prop.Name.ToUpper <> "" Then
+                    If prop.Name.ToString.ToUpper <> "" Then
 
                         ' The value is read before the attribute check. A failing getter therefore
                         ' skips the property even when the column would be excluded anyway.
@@ -515,7 +521,8 @@ Public Class Common
             ' Types are looked up in the assembly that defines BaseDataAccessLayer, which may not
             ' be the executing assembly used above.
             Dim assembly As Assembly = Assembly.GetAssembly(GetType(BaseDataAccessLayer))
-            Return assembly.CreateInstance("DataAccessLayer." & DataAccessObjectName)
+            Dim obj As Object = assembly.CreateInstance("DataAccessLayer." & DataAccessObjectName)
+            Return obj
         Catch ex As Exception
             Throw ex
 
@@ -532,6 +539,9 @@ Public Class Common
         Try
             ' list Of dictonary 
             Dim ListOfDic As Object = (From G In SourceObject Where Not G.Value Is Nothing)
+            If NullValueINcluded = True Then
+                ListOfDic = ListOfDic
+            End If
 
             For Each Item As Object In ListOfDic
                 ' Dictionary keys must match destination property names exactly, including case.

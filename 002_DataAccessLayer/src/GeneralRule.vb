@@ -62,17 +62,17 @@ Public Class GeneralRule
             ObjectName = BaseInfoObj.GetType.Name
             If Not ObjectName.EndsWith("s") Then ObjectName = ObjectName & "s"
 
-            Dim tableProperty As PropertyInfo = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
-            If tableProperty Is Nothing Then
+            Dim PropList As PropertyInfo = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
+            If PropList Is Nothing Then
                 ObjectName = BaseInfoObj.GetType.Name & "es"
-                tableProperty = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
-                If tableProperty Is Nothing Then
+                PropList = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
+                If PropList Is Nothing Then
                     ObjectName = BaseInfoObj.GetType.Name.Substring(0, BaseInfoObj.GetType.Name.Length - 1) & "ies"
-                    tableProperty = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
+                    PropList = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
                 End If
             End If
 
-            Return tableProperty.GetValue(MContext, Nothing)
+            Return PropList.GetValue(MContext, Nothing)
 
         Catch ex As Exception
             Throw ex
@@ -113,7 +113,8 @@ Public Class GeneralRule
         Try
 
             Dim result As Integer = 0
-            Using connection = New SqlConnection(Common.ConnectionString)
+            Dim connectionString As String = Common.ConnectionString
+            Using connection = New SqlConnection(connectionString)
                 Dim Search As New SqlCommand
                 Search.Connection = connection
                 Search.CommandText = Pstr
@@ -138,8 +139,8 @@ Public Class GeneralRule
 
             Dim db As New DataModelDataContext
             Dim connection As New SqlConnection
-            Dim asyncConnectionString As String = db.Connection.ConnectionString + ";Asynchronous Processing=true;"
-            connection.ConnectionString = asyncConnectionString
+            Dim connectionStringBuilder As String = db.Connection.ConnectionString + ";Asynchronous Processing=true;"
+            connection.ConnectionString = connectionStringBuilder
             connection.Open()
             Dim myCommand = New SqlCommand(Pstr, connection)
             Dim asyncResult As IAsyncResult = myCommand.BeginExecuteReader(CommandBehavior.SequentialAccess)
@@ -160,7 +161,8 @@ Public Class GeneralRule
         Try
 
             Dim result As Object = Nothing
-            Using connection = New SqlConnection(Common.ConnectionString)
+            Dim connectionString As String = Common.ConnectionString
+            Using connection = New SqlConnection(connectionString)
                 Dim Search As New SqlCommand
                 Search.Connection = connection
                 Search.CommandText = Pstr
@@ -185,7 +187,8 @@ Public Class GeneralRule
         Try
 
             Dim result As Object = Nothing
-            Using connection = New SqlConnection(ConnectionString)
+            Dim connectionString1 As String = ConnectionString
+            Using connection = New SqlConnection(connectionString1)
                 Dim Search As New SqlCommand
                 Search.Connection = connection
                 Search.CommandText = Pstr
@@ -215,7 +218,8 @@ Public Class GeneralRule
                 Return 0
             End If
             Dim result As Object
-            Using connection = New SqlConnection(Common.ConnectionString)
+            Dim connectionString As String = Common.ConnectionString
+            Using connection = New SqlConnection(connectionString)
                 Dim Search As New SqlCommand
                 Search.Connection = connection
 
@@ -249,7 +253,8 @@ Public Class GeneralRule
                 Return 0
             End If
             Dim result As Object
-            Using connection = New SqlConnection(pconnectionString)
+            Dim connectionString As String = pconnectionString
+            Using connection = New SqlConnection(connectionString)
                 Dim Search As New SqlCommand
                 Search.Connection = connection
 

@@ -56,16 +56,16 @@ Public Class SocketPaymentMellat
             ' :"1","Amount":"1000"}.
             MessageSende = "{""ServiceCode"" :""1"
             If pAmountValue.Length > 0 Then
-                MessageSende = MessageSende & """,""Amount"":""" & pAmountValue
+                MessageSende = MessageSende & """,""Amount"":""" & pAmountValue.ToString
             End If
             If pPayID.Length > 0 Then
-                MessageSende = MessageSende & """,""PayerId"":""" & pPayID
+                MessageSende = MessageSende & """,""PayerId"":""" & pPayID.ToString
             End If
             If DebitMsg.Length > 0 Then
-                MessageSende = MessageSende & """,""MerchantMsg"":""" & DebitMsg
+                MessageSende = MessageSende & """,""MerchantMsg"":""" & DebitMsg.ToString
             End If
             If PCPOS.Length > 0 Then
-                MessageSende = MessageSende & """,""PcID"":""" & PCPOS
+                MessageSende = MessageSende & """,""PcID"":""" & PCPOS.ToString
             End If
             MessageSende = MessageSende & """}"
 
@@ -73,7 +73,7 @@ Public Class SocketPaymentMellat
             NetStream.Write(SendByte, 0, SendByte.Length)
             ' 180000 ms is the three-minute wait; if it runs out, Read throws and the catch
             ' returns that message.
-            NetStream.ReadTimeout = 180000
+            NetStream.ReadTimeout = Int32.Parse(180000)
             Dim Countbyte As Integer = NetStream.Read(Buffer, 0, Buffer.Length)
             Dim JSon As String = Encoding.ASCII.GetString(Buffer)
 
@@ -90,7 +90,7 @@ Public Class SocketPaymentMellat
             Catch
 
             End Try
-            Return ex.Message
+            Return ex.Message.ToString
         End Try
         Return ""
     End Function

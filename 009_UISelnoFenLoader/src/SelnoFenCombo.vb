@@ -60,13 +60,13 @@ Public Class SelnoFenCombo
     ''' This one string serves both as a DataView RowFilter when reading cached XML and as the
     ''' argument to FindAllByCondition, so it must be valid in both places.
     ''' </summary>
-    Private _SelnoFenComboControlCondition As String
+    Private _SelnoFenCombo As String
     Public Property SelnoFenComboControlCondition() As String
         Get
-            Return _SelnoFenComboControlCondition
+            Return _SelnoFenCombo
         End Get
         Set(ByVal value As String)
-            _SelnoFenComboControlCondition = value
+            _SelnoFenCombo = value
         End Set
     End Property
 
@@ -343,13 +343,15 @@ Public Class SelnoFenCombo
                     End If
 
                 End If
-                If Not (_SelnoFenComboControlCondition Is Nothing OrElse _SelnoFenComboControlCondition.Trim = "") Then
+                If Not (_SelnoFenCombo Is Nothing OrElse _SelnoFenCombo.Trim = "") Then
                     Dim vdw As New DataView
+                    Dim newDataTAble As New DataTable
                     vdw.Table = vdt
-                    vdw.RowFilter = _SelnoFenComboControlCondition
+                    vdw.RowFilter = _SelnoFenCombo
                     ' ToTable copies only the rows that match, so the bound list no longer holds
                     ' the filtered-out rows.
-                    vdt = vdw.ToTable.Copy()
+                    newDataTAble = vdw.ToTable
+                    vdt = newDataTAble.Copy()
                 End If
 
                 ListDataSource = vdt
@@ -420,7 +422,8 @@ Public Class SelnoFenCombo
             If e.KeyCode = Keys.Enter Then
                 ' FindString matches by prefix. When nothing matches it returns -1, which clears
                 ' the selection.
-                ComboData.SelectedIndex = ComboData.FindString(ComboData.Text)
+                Dim vIndex As Integer = ComboData.FindString(ComboData.Text)
+                ComboData.SelectedIndex = vIndex
             End If
 
         Catch ex As Exception
@@ -513,13 +516,13 @@ Public Class SelnoFenCombo
     Public Function GetObjectByValue(ByVal PValue As String) As Object
         Try
             Dim vResultObj As Object = Nothing
-            Dim previousIndex As Integer
+            Dim vold As Integer
             ' The selection is moved only to read the item and is then restored, so the change
             ' events can fire twice.
-            previousIndex = ComboData.SelectedIndex
+            vold = ComboData.SelectedIndex
             Call SetValue(PValue)
             vResultObj = ComboData.SelectedItem
-            ComboData.SelectedIndex = previousIndex
+            ComboData.SelectedIndex = vold
             Return vResultObj
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "")

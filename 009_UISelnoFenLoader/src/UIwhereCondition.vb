@@ -100,12 +100,14 @@ Public Class UIWhereCondition
                 ColumnName = Row.Item(0).ToString.Split(".")(2)
                 Dim IsFk As Boolean = ObjBaseAdvancedSearch.IsForiegnKey(ColumnName)
                 If IsFk Then
-                    lst = ObjBaseAdvancedSearch.GetSelectedField(ColumnName)
+                    Dim FrsName As String = ObjBaseAdvancedSearch.GetSelectedField(ColumnName)
+                    lst = FrsName
                 Else
                     lst = ""
                 End If
                 If lst = "" Then
-                    lst = Row.Item(0).ToString.Split(".")(1) + "." + Row.Item(0).ToString.Split(".")(2)
+                    Dim t As String = Row.Item(0).ToString.Split(".")(1) + "." + Row.Item(0).ToString.Split(".")(2)
+                    lst = t
                 Else
                     Dim SplitSt(4) As String
                     SplitSt(0) = Row.Item(0).ToString.Split(".")(2)
@@ -198,29 +200,29 @@ Public Class UIWhereCondition
             End If
             TxtSeparaterCahr = "?"
             Dim Prefix As String = ""
-            Dim previousExpNumber As Integer = 0
-            Dim isParenOpen = False
+            Dim Perc As Integer = 0
+            Dim BaranSet = False
             _ConditionExpression = ""
             For Each R As DataRow In DtConditions.Rows
                 ExpStr = R.Item("Condition").ToString
-                If previousExpNumber <> R.Item("ExpNumber") And (Prefix = "") Then
+                If Perc <> R.Item("ExpNumber") And (Prefix = "") Then
                     Prefix = FindOperator(ExpStr)
                     If Not Prefix.Trim = "" Then
-                        ExpStr = ExpStr.Replace(Prefix, "").Trim
+                        ExpStr = ExpStr.ToString.Replace(Prefix, "").Trim
                     End If
-                    If isParenOpen Then
+                    If BaranSet Then
                         _ConditionExpression += ")"
                         _ConditionExpression += Prefix
-                        isParenOpen = False
+                        BaranSet = False
                         Prefix = ""
                         If R.Item("ExpNumber") > 0 Then
                             Prefix = "("
-                            isParenOpen = True
+                            BaranSet = True
                         End If
                     Else
                         _ConditionExpression += Prefix
                         Prefix = "("
-                        isParenOpen = True
+                        BaranSet = True
                     End If
 
                 End If
@@ -230,11 +232,11 @@ Public Class UIWhereCondition
                 Else
                     ExpStr = ExpStr & Prefix
                 End If
-                _ConditionExpression += ExpStr.Replace(TxtSeparaterCahr, " ") + " "
+                _ConditionExpression += ExpStr.ToString.Replace(TxtSeparaterCahr, " ") + " "
                 Prefix = ""
-                previousExpNumber = R.Item("ExpNumber")
+                Perc = R.Item("ExpNumber")
             Next
-            If isParenOpen Then
+            If BaranSet Then
                 _ConditionExpression += ")"
             End If
         Catch ex As Exception
@@ -274,7 +276,8 @@ Public Class UIWhereCondition
 
     Public Sub LoadControl(Of SrvTable)()
         Try
-            LoadControl(GetType(SrvTable).Name)
+            Dim l As String = GetType(SrvTable).Name
+            LoadControl(l)
         Catch ex As Exception
             Throw ex
         End Try
@@ -282,8 +285,8 @@ Public Class UIWhereCondition
 
     Private Sub ADDCondition()
         Try
-            Dim sqlOperator As String = " " + Cmboperators.Text.Split(":")(0) + " "
-            Dim displayOperator As String = " " + Cmboperators.Text.Split(":")(0) + " "
+            Dim Str As String = " " + Cmboperators.Text.Split(":")(0) + " "
+            Dim Str1 As String = " " + Cmboperators.Text.Split(":")(0) + " "
             Dim ValueCmbStr As String
             If CmbCIValue.Visible Then
                 ValueCmbStr = CmbCIValue.SelectedValue
@@ -298,10 +301,10 @@ Public Class UIWhereCondition
             ElseIf ValueCmbStr = "" Then
                 Throw New Exception("لطفا مقدار را مشخص کنید")
             End If
-            Select Case sqlOperator.ToLower.Trim
+            Select Case Str.ToLower.Trim
 
                 Case "like"
-                    displayOperator = " شامل "
+                    Str1 = " شامل "
                     ValueCmbStr = ValueCmbStr.Replace("@", "%")
                 Case "is not null"
                     ValueCmbStr = ValueCmbStr.Remove(1, 3).Replace("'", "")
@@ -317,11 +320,11 @@ Public Class UIWhereCondition
                     CmbLogicOperators.Focus()
                     Throw New Exception("لطفا عملگر شرطی را انتخاب کنید")
                 Else
-                    DtConditions.Rows.Add(DtConditions.Rows.Count + 1, CmbLogicOperators.Text.Split(":")(1) & CmbFields.Text & displayOperator & ValueCmbStr, CmbLogicOperators.Text.Split(":")(0) & CmbFields.SelectedValue & sqlOperator & ValueCmbStr)
+                    DtConditions.Rows.Add(DtConditions.Rows.Count + 1, CmbLogicOperators.Text.Split(":")(1) & CmbFields.Text & Str1 & ValueCmbStr, CmbLogicOperators.Text.Split(":")(0) & CmbFields.SelectedValue & Str & ValueCmbStr)
                 End If
 
             Else
-                DtConditions.Rows.Add(DtConditions.Rows.Count + 1, CmbFields.Text & displayOperator & ValueCmbStr, CmbFields.SelectedValue & sqlOperator & ValueCmbStr)
+                DtConditions.Rows.Add(DtConditions.Rows.Count + 1, CmbFields.Text & Str1 & ValueCmbStr, CmbFields.SelectedValue & Str & ValueCmbStr)
 
             End If
             GrdCondition.DataSource = DtConditions
@@ -365,7 +368,8 @@ Public Class UIWhereCondition
 
             If IsCIValue Then
                 CmbCIValue.Visible = True
-                Dim Vlt As DataTable = ObjBaseAdvancedSearch.FindCIData(CmbFields.SelectedValue)
+                Dim Vlt As New DataTable
+                Vlt = ObjBaseAdvancedSearch.FindCIData(CmbFields.SelectedValue)
                 CmbCIValue.DataSource = Nothing
                 Dim DispStr As String = "Description"
                 If Not Vlt.Columns.Contains(DispStr) Then
@@ -670,7 +674,8 @@ Public Class UIWhereCondition
     End Sub
     Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
         Try
-            Dim DtSourceTable As DataTable = SourceDt.Clone
+            Dim DtSourceTable As New DataTable
+            DtSourceTable = SourceDt.Clone
             DtSourceTable.Load(SourceDt.CreateDataReader(), LoadOption.OverwriteChanges)
             DtSourceTable.Load(LstDataSelect.CreateDataReader(), LoadOption.PreserveChanges)
             Dim Frm As New FrmFormula

@@ -8,7 +8,8 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
     Public Function CreateInsnatnceObjectFromSprcified(ByVal PobjectName As String) As Object
         Try
             Dim objAssembly As [Assembly] = System.Reflection.Assembly.GetExecutingAssembly()
-            Return objAssembly.CreateInstance("RenreNex.SelnoFenStructure." & PobjectName)
+            Dim instance As Object = objAssembly.CreateInstance("RenreNex.SelnoFenStructure." & PobjectName)
+            Return instance
         Catch ex As Exception
             Throw ex
         End Try
@@ -19,7 +20,8 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
             Dim mEntity As Object
             mEntity = objAssembly.CreateInstance("RenreNex.SelnoFenStructure." & PobjectName & "Entity")
             Dim tmpres As String = mEntity.GetType().GetProperty("TbName").GetValue(mEntity, Nothing).ToString()
-            Return tmpres.Split(".")(1)
+            Dim res As String = tmpres.Split(".")(1)
+            Return res
         Catch ex As Exception
             Throw ex
         End Try
@@ -101,7 +103,7 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
             ListOfForeignKey = New Dictionary(Of String, String)
             Dim ColumnValue As Object
             Dim ForeignTable As String
-            Dim foreignTableName As String
+            Dim lmnt As String
             For Each P As PropertyInfo In Pobject.GetType().GetProperties()
                 If CType(Pobject, BaseDataInfo).FilterColumn(P.Name.Replace("Column", ""), ReportMode) Then
                     Dim ColumnEntity As New DataTablesColumn
@@ -141,13 +143,13 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
                         If ForeignTable = "" Then
                             ForeignTable = GetSchema(PropertyName)
                         End If
-                        foreignTableName = ForeignTable
+                        lmnt = ForeignTable
                         ListOfForeignKey.Add(PropertyName, ForeignTable)
                         ForeignTable = GetColumnNameDescription(ForeignTable, objAssembly)
                         If ForeignTable <> "" Then
                             If CType(P.GetValue(Pobject, Nothing), ClsColumn).Visible Then
                                 Dim ColumnEntity As New DataTablesColumn
-                                Dim ColumnNameAlias As String = foreignTableName
+                                Dim ColumnNameAlias As String = lmnt
                                 With ColumnEntity
                                     If ColumnNameAlias.Contains(".") Then
                                         ColumnNameAlias = ColumnNameAlias.Split(".")(1)
@@ -157,8 +159,8 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
                                     If Not ListColentity.Where(Function(x) x.SelectExp.Contains(" as " & ColumnNameAlias)).FirstOrDefault Is Nothing Then
                                         ListColentity.Remove(ListColentity.Where(Function(x) x.SelectExp.Contains(" as " & ColumnNameAlias)).FirstOrDefault)
                                     ElseIf ColumnNameAlias = "UserAgent" Then
-                                        foreignTableName = "Creator"
-                                        ColumnNameAlias = foreignTableName
+                                        lmnt = "Creator"
+                                        ColumnNameAlias = lmnt
                                         If Not ListColentity.Where(Function(x) x.SelectExp.Contains(" as " & ColumnNameAlias)).FirstOrDefault Is Nothing Then
                                             ListColentity.Remove(ListColentity.Where(Function(x) x.SelectExp.Contains(" as " & ColumnNameAlias)).FirstOrDefault)
                                         End If
@@ -173,7 +175,7 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
                                         .SelectExp = ForeignTable & " as " & ColumnNameAlias
                                     End If
                                     .bVisible = True
-                                    .sName = foreignTableName
+                                    .sName = lmnt
                                     .sTitle = CType(P.GetValue(Pobject, Nothing), ClsColumn).ColFrsName
                                     .sType = "string"
                                     .ShowInGrid = CType(ColumnValue, ClsColumn).ShowInGrid
