@@ -22,8 +22,8 @@ Public Class BI_ProjectLicTypeLayer
                     If DataAccessLayer.GeneralRule.GetData("select  ID from BI_ProjectLicType where  ISNULL(BI_City,0)>0").Rows.Count > 0 Then
                         ' The user's city comes through UserAgents.PersonelAgent, then
                         ' PersonelAgents.BI_City.
-                        Dim UserAgentID As Nullable(Of Decimal) = (Db.UserAgents.Where(Function(x) x.ID = UserTableID).Select(Function(x) x.PersonelAgent).FirstOrDefault)
-                        Dim BIcity As Nullable(Of Integer) = (Db.PersonelAgents.Where(Function(x) x.ID = UserAgentID).Select(Function(x) x.BI_City).FirstOrDefault)
+                        Dim personelAgentID As Nullable(Of Decimal) = (Db.UserAgents.Where(Function(x) x.ID = UserTableID).Select(Function(x) x.PersonelAgent).FirstOrDefault)
+                        Dim BIcity As Nullable(Of Integer) = (Db.PersonelAgents.Where(Function(x) x.ID = personelAgentID).Select(Function(x) x.BI_City).FirstOrDefault)
                         Return DataAccessLayer.GeneralRule.GetData("select  ID,Description,EntityCode from BI_ProjectLicType where  ISNULL(BI_City,0)=" & BIcity.ToString & " Order By EntityCode")
                     Else
                         Return Db.BI_ProjectLicTypes.OrderBy(Function(x) x.EntityCode).Select(Function(x) New With {x.ID, x.Description}).ToList()
@@ -38,11 +38,10 @@ Public Class BI_ProjectLicTypeLayer
     End Function
     Public Function GetListOfBI_ProjectLicType(pProjectNID As Decimal) As List(Of BI_ProjectLicType)
         Try
-            Dim BI_City As Nullable(Of Integer)
+            Dim currentLicTypeID As Nullable(Of Integer)
             Dim ProjectCity As Nullable(Of Integer)
             If pProjectNID > 0 Then
-                ' BI_City here holds the project's current licence type ID, not a city.
-                BI_City = Db.ProjectNIDs.Where(Function(x) x.ID = pProjectNID).Select(Function(x) x.BI_ProjectLicType).FirstOrDefault
+                currentLicTypeID = Db.ProjectNIDs.Where(Function(x) x.ID = pProjectNID).Select(Function(x) x.BI_ProjectLicType).FirstOrDefault
             End If
             ProjectCity = Db.ProjectNIDs.Where(Function(x) x.ID = pProjectNID).Select(Function(x) x.BI_City).FirstOrDefault
             ' A missing project, or one with city 0, uses the current user's agent city instead.
@@ -54,12 +53,12 @@ Public Class BI_ProjectLicTypeLayer
             ' ModifiedDate past the cut-off.
             Dim BI_ProjectLicType1 = Db.BI_ProjectLicTypes.Where(Function(x) x.BI_City.HasValue = False Or (x.ModifiedDate > "1402/03/01" And x.BI_City = ProjectCity)).ToList()
 
-            If BI_City.HasValue Then
+            If currentLicTypeID.HasValue Then
 
                 ' The project's current type is added back if the filter dropped it, so the
                 ' existing selection stays in the list.
-                If BI_ProjectLicType1.Where(Function(x) x.ID = BI_City).Count = 0 And BI_City.HasValue Then
-                    BI_ProjectLicType1.Add(Db.BI_ProjectLicTypes.Where(Function(x) x.ID = BI_City).FirstOrDefault)
+                If BI_ProjectLicType1.Where(Function(x) x.ID = currentLicTypeID).Count = 0 And currentLicTypeID.HasValue Then
+                    BI_ProjectLicType1.Add(Db.BI_ProjectLicTypes.Where(Function(x) x.ID = currentLicTypeID).FirstOrDefault)
                 End If
             End If
 
@@ -72,7 +71,7 @@ Public Class BI_ProjectLicTypeLayer
         Try
             If Action = ObjectControl.Insert Then
                 If Not PropertyObject.MW_ProjectTaskByMetraj.HasValue Then
-                    PropertyObject.MW_ProjectTaskByMetraj = 1
+                    PropertyObject.MW_ProjectTaskByMetraj = DataAccessLayer.MW_ProjectTaskByMetrajValue.ByGroup
                 End If
             End If
             ' -1 means no city and is stored as Nothing.

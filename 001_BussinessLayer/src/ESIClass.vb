@@ -27,7 +27,7 @@ Public Class ESIClass
     Public Shared Function GeteForMember(pMemberID As Decimal) As Nullable(Of Double)
         Try
             Dim DataContext As DataModelDataContext = New DataModelDataContext()
-            Dim Maxd As String = (From x In DataContext.MemberCoreLicenses Where x.MemberCore = Convert.ToDecimal(pMemberID) Select x.IssuingDate).FirstOrDefault
+            Dim licenseIssueDate As String = (From x In DataContext.MemberCoreLicenses Where x.MemberCore = Convert.ToDecimal(pMemberID) Select x.IssuingDate).FirstOrDefault
 
             Dim ESICommon As New Common
             If String.IsNullOrWhiteSpace(FirstDate) Then
@@ -42,20 +42,20 @@ Public Class ESIClass
             End If
 
 
-            If Not String.IsNullOrWhiteSpace(Maxd) Then
+            If Not String.IsNullOrWhiteSpace(licenseIssueDate) Then
                 ' This is a string comparison, so it orders dates correctly only when both use the
                 ' same zero-padded year/month/day form. Clamping makes FinishCount <= StartCount,
                 ' so the score never exceeds MultiNumber.
-                If Maxd < FirstDate Then
-                    Maxd = FirstDate
+                If licenseIssueDate < FirstDate Then
+                    licenseIssueDate = FirstDate
                 End If
             End If
 
-            Dim EMaxD As Date = ESICommon.GetEnglishDate(Maxd)
+            Dim licenseDate As Date = ESICommon.GetEnglishDate(licenseIssueDate)
             Dim EFirstDate As Date = ESICommon.GetEnglishDate(FirstDate)
 
             Dim StartCount As Integer = (Date.Now.Date - EFirstDate).Days
-            Dim FinishCount As Integer = (Date.Now.Date - EMaxD).Days
+            Dim FinishCount As Integer = (Date.Now.Date - licenseDate).Days
 
             ' A licence issued today makes FinishCount 0. The Decimal division then throws and the
             ' method returns Nothing.
@@ -210,8 +210,8 @@ Public Class ESIClass
 
             Dim CommonObject As New Common
 
-            Dim DateToDay As DateTime = Now.Date.AddDays(-365)
-            Dim DateTime As String = CommonObject.GetPersinanDate(DateToDay)
+            Dim cutoffDay As DateTime = Now.Date.AddDays(-365)
+            Dim cutoffDate As String = CommonObject.GetPersinanDate(cutoffDay)
 
             Dim ListState As New List(Of Short)
             ListState.Add(2)
@@ -222,12 +222,12 @@ Public Class ESIClass
             ListState.Add(10)
             ListState.Add(4)
 
-            Dim CompanyRecords = (From x In DataContext.MemberCoreCompanies Where ListState.Contains(x.MemberCore1.MW_MemberCompanyGroup) And x.MemberCorePersonel = pMemberID And x.UnAssignDate <> "" And x.UnAssignDate IsNot Nothing And x.UnAssignDate >= DateTime Select New With {.AssignDate = x.AssignDate, .UnAssignDate = x.UnAssignDate, .MemberCore = x.MemberCore}).Distinct.ToList
+            Dim CompanyRecords = (From x In DataContext.MemberCoreCompanies Where ListState.Contains(x.MemberCore1.MW_MemberCompanyGroup) And x.MemberCorePersonel = pMemberID And x.UnAssignDate <> "" And x.UnAssignDate IsNot Nothing And x.UnAssignDate >= cutoffDate Select New With {.AssignDate = x.AssignDate, .UnAssignDate = x.UnAssignDate, .MemberCore = x.MemberCore}).Distinct.ToList
 
             For Each item In CompanyRecords
                 Dim Sart1 As String = item.AssignDate
                 Dim Finich As String = item.UnAssignDate
-                If Sart1 < DateTime Then Sart1 = DateTime
+                If Sart1 < cutoffDate Then Sart1 = cutoffDate
                 Dim Start As Date = CommonObject.GetEnglishDate(Sart1)
 
                 Dim Finish As Date = CommonObject.GetEnglishDate(Finich)
@@ -291,8 +291,7 @@ Public Class ESIClass
             ' A Nothing result cannot convert to Integer. The conversion throws, and this method
             ' also returns Nothing.
             Dim out1 As Integer = GetPlanDelayForMemberByLicense(pMemberID)
-            Dim out2 As Integer = 0
-            Return out1 + out2
+            Return out1
 
         Catch ex As Exception
 

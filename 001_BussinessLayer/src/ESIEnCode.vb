@@ -64,8 +64,7 @@ Public Class ESIEnCode
                 End If
             Next
 
-            Dim resultInt As Decimal = Convert.ToDecimal(result)
-            Return resultInt
+            Return Convert.ToDecimal(result)
         Catch ex As Exception
             Return 0
         End Try

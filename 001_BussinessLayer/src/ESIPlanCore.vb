@@ -72,16 +72,16 @@ Public Class ESIPlanCore
 
             '809 => 800 shomare accounte  ,1 shomare noetarakoneshe ,9 shomare management
             RefNumber = 809L
-            Dim midpersentmod As Integer = Convert.ToInt32((PayNumber + RefNumber) Mod 99)
-            Dim mypercent As String = midpersentmod.ToString
-            If mypercent.Length > 2 Then
-                mypercent = mypercent.Take(2)
+            Dim checksum As Integer = Convert.ToInt32((PayNumber + RefNumber) Mod 99)
+            Dim checkDigits As String = checksum.ToString
+            If checkDigits.Length > 2 Then
+                checkDigits = checkDigits.Take(2)
             End If
-            If mypercent.Length = 1 Then
-                mypercent = "0" + mypercent
+            If checkDigits.Length = 1 Then
+                checkDigits = "0" + checkDigits
             End If
 
-            Return pRefNO & "1" & mypercent
+            Return pRefNO & "1" & checkDigits
         Catch ex As Exception
             Throw
         End Try
@@ -112,19 +112,19 @@ Public Class ESIPlanCore
 
             Dim itemDate As Date
             itemDate = mydate.GetEnglishDate(pFacktordate)
-            Dim myyear1 As Integer = New System.Globalization.PersianCalendar().GetDayOfYear(itemDate)
-            Dim myyear2 As String = ""
-            If myyear1.ToString.Length = 1 Then
-                myyear2 = "00" & myyear1
+            Dim dayOfYear As Integer = New System.Globalization.PersianCalendar().GetDayOfYear(itemDate)
+            Dim paddedDayOfYear As String = ""
+            If dayOfYear.ToString.Length = 1 Then
+                paddedDayOfYear = "00" & dayOfYear
             End If
-            If myyear1.ToString.Length = 2 Then
-                myyear2 = "0" & myyear1
+            If dayOfYear.ToString.Length = 2 Then
+                paddedDayOfYear = "0" & dayOfYear
             End If
-            If String.IsNullOrWhiteSpace(myyear2) Then
-                myyear2 = myyear1
+            If String.IsNullOrWhiteSpace(paddedDayOfYear) Then
+                paddedDayOfYear = dayOfYear
             End If
 
-            Dim RefNumber As String = pRefNO & myyear & myyear2 & "4"
+            Dim RefNumber As String = pRefNO & myyear & paddedDayOfYear & "4"
             For l = 0 To RefNumber.Length - 1
                 RefNumlist.Add(Convert.ToInt32(RefNumber.ToCharArray()(l).ToString))
             Next
@@ -178,15 +178,15 @@ Public Class ESIPlanCore
                 factor2 = factor2 + 1
             Next
 
-            Dim midpersentmod As Integer = Convert.ToInt32((PayNumber + RefNumber2 + PayNumber2) Mod 99)
-            Dim mypercent As String = midpersentmod.ToString
-            If mypercent.Length > 2 Then
-                mypercent = mypercent.Take(2)
+            Dim checksum As Integer = Convert.ToInt32((PayNumber + RefNumber2 + PayNumber2) Mod 99)
+            Dim checkDigits As String = checksum.ToString
+            If checkDigits.Length > 2 Then
+                checkDigits = checkDigits.Take(2)
             End If
-            If mypercent.Length = 1 Then
-                mypercent = "0" + mypercent
+            If checkDigits.Length = 1 Then
+                checkDigits = "0" + checkDigits
             End If
-            Return RefNumber & mypercent
+            Return RefNumber & checkDigits
         Catch ex As Exception
             Throw
         End Try

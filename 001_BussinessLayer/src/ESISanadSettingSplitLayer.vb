@@ -14,16 +14,14 @@ Public Class ESISanadSettingSplitLayer
             Dim IsForUpdateBaseFormTemplate = False
             ' Delete skips these checks, so the row is removed as it stands.
             If Not Action = ObjectControl.Delete Then
-                Dim zeroInt = 0
                 ' A Nothing value counts as not negative here and is left unchanged.
-                If PropertyObject.BI_ProjectReqType < zeroInt Then
+                If PropertyObject.BI_ProjectReqType < 0 Then
                     PropertyObject.BI_ProjectReqType = Nothing
                     IsForUpdateProjectReqType = False
                 End If
 
 
-                Dim zerodec As Decimal = 0
-                If PropertyObject.BaseFormTemplate < zerodec Then
+                If PropertyObject.BaseFormTemplate < 0 Then
                     PropertyObject.BaseFormTemplate = Nothing
                     IsForUpdateBaseFormTemplate = False
                 End If

@@ -53,22 +53,22 @@ Partial Public Class GasRequestCoreLayer
                     If MaxModuleNoInGasSetting IsNot Nothing Then
                         Dim MaxModuleNo As Decimal = 0
                         If MaxModuleNoInGasSetting > 0 Then
-                            Dim Ek As Object = GeneralRule.ExecuteScaller("select ISNULL(Max(ModuleNo),0) from GasModule where ModuleNo>=" & MaxModuleNoInGasSetting.ToString)
-                            If Ek Is Nothing Then
-                                Ek = MaxModuleNoInGasSetting
+                            Dim nextModuleNo As Object = GeneralRule.ExecuteScaller("select ISNULL(Max(ModuleNo),0) from GasModule where ModuleNo>=" & MaxModuleNoInGasSetting.ToString)
+                            If nextModuleNo Is Nothing Then
+                                nextModuleNo = MaxModuleNoInGasSetting
                                 FindGasModuleNull = True
-                            ElseIf String.IsNullOrWhiteSpace(Ek.ToString) Then
-                                Ek = MaxModuleNoInGasSetting
+                            ElseIf String.IsNullOrWhiteSpace(nextModuleNo.ToString) Then
+                                nextModuleNo = MaxModuleNoInGasSetting
                                 FindGasModuleNull = True
                             End If
 
                             If FindGasModuleNull = False Then
-                                ' Moves Ek forward to the first module number not yet in use.
-                                Do While (From x In .Db.GasModules Where x.ModuleNo = Convert.ToDecimal(Ek) Select x.ID).FirstOrDefault > 0
-                                    Ek = Convert.ToDecimal(Ek) + 1
+                                ' Moves nextModuleNo forward to the first module number not yet in use.
+                                Do While (From x In .Db.GasModules Where x.ModuleNo = Convert.ToDecimal(nextModuleNo) Select x.ID).FirstOrDefault > 0
+                                    nextModuleNo = Convert.ToDecimal(nextModuleNo) + 1
                                 Loop
                             End If
-                            MaxModuleNo = Convert.ToDecimal(Ek)
+                            MaxModuleNo = Convert.ToDecimal(nextModuleNo)
                         End If
 
                         ' MaxEcode is left one below the first free number because the loop adds 1
@@ -94,13 +94,13 @@ Partial Public Class GasRequestCoreLayer
                         Common.CopyObjectForUpdateNotZeroValue(QGasModule, CQ)
 
                         If IsAdmin Then
-                            Dim KKL As GasModule = (From x In .Db.GasModules Where x.GasRequestCore = .PropertyObject.ID And x.DEMIS_ENDS_ID Is Nothing).FirstOrDefault
-                            If KKL IsNot Nothing Then
+                            Dim activeModule As GasModule = (From x In .Db.GasModules Where x.GasRequestCore = .PropertyObject.ID And x.DEMIS_ENDS_ID Is Nothing).FirstOrDefault
+                            If activeModule IsNot Nothing Then
                                 With CQ
                                     .BI_GasResponseType = 1
-                                    .MemberCore = KKL.MemberCore
-                                    .MemberCoreDateTime = KKL.MemberCoreDateTime
-                                    .MW_GasModuleStep = KKL.MW_GasModuleStep
+                                    .MemberCore = activeModule.MemberCore
+                                    .MemberCoreDateTime = activeModule.MemberCoreDateTime
+                                    .MW_GasModuleStep = activeModule.MW_GasModuleStep
                                     .MemberComment = "بعد از اشکالی توسط کارشناس اضافه شد"
                                 End With
                             End If
@@ -151,13 +151,13 @@ Partial Public Class GasRequestCoreLayer
                         ' of the one assigned above. GasVersion is the count of modules already
                         ' holding that number, padded to two digits: 3 gives "03".
                         If QGasModule.ParentID IsNot Nothing And QGasModule.GasModule Is Nothing Then
-                            Dim DQV = (From x In .Db.GasModules Where x.ID = QGasModule.ParentID).FirstOrDefault
-                            If DQV IsNot Nothing Then
+                            Dim parentModule = (From x In .Db.GasModules Where x.ID = QGasModule.ParentID).FirstOrDefault
+                            If parentModule IsNot Nothing Then
                                 CQ.ParentID = QGasModule.ParentID
-                                Dim DQB = (From x In .Db.GasModules Where x.ModuleNo = DQV.ModuleNo).Count
-                                CQ.ModuleNo = DQV.ModuleNo
-                                CQ.GasVersion = DQB.ToString
-                                If Convert.ToInt64(DQB) < 10 Then CQ.GasVersion = "0" & DQB.ToString
+                                Dim sameNumberCount = (From x In .Db.GasModules Where x.ModuleNo = parentModule.ModuleNo).Count
+                                CQ.ModuleNo = parentModule.ModuleNo
+                                CQ.GasVersion = sameNumberCount.ToString
+                                If sameNumberCount < 10 Then CQ.GasVersion = "0" & sameNumberCount.ToString
                             End If
                         End If
 

@@ -865,8 +865,7 @@ Public Class GeneralObject
             ' DD and time 14:07:09 give YYYYMMDD140709. Calls within the same second return the
             ' same value.
             Dim StrDate = ObjCommon.Today.Replace("/", "").Trim & ObjCommon.GetTimeWithSecond.Replace(":", "").Trim
-            Dim RetVal As Decimal = Convert.ToDecimal(StrDate)
-            Return RetVal
+            Return Convert.ToDecimal(StrDate)
         Catch ex As Exception
             Throw
         End Try

@@ -258,7 +258,7 @@ Public Class MemberCoreActivityAgentLayer : Inherits ObjectLayer(Of MemberCoreAc
                 tmpESILog.EngTableName = "MemberCoreActivityAgent"
                 tmpESILog.FrsTableName = "نماینده مجری"
                 tmpESILog.LogDateTime = GeneralObject.Today() & " " & GetSimpleTimeNow()
-                tmpESILog.MW_ESILogType = 1
+                tmpESILog.MW_ESILogType = DataAccessLayer.MW_ESILogTypeValue.Delete
                 tmpESILog.FromInfo = (From x In Db.MemberCores
                                       Where x.ID = PropertyObject.MemberCore
                                       Select x.Description).FirstOrDefault

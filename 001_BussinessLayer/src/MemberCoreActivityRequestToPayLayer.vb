@@ -11,10 +11,9 @@ Public Class MemberCoreActivityRequestToPayLayer
             ''''MemberCoreActivityRequest
             If Action = DataAccessLayer.ObjectControl.Insert Then
                 Dim MCR As DataAccessLayer.MemberCoreActivityRequest
-                Dim LNGv As Long = 0
                 ' The paid value is recalculated only when a line with a positive return value is
                 ' added.
-                If Me.PropertyObject.ReturnValue > LNGv Then
+                If Me.PropertyObject.ReturnValue > 0 Then
                     MCR = (From x In Db.MemberCoreActivityRequests Where x.ID = Me.PropertyObject.MemberCoreActivityRequest).FirstOrDefault
 
                     ' A negative request number is looked up by its absolute value, but the sums
@@ -38,21 +37,19 @@ Public Class MemberCoreActivityRequestToPayLayer
 
                     End Try
 
-                    LNGv = 0
 
                     ' Comparing a Nothing difference gives Nothing, which takes the Else branch,
                     ' so a failed sum or a negative balance stores PMCV, which is Nothing here.
                     ' Example: paid 500, returned 200 gives 300.
-                    If TSUM - D >= LNGv Then
+                    If TSUM - D >= 0 Then
                         MCR.PaidMemberCoreValue = TSUM - D
                     Else
                         MCR.PaidMemberCoreValue = PMCV
 
                     End If
 
-                    LNGv = 0
                     ' A zero balance is stored as Nothing rather than 0.
-                    If MCR.PaidMemberCoreValue = LNGv Then
+                    If MCR.PaidMemberCoreValue = 0 Then
                         MCR.PaidMemberCoreValue = Nothing
                     End If
 

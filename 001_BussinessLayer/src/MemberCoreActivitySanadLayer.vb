@@ -13,18 +13,18 @@ Public Class MemberCoreActivitySanadLayer
             Dim ProjectNID As Decimal
 
             ProjectNID = Convert.ToDecimal(pProjectNID)
-            Dim oh As Nullable(Of Decimal)
+            Dim projectNIDCopyID As Nullable(Of Decimal)
             If pProjectNID.Length <> 0 Then
 
                 If (pProjectNIDCopy) = "-1" Then
-                    oh = Nothing
+                    projectNIDCopyID = Nothing
 
                 Else
-                    oh = Convert.ToDecimal(pProjectNIDCopy)
+                    projectNIDCopyID = Convert.ToDecimal(pProjectNIDCopy)
                 End If
             End If
-            If oh = 0 Then
-                oh = Nothing
+            If projectNIDCopyID = 0 Then
+                projectNIDCopyID = Nothing
 
 
             End If
@@ -37,11 +37,11 @@ Public Class MemberCoreActivitySanadLayer
             End If
             Dim NoNeedRequest As Boolean = False
             Dim MemberCoreActivitySanadheader As New DataAccessLayer.MemberCoreActivitySanad
-            If Not oh.HasValue Then ''  فیش نظارت بر مهندسی در اینجا 
+            If Not projectNIDCopyID.HasValue Then ''  فیش نظارت بر مهندسی در اینجا 
                 MemberCoreActivitySanadheader = (From x In Db.MemberCoreActivitySanads Where x.ProjectNIDCopy.HasValue = False And x.ProjectNID = ProjectNID And x.UserConfirmFishOwner = "ثبت دستی فیش نظارت" And (x.DateConfirmFishOwner = "" Or x.DateConfirmFishOwner Is Nothing)).FirstOrDefault
 
             Else
-                MemberCoreActivitySanadheader = (From x In Db.MemberCoreActivitySanads Where x.ProjectNIDCopy = oh And x.ProjectNID = ProjectNID And x.UserConfirmFishOwner = "ثبت دستی فیش نظارت" And (x.DateConfirmFishOwner = "" Or x.DateConfirmFishOwner Is Nothing)).FirstOrDefault
+                MemberCoreActivitySanadheader = (From x In Db.MemberCoreActivitySanads Where x.ProjectNIDCopy = projectNIDCopyID And x.ProjectNID = ProjectNID And x.UserConfirmFishOwner = "ثبت دستی فیش نظارت" And (x.DateConfirmFishOwner = "" Or x.DateConfirmFishOwner Is Nothing)).FirstOrDefault
 
             End If
 
@@ -50,7 +50,7 @@ Public Class MemberCoreActivitySanadLayer
                 MemberCoreActivitySanadheader = New DataAccessLayer.MemberCoreActivitySanad
 
                 With MemberCoreActivitySanadheader
-                    .ProjectNIDCopy = oh
+                    .ProjectNIDCopy = projectNIDCopyID
 
                     .ProjectNID = ProjectNID
                     .SanadDate = GeneralObject.Today
@@ -82,31 +82,31 @@ Public Class MemberCoreActivitySanadLayer
 
             Dim VarReqNo As New DataAccessLayer.MemberCoreActivityRequest
             If MemberCoreActivitySanadheader.ID <> 0 Then
-                If oh.HasValue Then
+                If projectNIDCopyID.HasValue Then
 
-                    If (From x In Db.MemberCoreActivityRequests Where x.MemberCoreActivitySanad = MemberCoreActivitySanadheader.ID And x.ProjectNIDCopy = oh And x.MW_MemberTask = Convert.ToByte(pMWCourse) And x.MW_MemberTask = 1).Count > 0 Then
+                    If (From x In Db.MemberCoreActivityRequests Where x.MemberCoreActivitySanad = MemberCoreActivitySanadheader.ID And x.ProjectNIDCopy = projectNIDCopyID And x.MW_MemberTask = Convert.ToByte(pMWCourse) And x.MW_MemberTask = 1).Count > 0 Then
                         Throw New Exception("برای این رشته قبلا ثبت شده است")
                     End If
                 End If
-                If Not oh.HasValue Then
+                If Not projectNIDCopyID.HasValue Then
                     If (From x In Db.MemberCoreActivityRequests Where x.MemberCoreActivitySanad = MemberCoreActivitySanadheader.ID And x.ProjectNIDCopy.HasValue = False And x.MW_MemberTask = Convert.ToByte(pMWCourse) And x.MW_MemberTask = 1).Count > 0 Then
                         Throw New Exception("برای این رشته قبلا ثبت شده است")
                     End If
                 End If
             End If
 
-            Dim MaxFloor As Integer = 5
+            Dim esiSharePercent As Integer = 5
 
             With VarReqNo
                 .ESIValueFromSupp = 0
                 If Not NoNeedRequest Then
-                    .ESIValueFromSupp = Convert.ToInt64(Convert.ToDecimal(Convert.ToInt64(psuppValue)) * (Convert.ToDecimal(MaxFloor) / Convert.ToDecimal(100)))
+                    .ESIValueFromSupp = Convert.ToInt64(Convert.ToDecimal(Convert.ToInt64(psuppValue)) * (Convert.ToDecimal(esiSharePercent) / Convert.ToDecimal(100)))
                 End If
                 .SuppValue = (Convert.ToInt64(psuppValue)) - .ESIValueFromSupp
                 .MemberCoreValue = Convert.ToInt64(pEngValue)
                 If Not NoNeedRequest Then
-                    .ESIValue = Convert.ToInt64(Convert.ToDecimal(Convert.ToInt64(.MemberCoreValue)) * (Convert.ToDecimal(MaxFloor) / Convert.ToDecimal(100))) + .ESIValueFromSupp
-                    .MemberCoreValue = .MemberCoreValue - Convert.ToInt64(Convert.ToDecimal(Convert.ToInt64(.MemberCoreValue)) * (Convert.ToDecimal(MaxFloor) / Convert.ToDecimal(100)))
+                    .ESIValue = Convert.ToInt64(Convert.ToDecimal(Convert.ToInt64(.MemberCoreValue)) * (Convert.ToDecimal(esiSharePercent) / Convert.ToDecimal(100))) + .ESIValueFromSupp
+                    .MemberCoreValue = .MemberCoreValue - Convert.ToInt64(Convert.ToDecimal(Convert.ToInt64(.MemberCoreValue)) * (Convert.ToDecimal(esiSharePercent) / Convert.ToDecimal(100)))
                 Else
                     .ESIValue = Convert.ToInt64(pEsiValue)
                 End If
@@ -122,8 +122,8 @@ Public Class MemberCoreActivitySanadLayer
                 .MetrajProject = Convert.ToDouble(pTotalMetraj)
 
                 .RefNO = (From x In Db.ProjectNIDs Where x.ID = ProjectNID).Select(Function(x) x.RefNo).FirstOrDefault
-                If oh > 0 Then
-                    .RefNO = ((From x In Db.ProjectNIDs Where x.ID = oh).Select(Function(x) x.RefNo).FirstOrDefault)
+                If projectNIDCopyID > 0 Then
+                    .RefNO = ((From x In Db.ProjectNIDs Where x.ID = projectNIDCopyID).Select(Function(x) x.RefNo).FirstOrDefault)
                 End If
                 .ProjectNID = ProjectNID
                 .FloorCount = 0
@@ -132,7 +132,7 @@ Public Class MemberCoreActivitySanadLayer
                 .BI_TariffGroupProject = Convert.ToInt32(PBITarriff)
                 .MW_MemberCourse = Convert.ToByte(pMWCourse)
                 Dim m As List(Of Nullable(Of Decimal))
-                If oh.HasValue Then
+                If projectNIDCopyID.HasValue Then
                     m = (From x In Db.MemberCoreActivities Where x.ProjectNID = MemberCoreActivitySanadheader.ProjectNID And x.ProjectNIDCopy = MemberCoreActivitySanadheader.ProjectNIDCopy And x.MW_MemberCourse = .MW_MemberCourse And x.MW_MemberTask = 1).Select(Function(x) x.MemberCore).Distinct.ToList
 
                 Else

@@ -6,8 +6,8 @@ Public Class MemberCoreConfirmToPayLayer
     Implements IDisposable
     Public Overrides Sub Save(ByVal Action As ObjectControl)
         Try
-            If Action = 0 Then
-                Dim l1 = (From x In Db.MemberCoreActivityRequests Where x.DateConfirmMemberCoreValue = "" And
+            If Action = ObjectControl.Insert Then
+                Dim requestsToConfirm = (From x In Db.MemberCoreActivityRequests Where x.DateConfirmMemberCoreValue = "" And
                           x.ProjectNID = PropertyObject.ProjectNID And
                           (x.MW_ActivityRequestStatuseType = 6 Or x.MW_ActivityRequestStatuseType = 11)).ToList
                 ' Status 3 requests join the list only if they already have an engineer and at
@@ -17,13 +17,13 @@ Public Class MemberCoreConfirmToPayLayer
                                   x.MemberCore.HasValue).ToList
                     If (From x In Db.MemberCoreActivities
                         Where x.MemberCoreActivityRequest = item.ID).Count > 0 Then
-                        l1.Add(item)
+                        requestsToConfirm.Add(item)
                     End If
 
                 Next
-                Dim Temp = 1
-                ' A SysComment of 1 or Nothing selects the final-approval path, and Temp stays 1.
-                ' Any other value takes the expert path with Temp 2. Both paths replace SysComment
+                Dim confirmToPayType = 1
+                ' A SysComment of 1 or Nothing selects the final-approval path, and confirmToPayType stays 1.
+                ' Any other value takes the expert path with confirmToPayType 2. Both paths replace SysComment
                 ' with their own label.
                 If PropertyObject.SysComment = 1 Or PropertyObject.SysComment Is Nothing Then
 
@@ -41,10 +41,10 @@ Public Class MemberCoreConfirmToPayLayer
                     End If
                     PropertyObject.SysComment = "تاییدنهایی بنا"
                 Else
-                    Temp = 2
+                    confirmToPayType = 2
                     ' The expert path drops the automatic list and confirms only the ids passed in
                     ' Extra_MemberCoreActivityRequet.
-                    l1 = New List(Of MemberCoreActivityRequest)
+                    requestsToConfirm = New List(Of MemberCoreActivityRequest)
 
                     PropertyObject.SysComment = "تایید کارشناس"
                     If PropertyObject.Extra_MemberCoreActivityRequet IsNot Nothing Then
@@ -72,7 +72,7 @@ Public Class MemberCoreConfirmToPayLayer
                                 Dim request = (From x In Db.MemberCoreActivityRequests Where x.DateConfirmMemberCoreValue = "" _
                                           And x.ID = Convert.ToDecimal(t1)).FirstOrDefault
                                 If request IsNot Nothing Then
-                                    l1.Add(request)
+                                    requestsToConfirm.Add(request)
 
                                 End If
                             End If
@@ -81,7 +81,7 @@ Public Class MemberCoreConfirmToPayLayer
 
                     End If
                 End If
-                For Each item In l1
+                For Each item In requestsToConfirm
                     If item.MemberCore Is Nothing Then
                         If item.ProjectNIDCopy IsNot Nothing Then
                             item.MemberCore = (From x In Db.MemberCoreActivities Where x.ProjectNID = PropertyObject.ProjectNID _
@@ -125,14 +125,14 @@ Public Class MemberCoreConfirmToPayLayer
 
                         item.DateConfirmMemberCoreValue = GeneralObject.Today() & " " & GeneralObject.GetSimpleTimeNow()
                         item.UserConfirmMemberCoreValue = (From x In Db.UserAgents Where x.ID = UserTableID Select x.FullName).FirstOrDefault
-                        item.MW_MemberCoreConfirmToPayType = Temp
+                        item.MW_MemberCoreConfirmToPayType = confirmToPayType
                         ' Each request is submitted on its own. If a later item throws, the
                         ' earlier ones stay confirmed.
                         Db.SubmitChanges()
                     End If
                 Next
                 Db.SubmitChanges()
-            ElseIf Action = 2 Then
+            ElseIf Action = ObjectControl.Delete Then
 
                 GetOne(PropertyObject.ID)
                 Dim lst1 As New List(Of ESILog)
@@ -147,7 +147,7 @@ Public Class MemberCoreConfirmToPayLayer
                     Dim Log As New ESILogLayer(1, UserTableID)
                     With Log.PropertyObject
 
-                        .MW_ESILogType = 1
+                        .MW_ESILogType = DataAccessLayer.MW_ESILogTypeValue.Delete
                         .FromInfo = item.MemberCore1.Description & " " & item.DateConfirmMemberCoreValue
                         .ToInfo = item.MW_MemberCourse1.Description & " " & item.MW_MemberTask1.Description
                         .BaseValue = (From c In Db.ProjectNIDs Where c.ID = PropertyObject.ProjectNID Select c.NID).FirstOrDefault

@@ -19,27 +19,27 @@ Partial Public Class MemberCoreFormLayer
             Dim Marhale As Integer = 1
             Dim kind As Integer = 1
             Dim RishteName As String = "معمار"
-            Dim bfto As DataAccessLayer.BaseFormTemplate = (From x In Db.BaseFormTemplates Where x.ID = pBaseFormTemplate).FirstOrDefault
+            Dim template As DataAccessLayer.BaseFormTemplate = (From x In Db.BaseFormTemplates Where x.ID = pBaseFormTemplate).FirstOrDefault
             ' These checks run in order and later matches overwrite earlier ones. A
             ' description containing several discipline keywords ends with the last match. The
             ' electrical and map keywords both give kind 5 and differ only in RishteName.
-            If bfto.Description.Contains("عمران") Then
+            If template.Description.Contains("عمران") Then
                 kind = 3
                 RishteName = "سازه"
             End If
-            If bfto.Description.Contains("سازه") Then
+            If template.Description.Contains("سازه") Then
                 kind = 3
                 RishteName = "سازه"
             End If
-            If bfto.Description.Contains("برق") Then
+            If template.Description.Contains("برق") Then
                 kind = 5
                 RishteName = "برق"
             End If
-            If bfto.Description.Contains("مکا") Then
+            If template.Description.Contains("مکا") Then
                 kind = 4
                 RishteName = "مکانیک"
             End If
-            If bfto.Description.Contains("نقشه") Then
+            If template.Description.Contains("نقشه") Then
                 kind = 5
                 RishteName = "نقشه"
             End If
@@ -53,12 +53,12 @@ Partial Public Class MemberCoreFormLayer
 
                     ' The replacement template carries only Description from the member
                     ' course, so BaseFormTemplateResponse is never set on it inside this loop.
-                    bfto = New DataAccessLayer.BaseFormTemplate With {.Description = (From x In Db.MW_MemberCourses Where x.ID = ab.MW_MemberCourseToShow Select x.Description).FirstOrDefault}
+                    template = New DataAccessLayer.BaseFormTemplate With {.Description = (From x In Db.MW_MemberCourses Where x.ID = ab.MW_MemberCourseToShow Select x.Description).FirstOrDefault}
 
                     ' If a course description matches no keyword, kind, RishteName and the
                     ' stage values carry over from the previous activity. On the first
                     ' activity, RishteName is empty and LastMarhale is 0.
-                    If bfto.Description.Contains("عمران") Then
+                    If template.Description.Contains("عمران") Then
                         kind = 3
                         RishteName = "سازه"
                         ' LastMarhale is the final stage each discipline must have recorded: 5
@@ -66,25 +66,25 @@ Partial Public Class MemberCoreFormLayer
                         LastMarhale = 5
                         MarhaleName = "پنجم"
                     End If
-                    If bfto.Description.Contains("سازه") Then
+                    If template.Description.Contains("سازه") Then
                         kind = 3
                         RishteName = "سازه"
                         LastMarhale = 5
                         MarhaleName = "پنجم"
                     End If
-                    If bfto.Description.Contains("برق") Then
+                    If template.Description.Contains("برق") Then
                         kind = 5
                         RishteName = "برق"
                         LastMarhale = 4
                         MarhaleName = "چهارم"
                     End If
-                    If bfto.Description.Contains("مکا") Then
+                    If template.Description.Contains("مکا") Then
                         kind = 4
                         RishteName = "مکانیک"
                         LastMarhale = 4
                         MarhaleName = "چهارم"
                     End If
-                    If bfto.Description.Contains("نقشه") Then
+                    If template.Description.Contains("نقشه") Then
                         kind = 5
                         RishteName = "نقشه"
                         LastMarhale = 3
@@ -105,7 +105,7 @@ Partial Public Class MemberCoreFormLayer
                                 Return " لطفا ابتدا مرحله " & MarhaleName & " از رشته " & RishteName & " را ثبت نمایید"
                             End If
                             If data.Select("DateControler<>''").Length = 0 Then
-                                If (From x In Db.MemberCoreFiles Where x.ProjectNID = pProjectNId And x.MemberCoreForm1.BaseFormTemplate = bfto.BaseFormTemplateResponse).Count = 0 Then
+                                If (From x In Db.MemberCoreFiles Where x.ProjectNID = pProjectNId And x.MemberCoreForm1.BaseFormTemplate = template.BaseFormTemplateResponse).Count = 0 Then
                                     Return " گزارشات ناظر عالی در سامانه برای این بنا سابقه ثبت ندارد و امکان ادامه وجود ندارد"
                                 End If
                             End If
@@ -115,8 +115,8 @@ Partial Public Class MemberCoreFormLayer
                             Return " لطفا ابتدا مرحله " & MarhaleName & " از رشته " & RishteName & " را ثبت نمایید"
                         End If
 
-                        If Not bfto.BaseFormTemplateResponse Is Nothing Then
-                            If (From x In Db.MemberCoreFiles Where x.ProjectNID = pProjectNId And x.MemberCoreForm1.BaseFormTemplate = bfto.BaseFormTemplateResponse).Count = 0 Then
+                        If Not template.BaseFormTemplateResponse Is Nothing Then
+                            If (From x In Db.MemberCoreFiles Where x.ProjectNID = pProjectNId And x.MemberCoreForm1.BaseFormTemplate = template.BaseFormTemplateResponse).Count = 0 Then
                                 Return " گزارشات ناظر عالی از این رشته برای این بنا سابقه ثبت ندارد و امکان ادامه وجود ندارد"
                             End If
                         End If
@@ -133,31 +133,31 @@ Partial Public Class MemberCoreFormLayer
 
             ' The stage number is taken from the ordinal word in the description. The last
             ' match wins, and it defaults to 1 when none matches.
-            If bfto.Description.Contains("دوم") Then
+            If template.Description.Contains("دوم") Then
                 Marhale = 2
             End If
-            If bfto.Description.Contains("سوم") Then
+            If template.Description.Contains("سوم") Then
                 Marhale = 3
             End If
-            If bfto.Description.Contains("چهارم") Then
+            If template.Description.Contains("چهارم") Then
                 Marhale = 4
             End If
-            If bfto.Description.Contains("پنجم") Then
+            If template.Description.Contains("پنجم") Then
                 Marhale = 5
             End If
-            If bfto.Description.Contains("ششم") Then
+            If template.Description.Contains("ششم") Then
                 Marhale = 6
             End If
-            If bfto.Description.Contains("هفتم") Then
+            If template.Description.Contains("هفتم") Then
                 Marhale = 7
             End If
-            If bfto.Description.Contains("هشتم") Then
+            If template.Description.Contains("هشتم") Then
                 Marhale = 8
             End If
 
             ' Only supervision-report templates, group 17, are stage-checked. Every other
             ' template returns an empty string.
-            If bfto.BI_BaseFormTemplateGroup = 17 Then
+            If template.BI_BaseFormTemplateGroup = 17 Then
                 Dim MarhaleName As String
 
                 ' A missing basement count is treated as 0 and a missing floor count as 1, so
@@ -180,7 +180,7 @@ Partial Public Class MemberCoreFormLayer
                 ' Structure type is compared only for the structure discipline. A template
                 ' with no floor type accepts any building.
                 If FloorType.HasValue And RishteName = "سازه" Then
-                    Dim TemplateFloorType As Integer? = bfto.BaseBookTechTemplateGroup1.MW_FloorType
+                    Dim TemplateFloorType As Integer? = template.BaseBookTechTemplateGroup1.MW_FloorType
                     If TemplateFloorType.HasValue Then
                         If TemplateFloorType <> FloorType Then
                             Return "نوع سازه این بنا برای این نوع نامه انتخاب شده سازگاز نمی باشد لطفا نوع نامه براساس نوع سازه مشخص شده ثبت نمایید " & (From X In Db.MW_FloorTypes Where X.ID = FloorType).Select(Function(x) x.Description).FirstOrDefault
@@ -236,7 +236,7 @@ Partial Public Class MemberCoreFormLayer
 
                 Dim TedadeMarahel As Integer = Marhale
                 Dim MarhaleRah1 As Boolean = False
-                Dim asd As Integer = 1
+                Dim stageNo As Integer = 1
 
                 MarhaleName = {"اول", "دوم", "سوم", "چهارم", "پنجم", "ششم", "هفتم", "هشتم"}(Marhale - 1)
                 ' The external register is matched on the exact stage number. The local check
@@ -255,11 +255,11 @@ Partial Public Class MemberCoreFormLayer
 
                 ' Stages 1 to Marhale - 1 must already be recorded before stage Marhale is
                 ' filed. For example, filing stage 5 checks stages 1 to 4.
-                Do While asd < TedadeMarahel
+                Do While stageNo < TedadeMarahel
                     ' Stage 2 is handled once, here, and is required only when the building
-                    ' has a basement. The general check further down skips asd = 2 for this
+                    ' has a basement. The general check further down skips stageNo = 2 for this
                     ' reason.
-                    If Not MarhaleRah1 And asd = 2 Then
+                    If Not MarhaleRah1 And stageNo = 2 Then
                         If UnderFloor > 0 Then
                             If HasExtraID Then
 
@@ -279,19 +279,19 @@ Partial Public Class MemberCoreFormLayer
                         MarhaleRah1 = True
                     End If
 
-                    If asd = 1 Then
+                    If stageNo = 1 Then
                         MarhaleName = "اول"
                     End If
-                    If asd = 2 Then
+                    If stageNo = 2 Then
                         MarhaleName = "دوم"
                     End If
-                    If asd = 3 Then
+                    If stageNo = 3 Then
                         MarhaleName = "سوم"
                     End If
-                    If asd = 4 Then
+                    If stageNo = 4 Then
                         MarhaleName = "چهارم"
                     End If
-                    If asd = 5 Then
+                    If stageNo = 5 Then
                         MarhaleName = "پنجم"
                     End If
 
@@ -299,8 +299,8 @@ Partial Public Class MemberCoreFormLayer
                     ' matches the rule that rejects filing that stage directly.
                     If FreeEsterdam <= 0 And RishteName = "سازه" Then
 
-                        If asd = 4 Then
-                            asd += 1
+                        If stageNo = 4 Then
+                            stageNo += 1
                             Continue Do
                         End If
                     End If
@@ -309,16 +309,16 @@ Partial Public Class MemberCoreFormLayer
                     ' For a single-floor structure, stages 3 and 4 are skipped, matching the
                     ' rejection of those stages above.
                     If CountFloor = 1 And RishteName = "سازه" Then
-                        If asd = 3 Or asd = 4 Then
-                            asd += 1
+                        If stageNo = 3 Or stageNo = 4 Then
+                            stageNo += 1
                             Continue Do
                         End If
                     End If
 
-                    If asd <> 2 Then
+                    If stageNo <> 2 Then
                         If HasExtraID Then
 
-                            Dim query As String = "select ID from [203.0.113.165\SQL2014].Engineering.dbo.NezaratGozaresh  where  IdParvande=" & ExtraID & "  and kind=" & kind & " and Marhale=" & asd
+                            Dim query As String = "select ID from [203.0.113.165\SQL2014].Engineering.dbo.NezaratGozaresh  where  IdParvande=" & ExtraID & "  and kind=" & kind & " and Marhale=" & stageNo
                             Dim data As DataTable = GeneralRule.GetData(query)
                             ' A stage counts as done if either the external register or the
                             ' local group-17 files hold it. The local files are queried only
@@ -334,7 +334,7 @@ Partial Public Class MemberCoreFormLayer
                             End If
                         End If
                     End If
-                    asd += 1
+                    stageNo += 1
 
                 Loop
             End If

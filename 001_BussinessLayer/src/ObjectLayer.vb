@@ -285,7 +285,7 @@ Public Class ObjectLayer(Of ObjectType)
             Log = New ESILog
             rc = New Common
             With Log
-                .MW_ESILogType = 1
+                .MW_ESILogType = DataAccessLayer.MW_ESILogTypeValue.Delete
                 .LogDateTime = rc.PersianDate(Now.Date) & " " & rc.GetTime()
                 .EngTableName = pobj.GetType().Name
                 .FrsTableName = pFrs
@@ -513,13 +513,13 @@ Public Class ObjectLayer(Of ObjectType)
             Dim ob As New GeneralObject()
             Lis = GetNotForignKey(False)
 
-            Dim aaa As IQueryable(Of ObjectType) = GetQueryableObject()
+            Dim query As IQueryable(Of ObjectType) = GetQueryableObject()
 
             Dim ResStr As String = ""
             For Each item As String In Lis
                 ResStr = ResStr & item & " as " & item & ","
             Next
-            Return aaa.Select("New ( " & ResStr.TrimEnd(",") & ")")
+            Return query.Select("New ( " & ResStr.TrimEnd(",") & ")")
 
         Catch ex As Exception
             Throw ex
@@ -534,7 +534,7 @@ Public Class ObjectLayer(Of ObjectType)
             Dim ob As New GeneralObject()
             Lis = GetNotForignKey(False)
 
-            Dim aaa As IQueryable(Of ObjectType) = GetQueryableObject()
+            Dim query As IQueryable(Of ObjectType) = GetQueryableObject()
 
             Dim ResStr As String = ""
             For Each item As String In Lis
@@ -542,7 +542,7 @@ Public Class ObjectLayer(Of ObjectType)
             Next
             Dim rc As New Common
 
-            Dim tmp As String = aaa.Select("New ( " & ResStr.TrimEnd(",") & ")").ToString
+            Dim tmp As String = query.Select("New ( " & ResStr.TrimEnd(",") & ")").ToString
             Dim obj As ObjectType = DB.ExecuteQuery(Of ObjectType) _
             ((tmp & " Where ID=") & PID, PID).FirstOrDefault()
             Dim nob As ObjectType = rc.CreateInsnatnceObjectFromSprcified(_ObjectTypeName)

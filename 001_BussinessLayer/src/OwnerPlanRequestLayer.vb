@@ -125,7 +125,7 @@ Public Class OwnerPlanRequestLayer
 
                 ' Every added request gets owner type 1, which is what the duplicate checks above
                 ' search for.
-                PropertyObject.MW_ProjectOwnerType = Convert.ToInt16(1)
+                PropertyObject.MW_ProjectOwnerType = 1
 
                 For Each x As String In PropertyObject.Extra_StructureType.Split(",")
                     If String.IsNullOrWhiteSpace(x) Then

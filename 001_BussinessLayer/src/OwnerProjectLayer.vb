@@ -122,7 +122,7 @@ Public Class OwnerProjectLayer
                         PropertyObject.ProjectNID = idNID
                     End If
                 End If
-                PropertyObject.MW_ProjectOwnerType = Convert.ToInt16(1)
+                PropertyObject.MW_ProjectOwnerType = 1
 
 
                 ' Extra_StructureType is a comma list of structure-type IDs and must not be
@@ -438,7 +438,7 @@ Public Class OwnerProjectLayer
                 .CountFloor = projectNidItem.CountFloor
                 .AddressProject = projectNidItem.AddressProject
                 ' Owner type 4 marks records built here. Save sets type 1 instead.
-                .MW_ProjectOwnerType = Convert.ToInt16(4)
+                .MW_ProjectOwnerType = 4
                 .ProjectNID = projectNidItem.ID
                 .CreatedDate = GeneralObject.Today
                 .Creator = UserTableID

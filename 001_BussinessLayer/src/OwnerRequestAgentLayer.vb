@@ -94,7 +94,7 @@ Public Class OwnerRequestAgentLayer
         Try
             Dim OldPaied As Nullable(Of Integer) = 0
 
-            Dim RType As Nullable(Of Integer) = (From x In Db.AgentSettings
+            Dim preCost As Nullable(Of Integer) = (From x In Db.AgentSettings
                                                  Select x.PreCost27).FirstOrDefault()
 
             Dim OwnerRequestAgent = ReturnOne(pID)
@@ -103,23 +103,23 @@ Public Class OwnerRequestAgentLayer
                 Dim OR_M = Db.OwnerRequestAgentMemberCores.Where(Function(x) x.OwnerRequestAgent = pID).FirstOrDefault()
                 ' The member row is created only once, and only when a positive prepayment is
                 ' configured.
-                If OR_M Is Nothing AndAlso RType > 0 Then
+                If OR_M Is Nothing AndAlso preCost > 0 Then
                     OR_M = New OwnerRequestAgentMemberCore
                     With OR_M
                         .OwnerRequestAgent = pID
-                        .PreCost = RType
+                        .PreCost = preCost
                         Db.OwnerRequestAgentMemberCores.InsertOnSubmit(OR_M)
                         Db.SubmitChanges()
                     End With
                 End If
                 ' If the setting is missing, the amount stored on the member row is used.
-                If RType Is Nothing Then
+                If preCost Is Nothing Then
                     If OR_M IsNot Nothing Then
-                        RType = OR_M.PreCost
+                        preCost = OR_M.PreCost
                     End If
                 End If
-                If RType Is Nothing Then
-                    RType = 0
+                If preCost Is Nothing Then
+                    preCost = 0
                 End If
 
                 ' If this sum throws, the exception is swallowed and OldPaied stays 0, so the
@@ -140,7 +140,7 @@ Public Class OwnerRequestAgentLayer
                 ' A voucher is raised only for the part not yet confirmed, e.g. PreCost 500000
                 ' with 200000 confirmed gives 300000. With nothing outstanding, unconfirmed
                 ' vouchers are left as they are.
-                If RType - OldPaied > 0 Then
+                If preCost - OldPaied > 0 Then
 
                     Dim R_sans = (From x In Db.MemberCoreActivitySanads
                     Where x.MW_TariffGroupProjectType = 16 And x.OwnerRequestAgent = OwnerRequestAgent.ID And (x.DateConfirmFishOwner Is Nothing Or x.DateConfirmFishOwner = "")).ToList()
@@ -154,7 +154,7 @@ Public Class OwnerRequestAgentLayer
                     With Sanad
                         .MW_TariffGroupProjectType = 16
 
-                        ' The amount comes from the stored PreCost on OR_M, not from RType, so a
+                        ' The amount comes from the stored PreCost on OR_M, not from the local preCost, so a
                         ' row created earlier keeps its own amount.
                         .TotalSanadValue = OR_M.PreCost - OldPaied
                         .CommenFish = OR_M.ID.ToString()

@@ -14,7 +14,7 @@ Public Class PaidProjectNIDInMetrajLayer
     ''' </summary>
     Public Overrides Sub Save(ByVal Action As DataAccessLayer.ObjectControl)
         Try
-            If Action = 2 Then
+            If Action = DataAccessLayer.ObjectControl.Delete Then
                 ' Reloads the stored entry so that its type and ID come from the database.
                 Me.GetOne(PropertyObject.ID)
                 If PropertyObject.MW_PaidMetrajType = DataAccessLayer.enuMW_PaidMetrajType.BondInMetraj Then
@@ -29,12 +29,12 @@ Public Class PaidProjectNIDInMetrajLayer
                     ' The copy and its activities are submitted before the entry itself is
                     ' deleted.
                     Db.SubmitChanges()
-                    MyBase.Save(2)
+                    MyBase.Save(DataAccessLayer.ObjectControl.Delete)
                     Exit Sub
                 End If
 
             End If
-            If Action = 0 Then
+            If Action = DataAccessLayer.ObjectControl.Insert Then
                 Dim d As New GeneralObject
                 If PropertyObject.MW_PaidMetrajType = DataAccessLayer.enuMW_PaidMetrajType.BondInMetraj Then
 

@@ -56,8 +56,8 @@ Public Class UserAgentLayer
                 PropertyObject = (From x In Db.UserAgents Where x.UserName = PUserName And x.PassWord = PPassWord).FirstOrDefault
                 If PropertyObject Is Nothing Then Return Nothing
                 Dim PRole As Integer? = (From x In Db.PersonelAgents Where x.ID = PropertyObject.PersonelAgent Select x.MW_PersonelAgentRole).FirstOrDefault
-                Dim UAID As Decimal = (From z In Db.ResourceAccessAgents Where z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(3) And z.RoleAgent = PRole Select z.ID).FirstOrDefault
-                If UAID > 0 Then
+                Dim accessID As Decimal = (From z In Db.ResourceAccessAgents Where z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(3) And z.RoleAgent = PRole Select z.ID).FirstOrDefault
+                If accessID > 0 Then
                     Return PropertyObject
                 End If
                 Return Nothing
@@ -81,9 +81,9 @@ Public Class UserAgentLayer
         Try
             Dim u = (From z In Db.ResourceAccessAgents Where (z.UserAgent1.MW_Validation = Convert.ToInt32(1) Or z.UserAgent1.MW_Validation Is Nothing) And z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(1) And (z.UserAgent1.PersonelAgent1.MW_Validation = 1) And z.UserAgent1.UserName = PUserName And z.UserAgent1.PassWord = PPassWord).Select(Function(z) New With {.ID = z.UserAgent1.ID, .FirstName = z.UserAgent1.FirstName, .LastName = z.UserAgent1.LastName, .FullName = z.UserAgent1.FullName, .RoleAgent = z.UserAgent1.RoleAgent, .PersonelAgent = z.UserAgent1.PersonelAgent}).FirstOrDefault
             If u Is Nothing Then
-                Dim UAID As UserAgent = (From x In Db.UserAgents Where (x.MW_Validation = Convert.ToInt32(1) Or x.MW_Validation Is Nothing) And x.UserName = PUserName And x.PassWord = PPassWord).FirstOrDefault
-                If UAID Is Nothing Then Return Nothing
-                Return (From z In Db.ResourceAccessAgents Where z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(1) And z.RoleAgent = UAID.PersonelAgent1.MW_PersonelAgentRole).Select(Function(z) New With {.ID = UAID.ID, .FirstName = UAID.FirstName, .LastName = UAID.LastName, .FullName = UAID.FullName, .RoleAgent = UAID.PersonelAgent1.MW_PersonelAgentRole, .PersonelAgent = UAID.PersonelAgent}).FirstOrDefault
+                Dim matchedUser As UserAgent = (From x In Db.UserAgents Where (x.MW_Validation = Convert.ToInt32(1) Or x.MW_Validation Is Nothing) And x.UserName = PUserName And x.PassWord = PPassWord).FirstOrDefault
+                If matchedUser Is Nothing Then Return Nothing
+                Return (From z In Db.ResourceAccessAgents Where z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(1) And z.RoleAgent = matchedUser.PersonelAgent1.MW_PersonelAgentRole).Select(Function(z) New With {.ID = matchedUser.ID, .FirstName = matchedUser.FirstName, .LastName = matchedUser.LastName, .FullName = matchedUser.FullName, .RoleAgent = matchedUser.PersonelAgent1.MW_PersonelAgentRole, .PersonelAgent = matchedUser.PersonelAgent}).FirstOrDefault
             End If
             Return u
         Catch ex As Exception
@@ -112,8 +112,8 @@ Public Class UserAgentLayer
                 Dim u2 = (From x In Db.UserAgents Where x.UserName = PUserName And x.PassWord = PPassWord).FirstOrDefault
                 If u2 Is Nothing Then Return Nothing
                 Dim PRole As Integer? = (From x In Db.PersonelAgents Where x.ID = u2.PersonelAgent Select x.MW_PersonelAgentRole).FirstOrDefault
-                Dim UAID As Decimal = (From z In Db.ResourceAccessAgents Where z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(3) And z.RoleAgent = PRole Select z.ID).FirstOrDefault
-                If UAID > 0 Then Return u2
+                Dim accessID As Decimal = (From z In Db.ResourceAccessAgents Where z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(3) And z.RoleAgent = PRole Select z.ID).FirstOrDefault
+                If accessID > 0 Then Return u2
                 Return Nothing
             End If
             Return u
@@ -145,7 +145,7 @@ Public Class UserAgentLayer
                 If (From x In Db.UserAgents Where x.ID <> PropertyObject.ID And x.UserName = PropertyObject.UserName).FirstOrDefault IsNot Nothing Then Throw New Exception("نام کاربری تکراری می باشد لطفا نام کاربری دیگری را انتخاب فرمایید")
             End If
             If Not PropertyObject.MW_Validation.HasValue Then
-                PropertyObject.MW_Validation = Convert.ToInt32(1)
+                PropertyObject.MW_Validation = 1
             End If
             If PropertyObject.FirstName Is Nothing And Not Action = ObjectControl.valid Then
                 Dim persfn = (From x In Db.PersonelAgents Where x.ID = PropertyObject.PersonelAgent Select x.FirstName).FirstOrDefault
@@ -155,7 +155,7 @@ Public Class UserAgentLayer
             End If
             If Action = ObjectControl.valid Then
                 GetOne(Me.PropertyObject.ID)
-                PropertyObject.MW_Validation = Convert.ToInt32(2)
+                PropertyObject.MW_Validation = 2
                 Action = ObjectControl.Update
             End If
             MyBase.Save(Action)

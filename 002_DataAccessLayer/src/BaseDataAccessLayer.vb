@@ -32,25 +32,25 @@ Public MustInherit Class BaseDataAccessLayer
                 Dim ObjectHistory As Object = c.CreateInsnatnceObjectFromSprcified(ObjDataObjectType & "History")
                 If ObjectHistory Is Nothing Then Exit Sub
                 c.CopyObjectForUpdate(ObjDataObject, ObjectHistory)
-                Dim _FLD As PropertyInfo = ObjectHistory.GetType.GetProperties.Where(Function(x) x.Name = "CreateDate" Or x.Name = "CreatedDate").FirstOrDefault
-                If Not IsNothing(_FLD) Then
+                Dim auditProperty As PropertyInfo = ObjectHistory.GetType.GetProperties.Where(Function(x) x.Name = "CreateDate" Or x.Name = "CreatedDate").FirstOrDefault
+                If Not IsNothing(auditProperty) Then
                     ' Audit fields copied from the original are kept. Only empty ones are filled
                     ' here.
-                    If _FLD.GetValue(ObjectHistory, Nothing) Is Nothing Then _FLD.SetValue(ObjectHistory, c.Today, Nothing)
+                    If auditProperty.GetValue(ObjectHistory, Nothing) Is Nothing Then auditProperty.SetValue(ObjectHistory, c.Today, Nothing)
                 End If
-                _FLD = ObjectHistory.GetType.GetProperties.Where(Function(x) x.Name = "Creator").FirstOrDefault
-                If Not IsNothing(_FLD) Then
-                    If _FLD.GetValue(ObjectHistory, Nothing) Is Nothing Then _FLD.SetValue(ObjectHistory, UserTableID, Nothing)
+                auditProperty = ObjectHistory.GetType.GetProperties.Where(Function(x) x.Name = "Creator").FirstOrDefault
+                If Not IsNothing(auditProperty) Then
+                    If auditProperty.GetValue(ObjectHistory, Nothing) Is Nothing Then auditProperty.SetValue(ObjectHistory, UserTableID, Nothing)
                 End If
-                _FLD = ObjectHistory.GetType.GetProperties.Where(Function(x) x.Name = "Time").FirstOrDefault
-                If Not IsNothing(_FLD) Then
-                    If _FLD.GetValue(ObjectHistory, Nothing) Is Nothing Then _FLD.SetValue(ObjectHistory, c.GetTime, Nothing)
+                auditProperty = ObjectHistory.GetType.GetProperties.Where(Function(x) x.Name = "Time").FirstOrDefault
+                If Not IsNothing(auditProperty) Then
+                    If auditProperty.GetValue(ObjectHistory, Nothing) Is Nothing Then auditProperty.SetValue(ObjectHistory, c.GetTime, Nothing)
                 End If
-                _FLD = ObjectHistory.GetType.GetProperties.Where(Function(x) x.Name = "ChangeDateEng").FirstOrDefault
-                If Not IsNothing(_FLD) Then
+                auditProperty = ObjectHistory.GetType.GetProperties.Where(Function(x) x.Name = "ChangeDateEng").FirstOrDefault
+                If Not IsNothing(auditProperty) Then
                     ' ChangeDateEng is always overwritten with today's date, unlike the fields
                     ' above.
-                    _FLD.SetValue(ObjectHistory, Now.Date, Nothing)
+                    auditProperty.SetValue(ObjectHistory, Now.Date, Nothing)
                 End If
                 CallByName(DatabaseEntityProperty.GetValue(Db, Nothing), "InsertOnSubmit", CallType.Method, ObjectHistory)
                 ' The history row is submitted before the updates below, which read
@@ -80,8 +80,8 @@ Public MustInherit Class BaseDataAccessLayer
     Private Sub SetID(ByRef ObjDataObject As Object)
         Try
             Dim IdProp As PropertyInfo = ObjDataObject.GetType.GetProperties.Where(Function(x) x.Name = "ID").FirstOrDefault
-            Dim cat As String = GeneralRule.ExecuteScaller("select distinct TABLE_SCHEMA from INFORMATION_SCHEMA.COLUMNS where TABLE_NAME='" & ObjDataObject.GetType.Name & "'").ToString
-            Dim id As Object = GeneralRule.ExecuteScaller("Select ISNULL(MAX(ID),0)+1 as ID from " & cat & "." & ObjDataObject.GetType.Name)
+            Dim schema As String = GeneralRule.ExecuteScaller("select distinct TABLE_SCHEMA from INFORMATION_SCHEMA.COLUMNS where TABLE_NAME='" & ObjDataObject.GetType.Name & "'").ToString
+            Dim id As Object = GeneralRule.ExecuteScaller("Select ISNULL(MAX(ID),0)+1 as ID from " & schema & "." & ObjDataObject.GetType.Name)
             IdProp.SetValue(ObjDataObject, CTypeDynamic(id, IdProp.PropertyType), Nothing)
 
         Catch ex As Exception
@@ -92,9 +92,6 @@ Public MustInherit Class BaseDataAccessLayer
 
     Protected Sub Sumbit(ByVal ObjDataObject As Object, ByVal Action As ObjectControl)
         Try
-           Dim InsertOnSubmit As String = "InsertOnSubmit"
-           Dim SubmitChanges As String = "SubmitChanges"
-           Dim DeleteOnSubmit As String = "DeleteOnSubmit"
             Dim c As New Common
             If Action = ObjectControl.Insert Then
                 If Db Is Nothing Then
@@ -126,13 +123,13 @@ Public MustInherit Class BaseDataAccessLayer
             ' Audit fields are set before SubmitChanges so they are saved with the row.
             gr.SetCommonFieldValue(ObjDataObject, Action, UserTableID)
             If Action = ObjectControl.Insert Then
-                CallByName(DatabaseEntityProperty.GetValue(Db, Nothing), InsertOnSubmit, CallType.Method, ObjDataObject)
+                CallByName(DatabaseEntityProperty.GetValue(Db, Nothing), "InsertOnSubmit", CallType.Method, ObjDataObject)
             ElseIf Action = ObjectControl.Delete Then
-                CallByName(DatabaseEntityProperty.GetValue(Db, Nothing), DeleteOnSubmit, CallType.Method, ObjDataObject)
+                CallByName(DatabaseEntityProperty.GetValue(Db, Nothing), "DeleteOnSubmit", CallType.Method, ObjDataObject)
             End If
             ' An update makes no Insert or Delete call. Its changes go out only through this
             ' submit.
-            CallByName(Db, SubmitChanges, CallType.Method, Nothing)
+            CallByName(Db, "SubmitChanges", CallType.Method, Nothing)
             ' History is taken after the submit so the saved ID is the one that gets linked.
             SyncHistoryEntity(Action, ObjDataObject)
         Catch ex As Exception

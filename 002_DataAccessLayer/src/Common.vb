@@ -77,16 +77,16 @@ Public Class Common
             Return ""
         Else
             Dim parts() As String
-            Dim shp As String
-            shp = (Persia.Calendar.ConvertToPersian(PDate).Simple)
-            parts = shp.Split("/")
+            Dim shamsiDate As String
+            shamsiDate = (Persia.Calendar.ConvertToPersian(PDate).Simple)
+            parts = shamsiDate.Split("/")
             parts(0) = Number.ConvertToLatin(parts(0))
             parts(1) = Number.ConvertToLatin(parts(1))
             parts(2) = Number.ConvertToLatin(parts(2))
             ' Month and day are compared as numbers and padded to two digits, so a converted date
             ' of 1402/3/7 becomes "1402/03/07". The year is left as it is.
-            shp = parts(0) & "/" & IIf((parts(1) < 10), ("0" & parts(1)), parts(1)) & "/" & IIf((parts(2) < 10), ("0" & parts(2)), parts(2))
-            Return shp
+            shamsiDate = parts(0) & "/" & IIf((parts(1) < 10), ("0" & parts(1)), parts(1)) & "/" & IIf((parts(2) < 10), ("0" & parts(2)), parts(2))
+            Return shamsiDate
         End If
 
     End Function
@@ -135,20 +135,20 @@ Public Class Common
 
     Function Today() As String
         Try
-            Dim shp As String
+            Dim shamsiDate As String
             ' Today's Persian date is formatted the same way as PersianDate, with Latin digits and
             ' a padded month and day.
-            shp = (Persia.Calendar.ConvertToPersian(Now.Date).Simple)
+            shamsiDate = (Persia.Calendar.ConvertToPersian(Now.Date).Simple)
             Dim parts() As String
-            parts = shp.Split("/")
+            parts = shamsiDate.Split("/")
             parts(0) = Number.ConvertToLatin(parts(0))
             parts(1) = Number.ConvertToLatin(parts(1))
             parts(2) = Number.ConvertToLatin(parts(2))
 
-            shp = parts(0) & "/" & IIf((parts(1) < 10), ("0" & parts(1)), parts(1)) & "/" & IIf((parts(2) < 10), ("0" & parts(2)), parts(2))
+            shamsiDate = parts(0) & "/" & IIf((parts(1) < 10), ("0" & parts(1)), parts(1)) & "/" & IIf((parts(2) < 10), ("0" & parts(2)), parts(2))
 
 
-            Return shp
+            Return shamsiDate
 
         Catch ex As Exception
             Throw ex
@@ -158,18 +158,18 @@ Public Class Common
     End Function
     Function GetPersinanDate(ByVal PDate As Date) As String
         Try
-            Dim shp As String
+            Dim shamsiDate As String
             Dim parts() As String
 
 
-            shp = (Persia.Calendar.ConvertToPersian(PDate).Simple)
-            parts = shp.Split("/")
+            shamsiDate = (Persia.Calendar.ConvertToPersian(PDate).Simple)
+            parts = shamsiDate.Split("/")
             parts(0) = Number.ConvertToLatin(parts(0))
             parts(1) = Number.ConvertToLatin(parts(1))
             parts(2) = Number.ConvertToLatin(parts(2))
-            shp = parts(0) & "/" & IIf((parts(1) < 10), ("0" & parts(1)), parts(1)) & "/" & IIf((parts(2) < 10), ("0" & parts(2)), parts(2))
+            shamsiDate = parts(0) & "/" & IIf((parts(1) < 10), ("0" & parts(1)), parts(1)) & "/" & IIf((parts(2) < 10), ("0" & parts(2)), parts(2))
 
-            Return shp
+            Return shamsiDate
         Catch ex As Exception
             Throw ex
         End Try
@@ -177,13 +177,13 @@ Public Class Common
     End Function
     Function GetEnglishDate(ByVal PpersianDate As String) As DateTime
         Try
-            Dim yr, da, mo, dat As String
+            Dim dayText, monthText, yearText, dat As String
             ' Only the text before the first space is used, so any time part is ignored.
             dat = (PpersianDate.Split(" "))(0)
-            mo = (dat.Split("/"))(0)
-            da = (dat.Split("/"))(1)
-            yr = (dat.Split("/"))(2)
-            Return Calendar.ConvertToGregorian(mo, da, yr, CType(1, Persia.DateType))
+            yearText = (dat.Split("/"))(0)
+            monthText = (dat.Split("/"))(1)
+            dayText = (dat.Split("/"))(2)
+            Return Calendar.ConvertToGregorian(yearText, monthText, dayText, CType(1, Persia.DateType))
 
         Catch ex As Exception
             Throw
@@ -194,7 +194,7 @@ Public Class Common
     End Function
     Function AddDurationDate(ByVal PpersianDate As String, ByVal pVal As Integer, ByVal pType As Duration, ByVal pResult As DateType) As String
         Try
-            Dim yr, da, mo, dat As String
+            Dim dayText, monthText, yearText, dat As String
             Dim Englishdate As Date
             Dim HH As String = "00"
             Dim MM As String = "00"
@@ -203,9 +203,9 @@ Public Class Common
             ' The date is read as three "/"-separated parts in order, after digits are converted
             ' to Latin ones.
             dat = (PpersianDate.Split(" "))(0)
-            mo = Number.ConvertToLatin((dat.Split("/"))(0))
-            da = Number.ConvertToLatin((dat.Split("/"))(1))
-            yr = Number.ConvertToLatin((dat.Split("/"))(2))
+            yearText = Number.ConvertToLatin((dat.Split("/"))(0))
+            monthText = Number.ConvertToLatin((dat.Split("/"))(1))
+            dayText = Number.ConvertToLatin((dat.Split("/"))(2))
 
             ' The time after the first space is optional and defaults to 00:00:00. If present, it
             ' must have three colon-separated fields, or the index error is rethrown.
@@ -215,12 +215,10 @@ Public Class Common
                 MM = (PpersianDate.Split(" ")(1)).Split(":")(1)
                 ss = (PpersianDate.Split(" ")(1)).Split(":")(2)
             End If
-            Englishdate = Calendar.ConvertToGregorian(mo, da, yr, CType(1, Persia.DateType))
+            Englishdate = Calendar.ConvertToGregorian(yearText, monthText, dayText, CType(1, Persia.DateType))
             ' The hour, minute and second strings are converted to numbers implicitly here, so
             ' non-numeric text throws.
-            Dim TT As Date = Englishdate.AddHours(HH)
-            Dim MMN As Date = TT.AddMinutes(MM)
-            Englishdate = MMN.AddSeconds(ss)
+            Englishdate = Englishdate.AddHours(HH).AddMinutes(MM).AddSeconds(ss)
 
             ' Duration.Sec and any other value fall through to seconds.
             Select Case pType
@@ -283,9 +281,7 @@ Public Class Common
 
         Try
 
-            Dim obj As Object = Nothing
-            obj = CreateInsnatnceObjectFromSprcified(ObjectName)
-            Return obj
+            Return CreateInsnatnceObjectFromSprcified(ObjectName)
         Catch ex As Exception
             Throw ex
 
@@ -293,13 +289,11 @@ Public Class Common
     End Function
 
     Public Function CreateInsnatnceObjectFromSprcified(ByVal DataAccessObjectName As String)
-        Dim Parameter() As Object = {1}
         Dim myAssembly As System.Reflection.Assembly = _
         System.Reflection.Assembly.GetExecutingAssembly()
         ' The name is given without its namespace. If no such type exists, CreateInstance returns
         ' Nothing rather than throwing.
-        Dim mydynamicObject As Object = myAssembly.CreateInstance("DataAccessLayer." & DataAccessObjectName)
-        Return mydynamicObject
+        Return myAssembly.CreateInstance("DataAccessLayer." & DataAccessObjectName)
     End Function
 
     ''' <summary>
@@ -322,10 +316,10 @@ Public Class Common
                 Try
                     ' EntitySet associations and references to other entity types in this
                     ' namespace are skipped, so only scalar column values are copied.
-                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.ToString.StartsWith("DataAccessLayer") Then Continue For
+                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.StartsWith("DataAccessLayer") Then Continue For
 
 
-                    If prop.Name.ToString.ToUpper <> "" Then
+                    If prop.Name.ToUpper <> "" Then
 
                         value = SourceObject.GetType.GetProperty(prop.Name).GetValue(SourceObject, Nothing)
                         ' A source value of Nothing is never copied, so these methods cannot clear
@@ -366,7 +360,7 @@ Public Class Common
             For Each prop As PropertyInfo In SourceObject.GetType.GetProperties()
 
                 Try
-                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.ToString.StartsWith("DataAccessLayer") Then Continue For
+                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.StartsWith("DataAccessLayer") Then Continue For
 
 
                     Try
@@ -379,7 +373,7 @@ Public Class Common
                     End Try
                     ' The key is excluded whatever its case, so an update never overwrites the
                     ' destination's ID.
-                    If prop.Name.ToString.ToUpper <> "ID" Then
+                    If prop.Name.ToUpper <> "ID" Then
 
                         value = SourceObject.GetType.GetProperty(prop.Name).GetValue(SourceObject, Nothing)
                         If Not IsNothing(value) Then
@@ -417,7 +411,7 @@ Public Class Common
             For Each prop As PropertyInfo In SourceObject.GetType.GetProperties()
 
                 Try
-                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.ToString.StartsWith("DataAccessLayer") Then Continue For
+                    If prop.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or prop.PropertyType.FullName.StartsWith("DataAccessLayer") Then Continue For
 
 
 
@@ -426,7 +420,7 @@ Public Class Common
 
                     Catch
                     End Try
-                    If prop.Name.ToString.ToUpper <> "ID" Then
+                    If prop.Name.ToUpper <> "ID" Then
 
                         value = SourceObject.GetType.GetProperty(prop.Name).GetValue(SourceObject, Nothing)
                         If Not IsNothing(value) Then
@@ -479,7 +473,7 @@ Public Class Common
                     ' Unlike the other copy methods, this one does not skip association properties
                     ' or ID. It also assigns the value without converting it, so the source and
                     ' destination property types must match.
-                    If prop.Name.ToString.ToUpper <> "" Then
+                    If prop.Name.ToUpper <> "" Then
 
                         ' The value is read before the attribute check. A failing getter therefore
                         ' skips the property even when the column would be excluded anyway.
@@ -521,8 +515,7 @@ Public Class Common
             ' Types are looked up in the assembly that defines BaseDataAccessLayer, which may not
             ' be the executing assembly used above.
             Dim assembly As Assembly = Assembly.GetAssembly(GetType(BaseDataAccessLayer))
-            Dim obj As Object = assembly.CreateInstance("DataAccessLayer." & DataAccessObjectName)
-            Return obj
+            Return assembly.CreateInstance("DataAccessLayer." & DataAccessObjectName)
         Catch ex As Exception
             Throw ex
 
@@ -539,9 +532,6 @@ Public Class Common
         Try
             ' list Of dictonary 
             Dim ListOfDic As Object = (From G In SourceObject Where Not G.Value Is Nothing)
-            If NullValueINcluded = True Then
-                ListOfDic = ListOfDic
-            End If
 
             For Each Item As Object In ListOfDic
                 ' Dictionary keys must match destination property names exactly, including case.

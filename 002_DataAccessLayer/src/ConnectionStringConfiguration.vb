@@ -19,14 +19,14 @@ Public Class ConnectionStringConfiguration
         Try
             Dim FilePath As String = My.Application.Info.DirectoryPath & "\Linq.Dat"
             If File.Exists(FilePath) = True Then
-                Dim Linq As String = My.Computer.FileSystem.ReadAllText(FilePath)
+                Dim fileText As String = My.Computer.FileSystem.ReadAllText(FilePath)
                 Dim Builder As New SqlConnectionStringBuilder
                 ' The file's lines are read in this order: server, catalog, user name, password.
                 ' Any further lines are ignored.
-                Builder.DataSource = Linq.Split(ControlChars.NewLine)(0)
-                Builder.InitialCatalog = Linq.Split(ControlChars.NewLine)(1)
-                Builder.UserID = Linq.Split(ControlChars.NewLine)(2)
-                Builder.Password = Linq.Split(ControlChars.NewLine)(3)
+                Builder.DataSource = fileText.Split(ControlChars.NewLine)(0)
+                Builder.InitialCatalog = fileText.Split(ControlChars.NewLine)(1)
+                Builder.UserID = fileText.Split(ControlChars.NewLine)(2)
+                Builder.Password = fileText.Split(ControlChars.NewLine)(3)
                 ' Every double quote is removed, including any the builder placed around values.
                 ConnStr = Builder.ConnectionString.Replace(ChrW(34), "")
 

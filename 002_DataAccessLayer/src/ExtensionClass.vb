@@ -16,19 +16,19 @@ Public Module ExtensionClass
         Dim tableName As String = metaType.Table.TableName
 
         Dim memberName As String = metaType.GetDataMember(member).MappedName
-        Dim list As GetExtendedPropertyResult = ctx.GetExtendedProperty(tableName.Split(".")(0), tableName.Split(".")(1), memberName).FirstOrDefault
-        Return list.Value
+        Dim extendedProperty As GetExtendedPropertyResult = ctx.GetExtendedProperty(tableName.Split(".")(0), tableName.Split(".")(1), memberName).FirstOrDefault
+        Return extendedProperty.Value
 
     End Function
 
     Public Function GetProperty(Of TContext As DataModelDataContext) _
 (ByVal ctx As TContext, ByVal TableName As String) As String
 
-        Dim list As GetExtendedPropertyResult = ctx.GetExtendedProperty(TableName.Split(".")(0), TableName.Split(".")(1), Nothing).FirstOrDefault
-        If list Is Nothing Then
+        Dim extendedProperty As GetExtendedPropertyResult = ctx.GetExtendedProperty(TableName.Split(".")(0), TableName.Split(".")(1), Nothing).FirstOrDefault
+        If extendedProperty Is Nothing Then
             Return TableName
         Else
-            Return list.Value
+            Return extendedProperty.Value
         End If
 
 
@@ -40,10 +40,10 @@ Public Module ExtensionClass
 
         Dim FieldName As String = ctx.Storage.TrimStart("_")
         Dim cn As New DataModelDataContext
-        Dim list As GetExtendedPropertyResult = cn.GetExtendedProperty(PTableName.Split(".")(0), PTableName.Split(".")(1), FieldName).FirstOrDefault
+        Dim extendedProperty As GetExtendedPropertyResult = cn.GetExtendedProperty(PTableName.Split(".")(0), PTableName.Split(".")(1), FieldName).FirstOrDefault
         cn.Dispose()
-        If list Is Nothing Then Return ""
-        Return list.Value
+        If extendedProperty Is Nothing Then Return ""
+        Return extendedProperty.Value
 
 
     End Function
@@ -52,12 +52,11 @@ Public Module ExtensionClass
     Public Function GetProperty(ByVal ctx As System.Data.Linq.Mapping.DataAttribute, ByVal PTableName As String,
                                 ByVal PColumnName As String, ByVal propertyName As String) As String
 
-        Dim FieldName As String = PColumnName
         Dim cn As New DataModelDataContext
-        Dim list As GetExtendedPropertyResult = cn.GetExtendedProperty(PTableName.Split(".")(0), PTableName.Split(".")(1), FieldName).FirstOrDefault
+        Dim extendedProperty As GetExtendedPropertyResult = cn.GetExtendedProperty(PTableName.Split(".")(0), PTableName.Split(".")(1), PColumnName).FirstOrDefault
         cn.Dispose()
-        If list Is Nothing Then Return ""
-        Return list.Value
+        If extendedProperty Is Nothing Then Return ""
+        Return extendedProperty.Value
 
 
     End Function

@@ -62,17 +62,17 @@ Public Class GeneralRule
             ObjectName = BaseInfoObj.GetType.Name
             If Not ObjectName.EndsWith("s") Then ObjectName = ObjectName & "s"
 
-            Dim PropList As PropertyInfo = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
-            If PropList Is Nothing Then
+            Dim tableProperty As PropertyInfo = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
+            If tableProperty Is Nothing Then
                 ObjectName = BaseInfoObj.GetType.Name & "es"
-                PropList = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
-                If PropList Is Nothing Then
+                tableProperty = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
+                If tableProperty Is Nothing Then
                     ObjectName = BaseInfoObj.GetType.Name.Substring(0, BaseInfoObj.GetType.Name.Length - 1) & "ies"
-                    PropList = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
+                    tableProperty = MContext.GetType.GetProperties.Where(Function(x) x.Name = ObjectName).FirstOrDefault
                 End If
             End If
 
-            Return PropList.GetValue(MContext, Nothing)
+            Return tableProperty.GetValue(MContext, Nothing)
 
         Catch ex As Exception
             Throw ex
@@ -113,8 +113,7 @@ Public Class GeneralRule
         Try
 
             Dim result As Integer = 0
-            Dim connectionString As String = Common.ConnectionString
-            Using connection = New SqlConnection(connectionString)
+            Using connection = New SqlConnection(Common.ConnectionString)
                 Dim Search As New SqlCommand
                 Search.Connection = connection
                 Search.CommandText = Pstr
@@ -139,8 +138,8 @@ Public Class GeneralRule
 
             Dim db As New DataModelDataContext
             Dim connection As New SqlConnection
-            Dim connectionStringBuilder As String = db.Connection.ConnectionString + ";Asynchronous Processing=true;"
-            connection.ConnectionString = connectionStringBuilder
+            Dim asyncConnectionString As String = db.Connection.ConnectionString + ";Asynchronous Processing=true;"
+            connection.ConnectionString = asyncConnectionString
             connection.Open()
             Dim myCommand = New SqlCommand(Pstr, connection)
             Dim asyncResult As IAsyncResult = myCommand.BeginExecuteReader(CommandBehavior.SequentialAccess)
@@ -161,8 +160,7 @@ Public Class GeneralRule
         Try
 
             Dim result As Object = Nothing
-            Dim connectionString As String = Common.ConnectionString
-            Using connection = New SqlConnection(connectionString)
+            Using connection = New SqlConnection(Common.ConnectionString)
                 Dim Search As New SqlCommand
                 Search.Connection = connection
                 Search.CommandText = Pstr
@@ -187,8 +185,7 @@ Public Class GeneralRule
         Try
 
             Dim result As Object = Nothing
-            Dim connectionString1 As String = ConnectionString
-            Using connection = New SqlConnection(connectionString1)
+            Using connection = New SqlConnection(ConnectionString)
                 Dim Search As New SqlCommand
                 Search.Connection = connection
                 Search.CommandText = Pstr
@@ -218,8 +215,7 @@ Public Class GeneralRule
                 Return 0
             End If
             Dim result As Object
-            Dim connectionString As String = Common.ConnectionString
-            Using connection = New SqlConnection(connectionString)
+            Using connection = New SqlConnection(Common.ConnectionString)
                 Dim Search As New SqlCommand
                 Search.Connection = connection
 
@@ -253,8 +249,7 @@ Public Class GeneralRule
                 Return 0
             End If
             Dim result As Object
-            Dim connectionString As String = pconnectionString
-            Using connection = New SqlConnection(connectionString)
+            Using connection = New SqlConnection(pconnectionString)
                 Dim Search As New SqlCommand
                 Search.Connection = connection
 

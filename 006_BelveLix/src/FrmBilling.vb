@@ -20,27 +20,26 @@ Public Class FrmBilling
         If _ConnectionInfo Is Nothing Then
             _ConnectionInfo = New POS_PC_v3.Transaction.Connection
         End If
-        Dim p = _ConnectionInfo
-        Dim pConnectionType = "TCP/IP"
+        Dim connectionType = "TCP/IP"
         Try
-            pConnectionType = GetSetting("SelnoFen", "Setting1", "Connection", "")
+            connectionType = GetSetting("SelnoFen", "Setting1", "Connection", "")
         Catch ex As Exception
         End Try
         ' A blank setting, or a failed read, falls back to TCP/IP.
-        If String.IsNullOrWhiteSpace(pConnectionType) Then pConnectionType = "TCP/IP"
-        p.CommunicationType = pConnectionType
-        If pConnectionType = "TCP/IP" Then
+        If String.IsNullOrWhiteSpace(connectionType) Then connectionType = "TCP/IP"
+        _ConnectionInfo.CommunicationType = connectionType
+        If connectionType = "TCP/IP" Then
             ' GetPort(1) must hold "host:port". A value without ":" throws on index 1.
-            p.POS_IP = GetPort(1).Split(":")(0)
-            p.POS_PORTtcp = GetPort(1).Split(":")(1)
+            _ConnectionInfo.POS_IP = GetPort(1).Split(":")(0)
+            _ConnectionInfo.POS_PORTtcp = GetPort(1).Split(":")(1)
             ' 180000 ms is a 3-minute socket wait. The serial read below waits 600000 ms, or 10
             ' minutes, so the customer has time to use the card.
-            p.POSPC_TCPCOMMU_SocketRecTimeout = 180000
+            _ConnectionInfo.POSPC_TCPCOMMU_SocketRecTimeout = 180000
         Else
             ' In serial mode the part before ":" is used as the port name.
-            p.PC_PORT_Name = GetPort(1).Split(":")(0)
-            p.PC_PORT_BaudRate = 9600
-            p.PC_PORT_ReadTimeout = 600000
+            _ConnectionInfo.PC_PORT_Name = GetPort(1).Split(":")(0)
+            _ConnectionInfo.PC_PORT_BaudRate = 9600
+            _ConnectionInfo.PC_PORT_ReadTimeout = 600000
         End If
 
     End Sub
@@ -68,60 +67,60 @@ Public Class FrmBilling
     ''' transaction id.
     ''' </summary>
     Public Sub SendPosMellat(ByVal pval As Integer, ByVal pPayCode As String)
-        Dim ResOut As SocketPaymentMellat
+        Dim mellatSocket As SocketPaymentMellat
         Dim Payment As POS_PC_v3.Result
         Try
             Me.txtLog.Text = ""
             ' DoEvents lets the log repaint before the blocking reader call.
             Application.DoEvents()
-            Dim CPay = New POS_PC_v3.Transaction(_ConnectionInfo)
-            ResOut = New SocketPaymentMellat
+            Dim mellatTransaction = New POS_PC_v3.Transaction(_ConnectionInfo)
+            mellatSocket = New SocketPaymentMellat
             txtLog.Text &= vbCrLf & "کــارت روی کارتخوان بکشیــد"
             Application.DoEvents()
-            Dim Pres = ""
+            Dim socketError = ""
             If _ConnectionInfo.CommunicationType = "TCP/IP" Then
-                Pres = ResOut.SendToPOSMellatBySocket("127.0.0.1", Common.Port1, pval, pPayCode, Common.IP1, "سامانه سینا")
+                socketError = mellatSocket.SendToPOSMellatBySocket("127.0.0.1", Common.Port1, pval, pPayCode, Common.IP1, "سامانه سینا")
 
             Else
 
                 txtLog.Text = vbCrLf & "کــارت روی کارتخوان بکشیــد"
                 Application.DoEvents()
-                Payment = CPay.Payment(pPayCode, Common.IP1.ToUpper, pval.ToString, pPayCode, "YOUR_MERCHANT_ID", "سینا", True)
+                Payment = mellatTransaction.Payment(pPayCode, Common.IP1.ToUpper, pval.ToString, pPayCode, "YOUR_MERCHANT_ID", "سینا", True)
 
 
-                ResOut.ObjPayMentMellatModel = New PayMentMellatModel()
-                ResOut.ObjPayMentMellatModel.ReturnCode = Payment.ReturnCode
+                mellatSocket.ObjPayMentMellatModel = New PayMentMellatModel()
+                mellatSocket.ObjPayMentMellatModel.ReturnCode = Payment.ReturnCode
                 If Payment.ReturnCode = "119" Then txtLog.Text &= vbCrLf & " پورت سریال صحیح متصل نیست و یا درست انتخاب نشده "
 
-                ResOut.ObjPayMentMellatModel.Account = Payment.AccountNo
-                ResOut.ObjPayMentMellatModel.PAN = Payment.PAN
+                mellatSocket.ObjPayMentMellatModel.Account = Payment.AccountNo
+                mellatSocket.ObjPayMentMellatModel.PAN = Payment.PAN
 
             End If
             Application.DoEvents()
-            If Not String.IsNullOrWhiteSpace(Pres) Then
-                If Pres.Contains("No connection could be made because the target machine actively refused it 127.0.0.1:1024") Then
+            If Not String.IsNullOrWhiteSpace(socketError) Then
+                If socketError.Contains("No connection could be made because the target machine actively refused it 127.0.0.1:1024") Then
                     txtLog.Text &= vbCrLf & "برنامه سرویس دهنده پوز باید بسته و دوباره اجرا شود"
                 Else
-                    txtLog.Text &= vbCrLf & Pres
+                    txtLog.Text &= vbCrLf & socketError
                 End If
                 txtLog.Text &= vbCrLf & "بروز خطا در ارتباط دستگاه"
 
             End If
             ' With no result model, only the log messages above remain, and the item stays
             ' payable.
-            If ResOut.ObjPayMentMellatModel Is Nothing Then
+            If mellatSocket.ObjPayMentMellatModel Is Nothing Then
                 Exit Sub
             End If
             ' "100" is the only success code. Any other code leaves the item unpaid and disables
             ' the pay button.
-            If ResOut.ObjPayMentMellatModel.ReturnCode = "100" Then
+            If mellatSocket.ObjPayMentMellatModel.ReturnCode = "100" Then
 
-                Me.txtLog.Text = "شــماره حساب:" & ResOut.ObjPayMentMellatModel.Account
-                txtLog.Text &= vbCrLf & "تراکنش با موفقیت ثبت شد" & vbCrLf & pval & "ریال" & vbCrLf & ResOut.ObjPayMentMellatModel.TraceNumber & vbCrLf & "درحال ارسال اطلاعات کمی منتظر بمانید"
+                Me.txtLog.Text = "شــماره حساب:" & mellatSocket.ObjPayMentMellatModel.Account
+                txtLog.Text &= vbCrLf & "تراکنش با موفقیت ثبت شد" & vbCrLf & pval & "ریال" & vbCrLf & mellatSocket.ObjPayMentMellatModel.TraceNumber & vbCrLf & "درحال ارسال اطلاعات کمی منتظر بمانید"
                 Dim obj As New BelveLix.POS.BRANETOR
 
 
-                Dim res = obj.SavePosPayment(Me.PayID, ResOut.ObjPayMentMellatModel.TraceNumber, ResOut.ObjPayMentMellatModel.PAN, GetPort(1).Split(":")(0), "YOUR_PASSWORD")
+                Dim res = obj.SavePosPayment(Me.PayID, mellatSocket.ObjPayMentMellatModel.TraceNumber, mellatSocket.ObjPayMentMellatModel.PAN, GetPort(1).Split(":")(0), "YOUR_PASSWORD")
                 If String.IsNullOrWhiteSpace(res) Then
                     txtLog.Text &= vbCrLf & "اطلاعات با موفقیت ثبت شد . با تشکر"
                     Me.SimpleButton5.Enabled = False
@@ -140,14 +139,14 @@ Public Class FrmBilling
                 End If
             Else
                 txtLog.Text &= vbCrLf & "متاسفانه اطلاعات ثبت نشد "
-                txtLog.Text &= vbCrLf & "کد خطا: " & ResOut.ObjPayMentMellatModel.ReturnCode
-                If ResOut.ObjPayMentMellatModel.ReturnCode = "114" Then
+                txtLog.Text &= vbCrLf & "کد خطا: " & mellatSocket.ObjPayMentMellatModel.ReturnCode
+                If mellatSocket.ObjPayMentMellatModel.ReturnCode = "114" Then
                     txtLog.Text &= vbCrLf & "لغـــو عملیات توسط کاربر "
                 End If
-                If ResOut.ObjPayMentMellatModel.ReturnCode = "109" Then
+                If mellatSocket.ObjPayMentMellatModel.ReturnCode = "109" Then
                     txtLog.Text &= vbCrLf & "موجودی شما کــافی نیست "
                 End If
-                If ResOut.ObjPayMentMellatModel.ReturnCode = "124" Then
+                If mellatSocket.ObjPayMentMellatModel.ReturnCode = "124" Then
                     txtLog.Text &= vbCrLf & "کارت روی پوز کشیده نشده است "
                 End If
                 Me.SimpleButton5.Enabled = False
@@ -167,15 +166,15 @@ Public Class FrmBilling
             Application.DoEvents()
             Dim obj As New SolteVo.BRANETOR
             ' AccountNumber selects which stored "host:port" setting the reader uses.
-            Dim res = obj.StartCommunicate(pval, GetPort(AccountNumber).Split(":")(0), GetPort(AccountNumber).Split(":")(1))
+            Dim posResult = obj.StartCommunicate(pval, GetPort(AccountNumber).Split(":")(0), GetPort(AccountNumber).Split(":")(1))
             ' An empty Mass means the reader approved the transaction.
-            If res.Mass = "" Then
+            If posResult.Mass = "" Then
 
-                Me.txtLog.Text = "تراکنش با موفقیت ثبت شد" & vbCrLf & pval & "ریال" & vbCrLf & res.RefNo & vbCrLf & "درحال ارسال اطلاعات کمی منتظر بمانید"
+                Me.txtLog.Text = "تراکنش با موفقیت ثبت شد" & vbCrLf & pval & "ریال" & vbCrLf & posResult.RefNo & vbCrLf & "درحال ارسال اطلاعات کمی منتظر بمانید"
 
                 Dim objPos = New BelveLix.POS.BRANETOR
-                Dim ress = objPos.SavePosPayment(Me.PayID, res.RefNo, res.buyerCardNo, GetPort(AccountNumber).Split(":")(0), "YOUR_PASSWORD")
-                If String.IsNullOrWhiteSpace(ress) Then
+                Dim saveError = objPos.SavePosPayment(Me.PayID, posResult.RefNo, posResult.buyerCardNo, GetPort(AccountNumber).Split(":")(0), "YOUR_PASSWORD")
+                If String.IsNullOrWhiteSpace(saveError) Then
                     txtLog.Text &= vbCrLf & "اطلاعات با موفقیت ثبت شد . با تشکر"
                     Me.SimpleButton5.Enabled = False
                     For Each c As Control In PnlBtn.Controls
@@ -229,8 +228,8 @@ Public Class FrmBilling
                 Exit Sub
             End If
             Dim Res As New BussinessLayer.GeneralObject
-            Dim per As ProjectNIDObject = JsonConvert.DeserializeObject(Of ProjectNIDObject)(ResualtObj)
-            FillfromObject(per)
+            Dim project As ProjectNIDObject = JsonConvert.DeserializeObject(Of ProjectNIDObject)(ResualtObj)
+            FillfromObject(project)
 
 
         Catch ex As Exception
@@ -288,42 +287,42 @@ Public Class FrmBilling
     ''' <summary>
     ''' This rebuilds one button per item from lstBtn and clears the previous buttons first.
     ''' </summary>
-    Private Sub FillfromObject(ByVal post As ProjectNIDObject)
+    Private Sub FillfromObject(ByVal project As ProjectNIDObject)
         Try
 
 
-            Me.ObjProject = post
+            Me.ObjProject = project
 
-            txtFullName.Text = post.OwnerFullName
-            txtCountFish.Text = post.CountFish
-            txtCountFloor.Text = post.Count
-            txtMetraj.Text = post.Metraj
-            txtReqType.Text = post.ReqType
-            txtSUM.Text = post.ValueFish
+            txtFullName.Text = project.OwnerFullName
+            txtCountFish.Text = project.CountFish
+            txtCountFloor.Text = project.Count
+            txtMetraj.Text = project.Metraj
+            txtReqType.Text = project.ReqType
+            txtSUM.Text = project.ValueFish
             UiSearchCodePlan1.ChargeValue = ""
             txtAccountType.Text = ""
-            Dim _y = 0
+            Dim nextTabIndex = 0
             Me.PnlBtn.Controls.Clear()
-            For Each va In post.lstBtn
+            For Each item In project.lstBtn
                 Dim btn As Button = New Button()
-                btn.Name = va.Key
+                btn.Name = item.Key
 
 
                 ' Values carrying "N" are supervisor items. Every "N" is removed and "(ناظر)" is
                 ' added, and that marker later drives the texted-code check and the choice of
                 ' account 2.
-                If va.Value.Contains("N") Then
-                    btn.Text = va.Value.Replace("N", "") & " (ناظر) "
+                If item.Value.Contains("N") Then
+                    btn.Text = item.Value.Replace("N", "") & " (ناظر) "
                 Else
-                    btn.Text = va.Value
+                    btn.Text = item.Value
                 End If
                 btn.BackColor = System.Drawing.Color.PowderBlue
                 btn.Dock = System.Windows.Forms.DockStyle.Top
                 btn.Font = New System.Drawing.Font("B Yagut", 16.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
                 btn.Location = New System.Drawing.Point(2, 2)
                 btn.Size = New System.Drawing.Size(798, 88)
-                btn.TabIndex = _y
-                _y += 1
+                btn.TabIndex = nextTabIndex
+                nextTabIndex += 1
                 btn.UseVisualStyleBackColor = False
                 ' The tag is the button name minus "btn_", so a key of "btn_1024" gives the tag
                 ' "1024". The click handler converts it to Decimal for PayID, and paid buttons are
@@ -349,13 +348,12 @@ Public Class FrmBilling
             Me.UiSearchCodePlan1.ChargeValue = ""
             Me.SimpleButton5.Enabled = False
             Me.txtAccountType.Text = ""
-            Dim _name As String = CType(sender, Button).Name
-            Dim str As String = ""
-            Dim strCode As String = ""
+            Dim buttonText As String = ""
+            Dim amountText As String = ""
             Try
-                str = CType(sender, Button).Text
-                ' Text without "_" leaves strCode empty. It is used only in the code prompt.
-                strCode = str.Split("_")(1)
+                buttonText = CType(sender, Button).Text
+                ' Text without "_" leaves amountText empty. It is used only in the code prompt.
+                amountText = buttonText.Split("_")(1)
             Catch ex As Exception
             End Try
             If sender.Text.ToString.Contains("ناظر") Then
@@ -387,7 +385,7 @@ Public Class FrmBilling
 
             Dim conIsOk As Boolean = False
             Dim campaignCode As String = ""
-            If str.Contains("(ناظر)") Then
+            If buttonText.Contains("(ناظر)") Then
                 If String.IsNullOrWhiteSpace(GetPort(2)) Then
                     Me.txtLog.Text = "توجه تنظیمات حساب نظارت انجام نشده است"
                     Application.DoEvents()
@@ -412,7 +410,7 @@ Public Class FrmBilling
                             resInfo = String.Join(";", resParts, 2, resParts.Length - 2)
                         End If
 
-                        Dim value As String = InputBox("به شماره همراه ذیل ارسال شد " & vbCrLf & "مبلغ:" & strCode & vbCrLf & " " & campaignCode & vbCrLf & resInfo, "کد را وارد کنید", "")
+                        Dim value As String = InputBox("به شماره همراه ذیل ارسال شد " & vbCrLf & "مبلغ:" & amountText & vbCrLf & " " & campaignCode & vbCrLf & resInfo, "کد را وارد کنید", "")
                         ' The typed value must match the expected code exactly. A cancelled input
                         ' box returns an empty string and fails the match.
                         If Not value = smText Then
@@ -452,8 +450,7 @@ Public Class FrmBilling
             ' keeps the amount and PayID from the same click.
             If conIsOk Then
                 If sender.Text.ToString.Contains("_") Then
-                    Dim f As String = sender.Text.ToString.Split("_")(1).Replace(",", "").Replace("(ناظر)", "").Trim
-                    UiSearchCodePlan1.ChargeValue = f
+                    UiSearchCodePlan1.ChargeValue = sender.Text.ToString.Split("_")(1).Replace(",", "").Replace("(ناظر)", "").Trim
 
                 Else
                     Me.UiSearchCodePlan1.ChargeValue = sender.Text.ToString.Split(vbCrLf)(1).Replace(",", "").Replace("(ناظر)", "").Trim
@@ -487,8 +484,8 @@ Public Class FrmBilling
                 Exit Sub
             End If
             Dim Res As New BussinessLayer.GeneralObject
-            Dim per As ProjectNIDObject = JsonConvert.DeserializeObject(Of ProjectNIDObject)(ResualtObj)
-            FillfromObject(per)
+            Dim project As ProjectNIDObject = JsonConvert.DeserializeObject(Of ProjectNIDObject)(ResualtObj)
+            FillfromObject(project)
 
 
         Catch ex As Exception
@@ -517,21 +514,21 @@ Public Class FrmBilling
 
             End If
 
-            Dim pKintType As String = ""
+            Dim protocol As String = ""
             Dim accountNumber = 1
             ' txtAccountType is cleared on every item click and set only for supervisor items, so
             ' it decides account 1 or 2 here.
             If txtAccountType.Text.Contains("ناظر") Then
-                pKintType = GetSetting("SelnoFen", "Setting2", "Portocol")
+                protocol = GetSetting("SelnoFen", "Setting2", "Portocol")
                 accountNumber = 2
 
             Else
-                pKintType = GetSetting("SelnoFen", "Setting1", "Portocol")
+                protocol = GetSetting("SelnoFen", "Setting1", "Portocol")
             End If
 
             ' The supervisor account may only use the SendPos path. Protocol "Mellat" on account 2
             ' is refused.
-            If accountNumber = 2 And pKintType = "Mellat" Then
+            If accountNumber = 2 And protocol = "Mellat" Then
                 MsgBox("تنظیمــات صحیح انجام نشده است برای حساب ناظرین لطفا حساب کارتخوان پارسیان تنظیم شود در حال حاضر ملت تنظیم شده است")
 
                 Exit Sub
@@ -540,7 +537,7 @@ Public Class FrmBilling
 
 
 
-            If pKintType = "Mellat" Then
+            If protocol = "Mellat" Then
 
 
                 Dim ObjPos As New BelveLix.POS.BRANETOR

@@ -141,11 +141,11 @@ Public Class FrmMain
         txtLog.Text = ""
 
 
-        Dim port As Integer = 1
+        Dim accountNumber As Integer = 1
 
 
 
-        If (Common.GetPort(port) = "") Then
+        If (Common.GetPort(accountNumber) = "") Then
 
             txtLog.Text = "ابتدا تنظیمات برنامه را ثبت کنید "
 
@@ -378,51 +378,51 @@ Public Class FrmMain
         UiSearchCodePlan1.ChargeValue = ""
         SimpleButton5.Enabled = False
 
-        Dim k As DevExpress.XtraEditors.SimpleButton = sender
-        Dim n As String = k.Name
-        Dim m As String = sender.Text.ToString
-        If m.Split(vbCr)(1).Replace(",", "").Trim() = "0" Then
+        Dim clickedButton As DevExpress.XtraEditors.SimpleButton = sender
+        Dim buttonName As String = clickedButton.Name
+        Dim buttonText As String = sender.Text.ToString
+        If buttonText.Split(vbCr)(1).Replace(",", "").Trim() = "0" Then
             MsgBox("مبلغ صفر می باشد و قابل پرداخت نمی باشد", , "بروز خطا")
             Return
         End If
 
         Dim objESIP As New POS.BRANETOR
 
-        Dim shmob, code As String
-        Dim issend As Boolean = False
-        Dim sh As String = ""
-        Select Case n.Split("_")(1)
+        Dim expectedCode, enteredCode As String
+        Dim canPay As Boolean = False
+        Dim campaignCode As String = ""
+        Select Case buttonName.Split("_")(1)
             Case "1"
                 Dim res As String = objESIP.GenerateCode(PayID, Common.GetPort(1).Split(":")(0), "API_PASSWORD_PLACEHOLDER")
                 If String.IsNullOrWhiteSpace(res) Then
-                    issend = True
+                    canPay = True
                     GoTo B
                 End If
                 If res.Contains(";") Then
 
-                    shmob = res.Split(";")(1)
+                    expectedCode = res.Split(";")(1)
 
-                    sh = res.Split(";")(0)
+                    campaignCode = res.Split(";")(0)
 
-                    code = InputBox("به شماره همراه ذیل ارسال شد " + vbCrLf + "مبلغ:" + sender.Text.ToString.Split(vbCr)(1).Replace(",", "").Trim() + vbCrLf + " " + sh, "کد را وارد کنید")
-                    If Not code = shmob Then
-                        issend = False
+                    enteredCode = InputBox("به شماره همراه ذیل ارسال شد " + vbCrLf + "مبلغ:" + sender.Text.ToString.Split(vbCr)(1).Replace(",", "").Trim() + vbCrLf + " " + campaignCode, "کد را وارد کنید")
+                    If Not enteredCode = expectedCode Then
+                        canPay = False
                         MsgBox("کد وارد شده مطابقت ندارد", MsgBoxStyle.Critical, "بروز خطا")
 
                     Else
-                        issend = True
+                        canPay = True
                     End If
                 Else
 
 
-                    issend = False
+                    canPay = False
                     MsgBox("بروز خطا" + vbCrLf + res, vbExclamation, "بروز خطا")
 
                 End If
 B:
                 Try
-                    If issend = True Then
-                        objESIP.ConfirmContract(PayID, sh, Common.GetPort(1).Split(":")(0))
+                    If canPay = True Then
+                        objESIP.ConfirmContract(PayID, campaignCode, Common.GetPort(1).Split(":")(0))
                     End If
 
                 Catch ex As Exception
@@ -430,10 +430,10 @@ B:
                 End Try
 
             Case Else
-                issend = True
+                canPay = True
         End Select
 
-        If issend = True Then
+        If canPay = True Then
             UiSearchCodePlan1.ChargeValue = sender.Text.ToString.Split(vbCr)(1).Replace(",", "").Trim()
             UiSearchCodePlan1.SetEnabled(False)
             SimpleButton5.Enabled = True

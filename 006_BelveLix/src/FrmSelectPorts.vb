@@ -10,12 +10,12 @@ Public Class FrmSelectPorts
     Dim Portocol As String
     Dim Connection As String
     Public AccountType As Integer
-    Sub SaveInfoSetting(Port, IP, Portocol, Connection)
+    Sub SaveInfoSetting(IP, Port, Portocol, Connection)
         Try
 
             ' The file is SelnoFen plus the account number, e.g. SelnoFen1.sys. It is written as
             ' UTF-16 with a byte order mark, so ReadAllText detects the encoding when loading.
-            System.IO.File.WriteAllText(Application.StartupPath & "\SelnoFen" & AccountType & ".sys", Port & ";" & IP & ";" & Portocol & ";" & Connection, System.Text.Encoding.Unicode)
+            System.IO.File.WriteAllText(Application.StartupPath & "\SelnoFen" & AccountType & ".sys", IP & ";" & Port & ";" & Portocol & ";" & Connection, System.Text.Encoding.Unicode)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)

@@ -57,8 +57,8 @@ Public Class GeneralMethods
             Dim tDay As Date = Date.Now.Date
             ' The day is subtracted on the Gregorian date before conversion, so month and year
             ' rollover come from Date itself.
-            Dim mm As Date = tDay.AddDays(-1)
-            StrDate = Persia.Calendar.ConvertToPersian(mm).Simple
+            Dim previousDay As Date = tDay.AddDays(-1)
+            StrDate = Persia.Calendar.ConvertToPersian(previousDay).Simple
             Dates = StrDate.Split("/")
             Dates(0) = Persia.Number.ConvertToLatin(Dates(0))
             Dates(1) = Persia.Number.ConvertToLatin(Dates(1))

@@ -56,16 +56,16 @@ Public Class SocketPaymentMellat
             ' :"1","Amount":"1000"}.
             MessageSende = "{""ServiceCode"" :""1"
             If pAmountValue.Length > 0 Then
-                MessageSende = MessageSende & """,""Amount"":""" & pAmountValue.ToString
+                MessageSende = MessageSende & """,""Amount"":""" & pAmountValue
             End If
             If pPayID.Length > 0 Then
-                MessageSende = MessageSende & """,""PayerId"":""" & pPayID.ToString
+                MessageSende = MessageSende & """,""PayerId"":""" & pPayID
             End If
             If DebitMsg.Length > 0 Then
-                MessageSende = MessageSende & """,""MerchantMsg"":""" & DebitMsg.ToString
+                MessageSende = MessageSende & """,""MerchantMsg"":""" & DebitMsg
             End If
             If PCPOS.Length > 0 Then
-                MessageSende = MessageSende & """,""PcID"":""" & PCPOS.ToString
+                MessageSende = MessageSende & """,""PcID"":""" & PCPOS
             End If
             MessageSende = MessageSende & """}"
 
@@ -73,7 +73,7 @@ Public Class SocketPaymentMellat
             NetStream.Write(SendByte, 0, SendByte.Length)
             ' 180000 ms is the three-minute wait; if it runs out, Read throws and the catch
             ' returns that message.
-            NetStream.ReadTimeout = Int32.Parse(180000)
+            NetStream.ReadTimeout = 180000
             Dim Countbyte As Integer = NetStream.Read(Buffer, 0, Buffer.Length)
             Dim JSon As String = Encoding.ASCII.GetString(Buffer)
 
@@ -90,7 +90,7 @@ Public Class SocketPaymentMellat
             Catch
 
             End Try
-            Return ex.Message.ToString
+            Return ex.Message
         End Try
         Return ""
     End Function

@@ -136,12 +136,12 @@ Public Class UINID
     End Sub
     Private Sub BtnPreCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPreCode.Click
         Try
-            Dim NID As String = txtPreCode.Text
+            Dim preCode As String = txtPreCode.Text
             ' The file number is not trimmed, so any other text, including spaces, is passed on as
             ' typed.
-            If NID = "" Or NID = "0" Then Return
+            If preCode = "" Or preCode = "0" Then Return
 
-            RaiseEvent PreSearch(NID)
+            RaiseEvent PreSearch(preCode)
 
         Catch ex As Exception
 

@@ -49,15 +49,15 @@ namespace SolteVo
                 var lines = line.Split('\n');
                 foreach (var item in lines)
                 {
-                    var filed = new BTLV();
+                    var field = new BTLV();
                     var kv = item.Split('=');
                     if (kv.Length != 2)
                         continue;
 
-                    filed.AddEntry("AC", kv[0]);
-                    filed.AddEntry("AM", kv[1]);
+                    field.AddEntry("AC", kv[0]);
+                    field.AddEntry("AM", kv[1]);
 
-                    inputFields.AddEntry("ST", filed.ToString());
+                    inputFields.AddEntry("ST", field.ToString());
                 }
             }
 
@@ -68,16 +68,16 @@ namespace SolteVo
                 var lines = lin.Split('\n');
                 foreach (var item in lines)
                 {
-                    var filed = new BTLV();
+                    var field = new BTLV();
                     var kv = item.Split('=');
                     if (kv.Length != 2)
                         continue;
 
-                    filed.AddEntry("KY", kv[0]);
-                    filed.AddEntry("VL", kv[1]);
+                    field.AddEntry("KY", kv[0]);
+                    field.AddEntry("VL", kv[1]);
 
-                    inputFields.AddEntry("AV", filed.ToString());
-                    inputFields.AddEntry("PV", filed.ToString());
+                    inputFields.AddEntry("AV", field.ToString());
+                    inputFields.AddEntry("PV", field.ToString());
 
                 }
             }
@@ -93,49 +93,48 @@ namespace SolteVo
             {
                 // Pads the amount length to three digits, e.g. 6 becomes "006" and 45 becomes
                 // "045".
-                string str2 = strRequest.Length.ToString();
-                if (Convert.ToInt32(str2) < 100)
-                    str2 = "0" + str2;
-                if (Convert.ToInt32(str2) < 10)
-                    str2 = "0" + str2;
+                string amountLength = strRequest.Length.ToString();
+                if (Convert.ToInt32(amountLength) < 100)
+                    amountLength = "0" + amountLength;
+                if (Convert.ToInt32(amountLength) < 10)
+                    amountLength = "0" + amountLength;
                 // The RQ length assumes a four-character amount; a five-character amount gives
                 // 250, so the RQ length grows by one per extra character.
-                int num = 249 + (strRequest.Length - 4);
+                int requestLength = 249 + (strRequest.Length - 4);
                 // This frame is what is actually sent: only the AM length and value vary, every
                 // other tag and its three-digit length is fixed text, so the BTLV message built
                 // above never reaches the terminal.
-                string str3 = "PR006000000AM" + str2 + strRequest+  "CU003364R1005AsterR2005AsterT1009NovaShopsT2009NovaShopsSV000SG000AD000PD0011ST014AC0011AM003500ST014AC0012AM003500AV014KY002تتVL00223PV014KY002تتVL00223AV014KY002ببVL00227PV014KY002ببVL00227AV014KY002ککVL00228PV014KY002ککVL00228";
-                string str4 = "RQ" + num.ToString() + str3;
+                string request = "PR006000000AM" + amountLength + strRequest+  "CU003364R1005AsterR2005AsterT1009NovaShopsT2009NovaShopsSV000SG000AD000PD0011ST014AC0011AM003500ST014AC0012AM003500AV014KY002تتVL00223PV014KY002تتVL00223AV014KY002ببVL00227PV014KY002ببVL00227AV014KY002ککVL00228PV014KY002ککVL00228";
+                string requestEntry = "RQ" + requestLength.ToString() + request;
                 // The whole frame is prefixed by its own length, padded to four digits, e.g. a
                 // 300-character frame is sent as "0300" followed by the frame.
-                byte[] s = Encoding.GetEncoding("windows-1256").GetBytes(str4.Length.ToString().PadLeft(4, '0') + str4);
+                byte[] frame = Encoding.GetEncoding("windows-1256").GetBytes(requestEntry.Length.ToString().PadLeft(4, '0') + requestEntry);
              
-                string hkm = System.Text.Encoding.ASCII.GetString(s);
+                string frameText = System.Text.Encoding.ASCII.GetString(frame);
                 tcpc = new System.Net.Sockets.TcpClient(IP, Port);
                 stream = tcpc.GetStream();
                 
-                Console.WriteLine("Sending : " + hkm);
-                byte[] bb = s;
-                stream.Write(bb, 0, bb.Length);
+                Console.WriteLine("Sending : " + frameText);
+                stream.Write(frame, 0, frame.Length);
 
                 byte[] bytes = new byte[500];
                 // Only one read of at most 500 bytes is made, so a longer or split reply is cut
                 // short.
-                int comand = stream.Read(bytes, 0, 500);
+                int received = stream.Read(bytes, 0, 500);
                 
                 string resultpos = System.Text.Encoding.ASCII.GetString(bytes);
 
                 Boolean success = false;
-                string ss1 = new BTLV().ParsPosResp(bytes, comand, out success);
+                string response = new BTLV().ParsPosResp(bytes, received, out success);
                 // Success is decided only by this response text; the flag from ParsPosResp is
                 // overwritten.
-                if(ss1.Contains(" پاسخ تراکنش : 00"))
+                if(response.Contains(" پاسخ تراکنش : 00"))
                     success = true;
                 else
                     success = false;
                 if (success)
                 {
-                    ss1 = "موفق";
+                    response = "موفق";
                     res.Code = 0;
                     res.Mass = "";
 
@@ -145,10 +144,10 @@ namespace SolteVo
                 {
                     // The first response line, minus the "RS->" prefix, must be numeric, or
                     // Convert throws and the outer catch returns the exception message.
-                    ss1 = ss1.Split("\n".ToCharArray())[0];
-                    ss1 = ss1.Replace("RS->", "");
-                    res.Code = Convert.ToInt32(ss1);
-                    res.Mass = "تراکنش ناموفق کد خظای کارتخوان : " + ss1;
+                    response = response.Split("\n".ToCharArray())[0];
+                    response = response.Replace("RS->", "");
+                    res.Code = Convert.ToInt32(response);
+                    res.Mass = "تراکنش ناموفق کد خظای کارتخوان : " + response;
 
 
                 }
@@ -159,11 +158,11 @@ namespace SolteVo
                     // a missing tag throws and is swallowed, leaving the fields null.
                     int len = Convert.ToInt32(resultpos.Substring(resultpos.IndexOf("RN") + 2, 3));
                     string refno = resultpos.Substring(resultpos.IndexOf("RN") + 2 + 3, len);
-                    int lenn2 = Convert.ToInt32(resultpos.Substring(resultpos.IndexOf("PN") + 2, 3));
-                    string pann = resultpos.Substring(resultpos.IndexOf("PN") + 2 + 3, lenn2);
+                    int panLength = Convert.ToInt32(resultpos.Substring(resultpos.IndexOf("PN") + 2, 3));
+                    string pan = resultpos.Substring(resultpos.IndexOf("PN") + 2 + 3, panLength);
 
                     res.RefNo = refno;
-                    res.buyerCardNo = pann;
+                    res.buyerCardNo = pan;
                 }
                 catch
                 {

@@ -42,7 +42,7 @@ Public Class BinderObject
     Private Function GetProppertyOfTxt(ByVal PControlName As String) As String
         Try
             If PControlName.Contains("txt") Then
-                Return PControlName.ToString.Substring((PControlName.ToString.IndexOf("txt") + 3))
+                Return PControlName.Substring(PControlName.IndexOf("txt") + 3)
             Else
                 Return PControlName
             End If
@@ -564,7 +564,6 @@ Public Class BinderObject
             Next
             ' Reset before each sub-object so an earlier result does not carry over.
             ISChanged = False
-            Dim obj As Object = Nothing
             For Each pi As PropertyInfo In (From TmpPi As PropertyInfo In Pobject.GetType.GetProperties() Where TmpPi.ToString.StartsWith("DataAccessLayer."))
                 ' PropertyInfo.ToString gives "<type> <name>". A property "Owner As
                 ' DataAccessLayer.Person" gives "DataAccessLayer.Person Owner", which looks up a
@@ -575,8 +574,7 @@ Public Class BinderObject
                 If PropperyObject IsNot Nothing Then
                     If PropperyObject.GetValue(Pobject, Nothing) Is Nothing Then
 
-                        obj = Common.CreateInsnatnceObject(PathDll + "\DataAccessLayer.dll", pi.ToString.Split(" ")(0))
-                        pi.SetValue(Pobject, obj, Nothing)
+                        pi.SetValue(Pobject, Common.CreateInsnatnceObject(PathDll + "\DataAccessLayer.dll", pi.ToString.Split(" ")(0)), Nothing)
                         ISChanged = False
 
 

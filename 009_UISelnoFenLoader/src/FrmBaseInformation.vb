@@ -92,27 +92,26 @@ Public Class FrmBaseInformation
         Try
             Try
                 Dim Id As String = "0"
-                Dim foEntityObject As New BinderControls.BinderObject
-                Dim tmpObjName As String = _ObjectName
+                Dim entityBinder As New BinderControls.BinderObject
+                Dim layerName As String = _ObjectName
                 If Action = ObjectControl.Insert Then
                     ' The new ID is the highest existing ID plus one. For example, a highest ID of
                     ' 7 gives 8, and an empty table gives 1.
                     Id = GeneralObject.ExecuteScaller("Select ISNULL(MAX(ID),0)+1 as ID from " & _ObjectName)
                 End If
-                If Not tmpObjName.EndsWith("Layer") Then tmpObjName &= "Layer"
-                Dim newobj As New BussinessLayer.GeneralObject
-                Dim valneo As New Object
-                valneo = newobj.CreateInsnatnceObjectFromSprcified(tmpObjName, True, Common.ObjUser.ID)
-                valneo.PropertyObject.ID = Id
+                If Not layerName.EndsWith("Layer") Then layerName &= "Layer"
+                Dim layerFactory As New BussinessLayer.GeneralObject
+                Dim layerObject As Object = layerFactory.CreateInsnatnceObjectFromSprcified(layerName, True, Common.ObjUser.ID)
+                layerObject.PropertyObject.ID = Id
                 If Not Action = ObjectControl.Insert Then
                     Id = BindingSource1.Current.ID
                 End If
-                foEntityObject.GetObjectFromContainer(valneo.PropertyObject, PnlItems)
+                entityBinder.GetObjectFromContainer(layerObject.PropertyObject, PnlItems)
                 ' Set again after the panel values are copied in, so the row's own ID is what gets
                 ' saved, not anything copied from the controls. On insert it is the new ID;
                 ' otherwise it is the selected row's ID.
-                valneo.PropertyObject.ID = Id
-                valneo.Save(Action)
+                layerObject.PropertyObject.ID = Id
+                layerObject.Save(Action)
             Catch ex As Exception
                 ' This matches the SQL Server foreign-key violation text. Deleting an entry still
                 ' referenced elsewhere then shows a plain message instead of the raw error.

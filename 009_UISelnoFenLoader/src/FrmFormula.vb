@@ -23,13 +23,13 @@ Public Class FrmFormula
             ' show the rebuilt FormulaFrsName texts.
             Grd.DataSource = Nothing
             For Each item As FormolaModel In ListFormolaModel
-                Dim st As String = ""
-                For Each jtem As KeyValuePair(Of String, String) In item.FormulaExpression
+                Dim formulaText As String = ""
+                For Each term As KeyValuePair(Of String, String) In item.FormulaExpression
                     ' Values are joined with a trailing space, e.g. " Price" and "+ Qty" become "
                     ' Price + Qty ".
-                    st = st & jtem.Value & " "
+                    formulaText = formulaText & term.Value & " "
                 Next
-                item.FormulaFrsName = st
+                item.FormulaFrsName = formulaText
             Next
             Grd.DataSource = ListFormolaModel
         Catch ex As Exception
@@ -61,20 +61,20 @@ Public Class FrmFormula
 
             End If
 
-            Dim st = ""
-            Dim str As String = ""
-            Dim str2 As String = ""
+            Dim operatorText = ""
+            Dim termKey As String = ""
+            Dim termCaption As String = ""
             If ObjFoemolaModel.FormulaExpression.Count > 0 Then
-                st = CmbOpertion.SelectedItem.ToString()
+                operatorText = CmbOpertion.SelectedItem.ToString()
             End If
 
             ' Each term's key joins the operator with the field's ColEngName and its value does
             ' the same with ColFrsName. The first term has no operator, so "Price" then "+ Qty"
             ' gives keys " Price" and "+ Qty".
-            str = st & " " & GridView3.GetFocusedDataRow().Item("ColEngName").ToString
-            str2 = st & " " & GridView3.GetFocusedDataRow().Item("ColFrsName").ToString
+            termKey = operatorText & " " & GridView3.GetFocusedDataRow().Item("ColEngName").ToString
+            termCaption = operatorText & " " & GridView3.GetFocusedDataRow().Item("ColFrsName").ToString
 
-            ObjFoemolaModel.FormulaExpression.Add(str, str2)
+            ObjFoemolaModel.FormulaExpression.Add(termKey, termCaption)
 
             ' The grid is bound to a list of Value/Key objects to match the column FieldNames
             ' "Value" and "Key".

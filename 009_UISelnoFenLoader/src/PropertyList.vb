@@ -156,21 +156,21 @@ Public Partial Class PropertyList
 
                     Dim ObjectGeneral As New BussinessLayer.GeneralObject
                     Dim NewObj As Object = ObjectGeneral.CreateInsnatnceObjectFromSprcified(ObjectEntityName, True, Common.ObjUser.ID)
-                    Dim cc As PropertyInfo = NewObj.PropertyObject.GetType().GetProperty(Me._MasterEntity)
+                    Dim targetProperty As PropertyInfo = NewObj.PropertyObject.GetType().GetProperty(Me._MasterEntity)
                     ' Reflection SetValue does not convert types, so a Decimal property needs a
                     ' Decimal value.
-                    If cc.PropertyType.FullName.Contains("Decimal") Then
-                        cc.SetValue(NewObj.PropertyObject, Convert.ToDecimal(Me._MasterID), Nothing)
+                    If targetProperty.PropertyType.FullName.Contains("Decimal") Then
+                        targetProperty.SetValue(NewObj.PropertyObject, Convert.ToDecimal(Me._MasterID), Nothing)
                     Else
-                        cc.SetValue(NewObj.PropertyObject, Me._MasterID, Nothing)
+                        targetProperty.SetValue(NewObj.PropertyObject, Me._MasterID, Nothing)
 
                     End If
-                    cc = NewObj.PropertyObject.GetType().GetProperty(Me._BIEnityName)
+                    targetProperty = NewObj.PropertyObject.GetType().GetProperty(Me._BIEnityName)
                     ' The item value is set unconverted, so its type must match the property's
                     ' type.
-                    cc.SetValue(NewObj.PropertyObject, Me.ChkList.GetItemValue(i), Nothing)
+                    targetProperty.SetValue(NewObj.PropertyObject, Me.ChkList.GetItemValue(i), Nothing)
 
-                    NewObj.Save(CType(0, ObjectControl))
+                    NewObj.Save(ObjectControl.Insert)
                     ListID.Add(NewObj.PropertyObject.ID)
                 End If
                 i = i + 1

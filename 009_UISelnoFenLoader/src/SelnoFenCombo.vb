@@ -60,13 +60,13 @@ Public Class SelnoFenCombo
     ''' This one string serves both as a DataView RowFilter when reading cached XML and as the
     ''' argument to FindAllByCondition, so it must be valid in both places.
     ''' </summary>
-    Private _SelnoFenCombo As String
+    Private _SelnoFenComboControlCondition As String
     Public Property SelnoFenComboControlCondition() As String
         Get
-            Return _SelnoFenCombo
+            Return _SelnoFenComboControlCondition
         End Get
         Set(ByVal value As String)
-            _SelnoFenCombo = value
+            _SelnoFenComboControlCondition = value
         End Set
     End Property
 
@@ -343,15 +343,13 @@ Public Class SelnoFenCombo
                     End If
 
                 End If
-                If Not (_SelnoFenCombo Is Nothing OrElse _SelnoFenCombo.Trim = "") Then
+                If Not (_SelnoFenComboControlCondition Is Nothing OrElse _SelnoFenComboControlCondition.Trim = "") Then
                     Dim vdw As New DataView
-                    Dim newDataTAble As New DataTable
                     vdw.Table = vdt
-                    vdw.RowFilter = _SelnoFenCombo
+                    vdw.RowFilter = _SelnoFenComboControlCondition
                     ' ToTable copies only the rows that match, so the bound list no longer holds
                     ' the filtered-out rows.
-                    newDataTAble = vdw.ToTable
-                    vdt = newDataTAble.Copy()
+                    vdt = vdw.ToTable.Copy()
                 End If
 
                 ListDataSource = vdt
@@ -422,8 +420,7 @@ Public Class SelnoFenCombo
             If e.KeyCode = Keys.Enter Then
                 ' FindString matches by prefix. When nothing matches it returns -1, which clears
                 ' the selection.
-                Dim vIndex As Integer = ComboData.FindString(ComboData.Text)
-                ComboData.SelectedIndex = vIndex
+                ComboData.SelectedIndex = ComboData.FindString(ComboData.Text)
             End If
 
         Catch ex As Exception
@@ -516,13 +513,13 @@ Public Class SelnoFenCombo
     Public Function GetObjectByValue(ByVal PValue As String) As Object
         Try
             Dim vResultObj As Object = Nothing
-            Dim vold As Integer
+            Dim previousIndex As Integer
             ' The selection is moved only to read the item and is then restored, so the change
             ' events can fire twice.
-            vold = ComboData.SelectedIndex
+            previousIndex = ComboData.SelectedIndex
             Call SetValue(PValue)
             vResultObj = ComboData.SelectedItem
-            ComboData.SelectedIndex = vold
+            ComboData.SelectedIndex = previousIndex
             Return vResultObj
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "")

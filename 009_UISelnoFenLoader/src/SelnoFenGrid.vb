@@ -189,7 +189,7 @@ Public Class SelnoFenGrid
             Dim Pobject As Dictionary(Of String, String) = DataPlaceBoxObject.ColumnDescription
             For Each item As KeyValuePair(Of String, String) In Pobject
                 Dim NewCol As New Columns.GridColumn
-                NewCol.FieldName = item.Key.ToString
+                NewCol.FieldName = item.Key
                 NewCol.Caption = item.Value.ToString
                 NewCol.Visible = True
                 NewCol.OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Contains
@@ -219,9 +219,9 @@ Public Class SelnoFenGrid
             For Each item As KeyValuePair(Of String, String) In NewPobject
                 ' A column is added only when the key is a property of the sample object's type
                 ' and its caption differs from the key.
-                If Not IsNothing(Pobject.GetType.GetProperty(item.Key.ToString())) Then
+                If Not IsNothing(Pobject.GetType.GetProperty(item.Key)) Then
                     If item.Value <> item.Key Then
-                        Dim NewCol = MainView.Columns.AddField(item.Key.ToString)
+                        Dim NewCol = MainView.Columns.AddField(item.Key)
                         NewCol.Caption = item.Value.ToString
                         NewCol.Visible = True
                         NewCol.AppearanceCell.Options.UseTextOptions = True

@@ -40,20 +40,20 @@ Public Class SelnoFenGridMenue
         End Try
     End Sub
     Private Sub ToolStripMenuItemExcel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemExcel.Click
-        Dim ss As String
+        Dim exportPath As String
         Try
             If My.Computer.FileSystem.DirectoryExists(BussinessLayer.GeneralObject.Path & "\Excel") = False Then
                 My.Computer.FileSystem.CreateDirectory(BussinessLayer.GeneralObject.Path & "\Excel")
             End If
             ' Windows file names can't hold a colon, so a form titled "Sales: List" gives
             ' Path\Excel\Sales_ List_<GetfileName>.Xls.
-            ss = BussinessLayer.GeneralObject.Path & "\Excel\" & _Grd.FindForm.Text.Replace(":", "_") & "_" & BussinessLayer.GeneralObject.GetfileName & ".Xls"
+            exportPath = BussinessLayer.GeneralObject.Path & "\Excel\" & _Grd.FindForm.Text.Replace(":", "_") & "_" & BussinessLayer.GeneralObject.GetfileName & ".Xls"
 
-            MsgBox(ss, MsgBoxStyle.Information)
-            _Grd.ExportToXls(ss)
-            MsgBox("کاربر گرامی فایل در مسیر زیر موجود است" & vbNewLine & ss, MsgBoxStyle.Information, "")
+            MsgBox(exportPath, MsgBoxStyle.Information)
+            _Grd.ExportToXls(exportPath)
+            MsgBox("کاربر گرامی فایل در مسیر زیر موجود است" & vbNewLine & exportPath, MsgBoxStyle.Information, "")
             ' Opens the exported file with the program associated with .Xls files.
-            System.Diagnostics.Process.Start(ss)
+            System.Diagnostics.Process.Start(exportPath)
         Catch ex As Exception
             ' Any failure in creating the folder, exporting or opening is shown here with the
             ' menu's name as title.
@@ -83,7 +83,7 @@ Public Class SelnoFenGridMenue
 
     Private Sub ToolStripMenuItemSUM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemSUM.Click
         Dim col As GridColumn
-        Dim vv As Object
+        Dim focusedValue As Object
         Try
             ' A selected cell in the focused row picks the column.
             If CType(_Grd.MainView, GridView).GetSelectedCells(CType(_Grd.MainView, GridView).FocusedRowHandle).Length > 0 Then
@@ -91,10 +91,10 @@ Public Class SelnoFenGridMenue
             Else
                 ' Otherwise the first column whose value in the focused row equals the focused
                 ' value is used, so two columns with equal values resolve to the leftmost.
-                vv = CType(_Grd.MainView, GridView).GetFocusedValue()
-                For Each ggg As GridColumn In CType(_Grd.MainView, GridView).Columns
-                    If CType(_Grd.MainView, GridView).GetRowCellValue(CType(_Grd.MainView, GridView).FocusedRowHandle, ggg) = vv Then
-                        col = ggg
+                focusedValue = CType(_Grd.MainView, GridView).GetFocusedValue()
+                For Each candidate As GridColumn In CType(_Grd.MainView, GridView).Columns
+                    If CType(_Grd.MainView, GridView).GetRowCellValue(CType(_Grd.MainView, GridView).FocusedRowHandle, candidate) = focusedValue Then
+                        col = candidate
                         Exit For
                     End If
                 Next
@@ -111,7 +111,7 @@ Public Class SelnoFenGridMenue
     End Sub
 
     Public Sub CreateGridColumn(ByVal PlistSelect As Dictionary(Of String, String), Optional ByVal CreateBaseInfoColumnLookUp As Boolean = True)
-        Dim bb As DevExpress.XtraGrid.Columns.GridColumn
+        Dim newColumn As DevExpress.XtraGrid.Columns.GridColumn
         Dim i As Integer
         Dim Displaymember As String
         Dim TableDetail As DataTable
@@ -127,31 +127,31 @@ Public Class SelnoFenGridMenue
                     ' Entries captioned "xxx" and the "ID" key are skipped; i counts only added
                     ' columns, so indexes run 0, 1, 2 without gaps.
                     If (rec.Value <> "xxx" And rec.Key <> "ID") Then
-                        bb = New DevExpress.XtraGrid.Columns.GridColumn()
-                        bb.Caption = rec.Value
+                        newColumn = New DevExpress.XtraGrid.Columns.GridColumn()
+                        newColumn.Caption = rec.Value
                         ' Only the text after the last dot is used: "Customer.City" becomes
                         ' "City".
-                        bb.FieldName = rec.Key.Split(Chr(46))(rec.Key.Split(Chr(46)).Count - 1)
-                        bb.Visible = False
-                        bb.VisibleIndex = i
+                        newColumn.FieldName = rec.Key.Split(Chr(46))(rec.Key.Split(Chr(46)).Count - 1)
+                        newColumn.Visible = False
+                        newColumn.VisibleIndex = i
 
-                        bb.OptionsColumn.AllowEdit = False
+                        newColumn.OptionsColumn.AllowEdit = False
 
-                        bb.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-                        bb.AppearanceCell.Options.UseFont = True
-                        bb.AppearanceCell.Options.UseTextOptions = True
-                        bb.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-                        bb.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-                        bb.AppearanceHeader.Options.UseFont = True
-                        bb.AppearanceHeader.Options.UseTextOptions = True
-                        bb.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+                        newColumn.AppearanceCell.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+                        newColumn.AppearanceCell.Options.UseFont = True
+                        newColumn.AppearanceCell.Options.UseTextOptions = True
+                        newColumn.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+                        newColumn.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+                        newColumn.AppearanceHeader.Options.UseFont = True
+                        newColumn.AppearanceHeader.Options.UseTextOptions = True
+                        newColumn.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
 
                         ' Only the first added column gets the count summary; it shows when the
                         ' footer is on.
                         If i = 0 Then
-                            bb.SummaryItem.DisplayFormat = "تعداد={0:N0}"
-                            bb.SummaryItem.FieldName = bb.FieldName
-                            bb.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
+                            newColumn.SummaryItem.DisplayFormat = "تعداد={0:N0}"
+                            newColumn.SummaryItem.FieldName = newColumn.FieldName
+                            newColumn.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
                         End If
 
                         If CreateBaseInfoColumnLookUp Then
@@ -160,7 +160,7 @@ Public Class SelnoFenGridMenue
                             If obj.IsBaseInfoTable(rec.Key) Then
                                 Try
                                     TableDetail = New DataTable
-                                    Displaymember = obj.FindCIData(bb.FieldName, TableDetail)
+                                    Displaymember = obj.FindCIData(newColumn.FieldName, TableDetail)
                                     Dim ReposLook As New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
                                     ReposLook.DataSource = TableDetail
                                     ReposLook.AutoHeight = False
@@ -175,14 +175,14 @@ Public Class SelnoFenGridMenue
                                     ReposLook.ValueMember = "ID"
                                     ' If building the lookup fails, the column is still added as
                                     ' plain text.
-                                    bb.ColumnEdit = ReposLook
+                                    newColumn.ColumnEdit = ReposLook
                                 Catch ex As Exception
                                 End Try
 
                             End If
                         End If
 
-                        CType(_Grd.MainView, GridView).Columns.Add(bb)
+                        CType(_Grd.MainView, GridView).Columns.Add(newColumn)
                         i += 1
                     End If
 

@@ -100,14 +100,12 @@ Public Class UIWhereCondition
                 ColumnName = Row.Item(0).ToString.Split(".")(2)
                 Dim IsFk As Boolean = ObjBaseAdvancedSearch.IsForiegnKey(ColumnName)
                 If IsFk Then
-                    Dim FrsName As String = ObjBaseAdvancedSearch.GetSelectedField(ColumnName)
-                    lst = FrsName
+                    lst = ObjBaseAdvancedSearch.GetSelectedField(ColumnName)
                 Else
                     lst = ""
                 End If
                 If lst = "" Then
-                    Dim t As String = Row.Item(0).ToString.Split(".")(1) + "." + Row.Item(0).ToString.Split(".")(2)
-                    lst = t
+                    lst = Row.Item(0).ToString.Split(".")(1) + "." + Row.Item(0).ToString.Split(".")(2)
                 Else
                     Dim SplitSt(4) As String
                     SplitSt(0) = Row.Item(0).ToString.Split(".")(2)
@@ -200,29 +198,29 @@ Public Class UIWhereCondition
             End If
             TxtSeparaterCahr = "?"
             Dim Prefix As String = ""
-            Dim Perc As Integer = 0
-            Dim BaranSet = False
+            Dim previousExpNumber As Integer = 0
+            Dim isParenOpen = False
             _ConditionExpression = ""
             For Each R As DataRow In DtConditions.Rows
                 ExpStr = R.Item("Condition").ToString
-                If Perc <> R.Item("ExpNumber") And (Prefix = "") Then
+                If previousExpNumber <> R.Item("ExpNumber") And (Prefix = "") Then
                     Prefix = FindOperator(ExpStr)
                     If Not Prefix.Trim = "" Then
-                        ExpStr = ExpStr.ToString.Replace(Prefix, "").Trim
+                        ExpStr = ExpStr.Replace(Prefix, "").Trim
                     End If
-                    If BaranSet Then
+                    If isParenOpen Then
                         _ConditionExpression += ")"
                         _ConditionExpression += Prefix
-                        BaranSet = False
+                        isParenOpen = False
                         Prefix = ""
                         If R.Item("ExpNumber") > 0 Then
                             Prefix = "("
-                            BaranSet = True
+                            isParenOpen = True
                         End If
                     Else
                         _ConditionExpression += Prefix
                         Prefix = "("
-                        BaranSet = True
+                        isParenOpen = True
                     End If
 
                 End If
@@ -232,11 +230,11 @@ Public Class UIWhereCondition
                 Else
                     ExpStr = ExpStr & Prefix
                 End If
-                _ConditionExpression += ExpStr.ToString.Replace(TxtSeparaterCahr, " ") + " "
+                _ConditionExpression += ExpStr.Replace(TxtSeparaterCahr, " ") + " "
                 Prefix = ""
-                Perc = R.Item("ExpNumber")
+                previousExpNumber = R.Item("ExpNumber")
             Next
-            If BaranSet Then
+            If isParenOpen Then
                 _ConditionExpression += ")"
             End If
         Catch ex As Exception
@@ -276,8 +274,7 @@ Public Class UIWhereCondition
 
     Public Sub LoadControl(Of SrvTable)()
         Try
-            Dim l As String = GetType(SrvTable).Name
-            LoadControl(l)
+            LoadControl(GetType(SrvTable).Name)
         Catch ex As Exception
             Throw ex
         End Try
@@ -285,8 +282,8 @@ Public Class UIWhereCondition
 
     Private Sub ADDCondition()
         Try
-            Dim Str As String = " " + Cmboperators.Text.Split(":")(0) + " "
-            Dim Str1 As String = " " + Cmboperators.Text.Split(":")(0) + " "
+            Dim sqlOperator As String = " " + Cmboperators.Text.Split(":")(0) + " "
+            Dim displayOperator As String = " " + Cmboperators.Text.Split(":")(0) + " "
             Dim ValueCmbStr As String
             If CmbCIValue.Visible Then
                 ValueCmbStr = CmbCIValue.SelectedValue
@@ -301,10 +298,10 @@ Public Class UIWhereCondition
             ElseIf ValueCmbStr = "" Then
                 Throw New Exception("لطفا مقدار را مشخص کنید")
             End If
-            Select Case Str.ToLower.Trim
+            Select Case sqlOperator.ToLower.Trim
 
                 Case "like"
-                    Str1 = " شامل "
+                    displayOperator = " شامل "
                     ValueCmbStr = ValueCmbStr.Replace("@", "%")
                 Case "is not null"
                     ValueCmbStr = ValueCmbStr.Remove(1, 3).Replace("'", "")
@@ -320,11 +317,11 @@ Public Class UIWhereCondition
                     CmbLogicOperators.Focus()
                     Throw New Exception("لطفا عملگر شرطی را انتخاب کنید")
                 Else
-                    DtConditions.Rows.Add(DtConditions.Rows.Count + 1, CmbLogicOperators.Text.Split(":")(1) & CmbFields.Text & Str1 & ValueCmbStr, CmbLogicOperators.Text.Split(":")(0) & CmbFields.SelectedValue & Str & ValueCmbStr)
+                    DtConditions.Rows.Add(DtConditions.Rows.Count + 1, CmbLogicOperators.Text.Split(":")(1) & CmbFields.Text & displayOperator & ValueCmbStr, CmbLogicOperators.Text.Split(":")(0) & CmbFields.SelectedValue & sqlOperator & ValueCmbStr)
                 End If
 
             Else
-                DtConditions.Rows.Add(DtConditions.Rows.Count + 1, CmbFields.Text & Str1 & ValueCmbStr, CmbFields.SelectedValue & Str & ValueCmbStr)
+                DtConditions.Rows.Add(DtConditions.Rows.Count + 1, CmbFields.Text & displayOperator & ValueCmbStr, CmbFields.SelectedValue & sqlOperator & ValueCmbStr)
 
             End If
             GrdCondition.DataSource = DtConditions
@@ -368,8 +365,7 @@ Public Class UIWhereCondition
 
             If IsCIValue Then
                 CmbCIValue.Visible = True
-                Dim Vlt As New DataTable
-                Vlt = ObjBaseAdvancedSearch.FindCIData(CmbFields.SelectedValue)
+                Dim Vlt As DataTable = ObjBaseAdvancedSearch.FindCIData(CmbFields.SelectedValue)
                 CmbCIValue.DataSource = Nothing
                 Dim DispStr As String = "Description"
                 If Not Vlt.Columns.Contains(DispStr) Then
@@ -674,8 +670,7 @@ Public Class UIWhereCondition
     End Sub
     Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
         Try
-            Dim DtSourceTable As New DataTable
-            DtSourceTable = SourceDt.Clone
+            Dim DtSourceTable As DataTable = SourceDt.Clone
             DtSourceTable.Load(SourceDt.CreateDataReader(), LoadOption.OverwriteChanges)
             DtSourceTable.Load(LstDataSelect.CreateDataReader(), LoadOption.PreserveChanges)
             Dim Frm As New FrmFormula

@@ -12,7 +12,7 @@ Public Class XmlBaseSelnoFenCombo
     Public Event SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
     Dim ListDataSource As Object
     Private _Xml As SelnoFenGeneralObject.LoadXmlData.XmlDatatype
-    Private _SelnoFenCombo As String
+    Private _SelnoFenComboControlCondition As String
     Private _ValueMember As String
     Private _TxtEntityCodef As Boolean
     Private _DisplapMemeber As String
@@ -46,10 +46,10 @@ Public Class XmlBaseSelnoFenCombo
     End Property
     Public Property SelnoFenComboControlCondition() As String
         Set(ByVal value As String)
-            _SelnoFenCombo = value
+            _SelnoFenComboControlCondition = value
         End Set
         Get
-            Return _SelnoFenCombo
+            Return _SelnoFenComboControlCondition
         End Get
     End Property
     Public Property ValueMember() As String
@@ -221,7 +221,7 @@ Public Class XmlBaseSelnoFenCombo
             ComboData.Dock = DockStyle.Fill
         End If
         ' Zero means no XML type is chosen. Any failure while filling leaves the combo unbound.
-        If _Xml > 0 Then
+        If _Xml > SelnoFenGeneralObject.LoadXmlData.XmlDatatype.None Then
             Try
                 Fill()
             Catch ex As Exception
@@ -240,7 +240,7 @@ Public Class XmlBaseSelnoFenCombo
     End Sub
 
     Public Sub Fill()
-        If _Xml = 0 Then
+        If _Xml = SelnoFenGeneralObject.LoadXmlData.XmlDatatype.None Then
             Exit Sub
         End If
         Dim Selnofen As SelnoFenGeneralObject.LoadXmlData

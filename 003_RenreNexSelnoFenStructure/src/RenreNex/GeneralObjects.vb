@@ -8,8 +8,7 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
     Public Function CreateInsnatnceObjectFromSprcified(ByVal PobjectName As String) As Object
         Try
             Dim objAssembly As [Assembly] = System.Reflection.Assembly.GetExecutingAssembly()
-            Dim instance As Object = objAssembly.CreateInstance("RenreNex.SelnoFenStructure." & PobjectName)
-            Return instance
+            Return objAssembly.CreateInstance("RenreNex.SelnoFenStructure." & PobjectName)
         Catch ex As Exception
             Throw ex
         End Try
@@ -20,8 +19,7 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
             Dim mEntity As Object
             mEntity = objAssembly.CreateInstance("RenreNex.SelnoFenStructure." & PobjectName & "Entity")
             Dim tmpres As String = mEntity.GetType().GetProperty("TbName").GetValue(mEntity, Nothing).ToString()
-            Dim res As String = tmpres.Split(".")(1)
-            Return res
+            Return tmpres.Split(".")(1)
         Catch ex As Exception
             Throw ex
         End Try
@@ -103,7 +101,7 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
             ListOfForeignKey = New Dictionary(Of String, String)
             Dim ColumnValue As Object
             Dim ForeignTable As String
-            Dim lmnt As String
+            Dim foreignTableName As String
             For Each P As PropertyInfo In Pobject.GetType().GetProperties()
                 If CType(Pobject, BaseDataInfo).FilterColumn(P.Name.Replace("Column", ""), ReportMode) Then
                     Dim ColumnEntity As New DataTablesColumn
@@ -143,13 +141,13 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
                         If ForeignTable = "" Then
                             ForeignTable = GetSchema(PropertyName)
                         End If
-                        lmnt = ForeignTable
+                        foreignTableName = ForeignTable
                         ListOfForeignKey.Add(PropertyName, ForeignTable)
                         ForeignTable = GetColumnNameDescription(ForeignTable, objAssembly)
                         If ForeignTable <> "" Then
                             If CType(P.GetValue(Pobject, Nothing), ClsColumn).Visible Then
                                 Dim ColumnEntity As New DataTablesColumn
-                                Dim ColumnNameAlias As String = lmnt
+                                Dim ColumnNameAlias As String = foreignTableName
                                 With ColumnEntity
                                     If ColumnNameAlias.Contains(".") Then
                                         ColumnNameAlias = ColumnNameAlias.Split(".")(1)
@@ -159,8 +157,8 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
                                     If Not ListColentity.Where(Function(x) x.SelectExp.Contains(" as " & ColumnNameAlias)).FirstOrDefault Is Nothing Then
                                         ListColentity.Remove(ListColentity.Where(Function(x) x.SelectExp.Contains(" as " & ColumnNameAlias)).FirstOrDefault)
                                     ElseIf ColumnNameAlias = "UserAgent" Then
-                                        lmnt = "Creator"
-                                        ColumnNameAlias = lmnt
+                                        foreignTableName = "Creator"
+                                        ColumnNameAlias = foreignTableName
                                         If Not ListColentity.Where(Function(x) x.SelectExp.Contains(" as " & ColumnNameAlias)).FirstOrDefault Is Nothing Then
                                             ListColentity.Remove(ListColentity.Where(Function(x) x.SelectExp.Contains(" as " & ColumnNameAlias)).FirstOrDefault)
                                         End If
@@ -175,7 +173,7 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
                                         .SelectExp = ForeignTable & " as " & ColumnNameAlias
                                     End If
                                     .bVisible = True
-                                    .sName = lmnt
+                                    .sName = foreignTableName
                                     .sTitle = CType(P.GetValue(Pobject, Nothing), ClsColumn).ColFrsName
                                     .sType = "string"
                                     .ShowInGrid = CType(ColumnValue, ClsColumn).ShowInGrid

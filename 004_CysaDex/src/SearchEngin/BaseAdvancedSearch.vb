@@ -109,14 +109,14 @@ Public MustInherit Class BaseAdvancedSearch
     End Function
     Protected Function IsForiegnKey(ByVal PVal As String) As Boolean
         Try
-            Dim TmpBool As Boolean = False
+            Dim isNotProperty As Boolean = False
 
             ' A name that is not a property skips the dictionary check and goes straight to the
             ' database lookup.
             If _SrvObject.GetType().GetProperty(PVal) Is Nothing Then
-                TmpBool = True
+                isNotProperty = True
             End If
-            If TmpBool = False Then
+            If isNotProperty = False Then
                 ' A property whose value is not a ClsColumn or is Nothing throws here, and the
                 ' Catch turns that into False.
                 If CType(_SrvObject.GetType().GetProperty(PVal).GetValue(_SrvObject, Nothing), RenreNex.ClsColumn).IsForignKey Then

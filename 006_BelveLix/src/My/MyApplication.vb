@@ -14,10 +14,10 @@ Namespace My
                     MsgBox("کاربر گرامی مجوز به پوشه برنامه کاربری ویندوز شما ندارد لطفا خطای زیر را به مدیر سیستم داده شود" & vbCrLf & ex.Message & vbCrLf & "راه حل پیشنهادی دادن مجوز رایت به پوشه به اکانت کاربر جاری توسط ادمین سیستم", MsgBoxStyle.Critical, "LOG File")
                     End
                 End Try
-                Dim SavedConnectionString As String = Application.Info.DirectoryPath & "\Linq.Dat"
-                If System.IO.File.Exists(SavedConnectionString) Then
+                Dim connectionFilePath As String = Application.Info.DirectoryPath & "\Linq.Dat"
+                If System.IO.File.Exists(connectionFilePath) Then
                     Dim SavedConnData As String
-                    SavedConnData = My.Computer.FileSystem.ReadAllText(SavedConnectionString)
+                    SavedConnData = My.Computer.FileSystem.ReadAllText(connectionFilePath)
                     Dim ConnectionStringBuilder As New System.Data.SqlClient.SqlConnectionStringBuilder
                     ' Linq.Dat holds one value per line: server, database, user ID, password. If
                     ' the file is missing, no connection string is set here.
