@@ -24,7 +24,7 @@ Public Class BI_ProjectLicTypeLayer
                         ' PersonelAgents.BI_City.
                         Dim personelAgentID As Nullable(Of Decimal) = (Db.UserAgents.Where(Function(x) x.ID = UserTableID).Select(Function(x) x.PersonelAgent).FirstOrDefault)
                         Dim BIcity As Nullable(Of Integer) = (Db.PersonelAgents.Where(Function(x) x.ID = personelAgentID).Select(Function(x) x.BI_City).FirstOrDefault)
-                        Return DataAccessLayer.GeneralRule.GetData("select  ID,Description,EntityCode from BI_ProjectLicType where  ISNULL(BI_City,0)=" & BIcity.ToString & " Order By EntityCode")
+                        Return DataAccessLayer.GeneralRule.GetData("select  ID,Description,EntityCode from BI_ProjectLicType where  ISNULL(BI_City,0)=" & BIcity.GetValueOrDefault(0).ToString & " Order By EntityCode")
                     Else
                         Return Db.BI_ProjectLicTypes.OrderBy(Function(x) x.EntityCode).Select(Function(x) New With {x.ID, x.Description}).ToList()
                     End If
@@ -45,7 +45,7 @@ Public Class BI_ProjectLicTypeLayer
             End If
             ProjectCity = Db.ProjectNIDs.Where(Function(x) x.ID = pProjectNID).Select(Function(x) x.BI_City).FirstOrDefault
             ' A missing project, or one with city 0, uses the current user's agent city instead.
-            If pProjectNID = 0 OrElse ProjectCity = 0 Then
+            If pProjectNID = 0 OrElse ProjectCity.GetValueOrDefault(0) = 0 Then
                 ProjectCity = Db.UserAgents.Where(Function(x) x.ID = UserTableID).Select(Function(x) x.PersonelAgent1.BI_City).FirstOrDefault
             End If
 
