@@ -341,6 +341,10 @@ Public Class BI_TariffGroupProjectLayer
             ' This version runs the same fallback chain as GetBI_TariffGroupProjectID, without
             ' error logging or request types.
             Dim xx = (From t In Db.MW_TariffGroupProjectTypes Where t.MW_MemberTask = pMW_MemberTask).FirstOrDefault
+            If xx Is Nothing Then
+                xx = New MW_TariffGroupProjectType
+                xx.ID = 0
+            End If
             Dim sg As String = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & xx.ID.ToString & ")  Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & xx.ID.ToString & " and " & pMaxFloor & " between MinFloor and MaxFloor and " & pMetraj & " between MinMetraj and MaxMetraj and MW_MemberTask=" & pMW_MemberTask
             If Convert.ToInt32(pMW_MemberTask) < 3 Then
                 sg += " and MW_MemberCourse=" & pMW_MemberCourse
