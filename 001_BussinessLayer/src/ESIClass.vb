@@ -128,7 +128,7 @@ Public Class ESIClass
             If dt.Rows.Count = 0 Then
                 Return False
             End If
-            If String.IsNullOrWhiteSpace(dt.Rows(0)("MW_HolidayInclude")) Then
+            If IsDBNull(dt.Rows(0)("MW_HolidayInclude")) OrElse String.IsNullOrWhiteSpace(dt.Rows(0)("MW_HolidayInclude")) Then
                 Return True
             End If
 
@@ -364,6 +364,7 @@ Public Class ESIClass
                     item.eValue = GeteForMember(item.MemberCore)
                     DateContext.SubmitChanges()
                 Catch ex As Exception
+                    DateContext.Refresh(System.Data.Linq.RefreshMode.OverwriteCurrentValues, item)
 
                 End Try
             Next
