@@ -4,7 +4,7 @@ Public Class ESIGas
         Try
             Dim FilteredSourceObject As IEnumerable(Of KeyValuePair(Of String, String)) = From z In SourceObject Where Not (z.Value Is Nothing)
             If NullValueINcluded = True Then
-                FilteredSourceObject = FilteredSourceObject
+                FilteredSourceObject = SourceObject
             End If
             For Each item As Object In FilteredSourceObject
                 Dim Propertinfo As Reflection.PropertyInfo
@@ -14,8 +14,8 @@ Public Class ESIGas
                     Propertinfo = DestenitionObject.GetType.GetProperty(item.Key)
                 End If
                 If Not IsNothing(Propertinfo) Then
-                    If Not String.IsNullOrWhiteSpace(item.Value) Then
-                        If item.Value.ToLower <> "null" Then
+                    If NullValueINcluded OrElse Not String.IsNullOrWhiteSpace(item.Value) Then
+                        If item.Value Is Nothing OrElse item.Value.ToLower <> "null" Then
                             If Propertinfo.CanWrite Then
                                 Try
                                     Propertinfo.SetValue(DestenitionObject, CTypeDynamic(item.Value, Propertinfo.PropertyType), Nothing)
