@@ -108,7 +108,7 @@ Public Class ESIPlanCore
             'W X Y Z  M  L  K  J  I  H  G F E D C B A
             '61 59 53  47 43 41 37 31 29 23 19 17 13 11 7 5 3
 
-            Dim myyear As String = GeneralObject.Today.Split("/"c)(0).Substring(3, 1)  ' 1394 last number
+            Dim myyear As String = (New System.Globalization.PersianCalendar().GetYear(mydate.GetEnglishDate(pFacktordate)) Mod 10).ToString  ' 1394 last number
 
             Dim itemDate As Date
             itemDate = mydate.GetEnglishDate(pFacktordate)
@@ -217,11 +217,11 @@ Public Class ESIPlanCore
     End Function
 
     Public Function GetDataByAsynchronous(pquery As String) As Nullable(Of Decimal)
+        Dim cnn As New SqlConnection
         Try
 
             Dim mydata As New DataAccessLayer.DataModelDataContext
 
-            Dim cnn As New SqlConnection
 
             Dim myConnectionString As String = mydata.Connection.ConnectionString & ";Asynchronous Processing=true;"
             cnn.ConnectionString = myConnectionString
@@ -238,6 +238,7 @@ Public Class ESIPlanCore
                 Return Convert.ToDecimal(dt.Rows(0)(0).ToString)
             End If
         Catch ex As Exception
+            cnn.Dispose()
             Throw
         End Try
     End Function
