@@ -39,7 +39,7 @@ Public Class GasModuleLayer
         Try
             ' The total leaves out modules with DEMIS_ENDS_ID set or in steps 17 and 25. Any
             ' exception is absorbed, so the caller gets no signal whether PayValueMoney changed.
-            Dim TotaValu = GeneralRule.ExecuteScaller("select Sum(GasModule.ValueMoney ) from GasModule  where  DEMIS_ENDS_ID IS NULL and MW_GasModuleStep Not In (17,25)  and GasRequestCore=" & pGasrequestID.ToString)
+            Dim TotaValu = GeneralRule.ExecuteScaller("select ISNULL(Sum(GasModule.ValueMoney ),0) from GasModule  where  DEMIS_ENDS_ID IS NULL and MW_GasModuleStep Not In (17,25)  and GasRequestCore=" & pGasrequestID.ToString)
             GeneralRule.Exec("Update GasRequestCore set PayValueMoney=" & TotaValu.ToString & " where ID=" & pGasrequestID)
         Catch ex As Exception
         End Try
@@ -64,7 +64,7 @@ Public Class GasModuleLayer
                 If MaxCurModuleNo Is Nothing Then
                     MaxCurModuleNo = MaxModuleNo
                     IsExistNewModule = True
-                ElseIf String.IsNullOrWhiteSpace(MaxCurModuleNo.ToString) Then
+                ElseIf String.IsNullOrWhiteSpace(MaxCurModuleNo.ToString) OrElse Convert.ToDecimal(MaxCurModuleNo) = 0 Then
                     MaxCurModuleNo = MaxModuleNo
                     IsExistNewModule = True
                 End If
