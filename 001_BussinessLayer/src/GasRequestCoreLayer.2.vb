@@ -35,12 +35,12 @@ Partial Public Class GasRequestCoreLayer
                     For Each it2 In gids
                         NOTgids.Add(it2)
                     Next
-                    gids = New List(Of Decimal)
+                    gids.Clear()
                     GetSanadID(objsanad, GID, gids, NOTgids, IDGasreRequest)
                     Exit Sub
                 End If
             Next
-            gids = New List(Of Decimal)
+            gids.Clear()
         Catch ex As Exception
             Throw
         End Try
