@@ -43,7 +43,7 @@ Partial Public Class GasRequestCoreLayer
                             ModuleNo_ = MaxModuleNo
                             FlagModuleNO = True
                         Else
-                            If String.IsNullOrWhiteSpace(ModuleNo_.ToString) Then
+                            If String.IsNullOrWhiteSpace(ModuleNo_.ToString) OrElse Convert.ToDecimal(ModuleNo_) = 0 Then
                                 ModuleNo_ = MaxModuleNo
                                 FlagModuleNO = True
                             End If
@@ -63,13 +63,13 @@ Partial Public Class GasRequestCoreLayer
                 If Db.GasLetterNos.Count > 0 Then
                     Dim GasLetterNo = Db.GasLetterNos.Where(Function(x) x.BI_City = cityID).FirstOrDefault
                     If Not GasLetterNo Is Nothing Then
-                        ' When the city has a letter-number setting, it takes the highest later
-                        ' module number above MaxLetterNo, or MaxLetterNo itself.
-                        Dim GasModuleX = Db.GasModules.Where(Function(x) x.GasRequestCore1.OwnerGasRequest1.ProjectNID1.BI_City = cityID And x.ModuleNo > GasLetterNo.MaxLetterNo And x.CreatedDate > "1401/04/01").OrderByDescending(Function(x) x.ModuleNo).Select(Function(x) x.ModuleNo).FirstOrDefault
+                        ' When the city has a letter-number setting, it takes one more than the highest
+                        ' later module number at or above MaxLetterNo, or MaxLetterNo itself.
+                        Dim GasModuleX = Db.GasModules.Where(Function(x) x.GasRequestCore1.OwnerGasRequest1.ProjectNID1.BI_City = cityID And x.ModuleNo >= GasLetterNo.MaxLetterNo And x.CreatedDate > "1401/04/01").OrderByDescending(Function(x) x.ModuleNo).Select(Function(x) x.ModuleNo).FirstOrDefault
                         If GasModuleX = 0 Then
                             NewModuleNO = GasLetterNo.MaxLetterNo
                         Else
-                            NewModuleNO = GasModuleX
+                            NewModuleNO = GasModuleX + 1
                         End If
                     End If
                 End If
