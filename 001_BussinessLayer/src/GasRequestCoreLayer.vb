@@ -26,10 +26,10 @@ Partial Public Class GasRequestCoreLayer
             ' two vouchers on requests that have a new module. An unparsable id stays in the
             ' single-request query with requestId 0.
             If pId = "0" Then
-                listQuery = "Select GasRequestCoreLog,Count(*) c from MemberCoreActivitySanad join GasRequestCoreLog On GasRequestCoreLog.ID=GasRequestCoreLog join GasModule On GasModule.GasRequestCore=GasRequestCoreLog.GasRequestCore  " _
+                listQuery = "Select GasRequestCoreLog,Count(distinct MemberCoreActivitySanad.ID) c from MemberCoreActivitySanad join GasRequestCoreLog On GasRequestCoreLog.ID=GasRequestCoreLog join GasModule On GasModule.GasRequestCore=GasRequestCoreLog.GasRequestCore  " _
                            & " where Course=N'سندبدهی گاز' " _
                            & " and GasModule.IsNewModule=1 " _
-                           & "  Group By GasRequestCoreLog Having Count(*)=2"
+                           & "  Group By GasRequestCoreLog Having Count(distinct MemberCoreActivitySanad.ID)=2"
             End If
 
             For Each item In DataAccessLayer.GeneralRule.GetData(listQuery).Rows
@@ -54,13 +54,15 @@ Partial Public Class GasRequestCoreLayer
                             If glog.UserComment = "داده قدیمی" Then
                                 Continue For
                             End If
+                            Dim moduleNo As Double = 0
+                            Dim isModuleNo As Boolean = Double.TryParse(glog.UserComment, moduleNo)
                             Dim ModuleEdit = (From x In db.GasModules
                                             Where x.GasRequestCore = glog.GasRequestCore And
                                                      x.DEMIS_ENDS_ID.HasValue = False And
                                                      news.Contains(x.ID) = False And
                                                       x.CreatedDate <= sanad.SanadDate And
                                                      x.ValueMoney = sanad.TotalSanadValue And
-                                                      x.ModuleNo = CDbl(glog.UserComment)
+                                                      isModuleNo And x.ModuleNo = moduleNo
                                             ).OrderByDescending(Function(xx) xx.ID).FirstOrDefault
                             ' The second try drops the module-number match, because UserComment
                             ' may not hold a number of a module that fits.
