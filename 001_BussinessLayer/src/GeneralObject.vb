@@ -341,7 +341,8 @@ Public Class GeneralObject
                         phtml = phtml.Replace("</" & pTag.Replace("<", "") & ">", "")
 
                     End If
-
+                Else
+                    Exit While
                 End If
 
             End While
@@ -478,7 +479,7 @@ Public Class GeneralObject
                 Catch
                 End Try
                 SheetName = System.IO.Path.GetFileName(PrmPathExcelFile)
-                cmd = New OleDbDataAdapter("select * from [Sheet1]", objcon)
+                cmd = New OleDbDataAdapter("select * from [Sheet1$]", objcon)
                 cmd.TableMappings.Add("Table", "Attendence")
 
 
@@ -797,16 +798,16 @@ Public Class GeneralObject
                 Try
                     ' ID is never copied.
                     If sinfo.Name.ToString.ToUpper = "ID" Then Continue For
-                    If DestenitionObject.GetType().GetProperty(sinfo.Name) Is Nothing Then
-                        Dim DinFo As PropertyInfo = (From dinfoItem In DestenitionObject.GetType().GetProperties()
+                    If Not DestenitionObject.GetType().GetProperty(sinfo.Name) Is Nothing Then
+                        Dim DinFo As Object = (From dinfoItem In DestenitionObject.GetType().GetProperties()
                                                                   Where dinfoItem.ToString.Contains("DataAccessLayer.")
                                                                   Let objval = (From sinfval In dinfoItem.GetType().GetProperties() Where sinfval.Name = sinfo.Name)
                                                                   Select objval).FirstOrDefault
-                        Dim value As Object = DestenitionObject.GetType().GetProperty(sinfo.Name).GetValue(SourceObject, Nothing)
+                        Dim value As Object = sinfo.GetValue(SourceObject, Nothing)
                         If Not IsNothing(value) Then
 
-                            If IsNothing(sinfo.GetValue(DestenitionObject, Nothing)) Or sinfo.GetValue(DestenitionObject, Nothing).ToString = "0" Then
-                                sinfo.SetValue(DestenitionObject, value, Nothing)
+                            If IsNothing(DestenitionObject.GetType().GetProperty(sinfo.Name).GetValue(DestenitionObject, Nothing)) OrElse DestenitionObject.GetType().GetProperty(sinfo.Name).GetValue(DestenitionObject, Nothing).ToString = "0" Then
+                                DestenitionObject.GetType().GetProperty(sinfo.Name).SetValue(DestenitionObject, value, Nothing)
                             End If
                         End If
 
@@ -1135,8 +1136,10 @@ Public Class GeneralObject
 
             For Each StrCol As String In PColumn
                ' Each column is aliased by its text before the first dot, e.g. "A.B" becomes "A.B
-               ' as A". Two columns with the same prefix get the same alias.
-               StrDynamicColumn &= StrCol & " as " & StrCol.Split(".")(0) & ","
+               ' as A". A later column with a prefix already used is aliased "A_C" instead.
+               Dim StrAlias As String = StrCol.Split(".")(0)
+               If StrDynamicColumn.Contains(" as " & StrAlias & ",") Then StrAlias = StrCol.Replace(".", "_")
+               StrDynamicColumn &= StrCol & " as " & StrAlias & ","
             Next
             ' The business object must expose GetQueryableObject; the call is late-bound.
             Dim pQueryText As IQueryable = ObjDat.GetQueryableObject().Select("New ( " & StrDynamicColumn.TrimEnd(",") & ")")
