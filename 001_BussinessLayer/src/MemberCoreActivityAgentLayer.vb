@@ -169,7 +169,7 @@ Public Class MemberCoreActivityAgentLayer : Inherits ObjectLayer(Of MemberCoreAc
                         tmpESILog.LogDateTime = GeneralObject.Today() & " " & GetSimpleTimeNow()
                         tmpESILog.MW_ESILogType = 1
                         tmpESILog.FromInfo = (From x In Db.MemberCores
-                                              Where x.ID = PropertyObject.MemberCore
+                                              Where x.ID = tmpValueAvailable.MemberCore
                                               Select x.Description).FirstOrDefault
                         tmpESILog.ToInfo = ""
                         tmpESILog.UserInfo = (From x In Db.UserAgents
