@@ -32,6 +32,9 @@ Public Class MemberCoreActivityRequestLayer
                 ' MW_MemberTask changes.
                 TaskDesc = Me.Db.MW_MemberTasks.Where(Function(x) x.ID = PropertyObject.MW_MemberTask).Select(Function(x) x.Description).FirstOrDefault
             End If
+            If String.IsNullOrWhiteSpace(TaskDesc) Then
+                Return False
+            End If
             ' True when the description contains either keyword.
             If TaskDesc.Contains("دوربین") Then
                 Return True
@@ -497,7 +500,7 @@ Public Class MemberCoreActivityRequestLayer
                 .TotalSanadMetraj = pMetraj
                 .TotalSanadValue = .TotalSanadMetraj * PricePerMeter
                 .PayValue = PricePerMeter
-                .TaxValue = (objBI_TariffGroupProject.PercentOfSupp * .TotalSanadValue) / 100
+                .TaxValue = (If(objBI_TariffGroupProject.PercentOfSupp, 9) * .TotalSanadValue) / 100
                 .ProjectNIDCopy = ProjectNIDCopy1
                 .ExpireDatePay = ActivityDate
                 .MW_TariffGroupProjectType = 3
