@@ -46,7 +46,7 @@ Partial Public Class MemberCoreFormLayer
 
             End If
 
-            Dim mDb As New DataModelDataContext
+            Using mDb As New DataModelDataContext
             Dim mTitle As New BookTechFormTitle
 
             Dim myBaseBookTechTemplateGroup As BaseBookTechTemplateGroup
@@ -105,6 +105,8 @@ Partial Public Class MemberCoreFormLayer
 
             mDb.BookTechFormTitles.InsertOnSubmit(mTitle)
             mDb.SubmitChanges()
+            Return mTitle.ID
+            End Using
 
         Catch ex As Exception
             Throw
