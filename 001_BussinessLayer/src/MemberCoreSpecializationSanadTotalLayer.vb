@@ -18,7 +18,7 @@ Public Class MemberCoreSpecializationSanadTotalLayer
             If IsNothing(MemberCoreSpecialization) Then Return Nothing
             If Db.MemberCoreSpecializationSanads.Where(Function(x) x.MemberCoreSpecialization = MemberCoreSpecialization.ID And x.MemberCoreSpecializationSanadTotal = PropertyObject.ID).Select(Function(x) x.ID).FirstOrDefault > 0 Then Return Nothing
             If Not IsNothing(ObjCollection) Then
-                If ObjCollection.Where(Function(x) x.ID = MemberCoreSpecialization.ID).Count > 0 Then Return Nothing
+                If ObjCollection.Where(Function(x) x.MemberCoreSpecialization = MemberCoreSpecialization.ID And x.MemberCoreSpecializationSanadTotal = PropertyObject.ID).Count > 0 Then Return Nothing
             End If
             If MemberCoreSpecialization.LeftTaskCount Is Nothing And MemberCoreSpecialization.LeftCapacity Is Nothing Then Return Nothing 'بدلیل محدودیت ظرفیت
             Dim SanadCapacity As Integer? = PropertyObject.SanadCapacity
@@ -117,7 +117,7 @@ Public Class MemberCoreSpecializationSanadTotalLayer
                 If GeneralRule.GetData(NewMemberTable).Rows.Count > 0 Then
                     Dim MW_MemberTask As New List(Of Integer)
                     Dim ConstAll As Integer = -1
-                    If (If(item.MW_MemberTask, 0)) = ConstAll Then
+                    If (If(item.MW_MemberTask, ConstAll)) = ConstAll Then
                         MW_MemberTask.Add(1)
                         MW_MemberTask.Add(2)
                     Else
