@@ -183,6 +183,8 @@ Public Class ObjectLayer(Of ObjectType)
                 End If
             Next
         Catch ex As Exception
+            _ColumnDescription = Nothing
+            Throw
         End Try
     End Sub
 
@@ -544,7 +546,7 @@ Public Class ObjectLayer(Of ObjectType)
 
             Dim tmp As String = query.Select("New ( " & ResStr.TrimEnd(",") & ")").ToString
             Dim obj As ObjectType = DB.ExecuteQuery(Of ObjectType) _
-            ((tmp & " Where ID=") & PID, PID).FirstOrDefault()
+            (tmp & " Where ID={0}", PID).FirstOrDefault()
             Dim nob As ObjectType = rc.CreateInsnatnceObjectFromSprcified(_ObjectTypeName)
             rc.CopyObjectForUpdate(obj, nob)
 
