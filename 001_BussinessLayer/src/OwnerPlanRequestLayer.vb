@@ -98,7 +98,7 @@ Public Class OwnerPlanRequestLayer
                         With ProjectStructureType
                             .BI_StructureType = Convert.ToInt32(item)
                             .CreatedDate = GeneralObject.Today
-                            Entity.StructureType = (From x In Db.BI_StructureTypes Where x.ID = ProjectStructureType.BI_StructureType).Select(Function(x) x.Description).FirstOrDefault & ","
+                            Entity.StructureType &= (From x In Db.BI_StructureTypes Where x.ID = ProjectStructureType.BI_StructureType).Select(Function(x) x.Description).FirstOrDefault & ","
                             .Creator = UserTableID
                             Entity.ProjectStructureTypes.Add(ProjectStructureType)
                         End With
@@ -116,7 +116,7 @@ Public Class OwnerPlanRequestLayer
                     If Not String.IsNullOrWhiteSpace(PropertyObject.NID) Then
                         qId = (From x In Db.ProjectNIDs Where x.NID = PropertyObject.NID).Select(Function(x) x.ID).FirstOrDefault()
                     Else
-                        qId = (From x In Db.ProjectNIDs Where x.NID = PropertyObject.NID).Select(Function(x) x.ID).FirstOrDefault()
+                        qId = 0
                     End If
                     If qId > 0 Then
                         PropertyObject.ProjectNID = qId
@@ -183,6 +183,9 @@ Public Class OwnerPlanRequestLayer
                         .BI_ProjectLicType = 1
                         .BI_ProjectReqType = 1
                         .BI_EsRegion = (From x In Db.BI_EsRegions Where x.BI_City = PropertyObject.BI_City).Select(Function(x) x.ID).FirstOrDefault()
+                        If .BI_EsRegion = 0 Then
+                            .BI_EsRegion = 1
+                        End If
                         .UnderFloor = PropertyObject.UnderFloor
                         .MW_FloorType = PropertyObject.MW_FloorType
                         .UnitCount = PropertyObject.UnitCount
