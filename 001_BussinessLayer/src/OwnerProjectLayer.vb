@@ -360,7 +360,7 @@ Public Class OwnerProjectLayer
             ' When the ProjectNID has no mobile, a phone number starting with "09" is used as the
             ' mobile.
             If String.IsNullOrWhiteSpace(registerInfo.Mobile) Then
-                If registerInfo.PhoneNumber.ToString.StartsWith("09") Then
+                If registerInfo.PhoneNumber IsNot Nothing AndAlso registerInfo.PhoneNumber.ToString.StartsWith("09") Then
                     registerInfo.Mobile = registerInfo.PhoneNumber
                 End If
             End If
