@@ -23,7 +23,7 @@ Public Class OwnerRequestAgentLayer
 
                     ' The owner is found by national code only through projects of owner type 9;
                     ' otherwise a new owner is built.
-                    Dim R As OwnerRegisterInfo = (From x In DB.OwnerProjects Where x.MW_ProjectOwnerType = 9 And x.OwnerRegisterInfo1.NationalCode = PropertyObject.NationalCode Select x.OwnerRegisterInfo1).FirstOrDefault()
+                    Dim R As OwnerRegisterInfo = (From x In DB1.OwnerProjects Where x.MW_ProjectOwnerType = 9 And x.OwnerRegisterInfo1.NationalCode = PropertyObject.NationalCode Select x.OwnerRegisterInfo1).FirstOrDefault()
                     If R Is Nothing Then
                         R = New OwnerRegisterInfo
                     End If
@@ -41,9 +41,10 @@ Public Class OwnerRequestAgentLayer
                         .BI_City = PropertyObject.BI_City
                     End With
 
-                    Dim OP = R.OwnerProjects.FirstOrDefault()
+                    Dim OP = (From p In R.OwnerProjects Where p.MW_ProjectOwnerType = 9).FirstOrDefault()
                     If OP Is Nothing Then
                         OP = New OwnerProject
+                        OP.MW_ProjectOwnerType = 9
                     End If
                     With OP
                         .CreatedDate = Today()
@@ -55,12 +56,12 @@ Public Class OwnerRequestAgentLayer
                     End With
 
 
-                    ' Only a new project is linked to R; an existing one keeps its link.
+                    ' Only a new project is linked to R and inserted; an existing one keeps its link.
                     If OP.ID = 0 Then
                         OP.OwnerRegisterInfo1 = R
+                        DB1.OwnerProjects.InsertOnSubmit(OP)
                     End If
 
-                    DB1.OwnerProjects.InsertOnSubmit(OP)
                     DB1.SubmitChanges()
 
                     ' This is read after SubmitChanges so that a newly inserted owner has its
