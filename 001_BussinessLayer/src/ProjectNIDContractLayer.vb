@@ -28,6 +28,7 @@ Public Class ProjectNIDContractLayer
         Try
             If Action = ObjectControl.Delete Then
                 MyBase.Save(Action)
+                Return
             Else
                 With PropertyObject
                     ' The contractor comes from the project's latest initial-contract activity,
