@@ -76,7 +76,7 @@ Public Class ProjectNIDLayer : Inherits ObjectLayer(Of ProjectNID) : Implements 
                 Return "کاربرگرامی , شما مجاز به انتخاب این وضعیت  نمی باشید  "
             End If
             '-----------------------------------------------
-            If mlngPreviusMW_ProjectStatus = 2 And (pMW_ProjectStatuse = "9" Or pMW_ProjectStatuse = "1" Or pMW_ProjectStatuse = "10" Or pMW_ProjectStatuse = "9") Then
+            If mlngPreviusMW_ProjectStatus = 2 And (pMW_ProjectStatuse = "9" Or pMW_ProjectStatuse = "1" Or pMW_ProjectStatuse = "10" Or pMW_ProjectStatuse = "6") Then
                 If (From x In Db.ResourceAccessAgents Where x.UserAgent = UserTableID _
                                                       And x.ResourceAgent1.Comment = "ProjectNID.MW_ProjectStatuse.change.2to" _
                                                       Select x.ID).FirstOrDefault = 0 Then
