@@ -10,13 +10,14 @@ Public Class ResourceAccessAgentLayer
     Private Sub SetOnChild()
     End Sub
     ''' <summary>
-    ''' Any exception from the base save is caught and discarded, so a failed save returns
-    ''' normally and the caller cannot tell it from a successful one.
+    ''' Any exception from the base save is caught and rethrown, so a failed save is
+    ''' reported to the caller and can be told apart from a successful one.
     ''' </summary>
     Public Overrides Sub Save(Action As ObjectControl)
         Try
             MyBase.Save(Action)
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Public Sub New()
