@@ -21,11 +21,17 @@ Public Class SchduleSendInformationLayer
                 PropertyObject.AqCapacity = 0
                 ' Times are formatted before the clash query so its string comparison uses the
                 ' same format as stored rows.
+                If String.IsNullOrWhiteSpace(Me.PropertyObject.BeginTime) Then
+                    Me.PropertyObject.BeginTime = "00:00"
+                End If
+                If String.IsNullOrWhiteSpace(Me.PropertyObject.EndTime) Then
+                    Me.PropertyObject.EndTime = "23:59"
+                End If
                 PropertyObject.BeginTime = GeneralObject.FormatTime(PropertyObject.BeginTime)
                 PropertyObject.EndTime = GeneralObject.FormatTime(PropertyObject.EndTime)
-                ' A clash is a stored row on the same FromDate whose range lies wholly inside
+                ' A clash is a stored, not superseded row on the same FromDate whose range overlaps
                 ' the new range.
-                Obj = (From x In Db.SchduleSendInformations Where x.FromDate = PropertyObject.FromDate And x.BeginTime >= PropertyObject.BeginTime And x.EndTime <= PropertyObject.EndTime).FirstOrDefault
+                Obj = (From x In Db.SchduleSendInformations Where x.FromDate = PropertyObject.FromDate And x.MW_Validation <> 2 And x.BeginTime < PropertyObject.EndTime And x.EndTime > PropertyObject.BeginTime).FirstOrDefault
                 If Obj IsNot Nothing Then
                     Throw New Exception("بدلیل وجود تداخل با بازه زمانی تعریف شده قبلی ذیل امکان ثبت وجود ندارد " & Obj.FromDate & " " & Obj.BeginTime & "-" & Obj.EndTime)
                 End If
