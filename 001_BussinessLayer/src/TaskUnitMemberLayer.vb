@@ -127,6 +127,9 @@ Public Class TaskUnitMemberLayer : Inherits ObjectLayer(Of DataAccessLayer.TaskU
                 If Db.TaskUnitMembers.Where(Function(x) x.ID = PropertyObject.ID).Select(Function(x) x.ScheduleNo).FirstOrDefault > 0 Then
                     Throw New Exception("خطا این نوبت شماره گرفته شده و امکان لغو نمی باشد")
                 End If
+                If Db.TaskUnitMembers.Where(Function(x) x.ID = PropertyObject.ID).Select(Function(x) x.MW_Validation).FirstOrDefault = 2 Then
+                    Exit Sub
+                End If
                 ExecuteScaller("Update TaskUnitMember set MW_Validation=2,EndTakenDate='" & Today() & " " & GetSimpleTimeNow() & "'  where ID=" & PropertyObject.ID)
                 Dim oTSchedule As TaskUnitSchedule
                 oTSchedule = Db.TaskUnitMembers.Where(Function(x) x.ID = PropertyObject.ID).Select(Function(x) x.TaskUnitSchedule1).FirstOrDefault
