@@ -23,9 +23,9 @@ Public Class TaskUnitScheduleLayer
                 PropertyObject.EndTime = GeneralObject.FormatTime(PropertyObject.EndTime)
 
 
-                ' Only an existing slot of the same unit and date that lies wholly inside the new
+                ' Any existing, not deleted slot of the same unit and date that overlaps the new
                 ' start–end range blocks the add. The strings are compared after formatting.
-                Dim _TestTaskUnitSchedule = (From x In Db.TaskUnitSchedules Where x.BI_TaskUnit = PropertyObject.BI_TaskUnit And x.ScheduleDate = PropertyObject.ScheduleDate And x.StartTime >= PropertyObject.StartTime And x.EndTime <= PropertyObject.EndTime).FirstOrDefault
+                Dim _TestTaskUnitSchedule = (From x In Db.TaskUnitSchedules Where x.BI_TaskUnit = PropertyObject.BI_TaskUnit And x.ScheduleDate = PropertyObject.ScheduleDate And x.MW_Validation <> 2 And x.StartTime < PropertyObject.EndTime And x.EndTime > PropertyObject.StartTime).FirstOrDefault
 
                 If Not _TestTaskUnitSchedule Is Nothing Then
                     Throw New Exception("بدلیل وجود تداخل با بازه زمانی تعریف شده قبلی ذیل امکان ثبت وجود ندارد " & _TestTaskUnitSchedule.ScheduleDate & " " & _TestTaskUnitSchedule.StartTime & "-" & _TestTaskUnitSchedule.EndTime)
