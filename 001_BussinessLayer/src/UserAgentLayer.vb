@@ -53,7 +53,7 @@ Public Class UserAgentLayer
         Try
             PropertyObject = (From z In Db.ResourceAccessAgents Where (z.UserAgent1.MW_Validation = Convert.ToInt32(1) Or z.UserAgent1.MW_Validation Is Nothing) And z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(4) And z.UserAgent1.UserName = PUserName And z.UserAgent1.PassWord = PPassWord And (z.ResourceAgent1.Comment = "CallCenter") Select z.UserAgent1).FirstOrDefault
             If PropertyObject Is Nothing Then
-                PropertyObject = (From x In Db.UserAgents Where x.UserName = PUserName And x.PassWord = PPassWord).FirstOrDefault
+                PropertyObject = (From x In Db.UserAgents Where (x.MW_Validation = Convert.ToInt32(1) Or x.MW_Validation Is Nothing) And x.UserName = PUserName And x.PassWord = PPassWord).FirstOrDefault
                 If PropertyObject Is Nothing Then Return Nothing
                 Dim PRole As Integer? = (From x In Db.PersonelAgents Where x.ID = PropertyObject.PersonelAgent Select x.MW_PersonelAgentRole).FirstOrDefault
                 Dim accessID As Decimal = (From z In Db.ResourceAccessAgents Where z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(3) And z.RoleAgent = PRole Select z.ID).FirstOrDefault
@@ -109,7 +109,7 @@ Public Class UserAgentLayer
         Try
             Dim u = (From z In Db.ResourceAccessAgents Where (z.UserAgent1.MW_Validation = Convert.ToInt32(1) Or z.UserAgent1.MW_Validation Is Nothing) And z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(3) And z.UserAgent1.UserName = PUserName And z.UserAgent1.PassWord = PPassWord And (z.ResourceAgent1.Comment = "CallCenter")).Select(Function(z) z.UserAgent1).FirstOrDefault
             If u Is Nothing Then
-                Dim u2 = (From x In Db.UserAgents Where x.UserName = PUserName And x.PassWord = PPassWord).FirstOrDefault
+                Dim u2 = (From x In Db.UserAgents Where (x.MW_Validation = Convert.ToInt32(1) Or x.MW_Validation Is Nothing) And x.UserName = PUserName And x.PassWord = PPassWord).FirstOrDefault
                 If u2 Is Nothing Then Return Nothing
                 Dim PRole As Integer? = (From x In Db.PersonelAgents Where x.ID = u2.PersonelAgent Select x.MW_PersonelAgentRole).FirstOrDefault
                 Dim accessID As Decimal = (From z In Db.ResourceAccessAgents Where z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(3) And z.RoleAgent = PRole Select z.ID).FirstOrDefault
@@ -125,7 +125,7 @@ Public Class UserAgentLayer
         Try
             Return (From i In Db.UserAgents Where i.ID = Me.UserTableID Select i.PersonelAgent1).FirstOrDefault
         Catch ex As Exception
-            Return Nothing
+            Throw
         End Try
     End Function
     Public Function GetPersonelAgentID() As Decimal?
