@@ -15,8 +15,10 @@ Public Class UserApplicationGasModuleLayer
             If Action <> ObjectControl.Delete Then
 
                 ' Reads ProjectNID from the stored row, replacing any value on the object; with no
-                ' matching row it gets the type's default.
-                PropertyObject.ProjectNID = Db.UserApplicationGasModules.Where(Function(s) s.ID = PropertyObject.ID).Select(Function(x) x.ProjectNID).FirstOrDefault
+                ' matching row the object's own value is kept.
+                If Db.UserApplicationGasModules.Any(Function(s) s.ID = PropertyObject.ID) Then
+                    PropertyObject.ProjectNID = Db.UserApplicationGasModules.Where(Function(s) s.ID = PropertyObject.ID).Select(Function(x) x.ProjectNID).FirstOrDefault
+                End If
 
                 ' Cast to Integer? so a missing project gives Nothing, not 0.
                 Dim City As Integer? = Db.ProjectNIDs.Where(Function(x) x.ID = PropertyObject.ProjectNID).Select(Function(x) DirectCast(x.BI_City, Integer?)).FirstOrDefault
@@ -27,7 +29,7 @@ Public Class UserApplicationGasModuleLayer
                 If Region.HasValue Then
                     PropertyObject.BI_GasRegion = Db.UserApplicationGasModules.Where(Function(x) x.ID = PropertyObject.ID).Select(Function(x) x.BI_GasRegion).FirstOrDefault
                     Dim CityRegion = Db.BI_GasRegions.Where(Function(x) x.ID = PropertyObject.BI_GasRegion).Select(Function(x) DirectCast(x.BI_City, Integer?)).FirstOrDefault
-                    If Not CityRegion.HasValue Then
+                    If CityRegion.HasValue Then
                         City = CityRegion
                     End If
                 End If
