@@ -236,7 +236,7 @@ Partial Public Class BI_ReligonSub
 		End Set
 	End Property
 	
-	<Association(Name:="BI_ReligonSub_MemberProfile", Storage:="_MemberProfiles", ThisKey:="ID", OtherKey:="BI_Religon")>  _
+	<Association(Name:="BI_ReligonSub_MemberProfile", Storage:="_MemberProfiles", ThisKey:="ID", OtherKey:="BI_ReligonSub")>  _
 	Public Property MemberProfiles() As EntitySet(Of MemberProfile)
 		Get
 			Return Me._MemberProfiles
