@@ -105,7 +105,10 @@ Public Class GeneralRule
 
         Catch ex As Exception
 
-            System.IO.File.WriteAllText("c:\ExecuteStoreProcedure2.txt", Pstr & ex.Message)
+            Try
+                System.IO.File.WriteAllText("c:\ExecuteStoreProcedure2.txt", Pstr & ex.Message)
+            Catch
+            End Try
             Throw ex
         End Try
     End Function
@@ -137,7 +140,7 @@ Public Class GeneralRule
 
 
             Dim db As New DataModelDataContext
-            Dim connection As New SqlConnection
+            Using connection As New SqlConnection
             Dim asyncConnectionString As String = db.Connection.ConnectionString + ";Asynchronous Processing=true;"
             connection.ConnectionString = asyncConnectionString
             connection.Open()
@@ -149,6 +152,7 @@ Public Class GeneralRule
             connection.Close()
             connection.Dispose()
             Return 1
+            End Using
         Catch ex As Exception
             Throw
         End Try
