@@ -171,6 +171,9 @@ Public Class MemberCoreEducationLog
             ' Nullable.Equals treats two Nothing values as equal and treats Nothing and 0 as
             ' different. Clearing a value therefore counts as a change.
             If (Me._BI_Country.Equals(value) = False) Then
+                If Me._BI_Country1.HasLoadedOrAssignedValue Then
+                    Throw New ForeignKeyReferenceAlreadyHasValueException()
+                End If
                 Me.SendPropertyChanging()
                 Me._BI_Country = value
                 Me.SendPropertyChanged("BI_Country")
@@ -185,7 +188,7 @@ Public Class MemberCoreEducationLog
         End Get
         Set(ByVal value As System.Nullable(Of Integer))
             If (Me._BI_City.Equals(value) = False) Then
-                If (Me._BI_City1.HasLoadedOrAssignedValue OrElse Me._BI_Country1.HasLoadedOrAssignedValue) Then
+                If Me._BI_City1.HasLoadedOrAssignedValue Then
                     Throw New ForeignKeyReferenceAlreadyHasValueException()
                 End If
                 Me.SendPropertyChanging()
@@ -637,7 +640,7 @@ Public Class MemberCoreEducationLog
         End Set
     End Property
 
-    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="BI_Country_MemberCoreEducationLog", Storage:="_BI_Country1", ThisKey:="BI_City", OtherKey:="ID", IsForeignKey:=True)> _
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="BI_Country_MemberCoreEducationLog", Storage:="_BI_Country1", ThisKey:="BI_Country", OtherKey:="ID", IsForeignKey:=True)> _
     Public Property BI_Country1() As BI_Country
         Get
             Return Me._BI_Country1.Entity
@@ -654,9 +657,9 @@ Public Class MemberCoreEducationLog
                 Me._BI_Country1.Entity = value
                 If (Not (value) Is Nothing) Then
                     value.MemberCoreEducationLogs.Add(Me)
-                    Me._BI_City = value.ID
+                    Me._BI_Country = value.ID
                 Else
-                    Me._BI_City = Nothing
+                    Me._BI_Country = Nothing
                 End If
                 Me.SendPropertyChanged("BI_Country1")
             End If
