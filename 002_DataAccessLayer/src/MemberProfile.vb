@@ -600,6 +600,9 @@ Public Class MemberProfile
 		End Get
 		Set
 			If (Me._BI_ReligonSub.Equals(value) = false) Then
+				If Me._BI_ReligonSub1.HasLoadedOrAssignedValue Then
+					Throw New ForeignKeyReferenceAlreadyHasValueException()
+				End If
 				Me.SendPropertyChanging
 				Me._BI_ReligonSub = value
 				Me.SendPropertyChanged("BI_ReligonSub")
@@ -614,10 +617,9 @@ Public Class MemberProfile
 		End Get
 		Set
 			If (Me._BI_Religon.Equals(value) = false) Then
-				' Both BI_Religon1 and BI_ReligonSub1 are mapped on this column. If either one
-				' is loaded or assigned, a direct change is refused.
-				If (Me._BI_Religon1.HasLoadedOrAssignedValue  _
-							OrElse Me._BI_ReligonSub1.HasLoadedOrAssignedValue) Then
+				' BI_Religon1 is mapped on this column. If it is loaded or assigned, a direct
+				' change is refused.
+				If Me._BI_Religon1.HasLoadedOrAssignedValue Then
 					Throw New ForeignKeyReferenceAlreadyHasValueException()
 				End If
 				Me.SendPropertyChanging
@@ -1816,7 +1818,7 @@ Public Class MemberProfile
 		End Set
 	End Property
 	
-	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="BI_ReligonSub_MemberProfile", Storage:="_BI_ReligonSub1", ThisKey:="BI_Religon", OtherKey:="ID", IsForeignKey:=true)>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="BI_ReligonSub_MemberProfile", Storage:="_BI_ReligonSub1", ThisKey:="BI_ReligonSub", OtherKey:="ID", IsForeignKey:=true)>  _
 	Public Property BI_ReligonSub1() As BI_ReligonSub
 		Get
 			Return Me._BI_ReligonSub1.Entity
@@ -1834,9 +1836,9 @@ Public Class MemberProfile
 				Me._BI_ReligonSub1.Entity = value
 				If (Not (value) Is Nothing) Then
 					value.MemberProfiles.Add(Me)
-					Me._BI_Religon = value.ID
+					Me._BI_ReligonSub = value.ID
 				Else
-					Me._BI_Religon = New Nullable(Of Short)()
+					Me._BI_ReligonSub = New Nullable(Of Short)()
 				End If
 				Me.SendPropertyChanged("BI_ReligonSub1")
 			End If
