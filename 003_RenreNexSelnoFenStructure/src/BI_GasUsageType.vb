@@ -235,7 +235,7 @@ Public Class BI_GasUsageType
 
         End With
 
-        ' Creator is not flagged as a foreign key here, although it is in the other table
+        ' Creator is flagged as a foreign key here, as it is in the other table
         ' definitions in this namespace.
         With Creator
             .ColEngName = "Creator"
@@ -243,7 +243,7 @@ Public Class BI_GasUsageType
             .Visible = True
             .ShowInGrid = True
             .DefineType = "numeric"
-            .IsForignKey = False
+            .IsForignKey = True
 
         End With
 
