@@ -105,7 +105,7 @@ Public Class BaseFormTemplateTaskCourse
 
             .Visible = True
 
-            .DefineType = "numeric"
+            .DefineType = "string"
 
             .IsForignKey = False
 
