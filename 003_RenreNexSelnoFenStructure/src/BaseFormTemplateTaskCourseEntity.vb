@@ -18,7 +18,7 @@ Public Class BaseFormTemplateTaskCourseEntity
     Public Property BaseFormTemplate As Decimal
     Public Property MW_MemberCourse As Short
     Public Property MW_MemberTask As Short
-    Public Property CreatedDate As Char
+    Public Property CreatedDate As String
     Public Property Creator As Int32
     Public Property MW_Validation As Short
     Public Property Modifier As Int32
