@@ -369,7 +369,7 @@ Public Class GasPackage
         End With
         With TotalParamAlpha
             .ColEngName = "TotalParamAlpha"
-            .ColFrsName = "جمع ضریب بتا"
+            .ColFrsName = "جمع ضریب آلفا"
             .Visible = False
             .DefineType = "numeric"
             .IsForignKey = False
