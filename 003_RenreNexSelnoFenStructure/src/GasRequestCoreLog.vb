@@ -33,7 +33,7 @@ Public Class GasRequestCoreLog : Inherits BaseDataInfo
     Public Property BuildingNo As New ClsColumn With {.ColEngName = "GasRequestCore.BuildingNo", .ColFrsName = "شناسه بنا", .Visible = True, .ShowInGrid = True, .DefineType = "numeric", .IsForignKey = False}
     Public Property MainMetraj As New ClsColumn With {.ColEngName = "GasRequestCore.MainMetraj", .ColFrsName = "متراژ", .Visible = True, .ShowInGrid = True, .DefineType = "numeric", .IsForignKey = False}
     Public Property CountFloor As New ClsColumn With {.ColEngName = "GasRequestCore.CountFloor", .ColFrsName = "طبقه", .Visible = True, .ShowInGrid = True, .DefineType = "numeric", .IsForignKey = False}
-    Public Property OwnerFullName As New ClsColumn With {.ColEngName = "GasRequestCore.OwnerFullName", .ColFrsName = "مالک", .Visible = True, .ShowInGrid = True, .DefineType = "numeric", .IsForignKey = False}
+    Public Property OwnerFullName As New ClsColumn With {.ColEngName = "GasRequestCore.OwnerFullName", .ColFrsName = "مالک", .Visible = True, .ShowInGrid = True, .DefineType = "string", .IsForignKey = False}
     Public Property UnitCount As New ClsColumn With {.ColEngName = "GasRequestCore.UnitCount", .ColFrsName = "واحد", .Visible = True, .ShowInGrid = True, .DefineType = "numeric", .IsForignKey = False}
 
     ''' <summary>
