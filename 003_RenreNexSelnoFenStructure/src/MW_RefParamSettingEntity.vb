@@ -185,7 +185,7 @@ Public Class MW_RefParamSetting
             .ColFrsName = "ضریبQ"
             .Visible = True
             .ShowInGrid = True
-            .DefineType = "string"
+            .DefineType = "numeric"
             .IsForignKey = False
         End With
 
