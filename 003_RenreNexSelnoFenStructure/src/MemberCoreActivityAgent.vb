@@ -62,7 +62,7 @@ Public Class MemberCoreActivityAgent
             .ColFrsName = "نام مالک"
             .Visible = True
             .ShowInGrid = True
-            .DefineType = "numeric"
+            .DefineType = "string"
             .IsForignKey = False
         End With
 
