@@ -234,7 +234,7 @@ Public Class MemberProfile
         End With
         With Email
             .ColEngName = "Email"
-            .ColFrsName = "شماره فکس"
+            .ColFrsName = "پست الکترونیک"
             .Visible = True
             .DefineType = "string"
             .IsForignKey = False
@@ -504,7 +504,7 @@ Public Class MemberProfile
         End With
         With GraduateStartDate
             .ColEngName = "GraduateStartDate"
-            .ColFrsName = "تاریخ فارق التحصیلی"
+            .ColFrsName = "تاریخ شروع تحصیل"
             .Visible = True
             .DefineType = "string"
             .IsForignKey = False
