@@ -218,7 +218,7 @@ Public Class MemberProfile4
 
         With Email
             .ColEngName = "Email"
-            .ColFrsName = "شماره فکس"
+            .ColFrsName = "پست الکترونیک"
             .Visible = True
             .DefineType = "string"
             .IsForignKey = False
