@@ -207,7 +207,7 @@ Public Class MultiServiceRule
             .ColFrsName = "توضیحات"
             .Visible = True
             .ShowInGrid = True
-            .DefineType = "numeric"
+            .DefineType = "string"
             .IsForignKey = False
         End With
 
