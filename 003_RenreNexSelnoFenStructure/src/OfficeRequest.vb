@@ -665,7 +665,7 @@ End Class
             .ColFrsName = "توضیح بایگانی"
             .Visible = True
             .ShowInGrid = True
-            .DefineType = "numeric"
+            .DefineType = "string"
             .IsForignKey = False
         End With
 
