@@ -376,7 +376,7 @@ Public Class OwnerPlanRequest
             .ColFrsName = "متقاضی"
             .Visible = True
             .ShowInGrid = True
-            .DefineType = "numeric"
+            .DefineType = "string"
             .IsForignKey = False
         End With
 
