@@ -80,7 +80,7 @@ Public Class OwnerProject
             .ColFrsName = "نام مالک"
             .Visible = True
             .ShowInGrid = True
-            .DefineType = "numeric"
+            .DefineType = "string"
             .IsForignKey = False
         End With
         With NationalCode
