@@ -69,13 +69,13 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
     Private Function GetSchema(ByVal pName As String) As String
         Try
             Dim schema As String = ExecuteScaller("Select schema_name (schema_id) from sys.tables where name='" & Replace(pName, "'", "''") & "'")
-            If schema = "dbo" Then
+            If String.IsNullOrEmpty(schema) OrElse schema = "dbo" Then
                 Return pName
             Else
                 Return schema & "." & pName
             End If
         Catch ex As Exception
-            Return ""
+            Throw
         End Try
     End Function
     Public Function GetListOfColumns(ByVal Pobject As Object, Optional ByVal ReportMode As Boolean = False) As List(Of DataTablesColumn)
@@ -176,9 +176,9 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
                                     .sName = foreignTableName
                                     .sTitle = CType(P.GetValue(Pobject, Nothing), ClsColumn).ColFrsName
                                     .sType = "string"
-                                    .ShowInGrid = CType(ColumnValue, ClsColumn).ShowInGrid
-                                    .ShowInReport = CType(ColumnValue, ClsColumn).ReportVisible
-                                    .IsForignKey = CType(ColumnValue, ClsColumn).IsForignKey
+                                    .ShowInGrid = CType(P.GetValue(Pobject, Nothing), ClsColumn).ShowInGrid
+                                    .ShowInReport = CType(P.GetValue(Pobject, Nothing), ClsColumn).ReportVisible
+                                    .IsForignKey = CType(P.GetValue(Pobject, Nothing), ClsColumn).IsForignKey
                                     .HtmlData = ""
                                 End With
                                 'Remove line which select and and then remove
@@ -235,7 +235,7 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
             If TmpTableName <> "" Then
                 TblColumn = TblColumn & " into " & TmpTableName & " "
             End If
-            If mtemplate = "VwGasRequestCoreAgent" Then
+            If PobjectName = "VwGasRequestCoreAgent" Then
                 mtemplate = String.Format(mtemplate, TblColumn, JoinTables, PwhereCondition)
             Else
                 mtemplate = String.Format(mtemplate, TblColumn, JoinTables, PwhereCondition.Replace("where", "").Replace("Where", ""))
