@@ -324,12 +324,12 @@ Public Class ElectricRequestEntity
     End Property
     '------------------
 
-    Private M_OwnerFullName As Double
-    Public Property OwnerFullName() As Double
+    Private M_OwnerFullName As String
+    Public Property OwnerFullName() As String
         Get
             Return M_OwnerFullName
         End Get
-        Set(ByVal value As Double)
+        Set(ByVal value As String)
             M_OwnerFullName = value
         End Set
     End Property
@@ -346,12 +346,12 @@ Public Class ElectricRequestEntity
     End Property
     '------------------
 
-    Private M_OwnerNationalCode As Integer
-    Public Property OwnerNationalCode() As Integer
+    Private M_OwnerNationalCode As String
+    Public Property OwnerNationalCode() As String
         Get
             Return M_OwnerNationalCode
         End Get
-        Set(ByVal value As Integer)
+        Set(ByVal value As String)
             M_OwnerNationalCode = value
         End Set
     End Property
@@ -709,7 +709,7 @@ Public Class ElectricRequest
             .ColFrsName = "نام مالک"
             .Visible = True
             .ShowInGrid = True
-            .DefineType = "numeric"
+            .DefineType = "string"
             .IsForignKey = False
         End With
 
