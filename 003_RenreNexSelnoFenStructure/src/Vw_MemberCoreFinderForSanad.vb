@@ -266,7 +266,7 @@ Public Class Vw_MemberCoreFinderForSanad : Inherits BaseDataInfo
             .ColEngName = "ParentDescription"
             .ColFrsName = "شرکت"
             .Visible = True
-            .DefineType = "numeric"
+            .DefineType = "string"
             .IsForignKey = False
             .ShowInGrid = False
         End With
