@@ -389,6 +389,7 @@ Public Class FrmBilling
                 If String.IsNullOrWhiteSpace(GetPort(2)) Then
                     Me.txtLog.Text = "توجه تنظیمات حساب نظارت انجام نشده است"
                     Application.DoEvents()
+                    Me.Cursor = Cursors.Default
                     Exit Sub
                 End If
                 Dim res = Objj.GenerateCode(Me.PayID, GetPort(2).Split(":")(0), "YOUR_PASSWORD")
