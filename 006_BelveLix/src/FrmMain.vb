@@ -33,6 +33,11 @@ Public Class FrmMain
                 If String.IsNullOrWhiteSpace(res) Then
                     txtLog.Text += vbCrLf + "اطلاعات با موفقیت ثبت شد . با تشکر"
                     SimpleButton5.Enabled = False
+                    If Not S_9_0.Tag Is Nothing Then
+                        If S_9_0.Tag.ToString = Convert.ToDouble(PayID) Then
+                            S_9_0.Enabled = False
+                        End If
+                    End If
                     If Not S_1_3.Tag Is Nothing Then
                         If S_1_3.Tag.ToString = Convert.ToDouble(PayID) Then
                             S_1_3.Enabled = False
@@ -426,7 +431,8 @@ B:
                     End If
 
                 Catch ex As Exception
-
+                    canPay = False
+                    MsgBox("بروز خطا" + vbCrLf + ex.Message, vbExclamation, "بروز خطا")
                 End Try
 
             Case Else
