@@ -96,8 +96,12 @@ Public Class FrmSelectPorts
             If Me.txtIP.Text = "" Then
                 Throw New Exception(" Ipوارد فر مایید ")
             End If
-            ' If no reader type is chosen, ToString below throws after Port and IP are already
-            ' saved.
+            ' If no reader type is chosen, ToString below throws before anything is saved.
+            ' Account 2 returns here with the dialog still open if Mellat is chosen.
+            If ComboBox1.SelectedItem.ToString = "Mellat" And AccountType = 2 Then
+                MsgBox("توجه حساب مهرایران با دستگاه ملت نباید تنظیم شود باید کارتخوان پارسیان از بانک مهر ایران درخواست داده شود")
+                Exit Sub
+            End If
             SaveSetting("SelnoFen", "Setting" & AccountType, "Port", Me.txtPort.Text)
             SaveSetting("SelnoFen", "Setting" & AccountType, "IP", Me.txtIP.Text)
             SaveSetting("SelnoFen", "Setting" & AccountType, "Portocol", ComboBox1.SelectedItem.ToString)
@@ -113,12 +117,6 @@ Public Class FrmSelectPorts
             End If
 
             If ComboBox1.SelectedItem.ToString = "Mellat" Then
-                ' Account 2 returns here with the dialog still open, after its Port, IP and
-                ' Portocol were already saved.
-                If AccountType = 2 Then
-                    MsgBox("توجه حساب مهرایران با دستگاه ملت نباید تنظیم شود باید کارتخوان پارسیان از بانک مهر ایران درخواست داده شود")
-                    Exit Sub
-                End If
                 ' Mellat keys have no account suffix, so both accounts share them.
                 SaveSetting("SelnoFen", "Setting_Mellat", "Port", Me.txtPort.Text)
                 SaveSetting("SelnoFen", "Setting_Mellat", "IP", Me.txtIP.Text)
