@@ -17,7 +17,8 @@ Namespace My
                 Dim connectionFilePath As String = Application.Info.DirectoryPath & "\Linq.Dat"
                 If System.IO.File.Exists(connectionFilePath) Then
                     Dim SavedConnData As String
-                    SavedConnData = My.Computer.FileSystem.ReadAllText(connectionFilePath)
+                    ' Line feeds are dropped: the values are split at the carriage return only.
+                    SavedConnData = My.Computer.FileSystem.ReadAllText(connectionFilePath).Replace(vbLf, "")
                     Dim ConnectionStringBuilder As New System.Data.SqlClient.SqlConnectionStringBuilder
                     ' Linq.Dat holds one value per line: server, database, user ID, password. If
                     ' the file is missing, no connection string is set here.
@@ -25,8 +26,8 @@ Namespace My
                     ConnectionStringBuilder.InitialCatalog = SavedConnData.Split(vbCrLf)(1)
                     ConnectionStringBuilder.UserID = SavedConnData.Split(vbCrLf)(2)
                     ConnectionStringBuilder.Password = SavedConnData.Split(vbCrLf)(3)
-                    ' Double quotes the builder may add around values are removed.
-                    DataAccessLayer.ConnectionStringConfiguration.ConnectionString = ConnectionStringBuilder.ConnectionString.Replace("""", "")
+                    ' Quotes the builder may add around values are kept.
+                    DataAccessLayer.ConnectionStringConfiguration.ConnectionString = ConnectionStringBuilder.ConnectionString
                 End If
                 BussinessLayer.GeneralObject.Path = System.Windows.Forms.Application.StartupPath
                 DataAccessLayer.Common.PathDll = System.Windows.Forms.Application.StartupPath
