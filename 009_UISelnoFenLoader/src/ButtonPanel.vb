@@ -12,6 +12,7 @@ Public Class Buttonpanel
     ''' enabled state.
     ''' </summary>
     Public Sub UISecurity(ByVal objBiz As Object)
+        Me.objBiz = objBiz
         Try
             cmdNew.Enabled = objBiz.insertproperty
             CmdEdit.Enabled = objBiz.updateproperty
@@ -101,6 +102,7 @@ Public Class Buttonpanel
         CmdDelete.Enabled = True
         CmdEdit.Enabled = True
         cmdNew.Enabled = True
+        If objBiz IsNot Nothing Then UISecurity(objBiz)
     End Sub
     Private Sub CmdSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdSave.Click
         ' Hides Save and Cancel before raising, but Opretion stays NewOne or EditOne so the host
@@ -116,6 +118,7 @@ Public Class Buttonpanel
         CmdDelete.Enabled = True
         CmdEdit.Enabled = True
         cmdNew.Enabled = True
+        If objBiz IsNot Nothing Then UISecurity(objBiz)
         ' Reset before raising, so ClickCancle handlers already see ShowData.
         Opretion = Type.ShowData
         RaiseEvent ClickCancle()
