@@ -207,7 +207,7 @@ Public Class FrmBaseInformation
                     If EntityCodeControl.Text = "" Or EntityCodeControl.Text = "0" Then
                         EntityCodeControl.Text = GeneralObject.GetNextEntityCode(_ObjectName)
                     Else
-                        If Not GeneralObject.ISValidEntity(_ObjectName, BindingSource1.Current.ID, EntityCodeControl.Text, OP) Then
+                        If Not GeneralObject.ISValidEntity(_ObjectName, If(BindingSource1.Current Is Nothing, 0, BindingSource1.Current.ID), EntityCodeControl.Text, OP) Then
                             Dim newEntityCode As String = GeneralObject.GetNextEntityCode(_ObjectName)
                             ' If the user declines the system code, the save is abandoned and
                             ' focus returns to the code box.
