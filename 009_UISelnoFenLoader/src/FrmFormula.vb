@@ -139,8 +139,8 @@ Public Class FrmFormula
 
     Private Sub BtnDelete_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles BtnDelete.ButtonClick
         Try
-            ' The focused row handle is used as the list index.
-            ListFormolaModel.RemoveAt(GridView2.FocusedRowHandle)
+            ' The focused row handle is mapped to its index in the bound list.
+            ListFormolaModel.RemoveAt(GridView2.GetDataSourceRowIndex(GridView2.FocusedRowHandle))
             FillList()
         Catch ex As Exception
             GeneralObject.showEx(ex)

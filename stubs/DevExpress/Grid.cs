@@ -1003,6 +1003,9 @@ namespace DevExpress.XtraGrid.Views.Grid
             return l[rowHandle];
         }
 
+        // Rows show in their list's order here, so a row handle is its index in the list.
+        public int GetDataSourceRowIndex(int rowHandle) { return rowHandle; }
+
         public DataRow GetDataRow(int rowHandle)
         {
             DataRowView rv = GetRow(rowHandle) as DataRowView;
