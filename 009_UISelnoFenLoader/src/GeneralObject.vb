@@ -135,7 +135,7 @@ Public Class GeneralObject
         Try
             Dim TmpCommon As New Common
             Dim TmpDB As DataModelDataContext = TmpCommon.CreateInsnatnceObjectFromSprcified(Common.DataContextName)
-            Dim TmpObject As Object = TmpCommon.CreateInsnatnceObjectFromSprcified(PEntityCode)
+            Dim TmpObject As Object = TmpCommon.CreateInsnatnceObjectFromSprcified(PObjectType)
             ' Without an EntityCode property this returns Nothing, not an empty list.
             If TmpObject.GetType().GetProperty("EntityCode") IsNot Nothing Then
                 Return TmpDB.ExecuteQuery(Of ObjectType)("Select * from " & PObjectType & " Where EntityCode={0}", PEntityCode).ToList()
