@@ -9,6 +9,7 @@ Public Partial Class PropertyList
     ''' These are the link rows already stored for the current master.
     ''' </summary>
     Dim Current As DataTable
+    Dim DeleteFailed As Boolean
 #End Region
 
 #Region "Event"
@@ -19,11 +20,13 @@ Public Partial Class PropertyList
 #Region "Functions"
 
     Private GeneralObject As Object
+    Private _ShowSaveSet As Boolean
     Public Property ShowSave() As Boolean
         Get
             Return SimpleButton1.Visible
         End Get
         Set(ByVal Value As Boolean)
+            _ShowSaveSet = True
             SimpleButton1.Visible = Value
         End Set
     End Property
@@ -91,9 +94,12 @@ Public Partial Class PropertyList
     Public Function GetSelectedObjectedName() As String
         Try
             If ChkList.SelectedIndex >= 0 Then
-                ' This returns the link row's ID, not the item's. If no link row matches, indexing
-                ' (0) throws.
-                Return Me.Current.Select(_BIEnityName & "=" & ChkList.GetItemValue(ChkList.SelectedIndex))(0)("ID").ToString
+                ' This returns the link row's ID, not the item's. If no link row matches, -1 is
+                ' returned.
+                If Me.Current.Columns.Contains(_BIEnityName) Then
+                    Dim Rows() As DataRow = Me.Current.Select(_BIEnityName & "=" & ChkList.GetItemValue(ChkList.SelectedIndex))
+                    If Rows.Length > 0 Then Return Rows(0)("ID").ToString
+                End If
             End If
             Return -1
         Catch ex As Exception
@@ -143,16 +149,20 @@ Public Partial Class PropertyList
             Dim i As Integer = 0
             Dim SQL As String = ""
             Dim ListID As New List(Of Decimal)
+            DeleteFailed = False
             While Not Me.ChkList.GetItem(i) Is Nothing
+                Dim Deleted As Boolean = True
                 Try
                     ' Every listed item's link to this master is deleted first, ticked or not, so
-                    ' unticked items end up unlinked. A failed delete only shows a message; the
-                    ' loop goes on and a ticked item is still inserted.
+                    ' unticked items end up unlinked. A failed delete shows a message and the
+                    ' item is not inserted again.
                     GeneralRule.Exec("Delete from " & _ObjectEntityName & " Where " & _BIEnityName & "=" & ChkList.GetItemValue(i) & " and " & Me._MasterEntity & "=" & Me._MasterID)
                 Catch
+                    Deleted = False
+                    DeleteFailed = True
                     MsgBox("امکان حذف ساعت ذیل بدلیل داشتن سابقه وجود ندارد" & Chr(13) & Chr(10) & ChkList.GetItemText(i), MsgBoxStyle.Exclamation, "")
                 End Try
-                If ChkList.GetItemChecked(i) Then
+                If Deleted AndAlso ChkList.GetItemChecked(i) Then
 
                     Dim ObjectGeneral As New BussinessLayer.GeneralObject
                     Dim NewObj As Object = ObjectGeneral.CreateInsnatnceObjectFromSprcified(ObjectEntityName, True, Common.ObjUser.ID)
@@ -190,7 +200,9 @@ Public Partial Class PropertyList
     Private Sub SimpleButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SimpleButton1.Click
         Try
             Save()
-            MsgBox("عمليات با موفقيت انجام شد", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, "")
+            If Not DeleteFailed Then
+                MsgBox("عمليات با موفقيت انجام شد", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, "")
+            End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
@@ -199,8 +211,8 @@ Public Partial Class PropertyList
     End Sub
 
     Private Sub PropertyList_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' Hides the button on every load, so ShowSave set before Load is overwritten.
-        SimpleButton1.Visible = False
+        ' Hides the button on load unless ShowSave was set before Load.
+        If Not _ShowSaveSet Then SimpleButton1.Visible = False
     End Sub
 #End Region
 
