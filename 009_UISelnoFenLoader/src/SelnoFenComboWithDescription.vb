@@ -259,6 +259,7 @@ Public Class SelnoFenComboWithDescription
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -307,7 +308,7 @@ Public Class SelnoFenComboWithDescription
                             ' just bound.
                             Exit Sub
                         Catch ex As Exception
-
+                            Throw
                         End Try
                     End If
                 End If
