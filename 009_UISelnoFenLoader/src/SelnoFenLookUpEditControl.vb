@@ -45,8 +45,16 @@ Public Class SelnoFenLookUpEditControl
             Return UiSelnoFenLookUpEdit1
         End Get
         Set(ByVal value As UISelnoFenLookUpEdit)
-            ' Because the field is WithEvents, the edit handler moves to the new editor, but the
-            ' new editor is not placed in SplitContainer1.
+            ' Because the field is WithEvents, the edit handler moves to the new editor, and the
+            ' new editor takes the old editor's place in its container.
+            Dim oldEditor As UISelnoFenLookUpEdit = UiSelnoFenLookUpEdit1
+            If value IsNot Nothing AndAlso oldEditor IsNot Nothing AndAlso value IsNot oldEditor AndAlso oldEditor.Parent IsNot Nothing Then
+                Dim host As System.Windows.Forms.Control = oldEditor.Parent
+                value.Dock = oldEditor.Dock
+                value.Bounds = oldEditor.Bounds
+                host.Controls.Remove(oldEditor)
+                host.Controls.Add(value)
+            End If
             UiSelnoFenLookUpEdit1 = value
         End Set
     End Property
@@ -72,7 +80,7 @@ Public Class SelnoFenLookUpEditControl
                 UiSelnoFenLookUpEdit1.Fill()
             End If
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 #End Region
