@@ -68,7 +68,7 @@ Public Class SelnoFenTabmanager
 
             Next
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -140,10 +140,10 @@ Public Class SelnoFenTabmanager
 
                     End If
                 Catch ex As Exception
-                    ' After this message ListDataSource keeps its previous list, so the tabs are
-                    ' rebuilt from old data.
+                    ' After this message the error is passed on to the caller and the tabs are not
+                    ' rebuilt.
                     MsgBox("تابع مشخص شده ممكن است در لايه بزينس نباشد " & _FunctionName & vbCrLf & ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight, "SelnoFenCombo")
-
+                    Throw
                 End Try
             End If
 
