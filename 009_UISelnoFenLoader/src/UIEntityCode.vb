@@ -35,7 +35,7 @@ end if
 
 Catch ex As Exception
 
-txtEntityCode.Text = "0"
+System.Windows.Forms.MessageBox.Show(ex.Message)
 End Try
     
 End Sub
