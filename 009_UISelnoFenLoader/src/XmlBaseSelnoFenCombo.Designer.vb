@@ -26,7 +26,8 @@ Partial Class XmlBaseSelnoFenCombo
         Me.ComboData = New System.Windows.Forms.ComboBox
         Me.TxtEntityCode = New System.Windows.Forms.TextBox
         Me.Button2 = New System.Windows.Forms.Button
-        Me.ToolTip1 = New System.Windows.Forms.ToolTip
+        Me.components = New System.ComponentModel.Container
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.txtinfo = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
         '
