@@ -113,7 +113,7 @@ Public Class XmlBaseSelnoFenCombo
     End Property
     Public Property ReadOnlyCombo() As Boolean
         Set(ByVal value As Boolean)
-            ' The value goes straight to Enabled, so False disables the combo. Before that, the
+            ' The inverse of the value goes to Enabled, so True disables the combo. Before that, the
             ' full list is rebound and the code box is reset to "0", which also raises
             ' TextChanged.
             If value = False Then
@@ -122,10 +122,10 @@ Public Class XmlBaseSelnoFenCombo
                 ComboData.DataSource = ListDataSource
                 TxtEntityCode.Text = "0"
             End If
-            ComboData.Enabled = value
+            ComboData.Enabled = Not value
         End Set
         Get
-            Return ComboData.Enabled
+            Return Not ComboData.Enabled
         End Get
     End Property
     Public Property SelectedIndex() As Integer
