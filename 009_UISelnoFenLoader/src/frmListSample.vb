@@ -72,10 +72,11 @@ Public Class FrmlistSample
 
     Private Sub GridControl1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridControl1.DoubleClick
         Try
-            ' If no row is focused or the row has no property named ValueMember, the error is
-            ' swallowed and SelectedID keeps its previous value.
+            ' If no row is focused or the row has no property named ValueMember, the dialog
+            ' stays open and SelectedID keeps its previous value.
             _ID = GridView1.GetFocusedRow.GetType.GetProperty(_ValueMember).GetValue(GridView1.GetFocusedRow, Nothing)
         Catch ex As Exception
+            Exit Sub
         End Try
         Try
 
@@ -86,10 +87,10 @@ Public Class FrmlistSample
             End If
 
         Catch ex As Exception
-
+            Exit Sub
         End Try
 
-        ' The dialog reports OK even when neither key could be read.
+        ' The dialog reports OK only when the requested keys were read.
         Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub
