@@ -26,7 +26,8 @@ Partial Class SelnoFenCombo
         Me.ComboData = New System.Windows.Forms.ComboBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.TxtEntityCode = New DevExpress.XtraEditors.TextEdit()
-        Me.ToolTip1 = New System.Windows.Forms.ToolTip()
+        Me.components = New System.ComponentModel.Container()
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         CType(Me.TxtEntityCode.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '

@@ -168,11 +168,11 @@ Public Class SelnoFenCombo
 
     Public Property ReadOnlyCombo() As Boolean
         Get
-            ' This returns Enabled, so True means the user can pick a value.
-            Return ComboData.Enabled
+            ' This returns the inverse of Enabled, so True means the user cannot pick a value.
+            Return Not ComboData.Enabled
         End Get
         Set(ByVal value As Boolean)
-            ' Disabling rebinds the full list and resets the code to "0", undoing any code filter
+            ' Enabling rebinds the full list and resets the code to "0", undoing any code filter
             ' applied in the code box.
             If value = False Then
                 ComboData.DisplayMember = _DisplapMemeber
@@ -180,7 +180,7 @@ Public Class SelnoFenCombo
                 ComboData.DataSource = ListDataSource
                 TxtEntityCode.Text = "0"
             End If
-            ComboData.Enabled = value
+            ComboData.Enabled = Not value
         End Set
     End Property
     Public Property SelectedIndex() As Integer
@@ -450,7 +450,7 @@ Public Class SelnoFenCombo
                 ComboData.SelectedValue = vfrmlist.SelectedID
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
 

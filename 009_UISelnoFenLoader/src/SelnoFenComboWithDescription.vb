@@ -119,18 +119,18 @@ Public Class SelnoFenComboWithDescription
     End Property
     Public Property ReadOnlyCombo() As Boolean
         Get
-            Return ComboData.Enabled
+            Return Not ComboData.Enabled
         End Get
         Set(ByVal value As Boolean)
-            ' The getter returns Enabled, so True means editable. Setting False first rebinds the
-            ' full list and clears the filter text.
+            ' The getter returns the inverse of Enabled, so True means locked. Setting False first
+            ' rebinds the full list and clears the filter text.
             If Not value Then
                 ComboData.DisplayMember = _DisplapMemeber
                 ComboData.ValueMember = _ValueMember
                 ComboData.DataSource = ListDataSource
                 TxtDescription.Text = ""
             End If
-            ComboData.Enabled = value
+            ComboData.Enabled = Not value
         End Set
     End Property
     Public Property SelectedIndex() As Integer
