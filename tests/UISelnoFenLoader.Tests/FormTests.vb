@@ -72,6 +72,28 @@ Public Class FormTests
         db.SubmitChanges()
     End Sub
 
+    ''' <summary>A business object's rights, read late-bound as Buttonpanel.UISecurity reads them.</summary>
+    Public Class Rights
+        Public Property InsertProperty As Boolean = True
+        Public Property UpdateProperty As Boolean = True
+        Public Property DeleteProperty As Boolean = False
+    End Class
+
+    <Fact>
+    Public Sub ButtonpanelKeepsTheRightsItWasGivenAfterNewThenCancelOrSave()
+        Dim panel As New Buttonpanel
+        Ui.Show(panel)
+        panel.UISecurity(New Rights)
+        Dim delete = Ui.Part(Of SimpleButton)(panel, "CmdDelete")
+        Ui.Part(Of SimpleButton)(panel, "cmdNew").PerformClick()
+        Ui.Part(Of SimpleButton)(panel, "CmdCancle").PerformClick()
+        Assert.False(delete.Enabled)
+        Ui.Part(Of SimpleButton)(panel, "cmdNew").PerformClick()
+        Ui.Part(Of SimpleButton)(panel, "CmdSave").PerformClick()
+        Assert.False(delete.Enabled)
+        Assert.True(Ui.Part(Of SimpleButton)(panel, "CmdEdit").Enabled)
+    End Sub
+
     ''' <summary>A host form that names its record type, as the forms that hold UIEntityCode do.</summary>
     Private Class EntityForm
         Inherits Form
@@ -132,5 +154,12 @@ Public Class FormTests
             clean.RoleAgents.DeleteAllOnSubmit(clean.RoleAgents.Where(Function(r) r.ID = role.ID))
             clean.SubmitChanges()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub PropertyListShowsTheSaveButtonItsHostAskedForBeforeLoad()
+        Dim list As New PropertyList With {.ShowSave = True}
+        Ui.Show(list)
+        Assert.True(Ui.Part(Of SimpleButton)(list, "SimpleButton1").Visible)
     End Sub
 End Class

@@ -95,6 +95,15 @@ Public Class GridTests
     End Sub
 
     <Fact>
+    Public Sub SelnoFenLookUpEditControlShowsTheEditorItIsGivenInPlaceOfItsOwn()
+        Dim control As New SelnoFenLookUpEditControl
+        Ui.Show(control)
+        Dim edit As New UISelnoFenLookUpEdit
+        control.UISelnoFenLookUpEdit = edit
+        Assert.Equal({edit}, Ui.Part(Of SplitContainer)(control, "SplitContainer1").Panel1.Controls.Cast(Of Control)())
+    End Sub
+
+    <Fact>
     Public Sub SelnoFenTabmanagerMakesATabForEachRowOfItsCondition()
         Dim first = Rows.TaskUnit(1), second = Rows.TaskUnit(1)
         Try
