@@ -429,8 +429,7 @@ Public Class FrmBilling
                         MsgBox("بروز خطا" & vbCrLf & res, MsgBoxStyle.Exclamation, "بروز خطا")
                     End If
                 End If
-                ' Confirmation errors are swallowed, so they never block a payment that already
-                ' passed the code check.
+                ' A confirmation error blocks the payment.
                 Try
 
                     If conIsOk Then
@@ -441,7 +440,8 @@ Public Class FrmBilling
 
 
                 Catch ex As Exception
-
+                    conIsOk = False
+                    MsgBox("بروز خطا" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "بروز خطا")
                 End Try
             Else
                 conIsOk = True
