@@ -19,7 +19,8 @@ Public Class ConnectionStringConfiguration
         Try
             Dim FilePath As String = My.Application.Info.DirectoryPath & "\Linq.Dat"
             If File.Exists(FilePath) = True Then
-                Dim fileText As String = My.Computer.FileSystem.ReadAllText(FilePath)
+                ' Line feeds are dropped: the values are split at the carriage return only.
+                Dim fileText As String = My.Computer.FileSystem.ReadAllText(FilePath).Replace(ControlChars.Lf, "")
                 Dim Builder As New SqlConnectionStringBuilder
                 ' The file's lines are read in this order: server, catalog, user name, password.
                 ' Any further lines are ignored.
@@ -27,8 +28,8 @@ Public Class ConnectionStringConfiguration
                 Builder.InitialCatalog = fileText.Split(ControlChars.NewLine)(1)
                 Builder.UserID = fileText.Split(ControlChars.NewLine)(2)
                 Builder.Password = fileText.Split(ControlChars.NewLine)(3)
-                ' Every double quote is removed, including any the builder placed around values.
-                ConnStr = Builder.ConnectionString.Replace(ChrW(34), "")
+                ' Quotes the builder may add around values are kept.
+                ConnStr = Builder.ConnectionString
 
                 Return True
             Else
