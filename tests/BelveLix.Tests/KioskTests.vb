@@ -34,6 +34,32 @@ Public Class KioskTests
     End Sub
 
     <Fact>
+    Public Sub AMellatReaderIsRefusedOnTheSupervisionAccountAndItsSettingsStay()
+        OnUi(Sub()
+                 Dim main As New FrmMainV2
+                 main.Show()
+                 SetAccount(main, 2, "127.0.0.1", Terminal, "Parsian")
+                 Using d As New Dialogs
+                     d.Answer(Of FrmLogin)(Sub(f)
+                                               Find(f, "pass").Text = "SETTINGS_PASSWORD_PLACEHOLDER"
+                                               Press(Find(f, "SimpleButton1"))
+                                           End Sub)
+                     d.Answer(Of FrmSelectPorts)(Sub(f)
+                                                     Find(f, "txtIP").Text = "localhost"
+                                                     Find(f, "txtPort").Text = MellatService
+                                                     CType(Find(f, "ComboBox1"), ComboBox).SelectedItem = "Mellat"
+                                                     Press(Find(f, "SimpleButton4"))
+                                                     Press(Find(f, "SimpleButton3"))
+                                                 End Sub)
+                     Press(Find(main, "BtnSetting2"))
+                     Assert.Single(d.Messages)
+                 End Using
+                 Assert.Equal("127.0.0.1:" & Terminal, Common.GetPort(2))
+                 Assert.Equal("Parsian", GetSetting("SelnoFen", "Setting2", "Portocol", ""))
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub APropertyIsFoundByItsFileNumberWithItsPayableItems()
         OnUi(Sub()
                  Dim main As New FrmMainV2
@@ -76,6 +102,22 @@ Public Class KioskTests
                  Press(btn)
                  Press(Find(screen, "SimpleButton5"))
                  Assert.Contains("اطلاعات با موفقیت ثبت شد", Find(screen, "txtLog").Text)
+                 AssertRecorded(btn.Tag, Find(screen, "txtLog").Text, "6104337812345678")
+                 Assert.False(btn.Enabled)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheIdFeeIsPaidOnceOnTheFirstPaymentScreen()
+        OnUi(Sub()
+                 Dim main As New FrmMainV2
+                 main.Show()
+                 SetAccount(main, 1, "127.0.0.1", Terminal, "Parsian")
+                 Dim screen = Open(Of FrmMain)(main, "BtnMain")
+                 SearchByCode(screen, "2", "5", "7", "11")
+                 Dim btn = Find(screen, "S_9_0")
+                 Press(btn)
+                 Press(Find(screen, "SimpleButton5"))
                  AssertRecorded(btn.Tag, Find(screen, "txtLog").Text, "6104337812345678")
                  Assert.False(btn.Enabled)
              End Sub)
@@ -170,6 +212,21 @@ Public Class KioskTests
                      Assert.Equal({"مبلغ صفر می باشد و قابل پرداخت نمی باشد"}, d.Messages)
                  End Using
                  Assert.False(Find(screen, "SimpleButton5").Enabled)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ASupervisorItemWithoutASupervisionAccountLeavesTheCursorFree()
+        OnUi(Sub()
+                 Dim main As New FrmMainV2
+                 main.Show()
+                 SetAccount(main, 1, "127.0.0.1", Terminal, "Parsian")
+                 DeleteSetting("SelnoFen", "Setting2")
+                 Dim screen = Open(Of FrmBilling)(main, "BtnBilling")
+                 SearchByCode(screen, "1", "2", "3", "4")
+                 Press(Item(screen, "نظارت معماری"))
+                 Assert.Equal("توجه تنظیمات حساب نظارت انجام نشده است", Find(screen, "txtLog").Text)
+                 Assert.Equal(Cursors.Default, screen.Cursor)
              End Sub)
     End Sub
 
