@@ -541,7 +541,7 @@ Public Class MemberProfile4
 
         With GraduateStartDate
             .ColEngName = "GraduateStartDate"
-            .ColFrsName = "تاریخ فارق التحصیلی"
+            .ColFrsName = "تاریخ شروع تحصیل"
             .Visible = True
             .DefineType = "string"
             .IsForignKey = False
