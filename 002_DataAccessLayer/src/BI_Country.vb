@@ -193,7 +193,7 @@ Public Class BI_Country
 		End Set
 	End Property
 	
-	<Association(Name:="BI_Country_MemberCoreEducationLog", Storage:="_MemberCoreEducationLogs", ThisKey:="ID", OtherKey:="BI_City")>  _
+	<Association(Name:="BI_Country_MemberCoreEducationLog", Storage:="_MemberCoreEducationLogs", ThisKey:="ID", OtherKey:="BI_Country")>  _
 	Public Property MemberCoreEducationLogs() As EntitySet(Of MemberCoreEducationLog)
 		Get
 			Return Me._MemberCoreEducationLogs
