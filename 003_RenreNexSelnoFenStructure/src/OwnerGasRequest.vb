@@ -65,7 +65,7 @@ Public Class OwnerGasRequest
             .ColFrsName = "مالک"
             .Visible = True
             .ShowInGrid = True
-            .DefineType = "numeric"
+            .DefineType = "string"
             .IsForignKey = False
         End With
 
