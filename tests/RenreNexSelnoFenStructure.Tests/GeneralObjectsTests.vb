@@ -10,4 +10,10 @@ Public Class GeneralObjectsTests
         Assert.True(columns(0).bVisible)
         Assert.False(columns(0).ShowInGrid)
     End Sub
+
+    <Fact>
+    Public Sub GetSelectCommandKeepsTheWhereConditionOfTheAgentViewAsGiven()
+        Assert.Equal("Select distinct VwGasRequestCoreAgent.* from VwGasRequestCoreAgent Where Address=N'Nowhere'",
+                     New GeneralObjects().GetSelectCommand("VwGasRequestCoreAgent", "Address=N'Nowhere'", Nothing))
+    End Sub
 End Class
