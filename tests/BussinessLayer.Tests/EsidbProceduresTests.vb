@@ -99,6 +99,33 @@ Public Class EsidbProceduresTests
     End Sub
 
     <Fact>
+    Public Sub AGasMeterOfAProjectGetsTheTariffOfTheProjectsCity()
+        Dim db As New DataModelDataContext()
+        Dim kinds = GasKinds(db)
+        Tariff(db, kinds.Kind, kinds.ModuleType, 4, 0, 100, 1000)
+        Dim cityTariff = Tariff(db, kinds.Kind, kinds.ModuleType, 4, 0, 100, 2000)
+        cityTariff.BI_City1 = New BI_City With {.Description = "شهر", .OfficeBase1 = New OfficeBase With {.Description = "دفتر"}}
+        db.SubmitChanges()
+        Dim project As New ProjectNID With {.NID = TestDatabase.UniqueText(), .BI_City = cityTariff.BI_City}
+        db.ProjectNIDs.InsertOnSubmit(project)
+        db.SubmitChanges()
+
+        Dim layer As New UserApplicationGasModuleLayer(1)
+        With layer.PropertyObject
+            .MW_GasTariffType = kinds.Kind
+            .BI_GasModuleType = kinds.ModuleType
+            .BI_GasUsageType = kinds.Usage
+            .ModuleCapacity = 4
+            .ModuleMetraj = 80
+            .UnitCount = "1"
+            .ProjectNID = project.ID
+        End With
+        layer.Save(ObjectControl.Insert)
+        Assert.Equal(cityTariff.ID, CDec(layer.PropertyObject.GasTariff))
+        Assert.Equal(project.ID, CDec(New DataModelDataContext().UserApplicationGasModules.Single(Function(x) x.ID = layer.PropertyObject.ID).ProjectNID))
+    End Sub
+
+    <Fact>
     Public Sub TheByModuleTariffIsTheOneOfTheMetersOwnType()
         Dim db As New DataModelDataContext()
         Dim kinds = GasKinds(db)
@@ -183,6 +210,17 @@ Public Class EsidbProceduresTests
             Assert.False(ESIClass.CheckTimeLetter())
         Finally
             db.ExecuteCommand("delete from SelnoFenCalander where FrsDescription={0}", Today)
+            db.ExecuteCommand("delete from LetterSettingToSendTime where ActiveDate={0}", Today)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CheckTimeLetterAllowsLettersWhenTheNewestSettingHasNoHolidayFlag()
+        Dim db As New DataModelDataContext()
+        db.ExecuteCommand("insert into LetterSettingToSendTime (ActiveDate, FromTime, EndTime) values ({0}, '00:00', '23:59')", Today)
+        Try
+            Assert.True(ESIClass.CheckTimeLetter())
+        Finally
             db.ExecuteCommand("delete from LetterSettingToSendTime where ActiveDate={0}", Today)
         End Try
     End Sub

@@ -51,4 +51,18 @@ Public Class OwnerProjectLayerTests
         again.PropertyObject.Extra_StructureType = ""
         Assert.Throws(Of Exception)(Sub() again.Save(ObjectControl.Insert))
     End Sub
+
+    <Fact>
+    Public Sub AnOwnerProjectIsBuiltFromAProjectWithNeitherMobileNorPhone()
+        TestDatabase.Lookup("MW_ProjectOwnerType", 4)
+        TestDatabase.Lookup("BI_StructureType", 1)
+        Dim code = TestDatabase.UniqueText()
+        Dim db As New DataModelDataContext()
+        Dim project As New ProjectNID With {.NID = code, .OwnerFullName = "مالک " & code, .NationalCode = code}
+        db.ProjectNIDs.InsertOnSubmit(project)
+        db.SubmitChanges()
+        Dim layer As New OwnerProjectLayer(1)
+        layer.SaveOwnerProjectFromProjectNIDObject(project.ID)
+        Assert.Equal(code, New DataModelDataContext().OwnerProjects.Single(Function(x) x.ProjectNID = project.ID).OwnerRegisterInfo1.NationalCode)
+    End Sub
 End Class

@@ -69,4 +69,16 @@ Public Class TaskUnitMemberLayerTests
         Dim ex = Assert.Throws(Of Exception)(Sub() Book(slots(1), person))
         Assert.Contains("روز متوالی", ex.Message)
     End Sub
+
+    <Fact>
+    Public Sub CancellingABookingAgainGivesNoMoreCapacityBack()
+        Dim slot = AddSchedules("", 1)(0)
+        Dim booking = Book(slot, TestDatabase.UniqueText())
+        For i = 1 To 2
+            Dim cancel As New TaskUnitMemberLayer(1)
+            cancel.PropertyObject.ID = booking.ID
+            cancel.Save(ObjectControl.Update)
+        Next
+        Assert.Equal(0, Reload(slot).AqCapacity)
+    End Sub
 End Class

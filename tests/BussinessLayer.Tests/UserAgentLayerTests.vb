@@ -43,4 +43,26 @@ Public Class UserAgentLayerTests
         Assert.Matches("^14\d\d/\d\d/\d\d \d\d:\d\d$", New UserAgentLayer(1).ReturnOne(user.ID).LogInDateAndTime)
         Assert.True(New DataModelDataContext().UserLogins.Any(Function(x) x.FullName = user.FullName And x.IP = "127.0.0.1"))
     End Sub
+
+    <Fact>
+    Public Sub AUserWhoseRoleHasAccessCannotLogInOnceDeactivated()
+        TestDatabase.Lookup("MW_Validation", 2)
+        TestDatabase.Lookup("MW_PersonelAgentRole", 3001)
+        TestDatabase.Lookup("RoleAgent", 3001)
+        Dim name = "u" & TestDatabase.UniqueText()
+        Dim added = AddUser(name)
+        Dim db As New DataModelDataContext()
+        Dim resource As New ResourceAgent With {.ID = db.ResourceAgents.Select(Function(x) CType(x.ID, Integer?)).Max().GetValueOrDefault() + 1,
+                                                .Description = "ورود کارمند", .MW_ResourceType = 3}
+        db.ResourceAccessAgents.InsertOnSubmit(New ResourceAccessAgent With {.ResourceAgent1 = resource, .RoleAgent = 3001, .MW_SecurAccess = 2})
+        Dim personel As New PersonelAgent With {.FirstName = "کارمند", .LastName = name, .MW_PersonelAgentRole = 3001, .OfficeBase1 = New OfficeBase With {.Description = "دفتر"}}
+        db.PersonelAgents.InsertOnSubmit(personel)
+        db.SubmitChanges()
+        db.ExecuteCommand("update UserAgent set PersonelAgent={0} where ID={1}", personel.ID, added.ID)
+        Assert.Equal(added.ID, New UserAgentLayer(1).Validate(name, "رمز1").ID)
+
+        db.ExecuteCommand("update UserAgent set MW_Validation=2 where ID={0}", added.ID)
+        Assert.Null(New UserAgentLayer(1).Validate(name, "رمز1"))
+        Assert.Null(New UserAgentLayer(1).ValidateTransaction(name, "رمز1"))
+    End Sub
 End Class
