@@ -117,7 +117,7 @@ Public Class BI_TariffGroupProjectLayer
     End Function
 
     Public Function GetBI_TariffGroupProjectID(pMetraj As String, pMaxFloor As String, pMW_MemberTask As String, pMW_MemberCourse As String, pActivateDate As String, pBI_ProjectReqType As Integer?, pProjectNID As ProjectNID) As Integer?
-        Dim sg As String
+        Dim query As String
         Dim ActivityTariffDate As BI_ActivityTariffDate
 
         Try
@@ -150,16 +150,16 @@ Public Class BI_TariffGroupProjectLayer
             ' BI_ActivityTariffDate table. They also use fixed type 15 and course 6. This matches
             ' Save, where these tasks store a typed date.
             If pMW_MemberTask = "20" Or pMW_MemberTask = "19" Then
-                sg = "declare @ActivityTariffDate nvarchar(250);  select top 1 @ActivityTariffDate=ActivityTariffDate from BI_TariffGroupProject  where ActivityTariffDate<='" & pActivateDate & "' and MW_MemberTask=" & pMW_MemberTask & "  Order By  ActivityTariffDate desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where ActivityTariffDate=@ActivityTariffDate and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=15 and " & pMaxFloor & " between MinFloor and MaxFloor and " & pMetraj & " between MinMetraj and MaxMetraj and MW_MemberTask=" & pMW_MemberTask & " and MW_MemberCourse=6"
+                query = "declare @ActivityTariffDate nvarchar(250);  select top 1 @ActivityTariffDate=ActivityTariffDate from BI_TariffGroupProject  where ActivityTariffDate<='" & pActivateDate & "' and MW_MemberTask=" & pMW_MemberTask & "  Order By  ActivityTariffDate desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where ActivityTariffDate=@ActivityTariffDate and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=15 and " & pMaxFloor & " between MinFloor and MaxFloor and " & pMetraj & " between MinMetraj and MaxMetraj and MW_MemberTask=" & pMW_MemberTask & " and MW_MemberCourse=6"
 
-                x = DataAccessLayer.GeneralRule.ExecuteScaller(sg)
+                x = DataAccessLayer.GeneralRule.ExecuteScaller(query)
                 If x Is Nothing Then
                     ' Logging failures are swallowed so that writing the log never changes the
                     ' result. Nothing is still returned. A missing pProjectNID also ends up here.
                     Try
                         Dim e As New ESIErrorLog
                         e.NID = pProjectNID.NID
-                        e.ErrorSubSystem = sg
+                        e.ErrorSubSystem = query
                         e.CreatedDate = GeneralObject.Today
                         Db.ESIErrorLogs.InsertOnSubmit(e)
                         Db.SubmitChanges()
@@ -172,14 +172,14 @@ Public Class BI_TariffGroupProjectLayer
 
                 End If
             Else
-                Dim xx = (From t In Db.MW_TariffGroupProjectTypes Where t.MW_MemberTask = pMW_MemberTask).FirstOrDefault
+                Dim tariffGroupType = (From t In Db.MW_TariffGroupProjectTypes Where t.MW_MemberTask = pMW_MemberTask).FirstOrDefault
 
 
                 ' With no type row for the task, ID 0 is used. Then only untyped tariff dates and
                 ' groups stored with type 0 can match.
-                If xx Is Nothing Then
-                    xx = New MW_TariffGroupProjectType
-                    xx.ID = 0
+                If tariffGroupType Is Nothing Then
+                    tariffGroupType = New MW_TariffGroupProjectType
+                    tariffGroupType.ID = 0
                 End If
                 If Not pBI_ProjectReqType.HasValue Then
 
@@ -187,45 +187,45 @@ Public Class BI_TariffGroupProjectLayer
                     ' before the activation date. Dates of no type (ISNULL to 0) apply to every
                     ' type. The comparison is on text, so it only orders correctly when both sides
                     ' share one fixed-width, zero-padded format such as "1401/02/05".
-                    sg = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & xx.ID.ToString & ")  Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & xx.ID.ToString & " and " & pMaxFloor & " between MinFloor and MaxFloor and " & pMetraj & " between MinMetraj and MaxMetraj and MW_MemberTask=" & pMW_MemberTask
+                    query = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & tariffGroupType.ID.ToString & ")  Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & tariffGroupType.ID.ToString & " and " & pMaxFloor & " between MinFloor and MaxFloor and " & pMetraj & " between MinMetraj and MaxMetraj and MW_MemberTask=" & pMW_MemberTask
                     ' The course filter applies only to tasks below 3. Other tasks match
                     ' regardless of course.
                     If Convert.ToInt32(pMW_MemberTask) < 3 Then
-                        sg += " and MW_MemberCourse=" & pMW_MemberCourse
+                        query += " and MW_MemberCourse=" & pMW_MemberCourse
                     End If
-                    x = DataAccessLayer.GeneralRule.ExecuteScaller(sg)
+                    x = DataAccessLayer.GeneralRule.ExecuteScaller(query)
 
 
                     ' First fallback: within the floor band, take the area band with the smallest
                     ' MaxMetraj above the given area. For example, area 130 with bands ending at
                     ' 100, 150 and 300 gives the band ending at 150.
                     If x Is Nothing Then
-                        sg = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & xx.ID.ToString & ")   Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & xx.ID.ToString & " and " & pMaxFloor & " between MinFloor and MaxFloor and MaxMetraj>" & pMetraj & " and MW_MemberTask=" & pMW_MemberTask
+                        query = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & tariffGroupType.ID.ToString & ")   Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & tariffGroupType.ID.ToString & " and " & pMaxFloor & " between MinFloor and MaxFloor and MaxMetraj>" & pMetraj & " and MW_MemberTask=" & pMW_MemberTask
                         If Convert.ToInt32(pMW_MemberTask) < 3 Then
-                            sg += " and MW_MemberCourse=" & pMW_MemberCourse
+                            query += " and MW_MemberCourse=" & pMW_MemberCourse
                         End If
-                        sg += " Order by MaxMetraj asc"
-                        x = DataAccessLayer.GeneralRule.ExecuteScaller(sg)
+                        query += " Order by MaxMetraj asc"
+                        x = DataAccessLayer.GeneralRule.ExecuteScaller(query)
                         ' Second fallback: ignore area and match on floors only.
                         If x Is Nothing Then
-                            sg = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & xx.ID.ToString & ")   Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & xx.ID.ToString & " and " & pMaxFloor & " between MinFloor and MaxFloor and MW_MemberTask=" & pMW_MemberTask
+                            query = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & tariffGroupType.ID.ToString & ")   Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & tariffGroupType.ID.ToString & " and " & pMaxFloor & " between MinFloor and MaxFloor and MW_MemberTask=" & pMW_MemberTask
                             If Convert.ToInt32(pMW_MemberTask) < 3 Then
-                                sg += " and MW_MemberCourse=" & pMW_MemberCourse
+                                query += " and MW_MemberCourse=" & pMW_MemberCourse
                             End If
-                            x = DataAccessLayer.GeneralRule.ExecuteScaller(sg)
+                            x = DataAccessLayer.GeneralRule.ExecuteScaller(query)
                             ' Third fallback: take the MaxFloor of the group just found and choose
                             ' the group with the lowest MinFloor above it. For example, MaxFloor 5
                             ' leads to the band starting at 6. If this finds nothing, x is Nothing
                             ' again.
                             If Not x Is Nothing Then
-                                Dim sh As Integer = Convert.ToInt32(x)
-                                Dim MinFloorNID As Integer? = Db.BI_TariffGroupProjects.Where(Function(t) t.ID = sh).Select(Function(t) t.MaxFloor).FirstOrDefault
-                                sg = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & xx.ID.ToString & ")   Order By  Description desc;   select top 1  BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & xx.ID.ToString & " and MW_MemberTask=" & pMW_MemberTask & " and MinFloor>" & MinFloorNID.ToString
+                                Dim foundGroupID As Integer = Convert.ToInt32(x)
+                                Dim MinFloorNID As Integer? = Db.BI_TariffGroupProjects.Where(Function(t) t.ID = foundGroupID).Select(Function(t) t.MaxFloor).FirstOrDefault
+                                query = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & tariffGroupType.ID.ToString & ")   Order By  Description desc;   select top 1  BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & tariffGroupType.ID.ToString & " and MW_MemberTask=" & pMW_MemberTask & " and MinFloor>" & MinFloorNID.ToString
                                 If Convert.ToInt32(pMW_MemberTask) < 3 Then
-                                    sg += " and MW_MemberCourse=" & pMW_MemberCourse
+                                    query += " and MW_MemberCourse=" & pMW_MemberCourse
                                 End If
-                                sg += " Order By MinFloor asc"
-                                x = DataAccessLayer.GeneralRule.ExecuteScaller(sg)
+                                query += " Order By MinFloor asc"
+                                x = DataAccessLayer.GeneralRule.ExecuteScaller(query)
 
                             End If
                         End If
@@ -234,14 +234,14 @@ Public Class BI_TariffGroupProjectLayer
                     ' Request type 32 ignores floors, area, task and course, and matches any group
                     ' of that type with a positive DepthValue.
                     If pBI_ProjectReqType = 32 Then
-                        sg = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & xx.ID.ToString & ")   Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType=" & pBI_ProjectReqType & " and ISNULL(DepthValue,0)>0 "
+                        query = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & tariffGroupType.ID.ToString & ")   Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType=" & pBI_ProjectReqType & " and ISNULL(DepthValue,0)>0 "
                     Else
-                        sg = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & xx.ID.ToString & ")   Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=1 and " & pMaxFloor & " between MinFloor and MaxFloor and " & pMetraj & " between MinMetraj and MaxMetraj and MW_MemberTask=" & pMW_MemberTask & " and MW_MemberCourse=" & pMW_MemberCourse
+                        query = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & tariffGroupType.ID.ToString & ")   Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=1 and " & pMaxFloor & " between MinFloor and MaxFloor and " & pMetraj & " between MinMetraj and MaxMetraj and MW_MemberTask=" & pMW_MemberTask & " and MW_MemberCourse=" & pMW_MemberCourse
                         ' Task "2" replaces the type-1 query with the same query on type 2. The
                         ' comparison is on the text returned by SqlNumber, so "02" stays on type
                         ' 1.
                         If pMW_MemberTask = "2" Then
-                            sg = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & xx.ID.ToString & ")   Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=2 and " & pMaxFloor & " between MinFloor and MaxFloor and " & pMetraj & " between MinMetraj and MaxMetraj and MW_MemberTask=" & pMW_MemberTask & " and MW_MemberCourse=" & pMW_MemberCourse
+                            query = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & tariffGroupType.ID.ToString & ")   Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=2 and " & pMaxFloor & " between MinFloor and MaxFloor and " & pMetraj & " between MinMetraj and MaxMetraj and MW_MemberTask=" & pMW_MemberTask & " and MW_MemberCourse=" & pMW_MemberCourse
                         End If
                     End If
 
@@ -250,14 +250,14 @@ Public Class BI_TariffGroupProjectLayer
                 ' In the request-type branch no query has run yet, so its query runs here. After
                 ' the fallback chain this reruns the last query built.
                 If x Is Nothing Then
-                    x = DataAccessLayer.GeneralRule.ExecuteScaller(sg)
+                    x = DataAccessLayer.GeneralRule.ExecuteScaller(query)
                 End If
 
                 If x Is Nothing Then
                     Try
                         Dim xe As New ESIErrorLog
                         xe.NID = pProjectNID.NID
-                        xe.ErrorSubSystem = sg
+                        xe.ErrorSubSystem = query
                         xe.CreatedDate = GeneralObject.Today
                         Db.ESIErrorLogs.InsertOnSubmit(xe)
                         Db.SubmitChanges()
@@ -271,7 +271,7 @@ Public Class BI_TariffGroupProjectLayer
                         Try
                             Dim xe As New ESIErrorLog
                             xe.NID = pProjectNID.NID
-                            xe.ErrorSubSystem = sg
+                            xe.ErrorSubSystem = query
                             xe.CreatedDate = GeneralObject.Today
                             Db.ESIErrorLogs.InsertOnSubmit(xe)
                             Db.SubmitChanges()
@@ -286,7 +286,7 @@ Public Class BI_TariffGroupProjectLayer
                         Try
                             Dim xe As New ESIErrorLog
                             xe.NID = pProjectNID.NID
-                            xe.ErrorSubSystem = sg
+                            xe.ErrorSubSystem = query
                             xe.CreatedDate = GeneralObject.Today
                             Db.ESIErrorLogs.InsertOnSubmit(xe)
                             Db.SubmitChanges()
@@ -316,8 +316,8 @@ Public Class BI_TariffGroupProjectLayer
             pMetraj = SqlNumber(pMetraj)
             pMW_MemberTask = SqlNumber(pMW_MemberTask)
             pMW_MemberCourse = SqlNumber(pMW_MemberCourse)
-            Dim sg As String = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' Order By  Description desc; select ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID  and BI_ProjectReqType is NULL and  MW_TariffGroupProjectType=2 and " & pMaxFloor & " between MinFloor and MaxFloor and " & pMetraj & " between MinMetraj and MaxMetraj and MW_MemberTask=" & pMW_MemberTask & " and MW_MemberCourse=" & pMW_MemberCourse
-            Dim x As Object = DataAccessLayer.GeneralRule.ExecuteScaller(sg)
+            Dim query As String = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' Order By  Description desc; select ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID  and BI_ProjectReqType is NULL and  MW_TariffGroupProjectType=2 and " & pMaxFloor & " between MinFloor and MaxFloor and " & pMetraj & " between MinMetraj and MaxMetraj and MW_MemberTask=" & pMW_MemberTask & " and MW_MemberCourse=" & pMW_MemberCourse
+            Dim x As Object = DataAccessLayer.GeneralRule.ExecuteScaller(query)
             If x Is Nothing Then
                 Return Nothing
             End If
@@ -340,39 +340,39 @@ Public Class BI_TariffGroupProjectLayer
             pMW_MemberTask = SqlNumber(pMW_MemberTask)
             ' This version runs the same fallback chain as GetBI_TariffGroupProjectID, without
             ' error logging or request types.
-            Dim xx = (From t In Db.MW_TariffGroupProjectTypes Where t.MW_MemberTask = pMW_MemberTask).FirstOrDefault
-            If xx Is Nothing Then
-                xx = New MW_TariffGroupProjectType
-                xx.ID = 0
+            Dim tariffGroupType = (From t In Db.MW_TariffGroupProjectTypes Where t.MW_MemberTask = pMW_MemberTask).FirstOrDefault
+            If tariffGroupType Is Nothing Then
+                tariffGroupType = New MW_TariffGroupProjectType
+                tariffGroupType.ID = 0
             End If
-            Dim sg As String = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & xx.ID.ToString & ")  Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & xx.ID.ToString & " and " & pMaxFloor & " between MinFloor and MaxFloor and " & pMetraj & " between MinMetraj and MaxMetraj and MW_MemberTask=" & pMW_MemberTask
+            Dim query As String = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & tariffGroupType.ID.ToString & ")  Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & tariffGroupType.ID.ToString & " and " & pMaxFloor & " between MinFloor and MaxFloor and " & pMetraj & " between MinMetraj and MaxMetraj and MW_MemberTask=" & pMW_MemberTask
             If Convert.ToInt32(pMW_MemberTask) < 3 Then
-                sg += " and MW_MemberCourse=" & pMW_MemberCourse
+                query += " and MW_MemberCourse=" & pMW_MemberCourse
             End If
-            Dim x As Object = DataAccessLayer.GeneralRule.ExecuteScaller(sg)
+            Dim x As Object = DataAccessLayer.GeneralRule.ExecuteScaller(query)
             If x Is Nothing Then
-                sg = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & xx.ID.ToString & ")   Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & xx.ID.ToString & " and " & pMaxFloor & " between MinFloor and MaxFloor and MaxMetraj>" & pMetraj & " and MW_MemberTask=" & pMW_MemberTask
+                query = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & tariffGroupType.ID.ToString & ")   Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & tariffGroupType.ID.ToString & " and " & pMaxFloor & " between MinFloor and MaxFloor and MaxMetraj>" & pMetraj & " and MW_MemberTask=" & pMW_MemberTask
                 If Convert.ToInt32(pMW_MemberTask) < 3 Then
-                    sg += " and MW_MemberCourse=" & pMW_MemberCourse
+                    query += " and MW_MemberCourse=" & pMW_MemberCourse
                 End If
-                sg += " Order by MaxMetraj asc"
-                x = DataAccessLayer.GeneralRule.ExecuteScaller(sg)
+                query += " Order by MaxMetraj asc"
+                x = DataAccessLayer.GeneralRule.ExecuteScaller(query)
                 If x Is Nothing Then
-                    sg = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & xx.ID.ToString & ")   Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & xx.ID.ToString & " and " & pMaxFloor & " between MinFloor and MaxFloor and MW_MemberTask=" & pMW_MemberTask
+                    query = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & tariffGroupType.ID.ToString & ")   Order By  Description desc;   select BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & tariffGroupType.ID.ToString & " and " & pMaxFloor & " between MinFloor and MaxFloor and MW_MemberTask=" & pMW_MemberTask
                     If Convert.ToInt32(pMW_MemberTask) < 3 Then
-                        sg += " and MW_MemberCourse=" & pMW_MemberCourse
+                        query += " and MW_MemberCourse=" & pMW_MemberCourse
                     End If
-                    x = DataAccessLayer.GeneralRule.ExecuteScaller(sg)
+                    x = DataAccessLayer.GeneralRule.ExecuteScaller(query)
                     If Not x Is Nothing Then
-                        Dim sj As Integer = Convert.ToInt32(x)
-                        Dim MinFloorNID As Integer? = Db.BI_TariffGroupProjects.Where(Function(t) t.ID = sj).Select(Function(t) t.MaxFloor).FirstOrDefault
-                        sg = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & xx.ID.ToString & ")   Order By  Description desc;   select top 1  BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & xx.ID.ToString & " and MW_MemberTask=" & pMW_MemberTask & " and MinFloor>" & MinFloorNID.ToString
+                        Dim foundGroupID As Integer = Convert.ToInt32(x)
+                        Dim MinFloorNID As Integer? = Db.BI_TariffGroupProjects.Where(Function(t) t.ID = foundGroupID).Select(Function(t) t.MaxFloor).FirstOrDefault
+                        query = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' and ISNULL(MW_TariffGroupProjectType,0) in (0," & tariffGroupType.ID.ToString & ")   Order By  Description desc;   select top 1  BI_TariffGroupProject.ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=" & tariffGroupType.ID.ToString & " and MW_MemberTask=" & pMW_MemberTask & " and MinFloor>" & MinFloorNID.ToString
                         If Convert.ToInt32(pMW_MemberTask) < 3 Then
-                            sg += " and MW_MemberCourse=" & pMW_MemberCourse
+                            query += " and MW_MemberCourse=" & pMW_MemberCourse
                         End If
 
-                        sg += " Order By MinFloor asc"
-                        x = DataAccessLayer.GeneralRule.ExecuteScaller(sg)
+                        query += " Order By MinFloor asc"
+                        x = DataAccessLayer.GeneralRule.ExecuteScaller(query)
                     End If
                 End If
             End If
@@ -396,8 +396,8 @@ Public Class BI_TariffGroupProjectLayer
             pActivateDate = SqlText(pActivateDate)
             pMaxFloor = SqlNumber(pMaxFloor)
             pMetraj = SqlNumber(pMetraj)
-            Dim sg As String = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' Order By  Description desc; select ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID  and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=3 and " & pMaxFloor & " between MinFloor and MaxFloor and " & pMetraj & " between MinMetraj and MaxMetraj and MW_MemberTask IS NULL"
-            Dim x As Object = DataAccessLayer.GeneralRule.ExecuteScaller(sg)
+            Dim query As String = "declare @ID int; select top 1 @ID=ID from BI_ActivityTariffDate  where Description<='" & pActivateDate & "' Order By  Description desc; select ID from  BI_TariffGroupProject  where BI_ActivityTariffDate=@ID  and BI_ProjectReqType is NULL and MW_TariffGroupProjectType=3 and " & pMaxFloor & " between MinFloor and MaxFloor and " & pMetraj & " between MinMetraj and MaxMetraj and MW_MemberTask IS NULL"
+            Dim x As Object = DataAccessLayer.GeneralRule.ExecuteScaller(query)
             If x Is Nothing Then
                 Return Nothing
             End If
