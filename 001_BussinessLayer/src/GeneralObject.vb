@@ -799,10 +799,6 @@ Public Class GeneralObject
                     ' ID is never copied.
                     If sinfo.Name.ToString.ToUpper = "ID" Then Continue For
                     If Not DestenitionObject.GetType().GetProperty(sinfo.Name) Is Nothing Then
-                        Dim DinFo As Object = (From dinfoItem In DestenitionObject.GetType().GetProperties()
-                                                                  Where dinfoItem.ToString.Contains("DataAccessLayer.")
-                                                                  Let objval = (From sinfval In dinfoItem.GetType().GetProperties() Where sinfval.Name = sinfo.Name)
-                                                                  Select objval).FirstOrDefault
                         Dim value As Object = sinfo.GetValue(SourceObject, Nothing)
                         If Not IsNothing(value) Then
 
