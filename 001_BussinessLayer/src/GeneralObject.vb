@@ -460,7 +460,7 @@ Public Class GeneralObject
 
             ' "Data" becomes "[Data$]", the OLE DB worksheet form. A name already starting with
             ' "[" is used as given.
-            If Not SheetName.ToString.StartsWith("[") Then
+            If Not SheetName.StartsWith("[") Then
                 SheetName = "[" & SheetName & "$]"
             End If
             Dim cmd As New OleDbDataAdapter("select * from " & SheetName & "", objcon)
@@ -599,7 +599,7 @@ Public Class GeneralObject
                     If propertyItem.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Then Continue For
                     ' BI_ and MW_ properties always become Integer columns, whatever their
                     ' declared type.
-                    If propertyItem.Name.ToString.StartsWith("BI_") Or propertyItem.Name.ToString.StartsWith("MW_") Then
+                    If propertyItem.Name.StartsWith("BI_") Or propertyItem.Name.StartsWith("MW_") Then
                         DestenitionTable.Columns.Add(propertyItem.Name, GetType(Integer))
                     Else
                         ' Matching is on the full type name, which for Nullable(Of T) includes T.
@@ -797,7 +797,7 @@ Public Class GeneralObject
             For Each sinfo As PropertyInfo In SourceObject.GetType().GetProperties()
                 Try
                     ' ID is never copied.
-                    If sinfo.Name.ToString.ToUpper = "ID" Then Continue For
+                    If sinfo.Name.ToUpper = "ID" Then Continue For
                     If Not DestenitionObject.GetType().GetProperty(sinfo.Name) Is Nothing Then
                         Dim value As Object = sinfo.GetValue(SourceObject, Nothing)
                         If Not IsNothing(value) Then
@@ -1081,8 +1081,8 @@ Public Class GeneralObject
                     ' Skips EntitySet properties, DataAccessLayer-typed properties and ID. A value
                     ' whose text is "null" in any case becomes "". On a non-string property that
                     ' set fails and is ignored.
-                    If Pro.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or Pro.PropertyType.FullName.ToString.StartsWith("DataAccessLayer") Then Continue For
-                    If Pro.Name.ToString.ToUpper <> "ID" Then
+                    If Pro.PropertyType.FullName.Contains("System.Data.Linq.EntitySet") Or Pro.PropertyType.FullName.StartsWith("DataAccessLayer") Then Continue For
+                    If Pro.Name.ToUpper <> "ID" Then
 
                         Dim value As Object = PObject.GetType().GetProperty(Pro.Name).GetValue(PObject, Nothing)
                         If Not IsNothing(value) Then
