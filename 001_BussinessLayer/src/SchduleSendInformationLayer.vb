@@ -17,7 +17,7 @@ Public Class SchduleSendInformationLayer
             Dim Obj As SchduleSendInformation
             If Action = ObjectControl.Insert Then
                 ' New rows start with validation 1, and an edit sets the stored row to 2.
-                PropertyObject.MW_Validation = 1
+                PropertyObject.MW_Validation = MW_ValidationValue.Active
                 PropertyObject.AqCapacity = 0
                 ' Times are formatted before the clash query so its string comparison uses the
                 ' same format as stored rows.
@@ -31,7 +31,7 @@ Public Class SchduleSendInformationLayer
                 PropertyObject.EndTime = GeneralObject.FormatTime(PropertyObject.EndTime)
                 ' A clash is a stored, not superseded row on the same FromDate whose range overlaps
                 ' the new range.
-                Obj = (From x In Db.SchduleSendInformations Where x.FromDate = PropertyObject.FromDate And x.MW_Validation <> 2 And x.BeginTime < PropertyObject.EndTime And x.EndTime > PropertyObject.BeginTime).FirstOrDefault
+                Obj = (From x In Db.SchduleSendInformations Where x.FromDate = PropertyObject.FromDate And x.MW_Validation <> MW_ValidationValue.NoneActive And x.BeginTime < PropertyObject.EndTime And x.EndTime > PropertyObject.BeginTime).FirstOrDefault
                 If Obj IsNot Nothing Then
                     Throw New Exception("بدلیل وجود تداخل با بازه زمانی تعریف شده قبلی ذیل امکان ثبت وجود ندارد " & Obj.FromDate & " " & Obj.BeginTime & "-" & Obj.EndTime)
                 End If
@@ -63,7 +63,7 @@ Public Class SchduleSendInformationLayer
                 ' Only this stored row is updated and submitted, and the edited values in
                 ' PropertyObject are not written here.
                 Dim lObj = (From x In Db.SchduleSendInformations Where x.ID = Me.PropertyObject.ID).FirstOrDefault
-                lObj.MW_Validation = 2
+                lObj.MW_Validation = MW_ValidationValue.NoneActive
                 lObj.ModifiedDate = GeneralObject.Today
                 lObj.Modifier = UserTableID
                 Db.SubmitChanges()
