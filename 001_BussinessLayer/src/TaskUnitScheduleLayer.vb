@@ -10,7 +10,7 @@ Public Class TaskUnitScheduleLayer
             Dim Com As New Common
             If Action = ObjectControl.Insert Then
                 ' New slots start with MW_Validation 1 and AqCapacity 0.
-                PropertyObject.MW_Validation = 1
+                PropertyObject.MW_Validation = MW_ValidationValue.Active
                 PropertyObject.AqCapacity = 0
                 If String.IsNullOrEmpty(PropertyObject.StartTime) Then
                     Throw New Exception("ساعت شروع الزامی می باشد")
@@ -25,7 +25,7 @@ Public Class TaskUnitScheduleLayer
 
                 ' Any existing, not deleted slot of the same unit and date that overlaps the new
                 ' start–end range blocks the add. The strings are compared after formatting.
-                Dim _TestTaskUnitSchedule = (From x In Db.TaskUnitSchedules Where x.BI_TaskUnit = PropertyObject.BI_TaskUnit And x.ScheduleDate = PropertyObject.ScheduleDate And x.MW_Validation <> 2 And x.StartTime < PropertyObject.EndTime And x.EndTime > PropertyObject.StartTime).FirstOrDefault
+                Dim _TestTaskUnitSchedule = (From x In Db.TaskUnitSchedules Where x.BI_TaskUnit = PropertyObject.BI_TaskUnit And x.ScheduleDate = PropertyObject.ScheduleDate And x.MW_Validation <> MW_ValidationValue.NoneActive And x.StartTime < PropertyObject.EndTime And x.EndTime > PropertyObject.StartTime).FirstOrDefault
 
                 If Not _TestTaskUnitSchedule Is Nothing Then
                     Throw New Exception("بدلیل وجود تداخل با بازه زمانی تعریف شده قبلی ذیل امکان ثبت وجود ندارد " & _TestTaskUnitSchedule.ScheduleDate & " " & _TestTaskUnitSchedule.StartTime & "-" & _TestTaskUnitSchedule.EndTime)
@@ -49,7 +49,7 @@ Public Class TaskUnitScheduleLayer
                 Db = New DataAccessLayer.DataModelDataContext
                 Dim _TaskUnitSchedule = (From x In Db.TaskUnitSchedules Where x.ID = PropertyObject.ID).FirstOrDefault
                 ' If no row has this ID, _TaskUnitSchedule is Nothing and this line throws.
-                _TaskUnitSchedule.MW_Validation = 2
+                _TaskUnitSchedule.MW_Validation = MW_ValidationValue.NoneActive
                 _TaskUnitSchedule.ModifiedDate = GeneralObject.Today
                 _TaskUnitSchedule.Modifier = Me.UserTableID
                 Db.SubmitChanges()
