@@ -62,9 +62,9 @@ Public Class TaskUnitMemberLayer : Inherits ObjectLayer(Of DataAccessLayer.TaskU
                         ' Only active bookings (MW_Validation=1) at this same unit count.
                         ' Cancelled ones are ignored. Without a member, the person is matched by
                         ' national code.
-                        _Check = Db.TaskUnitMembers.Where(Function(x) x.MW_Validation = 1 And _ListOfDate.Contains(x.TaskUnitSchedule1.ScheduleDate) And x.TaskUnitSchedule1.BI_TaskUnit = _TaskUnit And x.NationalCode = PropertyObject.NationalCode).Count()
+                        _Check = Db.TaskUnitMembers.Where(Function(x) x.MW_Validation = MW_ValidationValue.Active And _ListOfDate.Contains(x.TaskUnitSchedule1.ScheduleDate) And x.TaskUnitSchedule1.BI_TaskUnit = _TaskUnit And x.NationalCode = PropertyObject.NationalCode).Count()
                     Else
-                        _Check = Db.TaskUnitMembers.Where(Function(x) x.MW_Validation = 1 And x.TaskUnitSchedule = PropertyObject.TaskUnitSchedule And x.NationalCode = PropertyObject.NationalCode).Count()
+                        _Check = Db.TaskUnitMembers.Where(Function(x) x.MW_Validation = MW_ValidationValue.Active And x.TaskUnitSchedule = PropertyObject.TaskUnitSchedule And x.NationalCode = PropertyObject.NationalCode).Count()
                     End If
                     If _Check > 0 Then
                         Throw New Exception("خطا  برای " & _StartNo & " روز متوالی  تنها یک نوبت می توانید بگیرید")
@@ -72,13 +72,13 @@ Public Class TaskUnitMemberLayer : Inherits ObjectLayer(Of DataAccessLayer.TaskU
                         If _Check = 0 Then
                             ' This limit is across all units: one active booking taken today per
                             ' national code, whatever date was booked.
-                            _Check = Db.TaskUnitMembers.Where(Function(x) x.MW_Validation = 1 And x.TakenDate = Today() And x.NationalCode = PropertyObject.NationalCode).Count()
+                            _Check = Db.TaskUnitMembers.Where(Function(x) x.MW_Validation = MW_ValidationValue.Active And x.TakenDate = Today() And x.NationalCode = PropertyObject.NationalCode).Count()
                             If _Check > 0 Then
                                 Throw New Exception("خطا  برای " & _StartNo & " در روز جاری  تنها یک نوبت می توانید بگیرید")
                             End If
                         End If
                     End If
-                    _CheckAddTaskUnit = Db.TaskUnitMembers.Where(Function(x) x.MW_Validation = 1 And x.TaskUnitSchedule1.ScheduleDate = MWScheduleDate And x.BI_TaskUnit = PropertyObject.BI_TaskUnit And x.NationalCode = PropertyObject.NationalCode).Count()
+                    _CheckAddTaskUnit = Db.TaskUnitMembers.Where(Function(x) x.MW_Validation = MW_ValidationValue.Active And x.TaskUnitSchedule1.ScheduleDate = MWScheduleDate And x.BI_TaskUnit = PropertyObject.BI_TaskUnit And x.NationalCode = PropertyObject.NationalCode).Count()
                 Else
                     Dim _Check As Integer = 0
                     If _StartNo > 0 Then
@@ -95,9 +95,9 @@ Public Class TaskUnitMemberLayer : Inherits ObjectLayer(Of DataAccessLayer.TaskU
                         For j = _StartNo - 1 To 1 Step -1
                             _ListOfDate.Add(oCommon.AddDurationDate(_ScheduleDate, -1 * (_Day + j) * 24, Common.Duration.Hour, Common.DateType.Persian))
                         Next
-                        _Check = Db.TaskUnitMembers.Where(Function(x) x.MW_Validation = 1 And _ListOfDate.Contains(x.TaskUnitSchedule1.ScheduleDate) And x.TaskUnitSchedule1.BI_TaskUnit = _TaskUnit And x.MemberCore = PropertyObject.MemberCore).Count()
+                        _Check = Db.TaskUnitMembers.Where(Function(x) x.MW_Validation = MW_ValidationValue.Active And _ListOfDate.Contains(x.TaskUnitSchedule1.ScheduleDate) And x.TaskUnitSchedule1.BI_TaskUnit = _TaskUnit And x.MemberCore = PropertyObject.MemberCore).Count()
                     Else
-                        _Check = Db.TaskUnitMembers.Where(Function(x) x.MW_Validation = 1 And x.TaskUnitSchedule = PropertyObject.TaskUnitSchedule And x.MemberCore = PropertyObject.MemberCore).Count()
+                        _Check = Db.TaskUnitMembers.Where(Function(x) x.MW_Validation = MW_ValidationValue.Active And x.TaskUnitSchedule = PropertyObject.TaskUnitSchedule And x.MemberCore = PropertyObject.MemberCore).Count()
                     End If
                     If _Check > 0 Then
                         Throw New Exception("خطا  برای " & _StartNo & " روز متوالی  تنها یک نوبت می توانید بگیرید")
@@ -106,13 +106,13 @@ Public Class TaskUnitMemberLayer : Inherits ObjectLayer(Of DataAccessLayer.TaskU
                             Dim _CheckInSameDay As Integer
                             ' Even for members the same-day rule is matched by national code, not
                             ' MemberCore.
-                            _CheckInSameDay = Db.TaskUnitMembers.Where(Function(x) x.MW_Validation = 1 And x.TakenDate = Today() And x.NationalCode = PropertyObject.NationalCode).Count()
+                            _CheckInSameDay = Db.TaskUnitMembers.Where(Function(x) x.MW_Validation = MW_ValidationValue.Active And x.TakenDate = Today() And x.NationalCode = PropertyObject.NationalCode).Count()
                             If _CheckInSameDay > 0 Then
                                 Throw New Exception("خطا  برای " & _StartNo & " در روز جاری  تنها یک نوبت می توانید بگیرید")
                             End If
                         End If
                     End If
-                    _CheckAddTaskUnit = Db.TaskUnitMembers.Where(Function(x) x.MW_Validation = 1 And x.TaskUnitSchedule1.ScheduleDate = MWScheduleDate And x.BI_TaskUnit = PropertyObject.BI_TaskUnit And x.MemberCore = PropertyObject.MemberCore).Count()
+                    _CheckAddTaskUnit = Db.TaskUnitMembers.Where(Function(x) x.MW_Validation = MW_ValidationValue.Active And x.TaskUnitSchedule1.ScheduleDate = MWScheduleDate And x.BI_TaskUnit = PropertyObject.BI_TaskUnit And x.MemberCore = PropertyObject.MemberCore).Count()
                 End If
                 Dim _MaxTakenCount As Integer?
                 _MaxTakenCount = Db.BI_TaskUnits.Where(Function(x) x.ID = PropertyObject.BI_TaskUnit).Select(Function(x) x.MaxTakenCount).FirstOrDefault
@@ -127,7 +127,7 @@ Public Class TaskUnitMemberLayer : Inherits ObjectLayer(Of DataAccessLayer.TaskU
                 If Db.TaskUnitMembers.Where(Function(x) x.ID = PropertyObject.ID).Select(Function(x) x.ScheduleNo).FirstOrDefault > 0 Then
                     Throw New Exception("خطا این نوبت شماره گرفته شده و امکان لغو نمی باشد")
                 End If
-                If Db.TaskUnitMembers.Where(Function(x) x.ID = PropertyObject.ID).Select(Function(x) x.MW_Validation).FirstOrDefault = 2 Then
+                If Db.TaskUnitMembers.Where(Function(x) x.ID = PropertyObject.ID).Select(Function(x) x.MW_Validation).FirstOrDefault = MW_ValidationValue.NoneActive Then
                     Exit Sub
                 End If
                 ExecuteScaller("Update TaskUnitMember set MW_Validation=2,EndTakenDate='" & Today() & " " & GetSimpleTimeNow() & "'  where ID=" & PropertyObject.ID)
@@ -178,21 +178,21 @@ Public Class TaskUnitMemberLayer : Inherits ObjectLayer(Of DataAccessLayer.TaskU
             MWScheduleDate = Today() & " " & GetSimpleTimeNow()
 
             Dim _Start As Integer
-            For Each item In Db.BI_TaskUnits.Where(Function(x) x.MW_Validation = 1 And x.ID = pBI_TaskUnit).ToList
+            For Each item In Db.BI_TaskUnits.Where(Function(x) x.MW_Validation = MW_ValidationValue.Active And x.ID = pBI_TaskUnit).ToList
                 _Start = item.StartNo
                 ' Numbering runs once per unit and date. Any already-numbered active booking
                 ' blocks a second run.
-                If Db.TaskUnitMembers.Where(Function(x) x.BI_TaskUnit = item.ID And x.MW_Validation = 1 And x.ScheduleNo.HasValue And x.TaskUnitSchedule1.ScheduleDate = pDate).Count() > 0 Then
+                If Db.TaskUnitMembers.Where(Function(x) x.BI_TaskUnit = item.ID And x.MW_Validation = MW_ValidationValue.Active And x.ScheduleNo.HasValue And x.TaskUnitSchedule1.ScheduleDate = pDate).Count() > 0 Then
                     Throw New Exception("خطا: برای این لیست قبلا شماره گذاری صورت پذیرفته است")
                 End If
                 ' Refused while any unnumbered active booking's slot has not yet ended.
-                If Db.TaskUnitMembers.Where(Function(x) x.BI_TaskUnit = item.ID And x.TaskUnitSchedule1.EndDateTime > MWScheduleDate And x.MW_Validation = 1 And x.ScheduleNo.HasValue = False And x.TaskUnitSchedule1.ScheduleDate = pDate).OrderBy(Function(c) c.TaskUnitSchedule1.StartTime & " " & c.TaskUnitSchedule1.EndTime).ThenBy(Function(x) x.MemberCore).Count() > 0 Then
+                If Db.TaskUnitMembers.Where(Function(x) x.BI_TaskUnit = item.ID And x.TaskUnitSchedule1.EndDateTime > MWScheduleDate And x.MW_Validation = MW_ValidationValue.Active And x.ScheduleNo.HasValue = False And x.TaskUnitSchedule1.ScheduleDate = pDate).OrderBy(Function(c) c.TaskUnitSchedule1.StartTime & " " & c.TaskUnitSchedule1.EndTime).ThenBy(Function(x) x.MemberCore).Count() > 0 Then
                     Throw New Exception("خطا: مهلت نوبت دهی به پایان نرسیده است")
                 End If
 
                 ' Numbers follow slot start/end, then MemberCore, then when the booking was taken.
                 ' A slot ending exactly at the current time is neither blocking nor numbered.
-                For Each item2 As TaskUnitMember In Db.TaskUnitMembers.Where(Function(x) x.BI_TaskUnit = item.ID And x.TaskUnitSchedule1.EndDateTime < MWScheduleDate And x.MW_Validation = 1 And x.ScheduleNo.HasValue = False And x.TaskUnitSchedule1.ScheduleDate = pDate).OrderBy(Function(c) c.TaskUnitSchedule1.StartTime & " " & c.TaskUnitSchedule1.EndTime).ThenBy(Function(x) x.MemberCore).ThenBy(Function(x) x.TakenDate).ThenBy(Function(x) x.TakenTime).ToList
+                For Each item2 As TaskUnitMember In Db.TaskUnitMembers.Where(Function(x) x.BI_TaskUnit = item.ID And x.TaskUnitSchedule1.EndDateTime < MWScheduleDate And x.MW_Validation = MW_ValidationValue.Active And x.ScheduleNo.HasValue = False And x.TaskUnitSchedule1.ScheduleDate = pDate).OrderBy(Function(c) c.TaskUnitSchedule1.StartTime & " " & c.TaskUnitSchedule1.EndTime).ThenBy(Function(x) x.MemberCore).ThenBy(Function(x) x.TakenDate).ThenBy(Function(x) x.TakenTime).ToList
                     item2.ScheduleNo = _Start
                     ' Members take their mobile from MemberCoreInfos, others use MobileNo. A
                     ' booking without a mobile is still numbered but gets no notice.
