@@ -25,12 +25,12 @@ Public Class MemberCoreActivityAgentLayer : Inherits ObjectLayer(Of MemberCoreAc
                 ' every conflict check below pass without throwing.
                 Dim ProjectNIDConfirmed = From x In Db.ExceptionProjectNIDs
                                           Where x.MW_ExceptionType = Convert.ToInt16(7) And
-                                          x.MW_Validation = 1 And
+                                          x.MW_Validation = MW_ValidationValue.Active And
                                           x.ProjectNID = Convert.ToDecimal(PropertyObject.ProjectNID)
                 If ProjectNIDConfirmed.Count > 0 Then HasConfirmed = True
                 ' A record reaching the Add path is always saved as active, whatever value the
                 ' caller set.
-                PropertyObject.MW_Validation = 1
+                PropertyObject.MW_Validation = MW_ValidationValue.Active
                 Dim tmpMemberTask = From x In Db.MemberCoreActivities
                                     Where x.ProjectNID = PropertyObject.ProjectNID And
                                     x.MW_MemberTask = 3 'مهندس ناظر
@@ -64,7 +64,7 @@ Public Class MemberCoreActivityAgentLayer : Inherits ObjectLayer(Of MemberCoreAc
                     Dim tmpMemberCoreType = (From x In Db.MemberCoreInfos
                                              Where x.NationalCode = tmpmcNationalCode And
                                              (x.MemberCore1.MW_MemberCoreType = 2) And
-                                             (x.MemberCore1.MW_Validation = 1)
+                                             (x.MemberCore1.MW_Validation = MW_ValidationValue.Active)
                                              Select x.MemberCore).FirstOrDefault
                     If tmpMemberCoreType > 0 Then
                     End If
@@ -75,13 +75,13 @@ Public Class MemberCoreActivityAgentLayer : Inherits ObjectLayer(Of MemberCoreAc
                 ' with the NID of the other project.
                 Dim tmpPropertyObjectProjectNID = From x In Db.MemberCoreActivityAgents
                                                   Where x.ID <> PropertyObject.ID And
-                                                  x.MW_Validation = 1 And
+                                                  x.MW_Validation = MW_ValidationValue.Active And
                                                   x.ProjectNID <> PropertyObject.ProjectNID And
                                                   x.MemberCore = PropertyObject.MemberCore
                 If tmpPropertyObjectProjectNID.Count > 0 Then
                     If Not HasConfirmed Then
                         Dim tmpValue = (From x In Db.MemberCoreActivityAgents
-                                        Where x.MW_Validation = 1 And
+                                        Where x.MW_Validation = MW_ValidationValue.Active And
                                         x.ProjectNID <> PropertyObject.ProjectNID And
                                         x.MemberCore = PropertyObject.MemberCore
                                         Select x.ProjectNID1.NID).FirstOrDefault
@@ -95,7 +95,7 @@ Public Class MemberCoreActivityAgentLayer : Inherits ObjectLayer(Of MemberCoreAc
                 ' duplicate of itself.
                 Dim tmpPropertyObject = From x In Db.MemberCoreActivityAgents
                                         Where x.ID <> PropertyObject.ID And
-                                        x.MW_Validation = 1 And
+                                        x.MW_Validation = MW_ValidationValue.Active And
                                         x.ProjectNID = PropertyObject.ProjectNID And
                                         x.MemberCore = PropertyObject.MemberCore
                 If tmpPropertyObject.Count > 0 Then
@@ -111,13 +111,13 @@ Public Class MemberCoreActivityAgentLayer : Inherits ObjectLayer(Of MemberCoreAc
                     If tmpmcNationalCode.Length = 10 Then
                         Dim tmpPropertyObjectNot = From x In Db.MemberCoreActivityAgents
                                                    Where x.ID <> PropertyObject.ID And
-                                                   x.MW_Validation = 1 And
+                                                   x.MW_Validation = MW_ValidationValue.Active And
                                                    x.ProjectNID <> PropertyObject.ProjectNID And
                                                    x.MemberCore1.MemberCoreInfos.FirstOrDefault.NationalCode = tmpmcNationalCode
                         If tmpPropertyObjectNot.Count > 0 Then
                             If Not HasConfirmed Then
                                 Dim tmpValue = (From x In Db.MemberCoreActivityAgents
-                                                Where x.MW_Validation = 1 And
+                                                Where x.MW_Validation = MW_ValidationValue.Active And
                                                 x.ProjectNID <> PropertyObject.ProjectNID And
                                                 x.MemberCore1.MemberCoreInfos.FirstOrDefault.NationalCode = tmpmcNationalCode
                                                 Select x.ProjectNID1.NID).FirstOrDefault
@@ -142,13 +142,13 @@ Public Class MemberCoreActivityAgentLayer : Inherits ObjectLayer(Of MemberCoreAc
                 ' The project's current active representative is voided before the new one is
                 ' recorded. Only the first match is voided per save.
                 Dim tmpPropertyObjectAvailable = From x In Db.MemberCoreActivityAgents
-                                                 Where x.MW_Validation = 1 And
+                                                 Where x.MW_Validation = MW_ValidationValue.Active And
                                                  x.ProjectNID = PropertyObject.ProjectNID
                 If tmpPropertyObjectAvailable.Count > 0 Then
                     Dim tmpValueAvailable = (From x In Db.MemberCoreActivityAgents
-                                             Where x.MW_Validation = 1 And
+                                             Where x.MW_Validation = MW_ValidationValue.Active And
                                              x.ProjectNID = PropertyObject.ProjectNID).FirstOrDefault
-                    tmpValueAvailable.MW_Validation = 2
+                    tmpValueAvailable.MW_Validation = MW_ValidationValue.NoneActive
                     tmpValueAvailable.Modifier = UserTableID
                     tmpValueAvailable.ModifiedDate = GeneralObject.Today()
 
@@ -167,7 +167,7 @@ Public Class MemberCoreActivityAgentLayer : Inherits ObjectLayer(Of MemberCoreAc
                         ' LogDateTime is stored as text, a date string and a time string joined by
                         ' a space.
                         tmpESILog.LogDateTime = GeneralObject.Today() & " " & GetSimpleTimeNow()
-                        tmpESILog.MW_ESILogType = 1
+                        tmpESILog.MW_ESILogType = DataAccessLayer.MW_ESILogTypeValue.Delete
                         tmpESILog.FromInfo = (From x In Db.MemberCores
                                               Where x.ID = tmpValueAvailable.MemberCore
                                               Select x.Description).FirstOrDefault
@@ -223,7 +223,7 @@ Public Class MemberCoreActivityAgentLayer : Inherits ObjectLayer(Of MemberCoreAc
 
             ' Rejecting an already-void record keeps a second delete from clearing the project
             ' again or writing a duplicate log.
-            If Me.PropertyObject.MW_Validation = 2 Then
+            If Me.PropertyObject.MW_Validation = MW_ValidationValue.NoneActive Then
                 Throw New Exception("این مورد قبلا فاقداعتبار و یا حذف شده است")
             End If
 
@@ -240,7 +240,7 @@ Public Class MemberCoreActivityAgentLayer : Inherits ObjectLayer(Of MemberCoreAc
                 End If
             End If
             ' Soft delete: the row is kept and only marked void with status 2.
-            Me.PropertyObject.MW_Validation = 2
+            Me.PropertyObject.MW_Validation = MW_ValidationValue.NoneActive
             Me.PropertyObject.DeleteLetterNo = tmpDeleteLetterNo
             Me.PropertyObject.DeleteLetterComment = tmpDeleteLetterComment
             MyBase.Save(ObjectControl.Update)
