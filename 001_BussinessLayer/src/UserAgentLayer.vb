@@ -46,17 +46,17 @@ Public Class UserAgentLayer
     End Function
 
     Public Function GetActiveUser()
-        Return (From i In Db.UserAgents Where i.MW_Validation = Convert.ToInt32(1) Or i.MW_Validation Is Nothing Select i).ToList
+        Return (From i In Db.UserAgents Where i.MW_Validation = MW_ValidationValue.Active Or i.MW_Validation Is Nothing Select i).ToList
     End Function
    
     Public Overloads Function Validate(PUserName As String, PPassWord As String) As UserAgent
         Try
-            PropertyObject = (From z In Db.ResourceAccessAgents Where (z.UserAgent1.MW_Validation = Convert.ToInt32(1) Or z.UserAgent1.MW_Validation Is Nothing) And z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(4) And z.UserAgent1.UserName = PUserName And z.UserAgent1.PassWord = PPassWord And (z.ResourceAgent1.Comment = "CallCenter") Select z.UserAgent1).FirstOrDefault
+            PropertyObject = (From z In Db.ResourceAccessAgents Where (z.UserAgent1.MW_Validation = MW_ValidationValue.Active Or z.UserAgent1.MW_Validation Is Nothing) And z.MW_SecurAccess = MW_SecurAccessValue.Allow And z.ResourceAgent1.MW_ResourceType = MW_ResourceTypeValue.CallCenter And z.UserAgent1.UserName = PUserName And z.UserAgent1.PassWord = PPassWord And (z.ResourceAgent1.Comment = "CallCenter") Select z.UserAgent1).FirstOrDefault
             If PropertyObject Is Nothing Then
-                PropertyObject = (From x In Db.UserAgents Where (x.MW_Validation = Convert.ToInt32(1) Or x.MW_Validation Is Nothing) And x.UserName = PUserName And x.PassWord = PPassWord).FirstOrDefault
+                PropertyObject = (From x In Db.UserAgents Where (x.MW_Validation = MW_ValidationValue.Active Or x.MW_Validation Is Nothing) And x.UserName = PUserName And x.PassWord = PPassWord).FirstOrDefault
                 If PropertyObject Is Nothing Then Return Nothing
                 Dim PRole As Integer? = (From x In Db.PersonelAgents Where x.ID = PropertyObject.PersonelAgent Select x.MW_PersonelAgentRole).FirstOrDefault
-                Dim accessID As Decimal = (From z In Db.ResourceAccessAgents Where z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(3) And z.RoleAgent = PRole Select z.ID).FirstOrDefault
+                Dim accessID As Decimal = (From z In Db.ResourceAccessAgents Where z.MW_SecurAccess = MW_SecurAccessValue.Allow And z.ResourceAgent1.MW_ResourceType = MW_ResourceTypeValue.AdminApp And z.RoleAgent = PRole Select z.ID).FirstOrDefault
                 If accessID > 0 Then
                     Return PropertyObject
                 End If
@@ -70,7 +70,7 @@ Public Class UserAgentLayer
 
     Public Function ValidateAdmin(PUserName As String, PPassWord As String) As UserAgent
         Try
-            Me.PropertyObject = (From z In Db.ResourceAccessAgents Where (z.UserAgent1.MW_Validation = Convert.ToInt32(1) Or z.UserAgent1.MW_Validation Is Nothing) And z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(3) And z.UserAgent1.UserName = PUserName And z.UserAgent1.PassWord = PPassWord And (z.ResourceAgent1.Comment = "Administrator") Select z.UserAgent1).FirstOrDefault
+            Me.PropertyObject = (From z In Db.ResourceAccessAgents Where (z.UserAgent1.MW_Validation = MW_ValidationValue.Active Or z.UserAgent1.MW_Validation Is Nothing) And z.MW_SecurAccess = MW_SecurAccessValue.Allow And z.ResourceAgent1.MW_ResourceType = MW_ResourceTypeValue.AdminApp And z.UserAgent1.UserName = PUserName And z.UserAgent1.PassWord = PPassWord And (z.ResourceAgent1.Comment = "Administrator") Select z.UserAgent1).FirstOrDefault
             Return Me.PropertyObject
         Catch ex As Exception
             Throw ex
@@ -79,11 +79,11 @@ Public Class UserAgentLayer
 
     Public Function ValidateWebApplication(PUserName As String, PPassWord As String)
         Try
-            Dim u = (From z In Db.ResourceAccessAgents Where (z.UserAgent1.MW_Validation = Convert.ToInt32(1) Or z.UserAgent1.MW_Validation Is Nothing) And z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(1) And (z.UserAgent1.PersonelAgent1.MW_Validation = 1) And z.UserAgent1.UserName = PUserName And z.UserAgent1.PassWord = PPassWord).Select(Function(z) New With {.ID = z.UserAgent1.ID, .FirstName = z.UserAgent1.FirstName, .LastName = z.UserAgent1.LastName, .FullName = z.UserAgent1.FullName, .RoleAgent = z.UserAgent1.RoleAgent, .PersonelAgent = z.UserAgent1.PersonelAgent}).FirstOrDefault
+            Dim u = (From z In Db.ResourceAccessAgents Where (z.UserAgent1.MW_Validation = MW_ValidationValue.Active Or z.UserAgent1.MW_Validation Is Nothing) And z.MW_SecurAccess = MW_SecurAccessValue.Allow And z.ResourceAgent1.MW_ResourceType = MW_ResourceTypeValue.WebControl And (z.UserAgent1.PersonelAgent1.MW_Validation = MW_ValidationValue.Active) And z.UserAgent1.UserName = PUserName And z.UserAgent1.PassWord = PPassWord).Select(Function(z) New With {.ID = z.UserAgent1.ID, .FirstName = z.UserAgent1.FirstName, .LastName = z.UserAgent1.LastName, .FullName = z.UserAgent1.FullName, .RoleAgent = z.UserAgent1.RoleAgent, .PersonelAgent = z.UserAgent1.PersonelAgent}).FirstOrDefault
             If u Is Nothing Then
-                Dim matchedUser As UserAgent = (From x In Db.UserAgents Where (x.MW_Validation = Convert.ToInt32(1) Or x.MW_Validation Is Nothing) And x.UserName = PUserName And x.PassWord = PPassWord).FirstOrDefault
+                Dim matchedUser As UserAgent = (From x In Db.UserAgents Where (x.MW_Validation = MW_ValidationValue.Active Or x.MW_Validation Is Nothing) And x.UserName = PUserName And x.PassWord = PPassWord).FirstOrDefault
                 If matchedUser Is Nothing Then Return Nothing
-                Return (From z In Db.ResourceAccessAgents Where z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(1) And z.RoleAgent = matchedUser.PersonelAgent1.MW_PersonelAgentRole).Select(Function(z) New With {.ID = matchedUser.ID, .FirstName = matchedUser.FirstName, .LastName = matchedUser.LastName, .FullName = matchedUser.FullName, .RoleAgent = matchedUser.PersonelAgent1.MW_PersonelAgentRole, .PersonelAgent = matchedUser.PersonelAgent}).FirstOrDefault
+                Return (From z In Db.ResourceAccessAgents Where z.MW_SecurAccess = MW_SecurAccessValue.Allow And z.ResourceAgent1.MW_ResourceType = MW_ResourceTypeValue.WebControl And z.RoleAgent = matchedUser.PersonelAgent1.MW_PersonelAgentRole).Select(Function(z) New With {.ID = matchedUser.ID, .FirstName = matchedUser.FirstName, .LastName = matchedUser.LastName, .FullName = matchedUser.FullName, .RoleAgent = matchedUser.PersonelAgent1.MW_PersonelAgentRole, .PersonelAgent = matchedUser.PersonelAgent}).FirstOrDefault
             End If
             Return u
         Catch ex As Exception
@@ -92,7 +92,7 @@ Public Class UserAgentLayer
     End Function
     Public Function ValidateAdminWeb(PUserName As String, PPassWord As String)
         Try
-            Dim u = (From z In Db.ResourceAccessAgents Where (z.UserAgent1.MW_Validation = Convert.ToInt32(1) Or z.UserAgent1.MW_Validation Is Nothing) And (z.UserAgent1.PersonelAgent1.MW_Validation = 1) And z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(5) And z.UserAgent1.UserName = PUserName And z.UserAgent1.PassWord = PPassWord).Select(Function(z) New With {.ID = z.UserAgent1.ID, .FirstName = z.UserAgent1.FirstName, .LastName = z.UserAgent1.LastName, .FullName = z.UserAgent1.FullName, .RoleAgent = z.UserAgent1.RoleAgent, .PersonelAgent = z.UserAgent1.PersonelAgent}).FirstOrDefault
+            Dim u = (From z In Db.ResourceAccessAgents Where (z.UserAgent1.MW_Validation = MW_ValidationValue.Active Or z.UserAgent1.MW_Validation Is Nothing) And (z.UserAgent1.PersonelAgent1.MW_Validation = MW_ValidationValue.Active) And z.MW_SecurAccess = MW_SecurAccessValue.Allow And z.ResourceAgent1.MW_ResourceType = MW_ResourceTypeValue.AdminWebSite And z.UserAgent1.UserName = PUserName And z.UserAgent1.PassWord = PPassWord).Select(Function(z) New With {.ID = z.UserAgent1.ID, .FirstName = z.UserAgent1.FirstName, .LastName = z.UserAgent1.LastName, .FullName = z.UserAgent1.FullName, .RoleAgent = z.UserAgent1.RoleAgent, .PersonelAgent = z.UserAgent1.PersonelAgent}).FirstOrDefault
             Return u
         Catch ex As Exception
             Throw ex
@@ -107,12 +107,12 @@ Public Class UserAgentLayer
     End Function
     Function ValidateTransaction(PUserName As String, PPassWord As String)
         Try
-            Dim u = (From z In Db.ResourceAccessAgents Where (z.UserAgent1.MW_Validation = Convert.ToInt32(1) Or z.UserAgent1.MW_Validation Is Nothing) And z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(3) And z.UserAgent1.UserName = PUserName And z.UserAgent1.PassWord = PPassWord And (z.ResourceAgent1.Comment = "CallCenter")).Select(Function(z) z.UserAgent1).FirstOrDefault
+            Dim u = (From z In Db.ResourceAccessAgents Where (z.UserAgent1.MW_Validation = MW_ValidationValue.Active Or z.UserAgent1.MW_Validation Is Nothing) And z.MW_SecurAccess = MW_SecurAccessValue.Allow And z.ResourceAgent1.MW_ResourceType = MW_ResourceTypeValue.AdminApp And z.UserAgent1.UserName = PUserName And z.UserAgent1.PassWord = PPassWord And (z.ResourceAgent1.Comment = "CallCenter")).Select(Function(z) z.UserAgent1).FirstOrDefault
             If u Is Nothing Then
-                Dim u2 = (From x In Db.UserAgents Where (x.MW_Validation = Convert.ToInt32(1) Or x.MW_Validation Is Nothing) And x.UserName = PUserName And x.PassWord = PPassWord).FirstOrDefault
+                Dim u2 = (From x In Db.UserAgents Where (x.MW_Validation = MW_ValidationValue.Active Or x.MW_Validation Is Nothing) And x.UserName = PUserName And x.PassWord = PPassWord).FirstOrDefault
                 If u2 Is Nothing Then Return Nothing
                 Dim PRole As Integer? = (From x In Db.PersonelAgents Where x.ID = u2.PersonelAgent Select x.MW_PersonelAgentRole).FirstOrDefault
-                Dim accessID As Decimal = (From z In Db.ResourceAccessAgents Where z.MW_SecurAccess = Convert.ToInt32(2) And z.ResourceAgent1.MW_ResourceType = Convert.ToInt32(3) And z.RoleAgent = PRole Select z.ID).FirstOrDefault
+                Dim accessID As Decimal = (From z In Db.ResourceAccessAgents Where z.MW_SecurAccess = MW_SecurAccessValue.Allow And z.ResourceAgent1.MW_ResourceType = MW_ResourceTypeValue.AdminApp And z.RoleAgent = PRole Select z.ID).FirstOrDefault
                 If accessID > 0 Then Return u2
                 Return Nothing
             End If
@@ -145,7 +145,7 @@ Public Class UserAgentLayer
                 If (From x In Db.UserAgents Where x.ID <> PropertyObject.ID And x.UserName = PropertyObject.UserName).FirstOrDefault IsNot Nothing Then Throw New Exception("نام کاربری تکراری می باشد لطفا نام کاربری دیگری را انتخاب فرمایید")
             End If
             If Not PropertyObject.MW_Validation.HasValue Then
-                PropertyObject.MW_Validation = 1
+                PropertyObject.MW_Validation = MW_ValidationValue.Active
             End If
             If PropertyObject.FirstName Is Nothing And Not Action = ObjectControl.valid Then
                 Dim persfn = (From x In Db.PersonelAgents Where x.ID = PropertyObject.PersonelAgent Select x.FirstName).FirstOrDefault
@@ -155,7 +155,7 @@ Public Class UserAgentLayer
             End If
             If Action = ObjectControl.valid Then
                 GetOne(Me.PropertyObject.ID)
-                PropertyObject.MW_Validation = 2
+                PropertyObject.MW_Validation = MW_ValidationValue.NoneActive
                 Action = ObjectControl.Update
             End If
             MyBase.Save(Action)
