@@ -92,7 +92,7 @@ Public Class ESIClass
             Next
             Dim City As Integer? = o.ProjectNID1.BI_City
             If o.MW_MemberTask = 1 Then
-                Dim [cDate] As ESICourseDate = (From x In dataContext1.ESICourseDates Where x.MW_Validation = 1).FirstOrDefault()
+                Dim [cDate] As ESICourseDate = (From x In dataContext1.ESICourseDates Where x.MW_Validation = MW_ValidationValue.Active).FirstOrDefault()
                 Dim Result As String = Nothing
                 Dim PMainMetrajInfo = o.MemberCoreActivitySanad1.MainMetrajInfo
                 ' The exclusion list is passed as a Unicode literal with its quotes doubled, and

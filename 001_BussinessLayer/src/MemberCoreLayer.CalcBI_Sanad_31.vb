@@ -34,7 +34,7 @@ Partial Public Class MemberCoreLayer
                     Continue For
                 End If
                 If Not String.IsNullOrWhiteSpace(SanadComment) And SanadComment <> "0000" And SanadComment <> "0000/00/00" Then
-                    Dim ESICourse = (From x In Db.ESICourseDates Where x.MW_Validation = 1).FirstOrDefault
+                    Dim ESICourse = (From x In Db.ESICourseDates Where x.MW_Validation = MW_ValidationValue.Active).FirstOrDefault
                     Dim ExecuteDate As String
                     ' The later of the invalidity start and the course start is used.
                     If ESICourse IsNot Nothing AndAlso BegineDisease.BeginInValidDate < ESICourse.FromDate Then

@@ -28,7 +28,7 @@ Partial Public Class MemberCoreLayer
                 Dim dataIn = (From x In Db.MemberCoreCondemnations Where x.MemberCore = item.MemberCore And x.EndInValidDate <> "" And x.BeginInValidDate <> "" Order By x.ID Descending).FirstOrDefault
                 If dataIn Is Nothing Then Continue For
                 If String.IsNullOrWhiteSpace(tenPercent) = False And tenPercent <> "0000" And tenPercent <> "0000/00/00" Then
-                    newCourseDate = (From x In Db.ESICourseDates Where x.MW_Validation = 1).FirstOrDefault
+                    newCourseDate = (From x In Db.ESICourseDates Where x.MW_Validation = MW_ValidationValue.Active).FirstOrDefault
                     Dim FromDate As String
                     ' An invalidity that began before the validated course is counted from the
                     ' course start.
