@@ -7,22 +7,22 @@ Partial Public Class GasRequestCoreLayer
     Implements IDisposable
 
 
-    Private Shared Sub GetSanadID(ByVal objsanad As DataAccessLayer.MemberCoreActivitySanad, ByVal GID As List(Of Decimal), ByVal gids As List(Of Decimal), ByRef NOTgids As List(Of Decimal), ByVal IDGasreRequest As Decimal)
+    Private Shared Sub GetSanadID(ByVal objsanad As DataAccessLayer.MemberCoreActivitySanad, ByVal usedModuleIds As List(Of Decimal), ByVal moduleIds As List(Of Decimal), ByRef excludedModuleIds As List(Of Decimal), ByVal IDGasreRequest As Decimal)
         Try
             Dim db As New DataAccessLayer.DataModelDataContext()
             Dim Total As Decimal = 0
-            Dim nongids As New List(Of Decimal)
-            For Each it In NOTgids
-                nongids.Add(it)
+            Dim excludedSoFar As New List(Of Decimal)
+            For Each it In excludedModuleIds
+                excludedSoFar.Add(it)
             Next
-            Dim Model = From p In db.GasModules
-                        Where p.GasRequestCore = IDGasreRequest And p.ValueMoney <= objsanad.TotalSanadValue And p.DEMIS_ENDS_ID.HasValue = False And nongids.Contains(p.ID) = False And GID.Contains(p.ID) = False And p.CreatedDate <= objsanad.SanadDate
+            Dim candidates = From p In db.GasModules
+                        Where p.GasRequestCore = IDGasreRequest And p.ValueMoney <= objsanad.TotalSanadValue And p.DEMIS_ENDS_ID.HasValue = False And excludedSoFar.Contains(p.ID) = False And usedModuleIds.Contains(p.ID) = False And p.CreatedDate <= objsanad.SanadDate
                         Order By p.ValueMoney
             ' Ascending value order makes this a greedy smallest-first sum. For example, target
             ' 100 with values 30, 30, 50 reaches 60, then 110, and overshoots.
-            For Each it In Model.ToList
+            For Each it In candidates.ToList
                 Total += it.ValueMoney
-                gids.Add(it.ID)
+                moduleIds.Add(it.ID)
 
 
                 ' Only an exact Decimal match ends the search.
@@ -32,15 +32,15 @@ Partial Public Class GasRequestCoreLayer
                 If Total > objsanad.TotalSanadValue Then
                     ' Every picked ID is excluded, so each retry has fewer candidates and the
                     ' recursion ends once none remain.
-                    For Each it2 In gids
-                        NOTgids.Add(it2)
+                    For Each it2 In moduleIds
+                        excludedModuleIds.Add(it2)
                     Next
-                    gids.Clear()
-                    GetSanadID(objsanad, GID, gids, NOTgids, IDGasreRequest)
+                    moduleIds.Clear()
+                    GetSanadID(objsanad, usedModuleIds, moduleIds, excludedModuleIds, IDGasreRequest)
                     Exit Sub
                 End If
             Next
-            gids.Clear()
+            moduleIds.Clear()
         Catch ex As Exception
             Throw
         End Try
