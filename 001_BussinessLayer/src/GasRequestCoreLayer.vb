@@ -10,7 +10,7 @@ Partial Public Class GasRequestCoreLayer
     ''' </summary>
     Public Shared Function GenerateGasRequestCoreLog(pId As String) As Object
         Try
-            Dim sanads As New List(Of Decimal)
+            Dim markedLogIds As New List(Of Decimal)
             Dim db As New DataModelDataContext
             If String.IsNullOrWhiteSpace(pId) Then
                 pId = "0"
@@ -33,23 +33,23 @@ Partial Public Class GasRequestCoreLayer
             End If
 
             For Each item In DataAccessLayer.GeneralRule.GetData(listQuery).Rows
-                Dim sanadAdd As Decimal = Convert.ToDecimal(item("GasRequestCoreLog"))
-                Dim news As New List(Of Decimal)
+                Dim logId As Decimal = Convert.ToDecimal(item("GasRequestCoreLog"))
+                Dim usedModuleIds As New List(Of Decimal)
                 Dim newSanads As New List(Of Decimal)
 
                 ' Vouchers load through db so that changes to them are saved by SubmitChanges.
-                Dim SanadAdds = (From x In db.MemberCoreActivitySanads
-                                Where x.GasRequestCoreLog = Convert.ToDecimal(sanadAdd.ToString) And x.Course = "سندبدهی گاز"
+                Dim logSanads = (From x In db.MemberCoreActivitySanads
+                                Where x.GasRequestCoreLog = Convert.ToDecimal(logId.ToString) And x.Course = "سندبدهی گاز"
                                 Select x).ToList
-                For Each sanad In SanadAdds
+                For Each sanad In logSanads
                     ' A log enters this branch until one of its vouchers reaches the marking step
                     ' below; after that, its remaining vouchers take the else branch and each gets
                     ' a new request step.
-                    If Not sanads.Contains(item("GasRequestCoreLog")) Then
+                    If Not markedLogIds.Contains(item("GasRequestCoreLog")) Then
 
                         Dim glog As New GasRequestCoreLog
                         glog = (From x In db.GasRequestCoreLogs
-                                    Where x.ID = sanadAdd).FirstOrDefault
+                                    Where x.ID = logId).FirstOrDefault
                         If Not String.IsNullOrWhiteSpace(glog.UserComment) Then
                             If glog.UserComment = "داده قدیمی" Then
                                 Continue For
@@ -59,7 +59,7 @@ Partial Public Class GasRequestCoreLayer
                             Dim ModuleEdit = (From x In db.GasModules
                                             Where x.GasRequestCore = glog.GasRequestCore And
                                                      x.DEMIS_ENDS_ID.HasValue = False And
-                                                     news.Contains(x.ID) = False And
+                                                     usedModuleIds.Contains(x.ID) = False And
                                                       x.CreatedDate <= sanad.SanadDate And
                                                      x.ValueMoney = sanad.TotalSanadValue And
                                                       isModuleNo And x.ModuleNo = moduleNo
@@ -70,7 +70,7 @@ Partial Public Class GasRequestCoreLayer
                                 ModuleEdit = (From x In db.GasModules
                                             Where x.GasRequestCore = glog.GasRequestCore And
                                                      x.DEMIS_ENDS_ID.HasValue = False And
-                                                     news.Contains(x.ID) = False And
+                                                     usedModuleIds.Contains(x.ID) = False And
                                                       x.CreatedDate <= sanad.SanadDate And
                                                      x.ValueMoney = sanad.TotalSanadValue
                                             ).OrderByDescending(Function(xx) xx.ID).FirstOrDefault
@@ -81,7 +81,7 @@ Partial Public Class GasRequestCoreLayer
                                 newSanads.Add(sanad.ID)
                                 Continue For
                             ElseIf ModuleEdit IsNot Nothing Then
-                                news.Add(ModuleEdit.ID)
+                                usedModuleIds.Add(ModuleEdit.ID)
                                 glog.UserComment = ModuleEdit.ModuleNo.ToString
                                 ' An existing module log is reused and only repointed to the
                                 ' matched module; a new one is built only when there is none.
@@ -116,18 +116,18 @@ Partial Public Class GasRequestCoreLayer
                         End If
                         ' Skipping the marker comment or deferring an unmatched voucher leaves the
                         ' log unmarked, so its next voucher is matched here again.
-                        sanads.Add(item("GasRequestCoreLog"))
+                        markedLogIds.Add(item("GasRequestCoreLog"))
                     Else
 
                         'Edit Sanad
 
                         Dim logAdd = (From x In db.GasRequestCoreLogs
-                                    Where x.ID = sanadAdd).FirstOrDefault
+                                    Where x.ID = logId).FirstOrDefault
 
                         Dim ModuleEdit = (From x In db.GasModules
                                         Where x.GasRequestCore = logAdd.GasRequestCore And
                                                  x.DEMIS_ENDS_ID.HasValue = False And
-                                                 news.Contains(x.ID) = False And
+                                                 usedModuleIds.Contains(x.ID) = False And
                                                       x.CreatedDate <= sanad.SanadDate And
                                                  x.ValueMoney = sanad.TotalSanadValue
                                         ).OrderByDescending(Function(xx) xx.ID).FirstOrDefault
@@ -136,7 +136,7 @@ Partial Public Class GasRequestCoreLayer
                             newSanads.Add(sanad.ID)
                             Continue For
                         End If
-                        news.Add(ModuleEdit.ID)
+                        usedModuleIds.Add(ModuleEdit.ID)
 
                         Dim log As New GasRequestCoreLog
                         With log
@@ -185,14 +185,14 @@ Partial Public Class GasRequestCoreLayer
                         Dim sanadItem = (From x In db.MemberCoreActivitySanads
                                         Where x.ID = sanad).FirstOrDefault
                         Dim moduleIds As New List(Of Decimal)
-                        Dim ans As New List(Of Decimal)
-                        Dim cargas = (From x In db.GasRequestCoreLogs Where x.ID = sanadAdd).FirstOrDefault
-                        GetSanadID(sanadItem, news, moduleIds, ans, cargas.GasRequestCore)
+                        Dim excludedModuleIds As New List(Of Decimal)
+                        Dim sanadLog = (From x In db.GasRequestCoreLogs Where x.ID = logId).FirstOrDefault
+                        GetSanadID(sanadItem, usedModuleIds, moduleIds, excludedModuleIds, sanadLog.GasRequestCore)
                         ' When GetSanadID returns no module ids, the voucher stays linked to its
                         ' old log.
                         If moduleIds.Count > 0 Then
                             Dim logAdd = (From x In db.GasRequestCoreLogs
-                                                Where x.ID = sanadAdd).FirstOrDefault
+                                                Where x.ID = logId).FirstOrDefault
                             Dim log As New GasRequestCoreLog
                             With log
                                 .LogDateTime = sanadItem.SanadDate & " " & sanadItem.SanadTime
@@ -207,19 +207,19 @@ Partial Public Class GasRequestCoreLayer
                                 .MW_GasTariffType = Nothing
                                 .GasRequestCore = logAdd.GasRequestCore
                             End With
-                            For Each sss In db.GasModules.Where(Function(x) moduleIds.Contains(x.ID)).ToList
+                            For Each addedModule In db.GasModules.Where(Function(x) moduleIds.Contains(x.ID)).ToList
                                 ' UserComment builds a comma list of module numbers. For modules
                                 ' 12 and 15 it goes ",12" to "12", then "12,15", because the
                                 ' leading comma is trimmed on each pass.
-                                log.UserComment &= "," & sss.ModuleNo.ToString
+                                log.UserComment &= "," & addedModule.ModuleNo.ToString
                                 Dim stateNew As New GasModuleLog
                                 With stateNew
                                     .CreatedDate = Today()
-                                    .GasModule = sss.ID
-                                    .GasTariff = sss.GasTariff
+                                    .GasModule = addedModule.ID
+                                    .GasTariff = addedModule.GasTariff
                                     .LogDateTime = Today() & " " & GetSimpleTimeNow()
-                                    .FileTitle = sss.ModuleNo
-                                    .FinalPayValue = sss.ValueMoney
+                                    .FileTitle = addedModule.ModuleNo
+                                    .FinalPayValue = addedModule.ValueMoney
                                     .MemberCore = logAdd.GasRequestCore1.MemberCoreAgent
                                     .MW_GasModuleStep = MW_GasModuleSteps.درخواست_خام
                                     .MW_GasMemberType = MW_GasMemberType.مشترک
