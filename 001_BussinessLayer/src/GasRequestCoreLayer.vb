@@ -39,7 +39,7 @@ Partial Public Class GasRequestCoreLayer
 
                 ' Vouchers load through db so that changes to them are saved by SubmitChanges.
                 Dim logSanads = (From x In db.MemberCoreActivitySanads
-                                Where x.GasRequestCoreLog = Convert.ToDecimal(logId.ToString) And x.Course = "سندبدهی گاز"
+                                Where x.GasRequestCoreLog = logId And x.Course = "سندبدهی گاز"
                                 Select x).ToList
                 For Each sanad In logSanads
                     ' A log enters this branch until one of its vouchers reaches the marking step
