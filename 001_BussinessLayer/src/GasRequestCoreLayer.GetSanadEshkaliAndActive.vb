@@ -41,7 +41,7 @@ Partial Public Class GasRequestCoreLayer
                 .TaxValue = Convert.ToInt64(Convert.ToDouble(.TotalESIValueExtra) * 0.09)
                 ' The amount to pay is the bare amount, without the surcharge or tax.
                 .TotalSanadValueToPay = pMoneyValue
-                .GasModuleLog = CType(pGasMOduleLogID.ToString(), Decimal)
+                .GasModuleLog = pGasMOduleLogID
                 .GasRequestCoreLog = ObjGasreqLog.ID
                 ' When no module log row matches, UserConfirmFishOwner is left unchanged.
                 Dim NoeNaghshe = (From x In Db.GasModuleLogs Where x.ID = pGasMOduleLogID Select New With {.ModuleNo = x.GasModule1.ModuleNo, .Version = x.GasModule1.GasVersion}).FirstOrDefault
