@@ -22,7 +22,6 @@ Partial Public Class GasRequestCoreLayer
             ' A passed-in voucher is filled in place, so fields not set below keep their earlier
             ' values.
             If objsanad1 Is Nothing Then objsanad1 = New MemberCoreActivitySanad()
-            Dim tmpNameSherkat = (From x In Db.GasRequestCoreLogs Where x.ID = ObjGasreqLog.ID Select x.GasRequestCore1.OwnerGasRequest1.OwnerProject1.OwnerRegisterInfo1.FullName).FirstOrDefault
             With objsanad1
                 .Course = "اشکالی گاز"
                 .OwnerProject = (ObjGasreqLog.GasRequestCore1.OwnerGasRequest1.OwnerProject)
@@ -67,7 +66,6 @@ Partial Public Class GasRequestCoreLayer
         Try
             Dim refrencetype As Short?
             If objsanad1 Is Nothing Then objsanad1 = New MemberCoreActivitySanad()
-            Dim tmpNameSherkat = (From x In Db.GasRequestCoreLogs Where x.ID = ObjGasreqLog.ID Select x.GasRequestCore1.OwnerGasRequest1.OwnerProject1.OwnerRegisterInfo1.FullName).FirstOrDefault
             With objsanad1
                 .Course = "مرحله دوم گاز"
                 .OwnerProject = ObjGasreqLog.GasRequestCore1.OwnerGasRequest1.OwnerProject
