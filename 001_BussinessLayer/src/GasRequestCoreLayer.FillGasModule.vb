@@ -97,7 +97,7 @@ Partial Public Class GasRequestCoreLayer
                             Dim activeModule As GasModule = (From x In .Db.GasModules Where x.GasRequestCore = .PropertyObject.ID And x.DEMIS_ENDS_ID Is Nothing).FirstOrDefault
                             If activeModule IsNot Nothing Then
                                 With CQ
-                                    .BI_GasResponseType = 1
+                                    .BI_GasResponseType = BI_GasResponseTypes.تایید
                                     .MemberCore = activeModule.MemberCore
                                     .MemberCoreDateTime = activeModule.MemberCoreDateTime
                                     .MW_GasModuleStep = activeModule.MW_GasModuleStep
@@ -164,7 +164,7 @@ Partial Public Class GasRequestCoreLayer
                         ' The request keeps the tariff type of the last module processed.
                         .PropertyObject.MW_GasTariffType = QGasModule.MW_GasTariffType
                         .PropertyObject.PayValueMoney += CQ.ValueMoney
-                        CQ.CountUnit = CType(QGasModule.UserApplicationGasUnits.ToList.Count, Integer?)
+                        CQ.CountUnit = QGasModule.UserApplicationGasUnits.ToList.Count
 
                         ' With no unit rows, a single unit is made. It is numbered from UnitNos,
                         ' which must then be numeric.
