@@ -544,9 +544,9 @@ Public Class ObjectLayer(Of ObjectType)
             Next
             Dim rc As New Common
 
-            Dim tmp As String = query.Select("New ( " & ResStr.TrimEnd(",") & ")").ToString
+            Dim selectText As String = query.Select("New ( " & ResStr.TrimEnd(",") & ")").ToString
             Dim obj As ObjectType = DB.ExecuteQuery(Of ObjectType) _
-            (tmp & " Where ID={0}", PID).FirstOrDefault()
+            (selectText & " Where ID={0}", PID).FirstOrDefault()
             Dim nob As ObjectType = rc.CreateInsnatnceObjectFromSprcified(_ObjectTypeName)
             rc.CopyObjectForUpdate(obj, nob)
 
