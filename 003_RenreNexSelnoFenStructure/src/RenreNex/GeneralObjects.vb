@@ -18,8 +18,8 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
             Dim objAssembly As [Assembly] = System.Reflection.Assembly.GetExecutingAssembly()
             Dim mEntity As Object
             mEntity = objAssembly.CreateInstance("RenreNex.SelnoFenStructure." & PobjectName & "Entity")
-            Dim tmpres As String = mEntity.GetType().GetProperty("TbName").GetValue(mEntity, Nothing).ToString()
-            Return tmpres.Split(".")(1)
+            Dim qualifiedTableName As String = mEntity.GetType().GetProperty("TbName").GetValue(mEntity, Nothing).ToString()
+            Return qualifiedTableName.Split(".")(1)
         Catch ex As Exception
             Throw ex
         End Try
@@ -94,8 +94,8 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
             End If
             Dim mEntity As Object
             mEntity = objAssembly.CreateInstance("RenreNex.SelnoFenStructure." & Pobject.GetType().Name & "Entity")
-            Dim tmpres As String = mEntity.GetType().GetProperty("TbName").GetValue(mEntity, Nothing).ToString()
-            Dim mTableName As String = tmpres.Split(".")(1)
+            Dim qualifiedTableName As String = mEntity.GetType().GetProperty("TbName").GetValue(mEntity, Nothing).ToString()
+            Dim mTableName As String = qualifiedTableName.Split(".")(1)
             Dim ListColentity As New List(Of DataTablesColumn)
             Dim PropertyName As String
             ListOfForeignKey = New Dictionary(Of String, String)
@@ -216,9 +216,9 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
             Next
             TblColumn = TblColumn.TrimEnd(",")
             Dim mTableName As String = ""
-            Dim tmpres As String = mEntity.GetType().GetProperty("TbName").GetValue(mEntity, Nothing).ToString()
-            mTableName = tmpres.Split(".")(1)
-            If Not tmpres.Split(".")(0) = "dbo" Then
+            Dim qualifiedTableName As String = mEntity.GetType().GetProperty("TbName").GetValue(mEntity, Nothing).ToString()
+            mTableName = qualifiedTableName.Split(".")(1)
+            If Not qualifiedTableName.Split(".")(0) = "dbo" Then
                 mTableName = mEntity.GetType().GetProperty("TbName").GetValue(mEntity, Nothing).ToString()
             End If
             Dim JoinTables As String = mTableName
