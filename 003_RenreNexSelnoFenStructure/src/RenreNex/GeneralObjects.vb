@@ -80,16 +80,16 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
     End Function
     Public Function GetListOfColumns(ByVal Pobject As Object, Optional ByVal ReportMode As Boolean = False) As List(Of DataTablesColumn)
         Try
-            Dim pColumnName As String
+            Dim objectName As String
             Dim objAssembly As [Assembly] = System.Reflection.Assembly.GetExecutingAssembly()
             If Pobject.GetType().Name.ToLower() = "string" Then
-                pColumnName = Pobject.ToString()
-                If pColumnName.Contains(";") Then
-                    pColumnName = pColumnName.Split(";")(0)
+                objectName = Pobject.ToString()
+                If objectName.Contains(";") Then
+                    objectName = objectName.Split(";")(0)
                 End If
-                Pobject = objAssembly.CreateInstance("RenreNex.SelnoFenStructure." & pColumnName)
+                Pobject = objAssembly.CreateInstance("RenreNex.SelnoFenStructure." & objectName)
                 If Pobject Is Nothing Then
-                    Throw New Exception("RenreNex.SelnoFenStructure." & pColumnName & " تعریف نشده است ")
+                    Throw New Exception("RenreNex.SelnoFenStructure." & objectName & " تعریف نشده است ")
                 End If
             End If
             Dim mEntity As Object
