@@ -41,7 +41,7 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
                 End If
             End If
 
-            Dim pColumnNameC As String = String.Empty
+            Dim quotedColumnNames As String = String.Empty
             Dim PropertyListDescription As String()
             PropertyListDescription = New String() {"Description", "FullName"}
             If Not mEntity Is Nothing Then
@@ -53,14 +53,14 @@ Dim ListOfForeignKey As Dictionary(Of String, String)
                 Next
             End If
             If AllDifineDataInfoComleted = True Then Return ""
-            pColumnNameC = "" : Dim result As Object
+            quotedColumnNames = "" : Dim result As Object
             For Each ColName As String In PropertyListDescription
-                pColumnNameC = pColumnNameC & "'" & ColName & "',"
+                quotedColumnNames = quotedColumnNames & "'" & ColName & "',"
             Next
-            pColumnNameC = pColumnNameC.TrimEnd(",")
+            quotedColumnNames = quotedColumnNames.TrimEnd(",")
             result = ExecuteScaller("select column_name from information_schema.columns " & _
                                     " where table_name = '" & Replace(objectName, "'", "''") & "'" & _
-                                    " and column_name in (" & pColumnNameC & ")")
+                                    " and column_name in (" & quotedColumnNames & ")")
             Return CStr(result)
         Catch ex As Exception
             Throw ex
