@@ -144,9 +144,9 @@ Public MustInherit Class BaseAdvancedSearch
             ' Finds whether the table or view has a Description or FullName column; with both, the
             ' first row returned wins.
             Dim StrQuery As String = "select Columns.name from Sys.columns join sys.tables on tables.object_id=columns.object_id where tables.name='" & SafeVal & "' and  ( columns.name='Description' or columns.name='FullName') union all select Columns.name from Sys.columns join sys.views tables on tables.object_id=columns.object_id where tables.name='" & SafeVal & "' and  ( columns.name='Description' or columns.name='FullName') "
-            Dim TMpObj As Object = DataAccessLayer.GeneralRule.ExecuteScaller(StrQuery)
-            If Not TMpObj Is Nothing Then
-                Return TMpObj
+            Dim descriptionColumn As Object = DataAccessLayer.GeneralRule.ExecuteScaller(StrQuery)
+            If Not descriptionColumn Is Nothing Then
+                Return descriptionColumn
             Else
                 Return ""
             End If
