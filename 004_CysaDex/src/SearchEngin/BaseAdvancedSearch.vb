@@ -55,21 +55,21 @@ Public MustInherit Class BaseAdvancedSearch
         Dim AllFieldDt As New DataTable
         AllFieldDt.Columns.Add("ColEngName")
         AllFieldDt.Columns.Add("ColFrsName")
-        Dim TmpObj As Object
+        Dim column As Object
         Try
             If _SrvObject Is Nothing Then Initilizing()
             ' Only ClsColumn-typed properties count; any other property value is ignored.
             For Each pi As PropertyInfo In _SrvObject.GetType().GetProperties()
-                TmpObj = pi.GetValue(_SrvObject, Nothing)
-                If Not TmpObj Is Nothing Then
-                    If TypeOf (TmpObj) Is RenreNex.ClsColumn Then
-                        If TmpObj.ColEngName IsNot Nothing Then
+                column = pi.GetValue(_SrvObject, Nothing)
+                If Not column Is Nothing Then
+                    If TypeOf (column) Is RenreNex.ClsColumn Then
+                        If column.ColEngName IsNot Nothing Then
                             ' Case-insensitive prefix test, so "ID", "IdPerson" and any other name
                             ' starting with "id" are hidden.
-                            If Not TmpObj.ColEngName.ToString.ToLower.StartsWith("id") Then
+                            If Not column.ColEngName.ToString.ToLower.StartsWith("id") Then
                                 ' The key is qualified by table, e.g. "Person.Name", and the
                                 ' second column holds the column's ColFrsName.
-                                If TmpObj.Visible Then AllFieldDt.Rows.Add(_TableName & "." & TmpObj.ColEngName, pi.GetValue(_SrvObject, Nothing).ColFrsName)
+                                If column.Visible Then AllFieldDt.Rows.Add(_TableName & "." & column.ColEngName, pi.GetValue(_SrvObject, Nothing).ColFrsName)
                             End If
                         End If
                     End If
@@ -85,18 +85,18 @@ Public MustInherit Class BaseAdvancedSearch
         Dim AllFieldDt As New DataTable
         AllFieldDt.Columns.Add("ColEngName")
         AllFieldDt.Columns.Add("ColFrsName")
-        Dim TmpObj As Object
+        Dim column As Object
         Try
             If _SrvObject Is Nothing Then Initilizing()
             For Each pi As PropertyInfo In _SrvObject.GetType().GetProperties()
-                TmpObj = pi.GetValue(_SrvObject, Nothing)
-                If Not TmpObj Is Nothing Then
-                    If TypeOf (TmpObj) Is RenreNex.ClsColumn Then
-                        If TmpObj.ColEngName IsNot Nothing Then
-                            If Not TmpObj.ColEngName.ToString.ToLower.StartsWith("id") Then
+                column = pi.GetValue(_SrvObject, Nothing)
+                If Not column Is Nothing Then
+                    If TypeOf (column) Is RenreNex.ClsColumn Then
+                        If column.ColEngName IsNot Nothing Then
+                            If Not column.ColEngName.ToString.ToLower.StartsWith("id") Then
                                 ' Same filter as GetAllFields, but it checks ReportVisible instead
                                 ' of Visible.
-                                If CType(TmpObj, RenreNex.ClsColumn).ReportVisible Then AllFieldDt.Rows.Add(_TableName & "." & TmpObj.ColEngName, pi.GetValue(_SrvObject, Nothing).ColFrsName)
+                                If CType(column, RenreNex.ClsColumn).ReportVisible Then AllFieldDt.Rows.Add(_TableName & "." & column.ColEngName, pi.GetValue(_SrvObject, Nothing).ColFrsName)
                             End If
                         End If
                     End If
