@@ -22,14 +22,14 @@ Public Class FrmMain
             txtLog.Text = "در حال ارسال اطلاعات به دستگاه کارت خوان"
             Application.DoEvents()
             Dim objPos As New SolteVo.BRANETOR
-            Dim P As SolteVo.ResultPos = objPos.StartCommunicate(pval, Common.GetPort(1).Split(":")(0), Common.GetPort(1).Split(":")(1))
-            If P.Mass = "" Then
+            Dim posResult As SolteVo.ResultPos = objPos.StartCommunicate(pval, Common.GetPort(1).Split(":")(0), Common.GetPort(1).Split(":")(1))
+            If posResult.Mass = "" Then
 
-                txtLog.Text = "تراکنش با موفقیت ثبت شد" + vbCrLf & pval & "ریال" + vbCrLf + P.RefNo + vbCrLf + "درحال ارسال اطلاعات کمی منتظر بمانید"
+                txtLog.Text = "تراکنش با موفقیت ثبت شد" + vbCrLf & pval & "ریال" + vbCrLf + posResult.RefNo + vbCrLf + "درحال ارسال اطلاعات کمی منتظر بمانید"
 
 
                 Dim objESIP As New POS.BRANETOR
-                Dim res As String = objESIP.SavePosPayment(PayID, P.RefNo, P.buyerCardNo, Common.GetPort(1).Split(":")(0), "API_PASSWORD_PLACEHOLDER")
+                Dim res As String = objESIP.SavePosPayment(PayID, posResult.RefNo, posResult.buyerCardNo, Common.GetPort(1).Split(":")(0), "API_PASSWORD_PLACEHOLDER")
                 If String.IsNullOrWhiteSpace(res) Then
                     txtLog.Text += vbCrLf + "اطلاعات با موفقیت ثبت شد . با تشکر"
                     SimpleButton5.Enabled = False
