@@ -226,9 +226,9 @@ Public Class FrmMain
 
             Me.Cursor = Cursors.WaitCursor
 
-            Dim O As New POS.BRANETOR
+            Dim objESIP As New POS.BRANETOR
 
-            Dim res = O.GetNosaziInfo(pNosaziCode, txtPreCode.Text.Trim(), "API_PASSWORD_PLACEHOLDER")
+            Dim res = objESIP.GetNosaziInfo(pNosaziCode, txtPreCode.Text.Trim(), "API_PASSWORD_PLACEHOLDER")
             If String.IsNullOrWhiteSpace(res.ToString) Then
 
                 txtLog.Text = "کد نوسازی اشتباه است"
