@@ -208,7 +208,7 @@ Public Class FrmBilling
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub Uinid1_Search(ByVal pNosaziCode As String, ByVal pD As String, ByVal pR As String, ByVal pB As String, ByVal pH As String) Handles Uinid1.Search
+    Private Sub Uinid1_Search(ByVal pNosaziCode As String, ByVal pDistrict As String, ByVal pRegion As String, ByVal pBlock As String, ByVal pHouse As String) Handles Uinid1.Search
         Try
             EmptyUI()
             Me.PnlBtn.Controls.Clear()

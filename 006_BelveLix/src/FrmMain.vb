@@ -214,7 +214,7 @@ Public Class FrmMain
 
     End Sub
 
-    Private Sub Uinid1_Search(pNosaziCode As String, pD As String, pR As String, pB As String, pH As String) Handles Uinid1.Search
+    Private Sub Uinid1_Search(pNosaziCode As String, pDistrict As String, pRegion As String, pBlock As String, pHouse As String) Handles Uinid1.Search
         Try
             txtLog.Text = ""
             If String.IsNullOrWhiteSpace(txtPreCode.Text) And pNosaziCode = "" Then
