@@ -381,7 +381,7 @@ Public Class FrmBilling
             End If
 
 
-            Dim Objj As New BelveLix.POS.BRANETOR
+            Dim objPos As New BelveLix.POS.BRANETOR
 
             Dim conIsOk As Boolean = False
             Dim campaignCode As String = ""
@@ -392,7 +392,7 @@ Public Class FrmBilling
                     Me.Cursor = Cursors.Default
                     Exit Sub
                 End If
-                Dim res = Objj.GenerateCode(Me.PayID, GetPort(2).Split(":")(0), "YOUR_PASSWORD")
+                Dim res = objPos.GenerateCode(Me.PayID, GetPort(2).Split(":")(0), "YOUR_PASSWORD")
                 ' An empty reply means no texted code is needed for this item, so payment may go
                 ' ahead.
                 If String.IsNullOrWhiteSpace(res) Then
@@ -434,7 +434,7 @@ Public Class FrmBilling
 
                     If conIsOk Then
 
-                        Objj.ConfirmContract(Me.PayID, campaignCode, GetPort(2).Split(":")(0))
+                        objPos.ConfirmContract(Me.PayID, campaignCode, GetPort(2).Split(":")(0))
 
                     End If
 
