@@ -227,7 +227,6 @@ Public Class FrmBilling
                 Me.Cursor = Cursors.Default
                 Exit Sub
             End If
-            Dim Res As New BussinessLayer.GeneralObject
             Dim project As ProjectNIDObject = JsonConvert.DeserializeObject(Of ProjectNIDObject)(ResualtObj)
             FillfromObject(project)
 
@@ -484,7 +483,6 @@ Public Class FrmBilling
                 Me.Cursor = Cursors.Default
                 Exit Sub
             End If
-            Dim Res As New BussinessLayer.GeneralObject
             Dim project As ProjectNIDObject = JsonConvert.DeserializeObject(Of ProjectNIDObject)(ResualtObj)
             FillfromObject(project)
 

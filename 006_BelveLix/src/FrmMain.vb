@@ -237,7 +237,6 @@ Public Class FrmMain
             End If
 
 
-            Dim g As New BussinessLayer.GeneralObject
             Dim obj As ProjectNIDObject = Newtonsoft.Json.JsonConvert.DeserializeObject(Of ProjectNIDObject)(res)
 
 
