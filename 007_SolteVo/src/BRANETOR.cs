@@ -39,13 +39,13 @@ namespace SolteVo
             inputFields.AddEntry("AD", "");
             inputFields.AddEntry("PD", "1");
 
-           string str = "1=500\n2=500";
-           string str1 ="تت=23\nبب=27\nکک=28";
+           string additionalIndexes = "1=500\n2=500";
+           string additionalValues ="تت=23\nبب=27\nکک=28";
 
             //additional data fields: indexes
-            if (!string.IsNullOrEmpty(str))
+            if (!string.IsNullOrEmpty(additionalIndexes))
             {
-                string line = str.Replace("\r\n", "\n");
+                string line = additionalIndexes.Replace("\r\n", "\n");
                 var lines = line.Split('\n');
                 foreach (var item in lines)
                 {
@@ -62,9 +62,9 @@ namespace SolteVo
             }
 
             //additional data fields: values
-            if (!string.IsNullOrEmpty(str))
+            if (!string.IsNullOrEmpty(additionalIndexes))
             {
-                string lin = str1.Replace("\r\n", "\n");
+                string lin = additionalValues.Replace("\r\n", "\n");
                 var lines = lin.Split('\n');
                 foreach (var item in lines)
                 {
