@@ -406,14 +406,14 @@ namespace DevExpressUtility
             // "MyApp.MainForm_gridView1_A.xml". An empty extend gives
             // "MyApp.MainForm_gridView1.xml". A grid not placed on a form throws, and the caller's
             // catch swallows it.
-            string s = this.gridControl.FindForm().GetType() + "_" + this.gridControl.MainView.Name;
+            string fileName = this.gridControl.FindForm().GetType() + "_" + this.gridControl.MainView.Name;
 
             if (!string.IsNullOrEmpty(extend))
             {
-                s += "_" + extend;
+                fileName += "_" + extend;
             }
 
-            return s + ".xml";
+            return fileName + ".xml";
         }
         #endregion
 
@@ -487,11 +487,11 @@ namespace DevExpressUtility
         {
             // The finish args are built from the start args, so values handlers changed at start
             // carry through.
-            LoadSaveFinishEventArgs e2 = new LoadSaveFinishEventArgs(e);
+            LoadSaveFinishEventArgs finishArgs = new LoadSaveFinishEventArgs(e);
 
             if (this.finishLoadSave != null)
             {
-                this.finishLoadSave(this, e2);
+                this.finishLoadSave(this, finishArgs);
             }
         }
 
