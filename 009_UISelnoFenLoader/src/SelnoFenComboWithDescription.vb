@@ -266,26 +266,25 @@ Public Class SelnoFenComboWithDescription
 
     Private Sub TxtEntityCode_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtDescription.KeyDown
         Try
-            Dim Searchtd
+            Dim SearchResult
             If TxtDescription.Text <> "" And TxtDescription.Text.Trim <> "" And e.KeyCode = Keys.Enter Then
                 ' The related object is created on first use when Fill has not run.
                 If ObjectRelated Is Nothing Then GetRelatedObject()
                 If Not ObjectRelated Is Nothing Then
 
-                    Searchtd = ObjectRelated.FindAllByDescription(TxtDescription.Text.Trim, _DisplapMemeber)
+                    SearchResult = ObjectRelated.FindAllByDescription(TxtDescription.Text.Trim, _DisplapMemeber)
                     ComboData.DisplayMember = _DisplapMemeber
                     ComboData.ValueMember = _ValueMember
                 Else
-                    Dim AD As New GeneralObject
                     If TypeOf (ListDataSource) Is DataTable Then
-                        Searchtd = New DataView(ListDataSource)
+                        SearchResult = New DataView(ListDataSource)
                         ' Matches the typed text anywhere in the display column. Single quotes are
                         ' doubled so a quote the user types stays literal, e.g. O'Neil becomes
                         ' 'O''Neil'.
-                        Searchtd.RowFilter = _DisplapMemeber + " Like '%" & TxtDescription.Text.Replace("'", "''") & "%' "
+                        SearchResult.RowFilter = _DisplapMemeber + " Like '%" & TxtDescription.Text.Replace("'", "''") & "%' "
                         ' The filtered rows are copied into a new table, so the original list
                         ' stays whole for the later restore on an empty Enter.
-                        Searchtd = Searchtd.ToTable
+                        SearchResult = SearchResult.ToTable
                     ElseIf ListDataSource IsNot Nothing And TxtDescription.Text <> "" Then
                         Try
                             Dim DtTmp As New DataTable
@@ -295,11 +294,11 @@ Public Class SelnoFenComboWithDescription
                             ' name through reflection. The two-column table uses the same member
                             ' names, so the existing DisplayMember and ValueMember bindings still
                             ' apply.
-                            For Each mtr In ListDataSource
-                                If mtr.GetType().GetProperty(_DisplapMemeber).GetValue(mtr, Nothing).ToString.Contains(TxtDescription.Text) Then
+                            For Each Entry In ListDataSource
+                                If Entry.GetType().GetProperty(_DisplapMemeber).GetValue(Entry, Nothing).ToString.Contains(TxtDescription.Text) Then
                                     DtTmp.Rows.Add( _
-                                                  mtr.GetType().GetProperty(_ValueMember).GetValue(mtr, Nothing), _
-                                                  mtr.GetType().GetProperty(_DisplapMemeber).GetValue(mtr, Nothing))
+                                                  Entry.GetType().GetProperty(_ValueMember).GetValue(Entry, Nothing), _
+                                                  Entry.GetType().GetProperty(_DisplapMemeber).GetValue(Entry, Nothing))
                                 End If
                             Next
                             ComboData.DataSource = DtTmp
@@ -312,7 +311,7 @@ Public Class SelnoFenComboWithDescription
                         End Try
                     End If
                 End If
-                ComboData.DataSource = Searchtd
+                ComboData.DataSource = SearchResult
                 Button1.Visible = _ShowList
             ElseIf e.KeyCode = Keys.Enter Then
                 ComboData.DisplayMember = _DisplapMemeber
