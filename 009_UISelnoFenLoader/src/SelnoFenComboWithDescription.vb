@@ -175,11 +175,11 @@ Public Class SelnoFenComboWithDescription
     ' Get Related Object By Object Name 
     Private Sub GetRelatedObject()
         Try
-            Dim AD As New BussinessLayer.GeneralObject
+            Dim GeneralOb As New BussinessLayer.GeneralObject
             ' Cleared first so a failed creation never leaves the object of an earlier name in
             ' place.
             ObjectRelated = Nothing
-            ObjectRelated = AD.CreateInsnatnceObjectFromSprcified(_ObjectName, False, 0)
+            ObjectRelated = GeneralOb.CreateInsnatnceObjectFromSprcified(_ObjectName, False, 0)
         Catch ex As Exception
             Throw ex
         End Try
