@@ -324,14 +324,14 @@ Public Class SelnoFenComboWithDescription
     End Sub
     Public Function GetObjectByValue(ByVal PValue As String) As Object
         Try
-            Dim Objectf As Object = Nothing
-            Dim Index As Integer = ComboData.SelectedIndex
+            Dim FoundItem As Object = Nothing
+            Dim PreviousIndex As Integer = ComboData.SelectedIndex
             ' Selects the value only to read its item, then restores the earlier index. Each step
             ' raises the relayed selection events.
             SetValue(PValue)
-            Objectf = ComboData.SelectedItem
-            ComboData.SelectedIndex = Index
-            Return Objectf
+            FoundItem = ComboData.SelectedItem
+            ComboData.SelectedIndex = PreviousIndex
+            Return FoundItem
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
