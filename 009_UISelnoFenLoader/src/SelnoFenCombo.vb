@@ -123,7 +123,7 @@ Public Class SelnoFenCombo
             Else
                 ' While the code box is shown, the combo keeps its designer layout so the box
                 ' docked on the right stays visible.
-                If _TxtEntityCodef Then
+                If _TxtEntityCodeVisible Then
                 Else
                     ComboData.Dock = DockStyle.Fill
                 End If
@@ -141,13 +141,13 @@ Public Class SelnoFenCombo
         End Set
     End Property
 
-    Private _TxtEntityCodef As Boolean
+    Private _TxtEntityCodeVisible As Boolean
     Public Property TxtEntityCodeVisible() As Boolean
         Get
-            Return _TxtEntityCodef
+            Return _TxtEntityCodeVisible
         End Get
         Set(ByVal value As Boolean)
-            _TxtEntityCodef = value
+            _TxtEntityCodeVisible = value
             TxtEntityCode.Visible = value
             If value Then
 
@@ -403,7 +403,7 @@ Public Class SelnoFenCombo
     End Sub
     Private Sub SelnoFenCombo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The combo fills the control only when neither the list button nor the code box is shown.
-        If Not _ShowList And Not _TxtEntityCodef Then
+        If Not _ShowList And Not _TxtEntityCodeVisible Then
             ComboData.Dock = DockStyle.Fill
         End If
         If Not String.IsNullOrEmpty(_ObjectName) Then

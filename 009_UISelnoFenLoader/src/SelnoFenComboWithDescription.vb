@@ -30,7 +30,7 @@ Public Class SelnoFenComboWithDescription
     Dim _ObjectNameForList As String
     Dim _ShowList As Boolean
     Dim _ValueMember As String
-    Dim _TxtEntityCodef As Boolean
+    Dim _TxtEntityCodeVisible As Boolean
     Dim _DisplapMemeber As String
 #End Region
     ' مشخص کردن نام تابع
@@ -82,7 +82,7 @@ Public Class SelnoFenComboWithDescription
             If value Then
                 ComboData.Dock = DockStyle.None
                 ComboData.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
-            ElseIf Not _TxtEntityCodef Then
+            ElseIf Not _TxtEntityCodeVisible Then
                 ComboData.Dock = DockStyle.Fill
             End If
 
@@ -99,10 +99,10 @@ Public Class SelnoFenComboWithDescription
     End Property
     Public Property TxtEntityCodeVisible() As Boolean
         Get
-            Return _TxtEntityCodef
+            Return _TxtEntityCodeVisible
         End Get
         Set(ByVal value As Boolean)
-            _TxtEntityCodef = value
+            _TxtEntityCodeVisible = value
             TxtDescription.Visible = value
             If value Then
             End If
@@ -226,7 +226,7 @@ Public Class SelnoFenComboWithDescription
     Private Sub SelnoFenCombo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Loading runs only at run time with an object name. Errors are swallowed so the host form
         ' still opens.
-        If Not _ShowList And Not _TxtEntityCodef Then ComboData.Dock = DockStyle.Fill
+        If Not _ShowList And Not _TxtEntityCodeVisible Then ComboData.Dock = DockStyle.Fill
         If Not String.IsNullOrEmpty(_ObjectName) And Not DesignMode Then
             Try
                 Fill()

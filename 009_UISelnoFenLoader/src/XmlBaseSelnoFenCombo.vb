@@ -14,7 +14,7 @@ Public Class XmlBaseSelnoFenCombo
     Private _Xml As SelnoFenGeneralObject.LoadXmlData.XmlDatatype
     Private _SelnoFenComboControlCondition As String
     Private _ValueMember As String
-    Private _TxtEntityCodef As Boolean
+    Private _TxtEntityCodeVisible As Boolean
     Private _DisplapMemeber As String
     Private _ObjectNameForList As String
     Private _ShowList As Boolean
@@ -63,7 +63,7 @@ Public Class XmlBaseSelnoFenCombo
     End Property
     Public Property TxtEntityCodeVisible() As Boolean
         Set(ByVal value As Boolean)
-            _TxtEntityCodef = value
+            _TxtEntityCodeVisible = value
             TxtEntityCode.Visible = value
             ' With the code box shown, the combo must not dock-fill, so it leaves room beside the
             ' box. Setting False does not bring back Fill.
@@ -73,7 +73,7 @@ Public Class XmlBaseSelnoFenCombo
             End If
         End Set
         Get
-            Return _TxtEntityCodef
+            Return _TxtEntityCodeVisible
         End Get
     End Property
     Public Property DisplayMemeber() As String
@@ -102,7 +102,7 @@ Public Class XmlBaseSelnoFenCombo
             Else
                 ' The combo fills the whole control only when neither the button nor the code box
                 ' is shown.
-                If _TxtEntityCodef = False Then
+                If _TxtEntityCodeVisible = False Then
                     ComboData.Dock = DockStyle.Fill
                 End If
             End If
@@ -217,7 +217,7 @@ Public Class XmlBaseSelnoFenCombo
     Private Sub SelnoFenCombo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Load always shows the code box, whatever value was set before.
         TxtEntityCodeVisible = True
-        If _ShowList = False And _TxtEntityCodef = False Then
+        If _ShowList = False And _TxtEntityCodeVisible = False Then
             ComboData.Dock = DockStyle.Fill
         End If
         ' Zero means no XML type is chosen. Any failure while filling leaves the combo unbound.
