@@ -455,7 +455,7 @@ Public Class SelnoFenCombo
     End Sub
 
     Private Sub TxtEntityCode_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtEntityCode.KeyDown
-        Dim newobj As Object = Nothing
+        Dim filteredRows As Object = Nothing
         Try
             ' Escape with a non-zero code resets it and rebinds the full list.
             If TxtEntityCode.Text <> "" And TxtEntityCode.Text <> "0" And e.KeyCode = Keys.Escape Then
@@ -484,16 +484,15 @@ Public Class SelnoFenCombo
                     Next
 
                 Else
-                    Dim Generalob As New GeneralObject
                     If TypeOf ListDataSource Is DataTable Then
                         ' A DataTable is narrowed to the rows with the typed code. The combo shows
                         ' only those rows until Escape, or Enter on an empty or zero code.
-                        newobj = New DataView(ListDataSource)
-                        newobj.RowFilter = "EntityCode=" & TxtEntityCode.Text.Replace(",", "")
-                        newobj = newobj.ToTable
+                        filteredRows = New DataView(ListDataSource)
+                        filteredRows.RowFilter = "EntityCode=" & TxtEntityCode.Text.Replace(",", "")
+                        filteredRows = filteredRows.ToTable
                     End If
                 End If
-                ComboData.DataSource = newobj
+                ComboData.DataSource = filteredRows
                 Button1.Visible = _ShowList
             Else
                 ' Enter with an empty or zero code restores the full list.
