@@ -243,8 +243,6 @@ Public Class XmlBaseSelnoFenCombo
         If _Xml = SelnoFenGeneralObject.LoadXmlData.XmlDatatype.None Then
             Exit Sub
         End If
-        Dim Selnofen As SelnoFenGeneralObject.LoadXmlData
-        Selnofen = New SelnoFenGeneralObject.LoadXmlData
         ListDataSource = SelnoFenGeneralObject.LoadXmlData.GetXmlData(_Xml)
         SetDataSource(ListDataSource)
     End Sub
