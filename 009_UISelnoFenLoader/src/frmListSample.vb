@@ -111,15 +111,15 @@ Public Class FrmlistSample
             If PDic Is Nothing Then Exit Sub
             GridView1.Columns.Clear()
             Dim Index As Integer = 0
-            For Each D As KeyValuePair(Of String, String) In PDic
+            For Each KeyValue As KeyValuePair(Of String, String) In PDic
                 ' Entries keyed "ID" or captioned "xxx" get no column.
-                If D.Value <> "xxx" And D.Key <> "ID" Then
+                If KeyValue.Value <> "xxx" And KeyValue.Key <> "ID" Then
 
                     Dim NewColumn As New DevExpress.XtraGrid.Columns.GridColumn
-                    NewColumn.Caption = D.Value
+                    NewColumn.Caption = KeyValue.Value
                     ' Only the text before the first dot becomes the bound field, so
                     ' "Customer.Name" binds to "Customer".
-                    NewColumn.FieldName = D.Key.Split(".")(0)
+                    NewColumn.FieldName = KeyValue.Key.Split(".")(0)
                     NewColumn.Visible = False
                     NewColumn.VisibleIndex = Index
                     GridView1.Columns.Add(NewColumn)
@@ -139,14 +139,14 @@ Public Class FrmlistSample
             If Not ObjName.EndsWith("Layer") Then ObjName += "Layer"
 
             Dim functionresult As Object = Nothing
-            Dim A As Assembly
-            A = Assembly.LoadFile(Application.StartupPath & "\BussinessLayer.dll")
+            Dim LayerAssembly As Assembly
+            LayerAssembly = Assembly.LoadFile(Application.StartupPath & "\BussinessLayer.dll")
 
-            If Not IsNothing(A) Then
+            If Not IsNothing(LayerAssembly) Then
 
                 ' The type name is matched ignoring case, and its constructor receives the single
                 ' argument 1.
-                Dim Obj As Object = A.CreateInstance(("BussinessLayer." & ObjName), True, BindingFlags.CreateInstance, Nothing, New Object(0) {1}, Nothing, Nothing)
+                Dim Obj As Object = LayerAssembly.CreateInstance(("BussinessLayer." & ObjName), True, BindingFlags.CreateInstance, Nothing, New Object(0) {1}, Nothing, Nothing)
                 ' An unknown type closes the window without raising CompleteData.
                 If Obj Is Nothing Then
                     Me.Close()
