@@ -64,18 +64,18 @@ Public Class FrmBaseInformation
         Try
 
             If String.IsNullOrWhiteSpace(Me._ObjectName) Then Exit Sub
-            Dim namelayer As String = Me._ObjectName
+            Dim layerName As String = Me._ObjectName
             ' "Unit" becomes "UnitLayer", and "UnitLayer" is kept as is.
-            If Not namelayer.EndsWith("Layer") Then
-                namelayer &= "Layer"
+            If Not layerName.EndsWith("Layer") Then
+                layerName &= "Layer"
             End If
-            Dim MyObj As Object = Nothing
-            Dim asmbl As System.Reflection.Assembly = Reflection.Assembly.LoadFile(Application.StartupPath + "\BussinessLayer.dll")
-            If Not IsNothing(asmbl) Then
+            Dim layerObject As Object = Nothing
+            Dim layerAssembly As System.Reflection.Assembly = Reflection.Assembly.LoadFile(Application.StartupPath + "\BussinessLayer.dll")
+            If Not IsNothing(layerAssembly) Then
                 ' The type name is matched ignoring case, and the constructor is given the single
                 ' argument 1. If no instance is created, the grid keeps its previous data source.
-                MyObj = asmbl.CreateInstance("BussinessLayer." & namelayer, True, BindingFlags.CreateInstance, Nothing, {1}, Nothing, Nothing)
-                If Not MyObj Is Nothing Then Me.BindingSource1.DataSource = MyObj.FindBaseInfoList()
+                layerObject = layerAssembly.CreateInstance("BussinessLayer." & layerName, True, BindingFlags.CreateInstance, Nothing, {1}, Nothing, Nothing)
+                If Not layerObject Is Nothing Then Me.BindingSource1.DataSource = layerObject.FindBaseInfoList()
                 Grd.DataSource = Me.BindingSource1
             End If
             ' The code column is hidden when the panel has no "txtEntityCode" control.
