@@ -47,8 +47,8 @@ end if
 ' Start hidden and unmasked so that string codes, or a failed lookup, keep free-text entry.
 Button2.Visible =false
    txtEntityCode.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
-Dim objcommon1 As New Common 
-Dim obj As Object = objcommon1.CreateInsnatnceObjectFromSprcified(_ObjectName)
+Dim objCommon As New Common 
+Dim obj As Object = objCommon.CreateInsnatnceObjectFromSprcified(_ObjectName)
 If  Not obj Is Nothing then
 ' A record type without an EntityCode property makes this throw, and the catch then sets the code
 ' to 0.
