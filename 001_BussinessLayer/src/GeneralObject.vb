@@ -798,12 +798,14 @@ Public Class GeneralObject
                 Try
                     ' ID is never copied.
                     If sinfo.Name.ToUpper = "ID" Then Continue For
-                    If Not DestenitionObject.GetType().GetProperty(sinfo.Name) Is Nothing Then
+                    Dim destinationProperty As PropertyInfo = DestenitionObject.GetType().GetProperty(sinfo.Name)
+                    If Not destinationProperty Is Nothing Then
                         Dim value As Object = sinfo.GetValue(SourceObject, Nothing)
                         If Not IsNothing(value) Then
 
-                            If IsNothing(DestenitionObject.GetType().GetProperty(sinfo.Name).GetValue(DestenitionObject, Nothing)) OrElse DestenitionObject.GetType().GetProperty(sinfo.Name).GetValue(DestenitionObject, Nothing).ToString = "0" Then
-                                DestenitionObject.GetType().GetProperty(sinfo.Name).SetValue(DestenitionObject, value, Nothing)
+                            Dim currentValue As Object = destinationProperty.GetValue(DestenitionObject, Nothing)
+                            If IsNothing(currentValue) OrElse currentValue.ToString = "0" Then
+                                destinationProperty.SetValue(DestenitionObject, value, Nothing)
                             End If
                         End If
 
