@@ -13,6 +13,7 @@ Public Class ElectionSerialDetailLayer
             If Action = ObjectControl.Insert Then
                 If UserTableID > 6 Then Exit Sub
                 MyBase.Save(ObjectControl.Insert)
+                Exit Sub
             End If
             If Action = ObjectControl.Update Then
                 ' Reads the stored row so the used and defect checks see the saved state, not the
