@@ -84,12 +84,12 @@ Public Class MemberCoreActivitySanadLayer
             If MemberCoreActivitySanadheader.ID <> 0 Then
                 If projectNIDCopyID.HasValue Then
 
-                    If (From x In Db.MemberCoreActivityRequests Where x.MemberCoreActivitySanad = MemberCoreActivitySanadheader.ID And x.ProjectNIDCopy = projectNIDCopyID And x.MW_MemberTask = Convert.ToByte(pMWCourse) And x.MW_MemberTask = 1).Count > 0 Then
+                    If (From x In Db.MemberCoreActivityRequests Where x.MemberCoreActivitySanad = MemberCoreActivitySanadheader.ID And x.ProjectNIDCopy = projectNIDCopyID And x.MW_MemberCourse = Convert.ToByte(pMWCourse) And x.MW_MemberTask = 1).Count > 0 Then
                         Throw New Exception("برای این رشته قبلا ثبت شده است")
                     End If
                 End If
                 If Not projectNIDCopyID.HasValue Then
-                    If (From x In Db.MemberCoreActivityRequests Where x.MemberCoreActivitySanad = MemberCoreActivitySanadheader.ID And x.ProjectNIDCopy.HasValue = False And x.MW_MemberTask = Convert.ToByte(pMWCourse) And x.MW_MemberTask = 1).Count > 0 Then
+                    If (From x In Db.MemberCoreActivityRequests Where x.MemberCoreActivitySanad = MemberCoreActivitySanadheader.ID And x.ProjectNIDCopy.HasValue = False And x.MW_MemberCourse = Convert.ToByte(pMWCourse) And x.MW_MemberTask = 1).Count > 0 Then
                         Throw New Exception("برای این رشته قبلا ثبت شده است")
                     End If
                 End If

@@ -201,6 +201,20 @@ Public Class ActivityAndPaymentJobsTests
     End Sub
 
     <Fact>
+    Public Sub ASupervisionSlipIsRegisteredOnceForACourseOnItsOpenHeader()
+        Dim db As New DataModelDataContext()
+        Dim Project = AddProject(db, 100, 3)
+        For Each t In {"MW_MemberCourse 2", "MW_MemberTask 1", "MW_MemberCoreType 1", "MW_ActivityRequestStatuseType 1", "MW_MemberCoreActivitySanadType 2"}
+            TestDatabase.Lookup(t.Split(" "c)(0), CInt(t.Split(" "c)(1)))
+        Next
+        Dim Tariff = db.BI_TariffGroupProjects.Max(Function(x) x.ID).ToString()
+        Dim Register = Function() New MemberCoreActivitySanadLayer(1).RegFishNezarat("100000", "20000", "0", Project.ID.ToString(), "2", "-1", Tariff, "0", "100", "0")
+        Assert.Equal("1", Register())
+        Assert.Contains("قبلا", Assert.Throws(Of Exception)(Function() Register()).Message)
+        Assert.Equal(1, New DataModelDataContext().MemberCoreActivityRequests.Count(Function(x) x.ProjectNID = Project.ID))
+    End Sub
+
+    <Fact>
     Public Sub TheSecondStageReportIsFiledAfterTheFirstAndRefusedBeforeItAndTwice()
         Dim db As New DataModelDataContext()
         Dim Project = AddProject(db, 100, 3)
