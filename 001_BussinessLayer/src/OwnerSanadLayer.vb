@@ -57,12 +57,13 @@ Public Class OwnerSanadLayer : Inherits ObjectLayer(Of DataAccessLayer.OwnerSana
                 End If
             End If
             If Action = DataAccessLayer.ObjectControl.DeActive Then
-                ' Reloads the stored record, so deactivation changes only the validation fields
-                ' and other values on the passed object are not saved.
+                ' Reloads the stored record, so deactivation changes only the validation fields; of
+                ' the passed object's values only the comment typed on it is saved.
+                Dim TypedComment As String = PropertyObject.UnValidComment
                 Me.PropertyObject = ReturnOne(PropertyObject.ID)
                 Me.PropertyObject.MW_Validation = MW_ValidationValue.NoneActive
                 Me.PropertyObject.UnValidDateTime = GeneralObject.Today() & " " & GeneralObject.GetSimpleTimeNow()
-                Me.PropertyObject.UnValidComment = (From x In Db.UserAgents Where x.ID = UserTableID Select x.FullName).FirstOrDefault & " " & PropertyObject.UnValidComment
+                Me.PropertyObject.UnValidComment = (From x In Db.UserAgents Where x.ID = UserTableID Select x.FullName).FirstOrDefault & " " & TypedComment
                 ' Saved as an edit so the base class updates the existing row.
                 Action = DataAccessLayer.ObjectControl.Update
             End If

@@ -248,6 +248,7 @@ Public Class ActivityAndPaymentJobsTests
         Users.Save(ObjectControl.valid)
         Dim Sanads As New OwnerSanadLayer(1)
         Sanads.PropertyObject.ID = Sanad.ID
+        Sanads.PropertyObject.UnValidComment = "سند تکراری"
         Sanads.Save(ObjectControl.DeActive)
 
         Dim check As New DataModelDataContext()
@@ -255,5 +256,6 @@ Public Class ActivityAndPaymentJobsTests
         Dim Stored = check.OwnerSanads.Single(Function(x) x.ID = Sanad.ID)
         Assert.Equal(CShort(MW_ValidationValue.NoneActive), Stored.MW_Validation)
         Assert.StartsWith(GeneralObject.Today(), Stored.UnValidDateTime)
+        Assert.EndsWith(" سند تکراری", Stored.UnValidComment)
     End Sub
 End Class
