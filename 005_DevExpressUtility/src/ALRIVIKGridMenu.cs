@@ -36,12 +36,10 @@ namespace DevExpressUtility
         {
             this.InitializeComponent();
 
-            // Assigning Items builds the menu through Create, so this must run before the Opening
-            // handler is attached below, while the menu is still null.
+            // Assigning Items builds the menu through Create, which attaches the Opening handler.
             this.Items = this.CreateDefault();
             // Per-instance settings, used for the path whenever SaveFileOptions is not UseGlobal.
             this.configforsavefile = ConfigForSaveFile.GlobalInstance.CreateCopy();
-            this.menu.Opening += new CancelEventHandler(this.ALRIVIKGridMenue_Opening);
         }
 
         #region Menu Methods
@@ -70,6 +68,7 @@ namespace DevExpressUtility
 
             #region Create
             this.menu = new ContextMenuStrip();
+            this.menu.Opening += new CancelEventHandler(this.ALRIVIKGridMenue_Opening);
             this.menu.SuspendLayout();
             this.menu.Font = new System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
             this.menu.Name = "منو";

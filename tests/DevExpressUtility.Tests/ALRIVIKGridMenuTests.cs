@@ -258,6 +258,13 @@ namespace DevExpressUtility.Tests
                 f.Grid.ContextMenuStrip.Close();
                 f.Item("itemFilter").PerformClick();
                 Assert.False(f.View.OptionsView.ShowAutoFilterRow);
+
+                // A menu rebuilt by assigning Items refreshes its checks on opening too.
+                f.Menu.Items = null;
+                f.View.OptionsView.ShowAutoFilterRow = true;
+                f.Grid.ContextMenuStrip.Show(f.Grid, new System.Drawing.Point(10, 10));
+                Assert.True(f.Item("itemFilter").Checked);
+                f.Grid.ContextMenuStrip.Close();
             }
         }
     }
