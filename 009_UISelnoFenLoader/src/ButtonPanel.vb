@@ -63,6 +63,7 @@ Public Class Buttonpanel
         CmdEdit.Enabled = True
         CmdDelete.Enabled = True
         cmdNew.Enabled = True
+        If objBiz IsNot Nothing Then UISecurity(objBiz)
         Editpanel.Visible = False
     End Sub
 

@@ -92,6 +92,9 @@ Public Class FormTests
         Ui.Part(Of SimpleButton)(panel, "CmdSave").PerformClick()
         Assert.False(delete.Enabled)
         Assert.True(Ui.Part(Of SimpleButton)(panel, "CmdEdit").Enabled)
+        panel.SetAction(Type.ShowData)
+        Assert.False(delete.Enabled)
+        Assert.True(Ui.Part(Of SimpleButton)(panel, "cmdNew").Enabled)
     End Sub
 
     ''' <summary>A host form that names its record type, as the forms that hold UIEntityCode do.</summary>
