@@ -17,6 +17,7 @@ Public Module ExtensionClass
 
         Dim memberName As String = metaType.GetDataMember(member).MappedName
         Dim extendedProperty As GetExtendedPropertyResult = ctx.GetExtendedProperty(tableName.Split(".")(0), tableName.Split(".")(1), memberName).FirstOrDefault
+        If extendedProperty Is Nothing Then Return ""
         Return extendedProperty.Value
 
     End Function

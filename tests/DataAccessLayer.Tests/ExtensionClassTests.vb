@@ -22,6 +22,7 @@ Public Class ExtensionClassTests
             Assert.Equal("شرح نوع حذف", attribute.GetProperty("dbo.MW_DeletePlanType", "Description", "MS_Description"))
             Assert.Equal("شرح نوع حذف", ExtensionClass.GetProperty(New DataModelDataContext(), Function(db) db.MW_DeletePlanTypes.First().Description, "MS_Description"))
             Assert.Equal("", attribute.GetProperty("dbo.MW_DeletePlanType", "ID", "MS_Description"))
+            Assert.Equal("", ExtensionClass.GetProperty(New DataModelDataContext(), Function(db) db.MW_DeletePlanTypes.First().ID, "MS_Description"))
             Assert.Equal("dbo.MW_DeletePlanType", ExtensionClass.GetProperty(New DataModelDataContext(), "dbo.MW_DeletePlanType"))
             GeneralRule.Exec("exec sp_addextendedproperty N'MS_Description', N'نوع حذف طرح', " & Table)
             Try
