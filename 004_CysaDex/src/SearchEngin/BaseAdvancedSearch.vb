@@ -43,9 +43,9 @@ Public MustInherit Class BaseAdvancedSearch
             ' Only the service object is required; the entity object and its TbName are optional.
             If _SrvObject Is Nothing Then Throw New Exception("آبجکت متناظر با مدل جستجو پیدا نشده است")
             _EnObject = GenSrv.CreateInsnatnceObjectFromSprcified(EnObjName)
-            ' If the entity has no TbName property, _TableName stays Nothing and field keys start
-            ' with a bare ".".
-            If Not _EnObject.GetType().GetProperty("TbName") Is Nothing Then _TableName = _EnObject.GetType().GetProperty("TbName").GetValue(_EnObject, Nothing)
+            ' If there is no entity or it has no TbName property, _TableName stays Nothing and field
+            ' keys start with a bare ".".
+            If _EnObject IsNot Nothing AndAlso Not _EnObject.GetType().GetProperty("TbName") Is Nothing Then _TableName = _EnObject.GetType().GetProperty("TbName").GetValue(_EnObject, Nothing)
            
         Catch ex As Exception
             Throw ex
