@@ -400,6 +400,7 @@ Public Class BinderObject
                 PName = p2.GetValue(PControl, Nothing)
                 p2 = (From i As PropertyInfo In PObject.GetType.GetProperties Where i.Name = PName).FirstOrDefault
 
+                If p2 Is Nothing Then Exit Sub
                 If p2.PropertyType.ToString.Contains("Int32") And IsNothing(ID) = False Then
                     p2.SetValue(PObject, Convert.ToInt32(ID), Nothing)
                     ProccessControls.Add(PControl.Name)

@@ -72,6 +72,17 @@ Public Class BinderTests
         Assert.Equal(3, city.BI_Province1.BI_Country)
         Assert.Equal(Common.Today, city.BI_Province1.CreatedDate)
         Assert.Null(city.OfficeBase1)
+        ' A combo for a column of the office base only: the new province has no such property and
+        ' is passed over, and the office base takes the combo's value.
+        Dim cmb As New UISelnoFenLoader.SelnoFenCombo With {.Name = "txtMW_Validation", .ObjectName = "MW_Validation", .ValueMember = "ID", .DisplayMemeber = "Description"}
+        PnlItems.Controls.Add(cmb)
+        cmb.SetDataSource({New MW_Validation With {.ID = 2, .Description = "تایید"}}.ToList())
+        cmb.SelectedValue = 2S
+        PnlItems.Controls("txtOfficeBase").Text = ""
+        city = New BI_City
+        Call New BinderObject().Modify(Frm.Controls, city)
+        Assert.Equal(3, city.BI_Province1.BI_Country)
+        Assert.Equal(2, city.OfficeBase1.MW_Validation)
     End Sub
 
     <Fact>
