@@ -7,10 +7,7 @@ Public Class RuleTemplateTaskEntity
     Public Property ID() As Decimal
     Public Property MinMetraj() As Integer
     Public Property MinFloor() As Integer
-    ''' <summary>
-    ''' A Char holds a single character, while the column metadata declares RegisterNIDDate numeric.
-    ''' </summary>
-    Public Property RegisterNIDDate() As Char
+    Public Property RegisterNIDDate() As Integer
     Public Property MW_MemberTask() As Short
     Public Property BaseFormTemplate As Decimal
     Public Property MW_MemberCourseParam() As Short
@@ -154,7 +151,6 @@ Public Class RuleTemplateTask
             .ColFrsName = "تاریخ ثبت بنا"
             .Visible = True
             .ShowInGrid = True
-            ' Declared numeric although RuleTemplateTaskEntity stores this value as Char.
             .DefineType = "numeric"
             .IsForignKey = False
         End With
