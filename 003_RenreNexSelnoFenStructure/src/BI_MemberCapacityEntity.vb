@@ -13,8 +13,8 @@ Public Class BI_MemberCapacityEntity
 	Private M_MW_MemberCourse As Int16
 	Private M_MW_MemberTask As Int16
 	Private M_MW_ESIType As Int16
-	Private M_FromDate As Char
-	Private M_ToDate As Char
+	Private M_FromDate As String
+	Private M_ToDate As String
 	Private M_DefaultCapacity As Int16
 	''' <summary>
 	''' Double, so a fractional count such as 2.5 is kept, whereas DefaultCapacity is a whole Int16.
@@ -76,19 +76,19 @@ Public Class BI_MemberCapacityEntity
 			M_MW_ESIType = value
 		End Set
 	End Property
-	Public Property FromDate As Char
+	Public Property FromDate As String
 		Get
 			Return M_FromDate
 		End Get
-		Set(value As Char)
+		Set(value As String)
 			M_FromDate = value
 		End Set
 	End Property
-	Public Property ToDate As Char
+	Public Property ToDate As String
 		Get
 			Return M_ToDate
 		End Get
-		Set(value As Char)
+		Set(value As String)
 			M_ToDate = value
 		End Set
 	End Property
