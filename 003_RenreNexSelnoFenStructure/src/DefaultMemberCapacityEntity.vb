@@ -25,8 +25,8 @@ Public Class DefaultMemberCapacityEntity
     Private M_MW_MemberCourse As Short
     Private M_MW_MemberTask As Short
     Private M_MW_ESIType As Short
-    Private M_FromDate As Char
-    Private M_ToDate As Char
+    Private M_FromDate As String
+    Private M_ToDate As String
     Private M_DefaultCapacity As Short
     ''' <summary>
     ''' DefaultTaskCount is a Double, so it can hold fractional counts such as 2.5, unlike the
@@ -82,19 +82,19 @@ Public Class DefaultMemberCapacityEntity
             M_MW_ESIType = value
         End Set
     End Property
-    Property FromDate() As Char
+    Property FromDate() As String
         Get
             Return M_FromDate
         End Get
-        Set(ByVal value As Char)
+        Set(ByVal value As String)
             M_FromDate = value
         End Set
     End Property
-    Property ToDate() As Char
+    Property ToDate() As String
         Get
             Return M_ToDate
         End Get
-        Set(ByVal value As Char)
+        Set(ByVal value As String)
             M_ToDate = value
         End Set
     End Property
