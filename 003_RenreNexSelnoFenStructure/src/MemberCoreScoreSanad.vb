@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Plain record for one row of dbo.MemberCoreScoreSanad. No setter validates anything; each one
-''' stores the value as given. A new instance holds 0 in numeric fields, Nothing in strings and
-''' Chr(0) in Char fields, so an unset ID reads as 0.
+''' stores the value as given. A new instance holds 0 in numeric fields and Nothing in strings,
+''' so an unset ID reads as 0.
 ''' </summary>
 Public Class MemberCoreScoreSanadEntity
     ''' <summary>
@@ -103,30 +103,23 @@ Public Class MemberCoreScoreSanadEntity
             M_CreatedDate = Value
         End Set
     End Property
-    ''' <summary>
-    ''' A Char holds exactly one character, not a string. Under VB conversion rules, assigning a
-    ''' String keeps only its first character.
-    ''' </summary>
-    Private M_SanadDate As Char
+    Private M_SanadDate As String
 
-    Public Property SanadDate() As Char
+    Public Property SanadDate() As String
         Get
             Return M_SanadDate
         End Get
-        Set(ByVal Value As Char)
+        Set(ByVal Value As String)
             M_SanadDate = Value
         End Set
     End Property
-    ''' <summary>
-    ''' Same single-character rule as SanadDate.
-    ''' </summary>
-    Private M_SanadTime As Char
+    Private M_SanadTime As String
 
-    Public Property SanadTime() As Char
+    Public Property SanadTime() As String
         Get
             Return M_SanadTime
         End Get
-        Set(ByVal Value As Char)
+        Set(ByVal Value As String)
             M_SanadTime = Value
         End Set
     End Property
