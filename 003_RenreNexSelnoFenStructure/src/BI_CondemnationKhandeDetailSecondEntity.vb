@@ -1,6 +1,5 @@
 ''' <summary>
-''' Row values for the second-level detail table. Only ID, Description and EntityCode are carried on
-''' this object.
+''' Row values for the second-level detail table, with the IDs of both of its parent rows.
 ''' </summary>
 Public Class BI_CondemnationKhandeDetailSecondEntity
     Private M_TbName As String = "dbo.BI_CondemnationKhandeDetailSecond"
@@ -40,6 +39,24 @@ Public Class BI_CondemnationKhandeDetailSecondEntity
         End Get
         Set(ByVal value As String)
             M_EntityCode = value
+        End Set
+    End Property
+    Private M_BI_CondemnationKhande As Int32
+    Public Property BI_CondemnationKhande() As Int32
+        Get
+            Return M_BI_CondemnationKhande
+        End Get
+        Set(ByVal value As Int32)
+            M_BI_CondemnationKhande = value
+        End Set
+    End Property
+    Private M_BI_CondemnationKhandeDetail As Int32
+    Public Property BI_CondemnationKhandeDetail() As Int32
+        Get
+            Return M_BI_CondemnationKhandeDetail
+        End Get
+        Set(ByVal value As Int32)
+            M_BI_CondemnationKhandeDetail = value
         End Set
     End Property
 End Class
