@@ -76,6 +76,15 @@ Public Class BI_DisjunctionTarrifEntity
 			M_PriceValue = value
 		End Set
 	End Property
+	Private M_Coff As Integer
+	Public Property Coff() As Integer
+		Get
+			Return M_Coff
+		End Get
+		Set(ByVal value As Integer)
+			M_Coff = value
+		End Set
+	End Property
 	Private M_Modifier As Integer
 	Public Property Modifier() As Integer
 		Get
