@@ -217,7 +217,7 @@ Public Class MW_TariffGroupProjectType
         End With
 
         ' PayCode through AccCode are all typed string, matching the record's String fields, and
-        ' are shown both in forms and in grids.
+        ' are shown both in forms and in grids, except the IPG password, which is shown nowhere.
         With PayCode
             .ColEngName = "PayCode"
             .ColFrsName = "شناسه بانکی"
@@ -248,8 +248,9 @@ Public Class MW_TariffGroupProjectType
         With PassWord
             .ColEngName = "PassWord"
             .ColFrsName = "رمزعبورIPG"
-            .Visible = True
-            .ShowInGrid = True
+            .Visible = False
+            .ShowInGrid = False
+            .ReportVisible = False
             .DefineType = "string"
             .IsForignKey = False
         End With

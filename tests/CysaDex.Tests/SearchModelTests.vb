@@ -22,6 +22,11 @@ Public Class SearchModelTests
         ' The report list goes by ReportVisible, so the hidden link shows; ID never does.
         Assert.Equal({"dbo.BI_City.BI_Province", "dbo.BI_City.Description", "dbo.BI_City.EntityCode"},
                      Keys(New SearchModel("BI_City").FindFieldsForReport()))
+        ' The gateway password is listed neither for search nor for report.
+        Dim tariffType As New SearchModel("MW_TariffGroupProjectType")
+        Assert.Contains("dbo.MW_TariffGroupProjectType.UserName", Keys(tariffType.FindFields()))
+        Assert.DoesNotContain("dbo.MW_TariffGroupProjectType.PassWord", Keys(tariffType.FindFields()))
+        Assert.DoesNotContain("dbo.MW_TariffGroupProjectType.PassWord", Keys(tariffType.FindFieldsForReport()))
     End Sub
 
     <Fact>
