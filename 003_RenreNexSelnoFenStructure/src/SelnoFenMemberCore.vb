@@ -170,7 +170,7 @@ Public Class MemberCoreInMissionDetail
 
         With Lat
             .ColEngName = "Lat"
-            .ColFrsName = "طول جغرافیایی"
+            .ColFrsName = "عرض جغرافیایی"
             .Visible = True
             .DefineType = "numeric"
             .IsForignKey = False
@@ -178,7 +178,7 @@ Public Class MemberCoreInMissionDetail
 
         With Lon
             .ColEngName = "Lon"
-            .ColFrsName = "عرض جغرافیایی"
+            .ColFrsName = "طول جغرافیایی"
             .Visible = True
             .DefineType = "numeric"
             .IsForignKey = False

@@ -27,6 +27,10 @@ Public Class SearchModelTests
         Assert.Contains("dbo.MW_TariffGroupProjectType.UserName", Keys(tariffType.FindFields()))
         Assert.DoesNotContain("dbo.MW_TariffGroupProjectType.PassWord", Keys(tariffType.FindFields()))
         Assert.DoesNotContain("dbo.MW_TariffGroupProjectType.PassWord", Keys(tariffType.FindFieldsForReport()))
+        ' Lat is captioned latitude, Lon longitude.
+        Dim mission = New SearchModel("MemberCoreInMissionDetail").FindFields()
+        Assert.Equal("عرض جغرافیایی", mission.Select("ColEngName = 'dbo.MemberCoreInMissionDetail.Lat'")(0)("ColFrsName"))
+        Assert.Equal("طول جغرافیایی", mission.Select("ColEngName = 'dbo.MemberCoreInMissionDetail.Lon'")(0)("ColFrsName"))
     End Sub
 
     <Fact>
