@@ -24,8 +24,9 @@ Public Class SearchModelTests
                      Keys(New SearchModel("BI_City").FindFieldsForReport()))
         ' The gateway password is listed neither for search nor for report.
         Dim tariffType As New SearchModel("MW_TariffGroupProjectType")
-        Assert.Contains("dbo.MW_TariffGroupProjectType.UserName", Keys(tariffType.FindFields()))
-        Assert.DoesNotContain("dbo.MW_TariffGroupProjectType.PassWord", Keys(tariffType.FindFields()))
+        Dim tariffFields = Keys(tariffType.FindFields())
+        Assert.Contains("dbo.MW_TariffGroupProjectType.UserName", tariffFields)
+        Assert.DoesNotContain("dbo.MW_TariffGroupProjectType.PassWord", tariffFields)
         Assert.DoesNotContain("dbo.MW_TariffGroupProjectType.PassWord", Keys(tariffType.FindFieldsForReport()))
         ' Lat is captioned latitude, Lon longitude.
         Dim mission = New SearchModel("MemberCoreInMissionDetail").FindFields()
