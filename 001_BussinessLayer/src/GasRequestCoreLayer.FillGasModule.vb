@@ -57,7 +57,7 @@ Partial Public Class GasRequestCoreLayer
                             If nextModuleNo Is Nothing Then
                                 nextModuleNo = MaxModuleNoInGasSetting
                                 FindGasModuleNull = True
-                            ElseIf String.IsNullOrWhiteSpace(nextModuleNo.ToString) Then
+                            ElseIf String.IsNullOrWhiteSpace(nextModuleNo.ToString) OrElse Convert.ToDecimal(nextModuleNo) = 0 Then
                                 nextModuleNo = MaxModuleNoInGasSetting
                                 FindGasModuleNull = True
                             End If
