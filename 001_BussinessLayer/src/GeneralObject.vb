@@ -234,10 +234,12 @@ Public Class GeneralObject
             Dim ObjCommon As New DataAccessLayer.Common
             Dim ToDay As String = ObjCommon.Today
             Dim output As String = ToDay.Split("/")(0) & "/" & ToDay.Split("/")(1) & "/" & "31"
-            ' Every month ends at day 31 here except month "12", which ends at 29. The check needs
-            ' the two-digit "12".
+            ' Months 1 to 6 end at day 31, months 7 to 11 at 30 and month "12" at 29. The checks need
+            ' the two-digit month.
             If output.EndsWith("/12/31") Then
                 output = ToDay.Split("/")(0) & "/" & "12" & "/" & "29"
+            ElseIf ToDay.Split("/")(1) > "06" Then
+                output = ToDay.Split("/")(0) & "/" & ToDay.Split("/")(1) & "/" & "30"
             End If
             Return output
         Catch ex As Exception
