@@ -47,9 +47,10 @@ Public Class OwnerSanadLayer : Inherits ObjectLayer(Of DataAccessLayer.OwnerSana
                 End If
                 If Not String.IsNullOrWhiteSpace(PropertyObject.FishNO) Then
                     ' FishNO must be numeric or CDbl throws and the save is aborted. A non-zero
-                    ' receipt sets ConfirmDateAndTime, which removes the voucher from
-                    ' CheckIsExistNotPaidOwnerSanad results.
-                    If CDbl(PropertyObject.FishNO) <> "0" Then
+                    ' receipt on a voucher not yet confirmed sets ConfirmDateAndTime, which removes
+                    ' the voucher from CheckIsExistNotPaidOwnerSanad results; a confirmed voucher
+                    ' keeps its confirming user and time.
+                    If CDbl(PropertyObject.FishNO) <> "0" And (From x In Db.OwnerSanads Where x.ID = PropertyObject.ID Select x.ConfirmDateAndTime).FirstOrDefault Is Nothing Then
                         PropertyObject.ConfirmUserFullName = (From x In Db.UserAgents Where x.ID = UserTableID Select x.FullName).FirstOrDefault
                         PropertyObject.ConfirmDateAndTime = GeneralObject.Today() & " " & GeneralObject.GetSimpleTimeNow()
                         PropertyObject.ConfirmIP = ""

@@ -241,6 +241,24 @@ Public Class ActivityAndPaymentJobsTests
     End Sub
 
     <Fact>
+    Public Sub AReceiptConfirmsAVoucherOnceAndAnEditKeepsItsConfirmation()
+        Dim db As New DataModelDataContext()
+        Dim Confirmed As New OwnerSanad With {.SavadValue = 1000, .MW_Validation = MW_ValidationValue.Active, .FishNO = 12, .ConfirmDateAndTime = "1400/01/01 10:00"}
+        Dim Open As New OwnerSanad With {.SavadValue = 1000, .MW_Validation = MW_ValidationValue.Active}
+        db.OwnerSanads.InsertAllOnSubmit({Confirmed, Open})
+        db.SubmitChanges()
+        For Each Sanad In {Confirmed, Open}
+            Dim Sanads As New OwnerSanadLayer(1)
+            Sanads.PropertyObject.ID = Sanad.ID
+            Sanads.PropertyObject.FishNO = 13
+            Sanads.Save(ObjectControl.Update)
+        Next
+        Dim check As New DataModelDataContext()
+        Assert.Equal("1400/01/01 10:00", check.OwnerSanads.Single(Function(x) x.ID = Confirmed.ID).ConfirmDateAndTime)
+        Assert.StartsWith(GeneralObject.Today(), check.OwnerSanads.Single(Function(x) x.ID = Open.ID).ConfirmDateAndTime)
+    End Sub
+
+    <Fact>
     Public Sub AUserIsDeactivatedThroughValidAndAVoucherThroughDeActive()
         Dim db As New DataModelDataContext()
         Dim User As New UserAgent With {.FirstName = "کاربر", .LastName = TestDatabase.UniqueText(), .UserName = "u" & TestDatabase.UniqueText(), .MW_Validation = 1}
