@@ -52,7 +52,8 @@ Partial Public Class MemberCoreFormLayer
                 For Each ab In (From x In Db.MemberCoreActivities Where x.ProjectNID = pProjectNId And x.MemberCore = pMemberCoreSender And x.MW_MemberTaskToShow = 1).ToList
 
                     ' The replacement template carries only Description from the member
-                    ' course, so BaseFormTemplateResponse is never set on it inside this loop.
+                    ' course, so BaseFormTemplateResponse is never set on it inside this loop,
+                    ' and the response checks below, which need one, are passed over.
                     template = New DataAccessLayer.BaseFormTemplate With {.Description = (From x In Db.MW_MemberCourses Where x.ID = ab.MW_MemberCourseToShow Select x.Description).FirstOrDefault}
 
                     ' If a course description matches no keyword, kind, RishteName and the
@@ -104,7 +105,7 @@ Partial Public Class MemberCoreFormLayer
                             If (From x In Db.MemberCoreFiles Where x.ProjectNID = pProjectNId And x.MemberCoreForm1.BaseFormTemplate1.BI_BaseFormTemplateGroup = 17 And x.MemberCoreForm1.BaseFormTemplate1.Description.Contains(MarhaleName) And x.MemberCoreForm1.BaseFormTemplate1.Description.Contains(RishteName)).Count = 0 Then
                                 Return " لطفا ابتدا مرحله " & MarhaleName & " از رشته " & RishteName & " را ثبت نمایید"
                             End If
-                            If data.Select("DateControler<>''").Length = 0 Then
+                            If data.Select("DateControler<>''").Length = 0 And Not template.BaseFormTemplateResponse Is Nothing Then
                                 If (From x In Db.MemberCoreFiles Where x.ProjectNID = pProjectNId And x.MemberCoreForm1.BaseFormTemplate = template.BaseFormTemplateResponse).Count = 0 Then
                                     Return " گزارشات ناظر عالی در سامانه برای این بنا سابقه ثبت ندارد و امکان ادامه وجود ندارد"
                                 End If

@@ -241,6 +241,26 @@ Public Class ActivityAndPaymentJobsTests
     End Sub
 
     <Fact>
+    Public Sub TheLastStageCheckAsksEachDisciplineOfTheMemberForItsLastStage()
+        Dim db As New DataModelDataContext()
+        TestDatabase.Lookup("BI_BaseFormTemplateGroup", 17)
+        db.ExecuteCommand("insert into MW_MemberCourse(ID, Description) select 92, N'سازه' where not exists (select 1 from MW_MemberCourse where ID=92)")
+        Dim Member As New MemberCore With {.Description = "ناظر"}
+        Dim Project As New ProjectNID With {.NID = TestDatabase.UniqueText(), .ExtraID = CDec(Now.Ticks Mod 1000000000)}
+        For Each Course In {92}
+            db.MemberCoreActivities.InsertOnSubmit(New MemberCoreActivity With {.ProjectNID1 = Project, .MemberCore1 = Member, .MW_MemberTaskToShow = 1, .MW_MemberCourseToShow = Course})
+        Next
+        Dim Last As New BaseFormTemplate With {.Description = "گزارش مرحله پنجم سازه", .BI_BaseFormTemplateGroup = 17}
+        db.BaseFormTemplates.InsertOnSubmit(Last)
+        db.SubmitChanges()
+        Dim layer As New MemberCoreFormLayer(1)
+        Assert.Contains("مرحله پنجم از رشته سازه", layer.ValidateBeforeSend(Project.ID, Last.ID, Member.ID, True))
+        db.MemberCoreFiles.InsertOnSubmit(New MemberCoreFile With {.ProjectNID = Project.ID, .MemberCoreForm1 = New MemberCoreForm With {.BaseFormTemplate = Last.ID}})
+        db.SubmitChanges()
+        Assert.Equal("", layer.ValidateBeforeSend(Project.ID, Last.ID, Member.ID, True))
+    End Sub
+
+    <Fact>
     Public Sub AReceiptConfirmsAVoucherOnceAndAnEditKeepsItsConfirmation()
         Dim db As New DataModelDataContext()
         Dim Confirmed As New OwnerSanad With {.SavadValue = 1000, .MW_Validation = MW_ValidationValue.Active, .FishNO = 12, .ConfirmDateAndTime = "1400/01/01 10:00"}
