@@ -57,8 +57,8 @@ Partial Public Class MemberCoreFormLayer
                     template = New DataAccessLayer.BaseFormTemplate With {.Description = (From x In Db.MW_MemberCourses Where x.ID = ab.MW_MemberCourseToShow Select x.Description).FirstOrDefault}
 
                     ' If a course description matches no keyword, kind, RishteName and the
-                    ' stage values carry over from the previous activity. On the first
-                    ' activity, RishteName is empty and LastMarhale is 0.
+                    ' stage values carry over from the previous activity, whose check is run
+                    ' again. Before any match RishteName is empty and the activity is passed over.
                     If template.Description.Contains("عمران") Then
                         kind = 3
                         RishteName = "سازه"
@@ -91,6 +91,7 @@ Partial Public Class MemberCoreFormLayer
                         LastMarhale = 3
                         MarhaleName = "سوم"
                     End If
+                    If RishteName = "" Then Continue For
 
                     If HasExtraID Then
 

@@ -244,10 +244,12 @@ Public Class ActivityAndPaymentJobsTests
     Public Sub TheLastStageCheckAsksEachDisciplineOfTheMemberForItsLastStage()
         Dim db As New DataModelDataContext()
         TestDatabase.Lookup("BI_BaseFormTemplateGroup", 17)
-        db.ExecuteCommand("insert into MW_MemberCourse(ID, Description) select 92, N'سازه' where not exists (select 1 from MW_MemberCourse where ID=92)")
+        For Each Course In {"91 معماری", "92 سازه"}
+            db.ExecuteCommand("insert into MW_MemberCourse(ID, Description) select {0}, {1} where not exists (select 1 from MW_MemberCourse where ID={0})", CInt(Course.Split(" "c)(0)), Course.Split(" "c)(1))
+        Next
         Dim Member As New MemberCore With {.Description = "ناظر"}
         Dim Project As New ProjectNID With {.NID = TestDatabase.UniqueText(), .ExtraID = CDec(Now.Ticks Mod 1000000000)}
-        For Each Course In {92}
+        For Each Course In {91, 92}
             db.MemberCoreActivities.InsertOnSubmit(New MemberCoreActivity With {.ProjectNID1 = Project, .MemberCore1 = Member, .MW_MemberTaskToShow = 1, .MW_MemberCourseToShow = Course})
         Next
         Dim Last As New BaseFormTemplate With {.Description = "گزارش مرحله پنجم سازه", .BI_BaseFormTemplateGroup = 17}
