@@ -317,11 +317,11 @@ Public Class UIWhereCondition
                     CmbLogicOperators.Focus()
                     Throw New Exception("لطفا عملگر شرطی را انتخاب کنید")
                 Else
-                    DtConditions.Rows.Add(DtConditions.Rows.Count + 1, CmbLogicOperators.Text.Split(":")(1) & CmbFields.Text & displayOperator & ValueCmbStr, CmbLogicOperators.Text.Split(":")(0) & CmbFields.SelectedValue & sqlOperator & ValueCmbStr)
+                    DtConditions.Rows.Add(Nothing, CmbLogicOperators.Text.Split(":")(1) & CmbFields.Text & displayOperator & ValueCmbStr, CmbLogicOperators.Text.Split(":")(0) & CmbFields.SelectedValue & sqlOperator & ValueCmbStr)
                 End If
 
             Else
-                DtConditions.Rows.Add(DtConditions.Rows.Count + 1, CmbFields.Text & displayOperator & ValueCmbStr, CmbFields.SelectedValue & sqlOperator & ValueCmbStr)
+                DtConditions.Rows.Add(Nothing, CmbFields.Text & displayOperator & ValueCmbStr, CmbFields.SelectedValue & sqlOperator & ValueCmbStr)
 
             End If
             GrdCondition.DataSource = DtConditions

@@ -1,5 +1,6 @@
 Imports DataAccessLayer
 Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Views.Grid
 Imports UISelnoFenLoader
@@ -33,6 +34,29 @@ Public Class WhereConditionTests
             Ui.Part(Of TextEdit)(where, "TxtValue").Text = value.ToString()
         End If
         Ui.Part(Of SimpleButton)(where, "SimpleButton3").PerformClick()
+    End Sub
+
+    ''' <summary>Clicks the delete button of the condition row, as a click on it does.</summary>
+    Private Shared Sub DeleteRow(ByVal where As UIWhereCondition, ByVal row As Integer)
+        Ui.Part(Of GridView)(where, "GridView1").FocusedRowHandle = row
+        Dim delete = Ui.Part(Of RepositoryItemButtonEdit)(where, "DeleteBtn")
+        GetType(RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(delete, New Object() {where, delete.Buttons(0)})
+    End Sub
+
+    <Fact>
+    Public Sub UIWhereConditionAddsAndDeletesTheConditionsAsked()
+        Dim where As New UIWhereCondition
+        Ui.Show(where)
+        where.LoadControl("TaskUnitSchedule")
+        AddCondition(where, "dbo.TaskUnitSchedule.Capacity", 0, 7)
+        AddCondition(where, "dbo.TaskUnitSchedule.StartTime", 1, "Am")
+        AddCondition(where, "dbo.TaskUnitSchedule.EndTime", 1, "Pm")
+        DeleteRow(where, 1)
+        ' A row added after a delete is the one its own delete button removes.
+        AddCondition(where, "dbo.TaskUnitSchedule.AqCapacity", 2, 3)
+        DeleteRow(where, 2)
+        Assert.Equal("dbo.TaskUnitSchedule.Capacity = '7' And dbo.TaskUnitSchedule.EndTime = 'Pm'", Plain(where.ConditionExpression))
+        Assert.Empty(Ui.Messages)
     End Sub
 
     <Fact>
