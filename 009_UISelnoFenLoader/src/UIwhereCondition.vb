@@ -304,9 +304,9 @@ Public Class UIWhereCondition
                     displayOperator = " شامل "
                     ValueCmbStr = ValueCmbStr.Replace("@", "%")
                 Case "is not null"
-                    ValueCmbStr = ValueCmbStr.Remove(1, 3).Replace("'", "")
+                    ValueCmbStr = ""
                 Case "is null"
-                    ValueCmbStr = ValueCmbStr.Remove(1, 3).Replace("'", "")
+                    ValueCmbStr = ""
                 Case Else
                     ValueCmbStr = ValueCmbStr.Replace("@", "")
 

@@ -24,10 +24,10 @@ Public Class WhereConditionTests
         list.SelectedIndex = CType(list.DataSource, DataTable).DefaultView.Cast(Of DataRowView).ToList().FindIndex(Function(r) r("ColEngName").ToString() = field)
     End Sub
 
-    Private Sub AddCondition(ByVal where As UIWhereCondition, ByVal field As String, ByVal logic As Integer, ByVal value As Object)
+    Private Sub AddCondition(ByVal where As UIWhereCondition, ByVal field As String, ByVal logic As Integer, ByVal value As Object, Optional ByVal op As Integer = 0)
         Ui.Part(Of ComboBox)(where, "CmbFields").SelectedValue = field
         Ui.Part(Of ComboBox)(where, "CmbLogicOperators").SelectedIndex = logic
-        Ui.Part(Of ComboBox)(where, "Cmboperators").SelectedIndex = 0
+        Ui.Part(Of ComboBox)(where, "Cmboperators").SelectedIndex = op
         If Ui.Part(Of ComboBox)(where, "CmbCIValue").Visible Then
             Ui.Part(Of ComboBox)(where, "CmbCIValue").SelectedValue = value
         Else
@@ -56,6 +56,12 @@ Public Class WhereConditionTests
         AddCondition(where, "dbo.TaskUnitSchedule.AqCapacity", 2, 3)
         DeleteRow(where, 2)
         Assert.Equal("dbo.TaskUnitSchedule.Capacity = '7' And dbo.TaskUnitSchedule.EndTime = 'Pm'", Plain(where.ConditionExpression))
+        ' IS NULL and IS NOT NULL take no value, whether a lookup or a text box holds one.
+        Dim unit = Rows.TaskUnit(1)
+        AddCondition(where, "dbo.TaskUnitSchedule.BI_TaskUnit", 2, unit.ID, 6)
+        AddCondition(where, "dbo.TaskUnitSchedule.StartTime", 1, "Am", 7)
+        Rows.Remove(unit)
+        Assert.Equal("dbo.TaskUnitSchedule.Capacity = '7' And dbo.TaskUnitSchedule.EndTime = 'Pm' OR dbo.TaskUnitSchedule.BI_TaskUnit IS NULL And dbo.TaskUnitSchedule.StartTime IS Not NuLL", Plain(where.ConditionExpression))
         Assert.Empty(Ui.Messages)
     End Sub
 
