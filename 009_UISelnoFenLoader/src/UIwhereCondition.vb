@@ -53,8 +53,8 @@ Public Class UIWhereCondition
         Try
             If DtConditions.Rows(0).Item("Condition").ToString.Trim.ToLower.StartsWith("and") Or DtConditions.Rows(0).Item("Condition").ToString.Trim.ToLower.StartsWith("or") Then
 
-                DtConditions.Rows(0).Item("Condition") = " " & DtConditions.Rows(0).Item("Condition").ToString.ToLower.Remove(0, 4)
-                DtConditions.Rows(0).Item("Description") = " " & DtConditions.Rows(0).Item("Description").ToString.ToLower.Remove(0, 2)
+                DtConditions.Rows(0).Item("Condition") = " " & DtConditions.Rows(0).Item("Condition").ToString.Remove(0, 4)
+                DtConditions.Rows(0).Item("Description") = " " & DtConditions.Rows(0).Item("Description").ToString.Remove(0, If(DtConditions.Rows(0).Item("Description").ToString.StartsWith(" یا"), 3, 2))
             End If
         Catch ex As Exception
         End Try

@@ -62,6 +62,12 @@ Public Class WhereConditionTests
         AddCondition(where, "dbo.TaskUnitSchedule.StartTime", 1, "Am", 7)
         Rows.Remove(unit)
         Assert.Equal("dbo.TaskUnitSchedule.Capacity = '7' And dbo.TaskUnitSchedule.EndTime = 'Pm' OR dbo.TaskUnitSchedule.BI_TaskUnit IS NULL And dbo.TaskUnitSchedule.StartTime IS Not NuLL", Plain(where.ConditionExpression))
+        ' The row that comes first loses its And or OR and keeps its own text.
+        DeleteRow(where, 0)
+        Assert.Equal("dbo.TaskUnitSchedule.EndTime = 'Pm' OR dbo.TaskUnitSchedule.BI_TaskUnit IS NULL And dbo.TaskUnitSchedule.StartTime IS Not NuLL", Plain(where.ConditionExpression))
+        DeleteRow(where, 0)
+        Dim caption = CType(Ui.Part(Of ComboBox)(where, "CmbFields").DataSource, DataTable).Select("ColEngName='dbo.TaskUnitSchedule.BI_TaskUnit'")(0)("ColFrsName")
+        Assert.Equal(caption & " IS NULL", Plain(Ui.Part(Of GridView)(where, "GridView1").GetDataRow(0)("Description")))
         Assert.Empty(Ui.Messages)
     End Sub
 
