@@ -604,7 +604,7 @@ Public Class UIWhereCondition
             End If
             Me.Cursor = Cursors.WaitCursor
             Dim MaxValue As Integer = 1
-            MaxValue = DtConditions.Compute("Max(ExpNumber)", "IsSelected=false")
+            If Not IsDBNull(DtConditions.Compute("Max(ExpNumber)", "IsSelected=false")) Then MaxValue = DtConditions.Compute("Max(ExpNumber)", "IsSelected=false")
             For Each R As DataRow In DtConditions.Select("IsSelected=True")
 
                 R.Item("ExpNumber") = MaxValue + 1

@@ -68,6 +68,12 @@ Public Class WhereConditionTests
         DeleteRow(where, 0)
         Dim caption = CType(Ui.Part(Of ComboBox)(where, "CmbFields").DataSource, DataTable).Select("ColEngName='dbo.TaskUnitSchedule.BI_TaskUnit'")(0)("ColFrsName")
         Assert.Equal(caption & " IS NULL", Plain(Ui.Part(Of GridView)(where, "GridView1").GetDataRow(0)("Description")))
+        ' All the conditions selected make one group.
+        For Each row As DataRow In CType(Ui.Part(Of GridControl)(where, "GrdCondition").DataSource, DataTable).Rows
+            row("IsSelected") = True
+        Next
+        Ui.Part(Of ToolStripButton)(where, "ToolStripButton5").PerformClick()
+        Assert.Equal("( dbo.TaskUnitSchedule.BI_TaskUnit IS NULL And dbo.TaskUnitSchedule.StartTime IS Not NuLL )", Plain(where.ConditionExpression))
         Assert.Empty(Ui.Messages)
     End Sub
 
