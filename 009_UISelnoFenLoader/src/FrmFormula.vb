@@ -70,9 +70,13 @@ Public Class FrmFormula
 
             ' Each term's key joins the operator with the field's ColEngName and its value does
             ' the same with ColFrsName. The first term has no operator, so "Price" then "+ Qty"
-            ' gives keys " Price" and "+ Qty".
+            ' gives keys " Price" and "+ Qty". A field taken again with the same operator gets a
+            ' trailing space on its key for each time, so "+ Qty" then "+ Qty" gives "+ Qty ".
             termKey = operatorText & " " & GridView3.GetFocusedDataRow().Item("ColEngName").ToString
             termCaption = operatorText & " " & GridView3.GetFocusedDataRow().Item("ColFrsName").ToString
+            While ObjFoemolaModel.FormulaExpression.ContainsKey(termKey)
+                termKey &= " "
+            End While
 
             ObjFoemolaModel.FormulaExpression.Add(termKey, termCaption)
 
