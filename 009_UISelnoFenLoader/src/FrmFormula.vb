@@ -128,6 +128,8 @@ Public Class FrmFormula
                 ' GetFocusedRow returns the anonymous Value/Key object, so Key is read late-bound.
                 If item.Key = GridView1.GetFocusedRow.Key Then
                     ObjFoemolaModel.FormulaExpression.Remove(item.Key)
+                    ' A copy has no slot left free by Remove, so the next term is added last.
+                    ObjFoemolaModel.FormulaExpression = New Dictionary(Of String, String)(ObjFoemolaModel.FormulaExpression)
                     ' Leaving right after Remove keeps the loop from enumerating a collection it
                     ' has just changed.
                     Exit For
