@@ -40,8 +40,8 @@ Public Class SocketPaymentMellat
         Try
             System.Net.ServicePointManager.Expect100Continue = False
 
-            ' VB bounds are inclusive, so this holds 10025 bytes. Only one Read is made, so the
-            ' whole reply must arrive in it.
+            ' VB bounds are inclusive, so this holds 10025 bytes. Reads go on until the reply's
+            ' closing brace has arrived, however the reply is split.
             Dim Buffer(10024) As Byte
 
             clientSocket = New TcpClient(IP, UInt16.Parse(PORT))
@@ -75,7 +75,12 @@ Public Class SocketPaymentMellat
             ' returns that message.
             NetStream.ReadTimeout = 180000
             Dim Countbyte As Integer = NetStream.Read(Buffer, 0, Buffer.Length)
-            Dim JSon As String = Encoding.ASCII.GetString(Buffer)
+            Do While Countbyte > 0 AndAlso Not Encoding.ASCII.GetString(Buffer, 0, Countbyte).TrimEnd().EndsWith("}")
+                Dim ReadCount As Integer = NetStream.Read(Buffer, Countbyte, Buffer.Length - Countbyte)
+                If ReadCount = 0 Then Exit Do
+                Countbyte += ReadCount
+            Loop
+            Dim JSon As String = Encoding.ASCII.GetString(Buffer, 0, Countbyte)
 
             Dim values As Dictionary(Of String, String) = JsonConvert.DeserializeObject(Of Dictionary(Of String, String))(JSon)
             ParseJson(values)

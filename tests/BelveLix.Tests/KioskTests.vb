@@ -160,6 +160,36 @@ Public Class KioskTests
     End Sub
 
     <Fact>
+    Public Sub AMellatReplyArrivingInTwoPartsIsReadWholeAndThePaymentSaved()
+        Dim service As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        service.Start()
+        Dim reply = Threading.Tasks.Task.Run(Sub()
+                                                 Using client = service.AcceptTcpClient()
+                                                     Dim stream = client.GetStream()
+                                                     stream.Read(New Byte(4095) {}, 0, 4096)
+                                                     Dim answer = Text.Encoding.ASCII.GetBytes("{""ReturnCode"":""100"",""AccountNo"":""1234567890"",""PAN"":""610433******5678"",""TraceNumber"":""654321""}")
+                                                     stream.Write(answer, 0, 30)
+                                                     Threading.Thread.Sleep(300)
+                                                     stream.Write(answer, 30, answer.Length - 30)
+                                                 End Using
+                                             End Sub)
+        OnUi(Sub()
+                 Dim main As New FrmMainV2
+                 main.Show()
+                 SetAccount(main, 1, "127.0.0.1", CStr(CType(service.LocalEndpoint, Net.IPEndPoint).Port), "Mellat")
+                 Dim screen = Open(Of FrmBilling)(main, "BtnBilling")
+                 SearchByCode(screen, "1", "2", "3", "4")
+                 Dim btn = Item(screen, "طراحی معماری")
+                 Press(btn)
+                 Press(Find(screen, "SimpleButton5"))
+                 Assert.Contains("اطلاعات با موفقیت ثبت شد", Find(screen, "txtLog").Text)
+                 AssertRecorded(btn.Tag, "654321", "610433******5678")
+             End Sub)
+        reply.Wait()
+        service.Stop()
+    End Sub
+
+    <Fact>
     Public Sub AMellatAccountOnASerialConnectionTakesTheSerialPort()
         OnUi(Sub()
                  Dim main As New FrmMainV2
