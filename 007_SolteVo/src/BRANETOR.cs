@@ -117,10 +117,19 @@ namespace SolteVo
                 Console.WriteLine("Sending : " + frameText);
                 stream.Write(frame, 0, frame.Length);
 
-                byte[] bytes = new byte[500];
-                // Only one read of at most 500 bytes is made, so a longer or split reply is cut
-                // short.
-                int received = stream.Read(bytes, 0, 500);
+                byte[] bytes = new byte[4];
+                // The reply is its length as four digits, then that many bytes; reads go on until
+                // both are in, however the reply is split.
+                int received = 0;
+                while (received < bytes.Length)
+                {
+                    int count = stream.Read(bytes, received, bytes.Length - received);
+                    if (count == 0)
+                        break;
+                    received += count;
+                    if (received == 4)
+                        Array.Resize(ref bytes, 4 + Convert.ToInt32(Encoding.ASCII.GetString(bytes, 0, 4)));
+                }
                 
                 string resultpos = System.Text.Encoding.ASCII.GetString(bytes);
 

@@ -37,6 +37,32 @@ namespace SolteVo.Tests
         }
 
         [Fact]
+        public void AReplyLongerThan500BytesArrivingInTwoPartsIsReadWhole()
+        {
+            var terminal = new TcpListener(IPAddress.Loopback, 0);
+            terminal.Start();
+            var reply = Task.Run(() =>
+            {
+                using (var client = terminal.AcceptTcpClient())
+                {
+                    var stream = client.GetStream();
+                    stream.Read(new byte[4096], 0, 4096);
+                    var body = "RS00200AD600" + new string('x', 600) + "RN012000000123456PN0166104337812345678";
+                    var answer = Encoding.ASCII.GetBytes(body.Length.ToString("0000") + body);
+                    stream.Write(answer, 0, 100);
+                    System.Threading.Thread.Sleep(300);
+                    stream.Write(answer, 100, answer.Length - 100);
+                }
+            });
+            var res = new BRANETOR().StartCommunicate("1500", "127.0.0.1", ((IPEndPoint)terminal.LocalEndpoint).Port);
+            reply.Wait();
+            terminal.Stop();
+            Assert.Equal(0, res.Code);
+            Assert.Equal("000000123456", res.RefNo);
+            Assert.Equal("6104337812345678", res.buyerCardNo);
+        }
+
+        [Fact]
         public void TheFrameCarriesTheKeyLettersInWindows1256()
         {
             var terminal = new TcpListener(IPAddress.Loopback, 0);
