@@ -436,9 +436,9 @@ Public Class BinderObject
 
                 ElseIf p2.PropertyType.ToString.Contains("Int16") And IsNothing(ID) = False Then
                     If PControl.Text = "" Then PControl.Text = "0"
-                    p2.SetValue(PObject, Convert.ToInt16(PControl.Text), Nothing)
+                    p2.SetValue(PObject, Convert.ToInt16(ID), Nothing)
                     ProccessControls.Add(PControl.Name)
-
+                    ISChanged = True
                     Exit Sub
                 ElseIf IsNothing(ID) = False Then
                     If ID.ToString.Contains("هیج مقداری") Then ID = ""

@@ -78,11 +78,17 @@ Public Class BinderTests
         PnlItems.Controls.Add(cmb)
         cmb.SetDataSource({New MW_Validation With {.ID = 2, .Description = "تایید"}}.ToList())
         cmb.SelectedValue = 2S
+        ' A combo for a SmallInt column of the office base gives its selected value, not its text.
+        Dim cmbType As New UISelnoFenLoader.SelnoFenCombo With {.Name = "txtBI_OfficeBaseType", .ObjectName = "BI_OfficeBaseType", .ValueMember = "ID", .DisplayMemeber = "Description"}
+        PnlItems.Controls.Add(cmbType)
+        cmbType.SetDataSource({New BI_OfficeBaseType With {.ID = 4S, .Description = "استانی"}}.ToList())
+        cmbType.SelectedValue = 4S
         PnlItems.Controls("txtOfficeBase").Text = ""
         city = New BI_City
         Call New BinderObject().Modify(Frm.Controls, city)
         Assert.Equal(3, city.BI_Province1.BI_Country)
         Assert.Equal(2, city.OfficeBase1.MW_Validation)
+        Assert.Equal(4S, city.OfficeBase1.BI_OfficeBaseType)
     End Sub
 
     <Fact>
