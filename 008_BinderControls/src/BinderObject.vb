@@ -414,16 +414,16 @@ Public Class BinderObject
                 ElseIf p2.PropertyType.ToString.Contains("Decimal") Or p2.PropertyType.ToString.Contains("Double") Then
                     If IsNothing(ID) = False Then
                         If p2.PropertyType.ToString.Contains("Decimal") Then
-                            If PControl.Text <> "" Then
-                                p2.SetValue(PObject, Convert.ToDecimal(PControl.Text), Nothing)
+                            If ID.ToString <> "" Then
+                                p2.SetValue(PObject, Convert.ToDecimal(ID), Nothing)
                             Else
                                 p2.SetValue(PObject, Nothing, Nothing)
                             End If
 
                         End If
                         If p2.PropertyType.ToString.Contains("Double") Then
-                            If PControl.Text <> "" Then
-                                p2.SetValue(PObject, Convert.ToDouble(PControl.Text), Nothing)
+                            If ID.ToString <> "" Then
+                                p2.SetValue(PObject, Convert.ToDouble(ID), Nothing)
                             Else
                                 p2.SetValue(PObject, Nothing, Nothing)
                             End If

@@ -56,6 +56,11 @@ Public Class BinderTests
         Call New BinderObject().Modify(Frm.Controls, city)
         Assert.Equal(7, city.BI_Province)
         Assert.Equal(9D, city.OfficeBase)
+        ' Named like a text box, the combo is offered to the new city of a region too.
+        cmbOffice.Name = "txtOfficeBase"
+        Dim region As Object = New BI_Region
+        Call New BinderObject().Modify(Frm.Controls, region)
+        Assert.Equal(9D, region.BI_City1.OfficeBase)
     End Sub
 
     <Fact>
