@@ -53,6 +53,9 @@ Namespace My
 
         Private Sub MyApplication_UnhandledException(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
             Try
+                ' Handling the event hides the framework's own error dialog, so the error is shown
+                ' here before the program closes.
+                MsgBox(e.Exception.Message, MsgBoxStyle.Critical, "MyApplication_UnhandledException")
             Catch ex As Exception
             End Try
         End Sub
