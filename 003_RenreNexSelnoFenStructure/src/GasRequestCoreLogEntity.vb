@@ -19,7 +19,7 @@ Public Class GasRequestCoreLogEntity
     Public Property FinalPayValue As Integer 'مبلغ
     Public Property UserComment As String 'توضیح متقاضی
     Public Property BI_GasReport As Short 'نوع گزارش
-    Public Property RepotComment As String 'گزارش
+    Public Property ReportComment As String 'گزارش
     Public Property GasModule As Decimal 'GasModule
     Public Property FileUrl As String 'فایل
     Public Property BI_GasResponseType As Short 'نوع کارشناسی
