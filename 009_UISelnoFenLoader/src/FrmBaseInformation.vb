@@ -88,7 +88,7 @@ Public Class FrmBaseInformation
         Dim BObject As New BinderControls.BinderObject
         BObject.ResetContainer(PnlItems.Controls)
     End Sub
-    Private Sub Sumbit(ByVal Action As ObjectControl)
+    Private Function Sumbit(ByVal Action As ObjectControl) As Boolean
         Try
             Try
                 Dim Id As String = "0"
@@ -112,6 +112,7 @@ Public Class FrmBaseInformation
                 ' otherwise it is the selected row's ID.
                 layerObject.PropertyObject.ID = Id
                 layerObject.Save(Action)
+                Return True
             Catch ex As Exception
                 ' This matches the SQL Server foreign-key violation text. Deleting an entry still
                 ' referenced elsewhere then shows a plain message instead of the raw error.
@@ -128,7 +129,7 @@ Public Class FrmBaseInformation
                 GeneralObject.showEx(ex)
             End If
         End Try
-    End Sub
+    End Function
 
     Private Sub FrmBaseInformation_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -222,7 +223,11 @@ Public Class FrmBaseInformation
                     End If
                 End If
             End If
-            Sumbit(OP)
+            ' A save the database refuses keeps the panel in its mode, with the typed values.
+            If Not Sumbit(OP) Then
+                Buttonpanel1.SetAction(Buttonpanel1.Opretion)
+                Exit Sub
+            End If
             LoadObject()
             SetControls(Type.ShowData)
         Catch ex As Exception

@@ -52,6 +52,19 @@ Public Class FormTests
         Dim description = Ui.Part(Of TextEdit)(frm, "txtDescription")
         Dim rows = Ui.Part(Of BindingSource)(frm, "BindingSource1")
         Ui.Part(Of SimpleButton)(panel, "cmdNew").PerformClick()
+        ' A description wider than its column (the stand-in is given SQL Server's check of it) is
+        ' refused, and the typed text stays in the open panel.
+        description.Text = New String("x"c, 251)
+        db.ExecuteCommand("ALTER TABLE BI_ProjectReqType ADD CONSTRAINT DescriptionWidth CHECK (LEN(Description) <= 250)")
+        Try
+            Ui.Part(Of SimpleButton)(panel, "CmdSave").PerformClick()
+        Finally
+            db.ExecuteCommand("ALTER TABLE BI_ProjectReqType DROP CONSTRAINT DescriptionWidth")
+        End Try
+        Assert.Equal(New String("x"c, 251), description.Text)
+        Assert.True(Ui.Part(Of SimpleButton)(panel, "CmdSave").Visible)
+        Assert.Single(Ui.Messages)
+        Ui.Messages.Clear()
         description.Text = name
         Ui.Part(Of SimpleButton)(panel, "CmdSave").PerformClick()
         Dim added = TestDatabase.Db().BI_ProjectReqTypes.Single(Function(r) r.Description = name)
