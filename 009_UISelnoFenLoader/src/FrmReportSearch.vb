@@ -44,7 +44,8 @@ Public Class FrmReportSearch
     End Sub
 
     Private Sub GridControl1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridControl1.DoubleClick
-        ' With no focused row the window stays open.
+        ' With no focused row, or a mouse double-click off the data rows, the window stays open.
+        If TypeOf e Is MouseEventArgs AndAlso Not GridView1.CalcHitInfo(CType(e, MouseEventArgs).Location).InDataRow Then Exit Sub
         If GridView1.GetFocusedRow Is Nothing Then Exit Sub
         SelnoFenSearchName = GridView1.GetFocusedRow.Description
         DialogResult = DialogResult.OK

@@ -71,6 +71,8 @@ Public Class FrmlistSample
 #End Region
 
     Private Sub GridControl1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridControl1.DoubleClick
+        ' A mouse double-click off the data rows (a column header, the filter row, empty space) picks nothing.
+        If TypeOf e Is MouseEventArgs AndAlso Not GridView1.CalcHitInfo(CType(e, MouseEventArgs).Location).InDataRow Then Exit Sub
         Try
             ' If no row is focused or the row has no property named ValueMember, the dialog
             ' stays open and SelectedID keeps its previous value.

@@ -55,7 +55,7 @@ namespace DevExpress.XtraGrid
             Grid.DataError += (s, e) => { e.ThrowException = false; };
             Grid.CurrentCellChanged += (s, e) => { GridView v = mainView as GridView; if (v != null) v.RaiseFocusedRowChanged(); };
             Grid.DataBindingComplete += (s, e) => { GridView v = mainView as GridView; if (v != null) v.UpdateFooter(); };
-            Grid.DoubleClick += (s, e) => { OnDoubleClick(e); GridView v = mainView as GridView; if (v != null) v.RaiseDoubleClick(e); };
+            Grid.DoubleClick += (s, e) => { e = AtGridControl(e); OnDoubleClick(e); GridView v = mainView as GridView; if (v != null) v.RaiseDoubleClick(e); };
             Grid.Click += (s, e) => { OnClick(e); GridView v = mainView as GridView; if (v != null) v.RaiseClick(e); };
             Grid.CellFormatting += (s, e) => { GridView v = mainView as GridView; if (v != null) v.FormatCell(e); };
             Grid.KeyDown += (s, e) => { OnKeyDown(e); if (mainView != null) mainView.RaiseKeyDown(e); };
@@ -70,6 +70,13 @@ namespace DevExpress.XtraGrid
             defaultView = new GridView();
             defaultView.Name = "gridView1";
             MainView = defaultView;
+        }
+
+        // A mouse event of the DataGridView, moved to this control's coordinates as DevExpress gives them.
+        private EventArgs AtGridControl(EventArgs e)
+        {
+            MouseEventArgs m = e as MouseEventArgs;
+            return m == null ? e : new MouseEventArgs(m.Button, m.Clicks, m.X + Grid.Left, m.Y + Grid.Top, m.Delta);
         }
 
         protected override void OnContextMenuStripChanged(EventArgs e)

@@ -18,6 +18,13 @@ Public Class FormTests
         Return list.Cast(Of Object).ToList().FindIndex(Function(r) CInt(r.ID) = id)
     End Function
 
+    ''' <summary>Double-clicks the grid with the mouse on a row's first shown cell (row -1: the column header).</summary>
+    Private Shared Sub DoubleClickAt(ByVal grid As GridControl, ByVal row As Integer)
+        Dim shown = grid.Controls.OfType(Of DataGridView).Single()
+        Dim cell = shown.GetCellDisplayRectangle(shown.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index, row, False)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 2, shown.Left + cell.X + cell.Width \ 2, shown.Top + cell.Y + cell.Height \ 2, 0)})
+    End Sub
+
     <Fact>
     Public Sub FrmlistSamplePicksTheDoubleClickedRow()
         Dim unit = Rows.TaskUnit(1)
@@ -27,12 +34,34 @@ Public Class FormTests
             Application.DoEvents()
             Dim grid = Ui.Part(Of GridControl)(frm, "GridControl1")
             Ui.Part(Of GridView)(frm, "GridView1").FocusedRowHandle = IndexOf(grid.DataSource, unit.ID)
-            Ui.DoubleClick(grid)
+            ' A double-click on the column header picks nothing; one on the row picks it.
+            DoubleClickAt(grid, -1)
+            Assert.Equal(DialogResult.None, frm.DialogResult)
+            DoubleClickAt(grid, IndexOf(grid.DataSource, unit.ID))
             Assert.Equal(DialogResult.OK, frm.DialogResult)
             Assert.Equal(unit.ID, frm.SelectedID)
             Assert.Empty(Ui.Messages)
         Finally
             Rows.Remove(unit)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FrmReportSearchPicksNothingOnAColumnHeaderDoubleClick()
+        Dim db = TestDatabase.Db()
+        Dim report As New SelnoFenReport With {.Description = TestDatabase.Unique("گزارش")}
+        db.SelnoFenReports.InsertOnSubmit(report)
+        db.SubmitChanges()
+        Try
+            Dim frm As New FrmReportSearch
+            frm.Show()
+            Application.DoEvents()
+            DoubleClickAt(Ui.Part(Of GridControl)(frm, "GridControl1"), -1)
+            Assert.Equal(DialogResult.None, frm.DialogResult)
+            frm.Dispose()
+        Finally
+            db.SelnoFenReports.DeleteOnSubmit(report)
+            db.SubmitChanges()
         End Try
     End Sub
 
