@@ -253,8 +253,8 @@ Public Class SelnoFenCombo
     End Sub
     Public Sub SetValueMemberID(ByVal pID As String)
         Try
-            ' Starting at -1 makes the counter equal the index of the matched item. Items must
-            ' expose an ID property, read through late binding.
+            ' Starting at -1 makes the counter equal the index of the matched item; an ID not in
+            ' the list selects no item. Items must expose an ID property, read through late binding.
             Dim vcounter As Integer = -1
             Dim vObj As Object
             For Each vObj In ListDataSource
@@ -263,6 +263,7 @@ Public Class SelnoFenCombo
                     Exit For
                 End If
             Next
+            If vcounter >= 0 AndAlso Not vObj.ID = pID Then vcounter = -1
             ComboData.SelectedIndex = vcounter
         Catch ex As Exception
 

@@ -30,6 +30,10 @@ Public Class ComboTests
             code.Text = active.EntityCode
             Ui.Press(code, Keys.Enter)
             Assert.Equal(active.ID, child.SelectedValue)
+            ' An ID the list does not hold selects no row, not the last (Mono's bound combo shows the first
+            ' row for none).
+            parent.SetValueMemberID("0")
+            Assert.NotEqual(Ids(parent.DataSource).Count - 1, parent.SelectedIndex)
             Assert.Empty(Ui.Messages)
         Finally
             Rows.Remove(active, inactive)
