@@ -69,8 +69,8 @@ Public Class SelnoFenGrid
         End Get
         Set(ByVal value As ObjectControl)
             _ControlMode = value
-            ' This applies only to columns that exist when the property is set. Columns generated
-            ' later by Fill or GenerateColumns are not touched.
+            ' This applies to the columns that exist when the property is set; GenerateColumns
+            ' applies it again to the columns it makes, and Fill a ShowData mode to those it binds.
             If Not DesignMode Then
                 ' Every mode other than ShowData makes all columns editable.
                 Select Case value
@@ -120,6 +120,7 @@ Public Class SelnoFenGrid
 
             ' Columns are prepared before binding, so the grid binds to the generated columns.
             Me.DataSource = ReturnedData
+            If _ControlMode = ObjectControl.ShowData Then SelnoFenControlMode = _ControlMode
             Cursor = Cursors.Default
         Catch ex As Exception
             ' The cursor is reset on the failure path too, before the exception is passed on.
@@ -198,6 +199,7 @@ Public Class SelnoFenGrid
                 NewCol.AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
                 MainView.Columns.Add(NewCol)
             Next
+            SelnoFenControlMode = _ControlMode
         Catch ex As Exception
             Throw
         End Try

@@ -33,10 +33,13 @@ Public Class GridTests
             Dim shown = grid.Controls.OfType(Of DataGridView).Single().Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).FormattedValue))
             Assert.Contains(unit.Description, shown)
             Assert.DoesNotContain(unit.ID.ToString(), shown)
-            ' Generated columns come from the layer's column captions, one for each field of the rows.
+            ' Generated columns come from the layer's column captions, one for each field of the rows,
+            ' and keep the grid's read-only mode.
+            grid.SelnoFenControlMode = ObjectControl.ShowData
             grid.SelnoFenAutoGenerateColumns = True
             grid.SelnoFenLoadData()
             Assert.Contains("Capacity", grid.MainGridView.Columns.Cast(Of GridColumn).Select(Function(c) c.FieldName))
+            Assert.All(grid.MainGridView.Columns.Cast(Of GridColumn), Sub(c) Assert.False(c.OptionsColumn.AllowEdit))
         Finally
             db.TaskUnitSchedules.DeleteOnSubmit(schedule)
             db.SubmitChanges()
