@@ -86,10 +86,11 @@ Public Class SelnoFenLookUpEditControl
 #End Region
 
     Private Sub UiSelnoFenLookUpEdit1_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiSelnoFenLookUpEdit1.EditValueChanged
-        ' The event is raised only while the value matches a row, so a value with no matching row
-        ' raises nothing.
+        ' A cleared value, or one with no matching row, is reported with no selected record.
         If Not SelectedObject Is Nothing Then
             RaiseEvent SelectValueChanged(SelectedObject, UiSelnoFenLookUpEdit1.EditValue)
+        Else
+            RaiseEvent SelectValueChanged(Nothing, UiSelnoFenLookUpEdit1.EditValue)
         End If
 
 

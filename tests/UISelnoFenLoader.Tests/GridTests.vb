@@ -92,6 +92,9 @@ Public Class GridTests
             control.SelectedValue = unit.ID
             Assert.Equal(unit.Description, CType(chosen, BI_TaskUnit).Description)
             Assert.Equal(unit.ID, control.SelectedValue)
+            ' A cleared value is reported too, with no row.
+            control.SelectedValue = Nothing
+            Assert.Null(chosen)
         Finally
             Rows.Remove(unit)
         End Try
