@@ -604,7 +604,8 @@ Public Class UIWhereCondition
             End If
             Me.Cursor = Cursors.WaitCursor
             Dim MaxValue As Integer = 1
-            If Not IsDBNull(DtConditions.Compute("Max(ExpNumber)", "IsSelected=false")) Then MaxValue = DtConditions.Compute("Max(ExpNumber)", "IsSelected=false")
+            Dim UnselectedMax As Object = DtConditions.Compute("Max(ExpNumber)", "IsSelected=false")
+            If Not IsDBNull(UnselectedMax) Then MaxValue = UnselectedMax
             For Each R As DataRow In DtConditions.Select("IsSelected=True")
 
                 R.Item("ExpNumber") = MaxValue + 1
