@@ -50,7 +50,7 @@ Public Class OwnerSanadLayer : Inherits ObjectLayer(Of DataAccessLayer.OwnerSana
                     ' receipt on a voucher not yet confirmed sets ConfirmDateAndTime, which removes
                     ' the voucher from CheckIsExistNotPaidOwnerSanad results; a confirmed voucher
                     ' keeps its confirming user and time.
-                    If CDbl(PropertyObject.FishNO) <> "0" And (From x In Db.OwnerSanads Where x.ID = PropertyObject.ID Select x.ConfirmDateAndTime).FirstOrDefault Is Nothing Then
+                    If CDbl(PropertyObject.FishNO) <> "0" AndAlso (From x In Db.OwnerSanads Where x.ID = PropertyObject.ID Select x.ConfirmDateAndTime).FirstOrDefault Is Nothing Then
                         PropertyObject.ConfirmUserFullName = (From x In Db.UserAgents Where x.ID = UserTableID Select x.FullName).FirstOrDefault
                         PropertyObject.ConfirmDateAndTime = GeneralObject.Today() & " " & GeneralObject.GetSimpleTimeNow()
                         PropertyObject.ConfirmIP = ""
