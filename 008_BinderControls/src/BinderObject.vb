@@ -452,14 +452,15 @@ Public Class BinderObject
             End If
 
             If IsNothing(p2) = False Then
-                ' Unlike SetInObject, empty text is not replaced with "0"; Convert.ToInt32("")
-                ' raises FormatException, which is rethrown.
+                ' As in SetInObject, empty text becomes "0" in the control itself.
                 If p2.PropertyType.ToString.Contains("Int32") Then
+                    If PControl.Text = "" Then PControl.Text = "0"
                     p2.SetValue(PObject, Convert.ToInt32(PControl.Text), Nothing)
                     ProccessControls.Add(PControl.Name)
                     ISChanged = True
 
                 ElseIf p2.PropertyType.ToString.Contains("Int64") Then
+                    If PControl.Text = "" Then PControl.Text = "0"
                     p2.SetValue(PObject, Convert.ToInt64(PControl.Text), Nothing)
                     ProccessControls.Add(PControl.Name)
                     ISChanged = True
@@ -498,6 +499,7 @@ Public Class BinderObject
 
 
                 ElseIf p2.PropertyType.ToString.Contains("Int16") Then
+                    If PControl.Text = "" Then PControl.Text = "0"
                     p2.SetValue(PObject, Convert.ToInt16(PControl.Text), Nothing)
                     ProccessControls.Add(PControl.Name)
                     ISChanged = True

@@ -94,6 +94,11 @@ Public Class BinderTests
         Assert.Equal(3, city.BI_Province1.BI_Country)
         Assert.Equal(2, city.OfficeBase1.MW_Validation)
         Assert.Equal(4S, city.OfficeBase1.BI_OfficeBaseType)
+        ' An empty box for a number of the new province stores zero, as the first pass does.
+        PnlItems.Controls("txtBI_Country").Text = ""
+        city = New BI_City
+        Call New BinderObject().Modify(Frm.Controls, city)
+        Assert.Equal(0, city.BI_Province1.BI_Country)
     End Sub
 
     <Fact>
