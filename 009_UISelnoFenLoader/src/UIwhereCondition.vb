@@ -302,13 +302,13 @@ Public Class UIWhereCondition
 
                 Case "like"
                     displayOperator = " شامل "
-                    ValueCmbStr = ValueCmbStr.Replace("@", "%")
+                    ValueCmbStr = System.Text.RegularExpressions.Regex.Replace(System.Text.RegularExpressions.Regex.Replace(ValueCmbStr, "^'@", "'%"), "@'$", "%'")
                 Case "is not null"
                     ValueCmbStr = ""
                 Case "is null"
                     ValueCmbStr = ""
                 Case Else
-                    ValueCmbStr = ValueCmbStr.Replace("@", "")
+                    ValueCmbStr = System.Text.RegularExpressions.Regex.Replace(ValueCmbStr, "^'@|@'$", "'")
 
             End Select
 

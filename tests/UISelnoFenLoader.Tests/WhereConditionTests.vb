@@ -74,6 +74,10 @@ Public Class WhereConditionTests
         Next
         Ui.Part(Of ToolStripButton)(where, "ToolStripButton5").PerformClick()
         Assert.Equal("( dbo.TaskUnitSchedule.BI_TaskUnit IS NULL And dbo.TaskUnitSchedule.StartTime IS Not NuLL )", Plain(where.ConditionExpression))
+        ' A value with an at sign, such as an email address, is compared as typed.
+        AddCondition(where, "dbo.TaskUnitSchedule.StartTime", 1, "a@b.ir")
+        AddCondition(where, "dbo.TaskUnitSchedule.EndTime", 1, "a@b", 8)
+        Assert.EndsWith("dbo.TaskUnitSchedule.StartTime = 'a@b.ir' And dbo.TaskUnitSchedule.EndTime Like '%a@b%'", Plain(where.ConditionExpression))
         Assert.Empty(Ui.Messages)
     End Sub
 
