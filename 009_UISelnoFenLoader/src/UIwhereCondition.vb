@@ -116,7 +116,7 @@ Public Class UIWhereCondition
                     lst = String.Concat(SplitSt)
                 End If
 
-                If Not Res.Contains(lst) Then
+                If Not ("," + Res).Contains("," + lst + ",") Then
                     Res += lst + ","
                 End If
             Next

@@ -103,6 +103,15 @@ Public Class WhereConditionTests
             Next
             Dim found = GeneralRule.GetData("Select " & where.GetSelectColumn() & " From " & where.FromCluse("TaskUnitSchedule") & " Where " & condition)
             Assert.Equal(unit.Description, found.Rows.Cast(Of DataRow).Single()("BI_TaskUnit"))
+            ' A column whose name begins one picked before it is selected too.
+            Dim extra As New UIWhereCondition
+            Ui.Show(extra)
+            extra.LoadControl("ProjectNIDExtraInformation")
+            For Each field In {"dbo.ProjectNIDExtraInformation.CommentDate", "dbo.ProjectNIDExtraInformation.Comment"}
+                Pick(Ui.Part(Of ListBoxControl)(extra, "LstSource"), field)
+                Ui.DoubleClick(Ui.Part(Of ListBoxControl)(extra, "LstSource"))
+            Next
+            Assert.Equal("ProjectNIDExtraInformation.CommentDate,ProjectNIDExtraInformation.Comment", extra.GetSelectColumn())
 
             ' A formula of one field, titled, through FrmFormula.
             Ui.OnDialog(Of FrmFormula)(
