@@ -302,13 +302,13 @@ Public Class UIWhereCondition
 
                 Case "like"
                     displayOperator = " شامل "
-                    ValueCmbStr = System.Text.RegularExpressions.Regex.Replace(System.Text.RegularExpressions.Regex.Replace(ValueCmbStr, "^'@", "'%"), "@'$", "%'")
+                    ValueCmbStr = System.Text.RegularExpressions.Regex.Replace(ValueCmbStr, "(?s)^'@(.*)@'$", "'%$1%'")
                 Case "is not null"
                     ValueCmbStr = ""
                 Case "is null"
                     ValueCmbStr = ""
                 Case Else
-                    ValueCmbStr = System.Text.RegularExpressions.Regex.Replace(ValueCmbStr, "^'@|@'$", "'")
+                    ValueCmbStr = System.Text.RegularExpressions.Regex.Replace(ValueCmbStr, "(?s)^'@(.*)@'$", "'$1'")
 
             End Select
 
